@@ -1,0 +1,28 @@
+Partial Class AddIcon
+    Inherits System.Windows.Forms.Button
+
+    'UserControl overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(AddIcon))
+        Me.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Image = CType(resources.GetObject("$this.Image"), System.Drawing.Bitmap)
+        Me.Size = New System.Drawing.Size(16, 16)
+
+    End Sub
+
+End Class

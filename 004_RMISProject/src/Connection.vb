@@ -1,0 +1,275 @@
+Imports System
+Imports System.Data
+Imports System.Security.Cryptography
+Imports System.Data.SqlClient
+Imports System.Data.OleDb
+Imports RMISProject.BaseDataLayer
+Public Class Connection
+    Inherits BaseDataLayer
+
+    Private RMISConn As New OleDbConnection(getConnectionString)
+    Private RMISCmd As New OleDbCommand
+    Private RMISTran As OleDbTransaction
+    Private RMISAdapter As OleDbDataAdapter
+    Private RMISpara As OleDbParameter
+
+
+    Public Sub New()
+        RMISCmd.Connection = RMISConn
+    End Sub
+    Public Function ExecuteCommand(ByVal cmdText As String) As Integer
+        Try
+            OpenConnection()
+            RMISCmd.CommandType = CommandType.Text
+            RMISCmd.CommandText = cmdText
+            RMISTran = RMISConn.BeginTransaction
+            RMISCmd.Transaction = RMISTran
+            ExecuteCommand = RMISCmd.ExecuteNonQuery
+            RMISTran.Commit()
+
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+            CloseConnection()
+        Finally
+            CloseConnection()
+            RMISCmd.Dispose()
+        End Try
+    End Function
+    Public Function ExecuteDataSet(ByVal cmdType As CommandType, ByVal strCmdText As String) As DataSet
+        RMISAdapter = New OleDb.OleDbDataAdapter
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISTran = RMISConn.BeginTransaction
+            RMISCmd.Transaction = RMISTran
+            RMISCmd.CommandText = strCmdText
+            RMISCmd.CommandType = cmdType
+            RMISAdapter = New OleDb.OleDbDataAdapter(RMISCmd)
+            RMISAdapter.Fill(ds)
+            Console.Write(ds)
+            RMISTran.Commit()
+            CloseConnection()
+            Return ds
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+
+
+        Finally
+            CloseConnection()
+        End Try
+    End Function
+
+    Public Function ExecuteReader(ByVal cmdText As String) As OleDbDataReader
+
+        RMISCmd.CommandType = CommandType.Text
+        RMISCmd.CommandText = cmdText
+
+        OpenConnection()
+        Try
+            ExecuteReader = RMISCmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Return ExecuteReader
+
+        Catch ex As Exception
+            CloseConnection()
+        End Try
+    End Function
+
+
+    Public Function ExecuteQuery(ByVal strCmdText As String) As DataSet
+        RMISAdapter = New OleDb.OleDbDataAdapter
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISCmd.CommandType = CommandType.Text
+            RMISCmd.CommandText = strCmdText
+            RMISTran = RMISConn.BeginTransaction
+            RMISCmd.Transaction = RMISTran
+            RMISAdapter = New OleDb.OleDbDataAdapter(RMISCmd)
+            RMISAdapter.Fill(ds)
+            Console.Write(ds)
+            RMISTran.Commit()
+            CloseConnection()
+            Return ds
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+
+
+        Finally
+            CloseConnection()
+        End Try
+    End Function
+
+    Public Function ExecuteSP(ByVal cmdText As String, ByVal Arrlst As ArrayList) As DataSet
+        Dim i, k As Integer
+
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISCmd.CommandType = CommandType.Text
+            RMISCmd.CommandText = cmdText
+            RMISTran = RMISConn.BeginTransaction
+            k = 0
+            For i = 0 To Arrlst.Count - 1 Step 2
+                RMISpara = New OleDbParameter
+                RMISpara.ParameterName = Arrlst(i)
+                RMISpara.Value = Arrlst(i + 1)
+                RMISCmd.Parameters.Add(Arrlst(i), OleDbType.VarChar, 100)
+                RMISCmd.Parameters.Item(k).Value = Arrlst(i + 1)
+                k = k + 1
+            Next
+            RMISCmd.Transaction = RMISTran
+            RMISAdapter = New OleDbDataAdapter(RMISCmd)
+            RMISAdapter.Fill(ds)
+            RMISTran.Commit()
+            Return ds
+
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+            CloseConnection()
+        Finally
+            CloseConnection()
+            RMISCmd.Dispose()
+        End Try
+    End Function
+
+    Public Function ExecuteDataTableInsert(Dt As DataTable, ByVal fldlst As ArrayList, ByVal vallst As ArrayList, ByVal query As String) As Integer
+        RMISAdapter = New OleDbDataAdapter
+        Dim i As Integer
+        Dim fld, anticatchno As String
+        Dim oledbtyp As OleDbType
+        Dim oledbsize As Integer
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISAdapter = New OleDbDataAdapter(RMISCmd)
+            RMISAdapter.InsertCommand = New OleDbCommand(query)
+            For i = 1 To fldlst.Count - 1
+                If vallst.Item(i).GetType.Name = "Int32" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 4
+                ElseIf vallst.Item(i).GetType.Name = "Int16" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 2
+                ElseIf vallst.Item(i).GetType.Name = "Int8" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 1
+                ElseIf vallst.Item(i).GetType.Name = "String" Then
+                    oledbtyp = OleDbType.VarChar
+                    oledbsize = 50
+                ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
+                    oledbtyp = OleDbType.Date
+                    oledbsize = 8
+                ElseIf vallst.Item(i).GetType.Name = "Double" Then
+                    oledbtyp = OleDbType.Numeric
+                    oledbsize = 9
+                End If
+                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
+            Next
+            RMISAdapter.InsertCommand.Connection = RMISConn
+            ExecuteDataTableInsert = RMISAdapter.Update(Dt)
+            Dt.AcceptChanges()
+            CloseConnection()
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+        Finally
+            CloseConnection()
+        End Try
+    End Function
+    Public Function ExecuteDataTableUpdate(Dt As DataTable, ByVal fldlst As ArrayList, ByVal vallst As ArrayList, ByVal query As String) As Integer
+        RMISAdapter = New OleDbDataAdapter
+        Dim i As Integer
+        Dim fld, anticatchno As String
+        Dim oledbtyp As OleDbType
+        Dim oledbsize As Integer
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISAdapter = New OleDbDataAdapter(RMISCmd)
+            RMISAdapter.InsertCommand = New OleDbCommand(query)
+            For i = 1 To fldlst.Count - 1
+                If vallst.Item(i).GetType.Name = "Int32" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 4
+                ElseIf vallst.Item(i).GetType.Name = "Int16" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 2
+                ElseIf vallst.Item(i).GetType.Name = "Int8" Then
+                    oledbtyp = OleDbType.Integer
+                    oledbsize = 1
+                ElseIf vallst.Item(i).GetType.Name = "Double" Then
+                    oledbtyp = OleDbType.Numeric
+                    oledbsize = 9
+                ElseIf vallst.Item(i).GetType.Name = "String" Then
+                    oledbtyp = OleDbType.VarChar
+                    oledbsize = 50
+                ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
+                    oledbtyp = OleDbType.Date
+                    oledbsize = 8
+                End If
+                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
+            Next
+            RMISAdapter.InsertCommand.Connection = RMISConn
+            ExecuteDataTableUpdate = RMISAdapter.Update(Dt)
+            Dt.AcceptChanges()
+            CloseConnection()
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+
+        Finally
+            CloseConnection()
+        End Try
+    End Function
+    Public Function ExecuteDeleteQuery(ByVal cmdText As String, ByVal Arrlst As ArrayList) As Integer
+        Dim i, k As Integer
+
+        Dim ds As New DataSet
+        Try
+            OpenConnection()
+            RMISCmd.CommandType = CommandType.StoredProcedure
+            RMISCmd.CommandText = cmdText
+            RMISTran = RMISConn.BeginTransaction
+            k = 0
+            For i = 0 To Arrlst.Count - 1 Step 2
+                RMISpara = New OleDbParameter
+                RMISpara.ParameterName = Arrlst(i)
+                RMISpara.Value = Arrlst(i + 1)
+                RMISCmd.Parameters.Add(Arrlst(i), OleDbType.VarChar, 100)
+                RMISCmd.Parameters.Item(k).Value = Arrlst(i + 1)
+                k = k + 1
+            Next
+            RMISCmd.Transaction = RMISTran
+            ExecuteDeleteQuery = RMISCmd.ExecuteNonQuery
+            RMISTran.Commit()
+        Catch ex As Exception
+            If (Not (RMISTran Is Nothing)) Then
+                RMISTran.Rollback()
+            End If
+            CloseConnection()
+        Finally
+            CloseConnection()
+            RMISCmd.Dispose()
+        End Try
+    End Function
+    Private Sub OpenConnection()
+        If (RMISConn.State = ConnectionState.Closed) Then
+            RMISConn.Open()
+        End If
+    End Sub
+    Private Sub CloseConnection()
+        If (RMISConn.State = ConnectionState.Open) Then
+            RMISConn.Close()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,34 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+
+Partial Public Class frmConnLogViw
+    Inherits System.Windows.Forms.Form
+    Public Const MF_DISABLED As Integer = &H2
+    Public Const MF_BYPOSITION As Integer = &H400
+    Declare Function RemoveMenu Lib "user32" (ByVal hMenu As Integer, ByVal nPosition As Integer, ByVal wFlags As Integer) As Integer
+    Declare Function GetSystemMenu Lib "user32.dll" (ByVal hwnd As System.IntPtr, ByVal bRevert As Boolean) As System.IntPtr
+    Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As Integer) As Integer
+
+
+    Function DisableMove(ByRef oForm As System.Windows.Forms.Form)
+        ' Position 1 of the default system menu is Move; removing it stops the window from being
+        ' dragged.
+        RemoveMenu(GetSystemMenu(oForm.Handle, False).ToInt32, 1, MF_BYPOSITION Or MF_DISABLED)
+        ' Redraw the menu bar so the change shows at once.
+        DrawMenuBar(oForm.Handle.ToInt32)
+    End Function
+
+    Private Sub frmConnLogViw_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Top = 10
+        Me.Left = 10
+        ' The window handle exists during Load, so the menu can be changed here.
+        DisableMove(Me)
+        fillListVw()
+    End Sub
+    Private Sub fillListVw()
+        Datagr.CaptionVisible = False
+        Datagr.PreferredColumnWidth = 500
+        Datagr.DataSource = common.DTconnlog
+    End Sub
+End Class

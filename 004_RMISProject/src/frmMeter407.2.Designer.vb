@@ -1,0 +1,57 @@
+Partial Class frmMeter407
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents T34 As CommonControls.Textbox
+    Friend WithEvents T33 As CommonControls.Textbox
+    Friend WithEvents T32 As CommonControls.Textbox
+    Friend WithEvents T31 As CommonControls.Textbox
+    Friend WithEvents T30 As CommonControls.Textbox
+    Friend WithEvents T29 As CommonControls.Textbox
+    Friend WithEvents T28 As CommonControls.Textbox
+    Friend WithEvents T24 As CommonControls.Textbox
+    Friend WithEvents Label38 As CommonControls.Label
+    Friend WithEvents Label39 As CommonControls.Label
+    Friend WithEvents Label40 As CommonControls.Label
+    Friend WithEvents Label41 As CommonControls.Label
+    Friend WithEvents Label42 As CommonControls.Label
+    Friend WithEvents Label43 As CommonControls.Label
+    Friend WithEvents Label44 As CommonControls.Label
+    Friend WithEvents Label45 As CommonControls.Label
+    Friend WithEvents Label46 As CommonControls.Label
+    Friend WithEvents Label47 As CommonControls.Label
+    Friend WithEvents T23 As CommonControls.Textbox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T42 As CommonControls.Textbox
+    Friend WithEvents T41 As CommonControls.Textbox
+    Friend WithEvents T40 As CommonControls.Textbox
+    Friend WithEvents T27 As CommonControls.Textbox
+    Friend WithEvents T26 As CommonControls.Textbox
+    Friend WithEvents T25 As CommonControls.Textbox
+    Friend WithEvents T39 As CommonControls.Textbox
+    Friend WithEvents T38 As CommonControls.Textbox
+    Friend WithEvents T37 As CommonControls.Textbox
+    Friend WithEvents Label48 As CommonControls.Label
+    Friend WithEvents Label49 As CommonControls.Label
+    Friend WithEvents Label50 As CommonControls.Label
+    Friend WithEvents Label51 As CommonControls.Label
+    Friend WithEvents Label52 As CommonControls.Label
+    Friend WithEvents Label53 As CommonControls.Label
+    Friend WithEvents Label54 As CommonControls.Label
+    Friend WithEvents Label55 As CommonControls.Label
+    Friend WithEvents Label56 As CommonControls.Label
+    Friend WithEvents Label57 As CommonControls.Label
+    Friend WithEvents T36 As CommonControls.Textbox
+    Friend WithEvents Label59 As CommonControls.Label
+    Friend WithEvents txtTotal As CommonControls.Textbox
+    Friend WithEvents GroupBox22 As CommonControls.GroupBox
+    Friend WithEvents R471 As CommonControls.RadioButton
+    Friend WithEvents R470 As CommonControls.RadioButton
+    Friend WithEvents GroupBox19 As CommonControls.GroupBox
+    Friend WithEvents R241 As CommonControls.RadioButton
+    Friend WithEvents R231 As CommonControls.RadioButton
+    Friend WithEvents R230 As CommonControls.RadioButton
+    Friend WithEvents GroupBox18 As CommonControls.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents R461 As CommonControls.RadioButton
+    Friend WithEvents R460 As CommonControls.RadioButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMeterValue103
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents R3_5_0 As CommonControls.RadioButton
+    Friend WithEvents GroupBox20 As CommonControls.GroupBox
+    Friend WithEvents T16 As CommonControls.Textbox
+    Friend WithEvents R4_1_1 As CommonControls.RadioButton
+    Friend WithEvents R4_1_0 As CommonControls.RadioButton
+    Friend WithEvents GroupBox22 As CommonControls.GroupBox
+    Friend WithEvents R4_7_1 As CommonControls.RadioButton
+    Friend WithEvents R4_7_0 As CommonControls.RadioButton
+    Friend WithEvents GroupBox19 As CommonControls.GroupBox
+    Friend WithEvents R3_4_1 As CommonControls.RadioButton
+    Friend WithEvents R3_3_1 As CommonControls.RadioButton
+    Friend WithEvents R3_3_0 As CommonControls.RadioButton
+    Friend WithEvents GroupBox18 As CommonControls.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents R4_6_1 As CommonControls.RadioButton
+    Friend WithEvents R4_6_0 As CommonControls.RadioButton
+    Friend WithEvents T17 As CommonControls.Textbox
+    Friend WithEvents R4_4_1 As CommonControls.RadioButton
+    Friend WithEvents R4_4_0 As CommonControls.RadioButton
+    Friend WithEvents Label59 As CommonControls.Label
+    Friend WithEvents txtTotal As CommonControls.Textbox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T42 As CommonControls.Textbox
+    Friend WithEvents T41 As CommonControls.Textbox
+    Friend WithEvents T40 As CommonControls.Textbox
+    Friend WithEvents T27 As CommonControls.Textbox
+    Friend WithEvents T26 As CommonControls.Textbox
+    Friend WithEvents T25 As CommonControls.Textbox
+    Friend WithEvents T39 As CommonControls.Textbox
+    Friend WithEvents T38 As CommonControls.Textbox
+    Friend WithEvents T37 As CommonControls.Textbox
+    Friend WithEvents Label48 As CommonControls.Label
+    Friend WithEvents Label49 As CommonControls.Label
+    Friend WithEvents Label50 As CommonControls.Label
+    Friend WithEvents Label51 As CommonControls.Label
+    Friend WithEvents Label52 As CommonControls.Label
+    Friend WithEvents Label53 As CommonControls.Label
+    Friend WithEvents Label54 As CommonControls.Label
+    Friend WithEvents Label55 As CommonControls.Label
+    Friend WithEvents Label56 As CommonControls.Label
+    Friend WithEvents Label57 As CommonControls.Label
+    Friend WithEvents T36 As CommonControls.Textbox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T35 As CommonControls.Textbox
+    Friend WithEvents T34 As CommonControls.Textbox
+    Friend WithEvents T33 As CommonControls.Textbox
+    Friend WithEvents T32 As CommonControls.Textbox
+    Friend WithEvents T31 As CommonControls.Textbox
+    Friend WithEvents T30 As CommonControls.Textbox
+    Friend WithEvents T29 As CommonControls.Textbox
+    Friend WithEvents T28 As CommonControls.Textbox
+    Friend WithEvents T24 As CommonControls.Textbox
+End Class

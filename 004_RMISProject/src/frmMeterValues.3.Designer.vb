@@ -1,0 +1,64 @@
+Imports CommonControls
+Partial Class frmMeterValues
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblUn As CommonControls.Label
+    Friend WithEvents GroupBox4 As CommonControls.GroupBox
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T12 As CommonControls.Textbox
+    Friend WithEvents T5 As CommonControls.Textbox
+    Friend WithEvents T20 As CommonControls.Textbox
+    Friend WithEvents T4 As CommonControls.Textbox
+    Friend WithEvents T6 As CommonControls.Textbox
+    Friend WithEvents Label24 As CommonControls.Label
+    Friend WithEvents Label25 As CommonControls.Label
+    Friend WithEvents Label26 As CommonControls.Label
+    Friend WithEvents Label27 As CommonControls.Label
+    Friend WithEvents Label28 As CommonControls.Label
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T18 As CommonControls.Textbox
+    Friend WithEvents T17 As CommonControls.Textbox
+    Friend WithEvents T25_1 As CommonControls.Textbox
+    Friend WithEvents T27 As CommonControls.Textbox
+    Friend WithEvents T24_1 As CommonControls.Textbox
+    Friend WithEvents Label34 As CommonControls.Label
+    Friend WithEvents Label35 As CommonControls.Label
+    Friend WithEvents lbl8 As CommonControls.Label
+    Friend WithEvents Label37 As CommonControls.Label
+    Friend WithEvents Label38 As CommonControls.Label
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T32 As CommonControls.Textbox
+    Friend WithEvents T9 As CommonControls.Textbox
+    Friend WithEvents T8 As CommonControls.Textbox
+    Friend WithEvents T16_1 As CommonControls.Textbox
+    Friend WithEvents T26 As CommonControls.Textbox
+    Friend WithEvents Label29 As CommonControls.Label
+    Friend WithEvents Label30 As CommonControls.Label
+    Friend WithEvents Label31 As CommonControls.Label
+    Friend WithEvents Label32 As CommonControls.Label
+    Friend WithEvents Label33 As CommonControls.Label
+    Friend WithEvents Label44 As CommonControls.Label
+    Friend WithEvents Label45 As CommonControls.Label
+    Friend WithEvents lbl9 As CommonControls.Label
+    Friend WithEvents Label41 As CommonControls.Label
+    Friend WithEvents Label42 As CommonControls.Label
+    Friend WithEvents Label39 As CommonControls.Label
+    Friend WithEvents T19 As CommonControls.Textbox
+    Friend WithEvents GroupBox5 As CommonControls.GroupBox
+    Friend WithEvents lbl7 As CommonControls.Label
+    Friend WithEvents lbl6 As CommonControls.Label
+    Friend WithEvents lbl5 As CommonControls.Label
+    Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T25 As CommonControls.Textbox
+    Friend WithEvents T24 As CommonControls.Textbox
+    Friend WithEvents T16 As CommonControls.Textbox
+    Friend WithEvents T71 As CommonControls.Textbox
+    Friend WithEvents Label53 As CommonControls.Label
+    Friend WithEvents lbl4 As CommonControls.Label
+    Friend WithEvents lbl3 As CommonControls.Label
+    Friend WithEvents btnClose As CommonControls.Button
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T40 As CommonControls.Textbox
+    Friend WithEvents T39 As CommonControls.Textbox
+    Friend WithEvents T38 As CommonControls.Textbox
+End Class
