@@ -2,7 +2,6 @@ Imports System.ComponentModel
 Imports System.ComponentModel.Design
 Imports System.Resources
 Imports System.Drawing.Design
-Public Delegate Sub SelectedTabPageChangeEventHandler(ByVal sender As Object, ByVal e As TabPageChangeEventArgs)
 
 Public Class TabControlEX
     Inherits TabControl

@@ -349,14 +349,14 @@ Public Class RUNNINGINSTANCELIB
 
     Public Shared Function CheckRunningInstance(ByVal StrEXEName As String) As Boolean
         Dim StrLockPath As String = Application.StartupPath & "\Instance.txt"
-        Dim LockFile As IO.FileStream
+        Dim LockFile As System.IO.FileStream
         Dim Proc As Process()
         Dim WndHandle As Long
 
         Try
             System.Threading.Monitor.Enter(StrLockPath)
 
-            If IO.File.Exists(StrLockPath) Then
+            If System.IO.File.Exists(StrLockPath) Then
                 Proc = System.Diagnostics.Process.GetProcessesByName(StrEXEName)
 
                 If Proc.Length > 1 Then
@@ -370,7 +370,7 @@ Public Class RUNNINGINSTANCELIB
                     Exit Function
                 End If
             Else
-                LockFile = New IO.FileStream(StrLockPath, IO.FileMode.Create)
+                LockFile = New System.IO.FileStream(StrLockPath, System.IO.FileMode.Create)
             End If
         Catch exp As Exception
             CheckRunningInstance = True

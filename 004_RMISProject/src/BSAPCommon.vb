@@ -106,4 +106,23 @@ Public Class BSAPCommon
     Public Shared G_Response As String
     Public Shared CoilLst As Boolean = False
     Public Shared CoilLstChange As Boolean = False
+    ''' <summary>
+    ''' False for TeleCorrector and TeleFlow, True for the other Bristol products; set from the
+    ''' node's product when a session starts.
+    ''' </summary>
+    Public Shared MICROFLOW As Boolean
+    ''' <summary>
+    ''' esc and A_DLE are the names the session code gives DLE where it collapses a doubled DLE.
+    ''' </summary>
+    Public Const esc As Integer = DLE
+    Public Const A_DLE As Integer = DLE
 End Class
+
+''' <summary>
+''' Tags of the session trees' group nodes, apart from the stream numbers that tag stream nodes.
+''' </summary>
+Public Enum CheckNode
+    Util = -1
+    Analysis = -2
+    SMS = -3
+End Enum

@@ -5,6 +5,14 @@ Imports RMISConstant
 ''' node's settings are held at a time.
 ''' </summary>
 Public Class common
+    ''' <summary>
+    ''' The session's port, RMISMain.objComm, under the bare name the session forms use.
+    ''' </summary>
+    Public Shared ReadOnly Property objComm() As MSCommLib.MSComm
+        Get
+            Return RMISMain.objComm
+        End Get
+    End Property
     Public Shared connected As Boolean = False
     Public Shared wait_time As Double = 500
     Public Shared Log_Create As Boolean = False
@@ -526,12 +534,9 @@ Public Class ROCCommon
     Public Shared ROCSGroup As Integer = &H1
     Public Shared ROCUname As String = "LOI"
     Public Shared ROCPwd As Integer = &H3E8
-    Public Shared crcres As Long
     Public Shared ROCOpCode As Integer
     Public Shared ROCPtType As Integer
     Public Shared ROCTotPara As Integer
-    Public Shared crc_lo As Integer
-    Public Shared crc_hi As Integer
     Public Shared R_AI As Integer
     Public Shared R_AO As Integer
     Public Shared R_DI As Integer

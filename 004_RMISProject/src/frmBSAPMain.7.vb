@@ -229,10 +229,10 @@ Partial Public Class frmBSAPMain
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
-            ' Stopping the timer first makes each start produce a single MonEvent.
+            ' Stopping the timer first makes each start produce a single Mon event.
             Timer1.Stop()
             Timer1.Enabled = False
-            RaiseEvent MonEvent()
+            RaiseEvent Mon()
 
         Catch ex As Exception
             Common.SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)

@@ -8,8 +8,8 @@ Partial Public Class frmBSAPMain
 
     '=================================================
 
-    Private Delegate Sub MonEventHandler()
-    Private Delegate Sub showDisEventHandler()
+    Public Delegate Sub MonEventHandler()
+    Public Delegate Sub showDisEventHandler()
 
     ''' <summary>
     ''' Builds the navigation tree. Stream nodes carry the stream number, their group nodes carry

@@ -77,12 +77,6 @@ Partial Public Class frmBSAPMain
     ''' </summary>
     Public Shared start_count As Integer
     Public Shared end_count As Integer
-    ''' <summary>
-    ''' These events are Shared, so the class holds every subscriber's delegate for the life of the
-    ''' application. A subscriber must remove its handler, or it is never collected.
-    ''' </summary>
-    Public Shared Event MonEvent As MonEventHandler
-    Public Shared Event showDisEvent As showDisEventHandler
     Dim IsMonitor As Boolean
     Dim collectMonitorData As Boolean = False
     ''' <summary>

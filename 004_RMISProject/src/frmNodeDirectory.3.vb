@@ -374,7 +374,7 @@ bristol_rtu_offline:
 
             BSAPCommon.want_signal_name = True
             ' When not connected, GetRTUVar keeps its default of False.
-            If BSAPCommon.connected = True Then
+            If common.connected = True Then
                 If BSAPCommon.MICROFLOW = False Then
                     ' For units other than MICROFLOW, the stream values already in Aga_stream are
                     ' copied into the table instead of being read from the RTU.

@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 Partial Public Class frmusBSAPMain
     Inherits System.Windows.Forms.Form
 
-    Private Delegate Sub MonEventHandler()
+    Public Delegate Sub MonEventHandler()
 
     Public Sub PanelShow()
         Try
@@ -239,7 +239,7 @@ Partial Public Class frmusBSAPMain
             SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)
         End Try
     End Sub
-    Private Delegate Sub showDisEventHandler()
+    Public Delegate Sub showDisEventHandler()
     Private Sub FormShow(ByRef obj As Object)
         Try
             PnlLoad.Visible = True
