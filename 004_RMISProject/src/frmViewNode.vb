@@ -68,7 +68,7 @@ Public Class frmViewNode
     End Sub
     Private Sub lsvNode_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lsvNode.MouseUp
         Try
-            If e.Button = Windows.Forms.MouseButtons.Right Then
+            If e.Button = System.Windows.Forms.MouseButtons.Right Then
                 ' With no row selected, SelectedIndices(0) throws and the Catch logs it, so no
                 ' menu is shown.
                 If lsvNode.Items(lsvNode.SelectedIndices(0)).SubItems(1).Text <> "" Then

@@ -1,0 +1,59 @@
+Imports Xunit
+Imports RMISConstant
+
+' Rules of the three libraries that the forms rest on.
+Public Class ConstantsAndControlsTests
+
+    <Fact>
+    Public Sub FormsOpenedInOneModeNameTestTheSameModeUnderAnother()
+        ' RMISMain opens frmNodeConfiguration with NEW_MODE and the form tests OP_NEW; the node
+        ' directory opens it with MODIFY_ENTRY and the form tests OP_EDIT.
+        Assert.Equal(OPMODE.OP_NEW, OPMODE.NEW_MODE)
+        Assert.Equal(OPMODE.OP_EDIT, OPMODE.MODIFY_ENTRY)
+        Assert.NotEqual(OPMODE.OP_NEW, OPMODE.OP_EDIT)
+        ' A mode never assigned is ADD, the new-entry mode of every form.
+        Dim unset As OPMODE
+        Assert.Equal(OPMODE.InsertMode, unset)
+        Assert.Equal(OPMODE.ADDNEW, unset)
+        Assert.Equal(OPMODE.EDIT, OPMODE.UPDATE)
+    End Sub
+
+    <Fact>
+    Public Sub TabControlKeepsThePageWhenTheChangeIsCancelled()
+        Dim tabs As New TestTabs()
+        tabs.TabPages.Add(New TabPage("one"))
+        tabs.TabPages.Add(New TabPage("two"))
+        tabs.SelectedIndex = 0
+        AddHandler tabs.SelectedIndexChanging, Sub(s, e) e.Cancel = (e.NextTab.Text = "two")
+        tabs.Change(tabs.TabPages(1))
+        Assert.Equal(0, tabs.SelectedIndex)
+        tabs.TabPages.Add(New TabPage("three"))
+        tabs.Change(tabs.TabPages(2))
+        Assert.Equal(2, tabs.SelectedIndex)
+    End Sub
+
+    Private Class TestTabs
+        Inherits CommonControls.TabControlEX
+        Public Sub Change(ByVal nextTab As TabPage)
+            OnSelectedIndexChanging(New CommonControls.TabPageChangeEventArgs(SelectedTab, nextTab))
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub CheckAllFlagsAPartlyFilledMaskedBoxButNotAFullOne()
+        Using frm As New Form
+            Dim phone As New CommonLib.FlexMaskEditBox()
+            phone.Mask = "(###)###-####"
+            phone.MaxLength = 10
+            phone.ErrorMessage = "Phone"
+            frm.Controls.Add(phone)
+            Dim er As New ErrorProvider()
+            phone.MaskCharInclude = False
+            phone.Text = "12345"
+            Assert.False(CommonLib.CTRL.checkall(frm, er, True))
+            Assert.Equal("Phone Field Is Invalid", er.GetError(phone))
+            phone.Text = "1234567890"
+            Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+        End Using
+    End Sub
+End Class
