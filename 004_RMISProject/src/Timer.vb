@@ -1,6 +1,5 @@
 Public Class Timer
 
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
     Private Shared lpti As Long
     Private ms_last_time() As Double
     Private ms_remaining() As Double

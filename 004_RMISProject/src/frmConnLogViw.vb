@@ -6,9 +6,6 @@ Partial Public Class frmConnLogViw
     Inherits System.Windows.Forms.Form
     Public Const MF_DISABLED As Integer = &H2
     Public Const MF_BYPOSITION As Integer = &H400
-    Declare Function RemoveMenu Lib "user32" (ByVal hMenu As Integer, ByVal nPosition As Integer, ByVal wFlags As Integer) As Integer
-    Declare Function GetSystemMenu Lib "user32.dll" (ByVal hwnd As System.IntPtr, ByVal bRevert As Boolean) As System.IntPtr
-    Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As Integer) As Integer
 
 
     Function DisableMove(ByRef oForm As System.Windows.Forms.Form)
