@@ -183,7 +183,7 @@ Public Class DilConnection
     Private Function COMdetect() As Boolean
         Try
 
-            Dim ports As String() = IO.Ports.SerialPort.GetPortNames()
+            Dim ports As String() = MSCommLib.MSComm.GetPortNames()
             cmbCOM.Items.Clear()
             cmbCOM.Items.Add("AUTO")
             cmbCOM.SelectedIndex = 0

@@ -63,7 +63,7 @@ Public Class frmNodeConfiguration
         Try
             'added for reading comm port list
             Dim portList() As String
-            portList = System.IO.Ports.SerialPort.GetPortNames
+            portList = MSCommLib.MSComm.GetPortNames
 
             Dim Current As String = cmbComm.Text
 
