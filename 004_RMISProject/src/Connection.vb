@@ -7,11 +7,11 @@ Imports RMISProject.BaseDataLayer
 Public Class Connection
     Inherits BaseDataLayer
 
-    Private RMISConn As New OleDbConnection(getConnectionString)
-    Private RMISCmd As New OleDbCommand
-    Private RMISTran As OleDbTransaction
-    Private RMISAdapter As OleDbDataAdapter
-    Private RMISpara As OleDbParameter
+    Private RMISConn As New SqliteConnection(getConnectionString)
+    Private RMISCmd As New SqliteCommand
+    Private RMISTran As SqliteTransaction
+    Private RMISAdapter As SqliteDataAdapter
+    Private RMISpara As SqliteParameter
 
 
     Public Sub New()
@@ -38,7 +38,7 @@ Public Class Connection
         End Try
     End Function
     Public Function ExecuteDataSet(ByVal cmdType As CommandType, ByVal strCmdText As String) As DataSet
-        RMISAdapter = New OleDb.OleDbDataAdapter
+        RMISAdapter = New SqliteDataAdapter
         Dim ds As New DataSet
         Try
             OpenConnection()
@@ -46,7 +46,7 @@ Public Class Connection
             RMISCmd.Transaction = RMISTran
             RMISCmd.CommandText = strCmdText
             RMISCmd.CommandType = cmdType
-            RMISAdapter = New OleDb.OleDbDataAdapter(RMISCmd)
+            RMISAdapter = New SqliteDataAdapter(RMISCmd)
             RMISAdapter.Fill(ds)
             Console.Write(ds)
             RMISTran.Commit()
@@ -63,7 +63,7 @@ Public Class Connection
         End Try
     End Function
 
-    Public Function ExecuteReader(ByVal cmdText As String) As OleDbDataReader
+    Public Function ExecuteReader(ByVal cmdText As String) As SqliteDataReader
 
         RMISCmd.CommandType = CommandType.Text
         RMISCmd.CommandText = cmdText
@@ -80,7 +80,7 @@ Public Class Connection
 
 
     Public Function ExecuteQuery(ByVal strCmdText As String) As DataSet
-        RMISAdapter = New OleDb.OleDbDataAdapter
+        RMISAdapter = New SqliteDataAdapter
         Dim ds As New DataSet
         Try
             OpenConnection()
@@ -88,7 +88,7 @@ Public Class Connection
             RMISCmd.CommandText = strCmdText
             RMISTran = RMISConn.BeginTransaction
             RMISCmd.Transaction = RMISTran
-            RMISAdapter = New OleDb.OleDbDataAdapter(RMISCmd)
+            RMISAdapter = New SqliteDataAdapter(RMISCmd)
             RMISAdapter.Fill(ds)
             Console.Write(ds)
             RMISTran.Commit()
@@ -112,19 +112,19 @@ Public Class Connection
         Try
             OpenConnection()
             RMISCmd.CommandType = CommandType.Text
-            RMISCmd.CommandText = cmdText
+            RMISCmd.CommandText = SavedQuery(cmdText)
             RMISTran = RMISConn.BeginTransaction
             k = 0
             For i = 0 To Arrlst.Count - 1 Step 2
-                RMISpara = New OleDbParameter
+                RMISpara = New SqliteParameter
                 RMISpara.ParameterName = Arrlst(i)
                 RMISpara.Value = Arrlst(i + 1)
-                RMISCmd.Parameters.Add(Arrlst(i), OleDbType.VarChar, 100)
+                RMISCmd.Parameters.Add(Arrlst(i), DbType.String, 100)
                 RMISCmd.Parameters.Item(k).Value = Arrlst(i + 1)
                 k = k + 1
             Next
             RMISCmd.Transaction = RMISTran
-            RMISAdapter = New OleDbDataAdapter(RMISCmd)
+            RMISAdapter = New SqliteDataAdapter(RMISCmd)
             RMISAdapter.Fill(ds)
             RMISTran.Commit()
             Return ds
@@ -141,34 +141,34 @@ Public Class Connection
     End Function
 
     Public Function ExecuteDataTableInsert(Dt As DataTable, ByVal fldlst As ArrayList, ByVal vallst As ArrayList, ByVal query As String) As Integer
-        RMISAdapter = New OleDbDataAdapter
+        RMISAdapter = New SqliteDataAdapter
         Dim i As Integer
         Dim fld, anticatchno As String
-        Dim oledbtyp As OleDbType
+        Dim oledbtyp As DbType
         Dim oledbsize As Integer
         Dim ds As New DataSet
         Try
             OpenConnection()
-            RMISAdapter = New OleDbDataAdapter(RMISCmd)
-            RMISAdapter.InsertCommand = New OleDbCommand(query)
+            RMISAdapter = New SqliteDataAdapter(RMISCmd)
+            RMISAdapter.InsertCommand = New SqliteCommand(query)
             For i = 1 To fldlst.Count - 1
                 If vallst.Item(i).GetType.Name = "Int32" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 4
                 ElseIf vallst.Item(i).GetType.Name = "Int16" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 2
                 ElseIf vallst.Item(i).GetType.Name = "Int8" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 1
                 ElseIf vallst.Item(i).GetType.Name = "String" Then
-                    oledbtyp = OleDbType.VarChar
+                    oledbtyp = DbType.String
                     oledbsize = 50
                 ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
-                    oledbtyp = OleDbType.Date
+                    oledbtyp = DbType.DateTime
                     oledbsize = 8
                 ElseIf vallst.Item(i).GetType.Name = "Double" Then
-                    oledbtyp = OleDbType.Numeric
+                    oledbtyp = DbType.Decimal
                     oledbsize = 9
                 End If
                 RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
@@ -186,34 +186,34 @@ Public Class Connection
         End Try
     End Function
     Public Function ExecuteDataTableUpdate(Dt As DataTable, ByVal fldlst As ArrayList, ByVal vallst As ArrayList, ByVal query As String) As Integer
-        RMISAdapter = New OleDbDataAdapter
+        RMISAdapter = New SqliteDataAdapter
         Dim i As Integer
         Dim fld, anticatchno As String
-        Dim oledbtyp As OleDbType
+        Dim oledbtyp As DbType
         Dim oledbsize As Integer
         Dim ds As New DataSet
         Try
             OpenConnection()
-            RMISAdapter = New OleDbDataAdapter(RMISCmd)
-            RMISAdapter.InsertCommand = New OleDbCommand(query)
+            RMISAdapter = New SqliteDataAdapter(RMISCmd)
+            RMISAdapter.InsertCommand = New SqliteCommand(query)
             For i = 1 To fldlst.Count - 1
                 If vallst.Item(i).GetType.Name = "Int32" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 4
                 ElseIf vallst.Item(i).GetType.Name = "Int16" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 2
                 ElseIf vallst.Item(i).GetType.Name = "Int8" Then
-                    oledbtyp = OleDbType.Integer
+                    oledbtyp = DbType.Int32
                     oledbsize = 1
                 ElseIf vallst.Item(i).GetType.Name = "Double" Then
-                    oledbtyp = OleDbType.Numeric
+                    oledbtyp = DbType.Decimal
                     oledbsize = 9
                 ElseIf vallst.Item(i).GetType.Name = "String" Then
-                    oledbtyp = OleDbType.VarChar
+                    oledbtyp = DbType.String
                     oledbsize = 50
                 ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
-                    oledbtyp = OleDbType.Date
+                    oledbtyp = DbType.DateTime
                     oledbsize = 8
                 End If
                 RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
@@ -237,15 +237,15 @@ Public Class Connection
         Dim ds As New DataSet
         Try
             OpenConnection()
-            RMISCmd.CommandType = CommandType.StoredProcedure
-            RMISCmd.CommandText = cmdText
+            RMISCmd.CommandType = CommandType.Text
+            RMISCmd.CommandText = SavedQuery(cmdText)
             RMISTran = RMISConn.BeginTransaction
             k = 0
             For i = 0 To Arrlst.Count - 1 Step 2
-                RMISpara = New OleDbParameter
+                RMISpara = New SqliteParameter
                 RMISpara.ParameterName = Arrlst(i)
                 RMISpara.Value = Arrlst(i + 1)
-                RMISCmd.Parameters.Add(Arrlst(i), OleDbType.VarChar, 100)
+                RMISCmd.Parameters.Add(Arrlst(i), DbType.String, 100)
                 RMISCmd.Parameters.Item(k).Value = Arrlst(i + 1)
                 k = k + 1
             Next
@@ -261,6 +261,20 @@ Public Class Connection
             CloseConnection()
             RMISCmd.Dispose()
         End Try
+    End Function
+    ''' <summary>
+    ''' Jet ran a saved query by its name ("q_name" or "Select * from q_name"); SQLite holds none,
+    ''' so its SQL is read from tSavedQuery (Database/RMIS.sql) and runs in place of the name. Its
+    ''' parameters are ? marks, bound by position whatever names the caller gives them.
+    ''' </summary>
+    Private Function SavedQuery(ByVal cmdText As String) As String
+        Dim qName As String = Trim(cmdText)
+        If qName.ToLower.StartsWith("select * from ") Then qName = Trim(qName.Substring(14))
+        Dim qCmd As New SqliteCommand("select sql from tSavedQuery where name = @name", RMISConn)
+        qCmd.Parameters.AddWithValue("@name", qName)
+        Dim qSql As Object = qCmd.ExecuteScalar
+        If qSql Is Nothing OrElse IsDBNull(qSql) Then Return cmdText
+        Return qSql.ToString
     End Function
     Private Sub OpenConnection()
         If (RMISConn.State = ConnectionState.Closed) Then

@@ -21,6 +21,7 @@ Public Class DAL
         Dim nowval As String
         For i = 1 To Vallst.Count - 1
             nowval = Vallst.Item(i).ToString
+            If TypeOf Vallst.Item(i) Is DateTime Then nowval = Format(Vallst.Item(i), "yyyy-MM-dd HH:mm:ss")
             If (i = 1) Then
                 If (Vallst.Item(i).GetType.Name = "String" Or Vallst.Item(i).GetType.Name = "DateTime") Then
                     qry = qry & "'" & Trim$(Replace(nowval, "'", "''")) & "'"
@@ -61,6 +62,7 @@ Public Class DAL
         Dim qry As String = ""
         qry = "Update " & TBLName & " set "
         For i = 1 To FLDLst.Count - 1
+            If TypeOf ValLst.Item(i) Is DateTime Then ValLst.Item(i) = Format(ValLst.Item(i), "yyyy-MM-dd HH:mm:ss")
             If (i = 1) Then
                 If (ValLst.Item(i).GetType.Name = "String" Or ValLst.Item(i).GetType.Name = "DateTime") Then
                     qry = qry & FLDLst.Item(i).ToString & " = " & "'" & Replace(ValLst.Item(i).ToString, "'", "''") & "'"
@@ -109,9 +111,9 @@ Public Class DAL
         qry = qry & ") values ("
         For i = 1 To fldlst.Count - 1
             If i = 1 Then
-                qry = qry & fldlst.Item(i).ToString
+                qry = qry & "@" & fldlst.Item(i).ToString
             Else
-                qry = qry & "," & fldlst.Item(i).ToString
+                qry = qry & ",@" & fldlst.Item(i).ToString
             End If
         Next
         qry = qry & ")"

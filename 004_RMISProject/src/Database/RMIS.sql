@@ -1,0 +1,523 @@
+-- RMIS database for SQLite, in place of the Access file RMIS.mdb that the code opened through Jet.
+-- The build makes Database/RMIS.db beside the exe from this file when that file is absent
+-- (sqlite3 RMIS.db < RMIS.sql); an existing RMIS.db keeps its user data.
+-- Tables: every table named in RMISConstant.Constants (TBL*) and every literal table name in the
+-- code, with the columns that the t*.vb row classes (FieldName lists), the Rows(i)("name") reads,
+-- the filters and the INSERT/UPDATE statements of the code use. The first field of each row class
+-- is the AutoNumber that DAL skips (INTEGER PRIMARY KEY AUTOINCREMENT). Declared types are those
+-- that make Mono.Data.Sqlite give back what Jet gave: BOOLEAN (Yes/No), DATETIME (Date/Time,
+-- stored as yyyy-MM-dd HH:mm:ss text), DOUBLE, INTEGER, TEXT. Text compares without regard to case,
+-- as Jet did (COLLATE NOCASE).
+-- Saved queries: Jet ran "Select * from q_name" and the stored procedure "q_name" itself; SQLite
+-- keeps no parameterised view, so tSavedQuery holds each saved query's SQL under its name, and
+-- Connection.vb runs that SQL in place of the name. Parameters are "?" marks, bound by position in
+-- the order the callers add them (as Jet bound them), whatever names the callers give.
+-- No licence row and no user: frmLicence registers the licence, frmLogin creates Admin.
+
+PRAGMA foreign_keys = OFF;
+BEGIN TRANSACTION;
+
+-- ---------------------------------------------------------------- main window, users, settings
+CREATE TABLE tUser (                        -- tUser.vb
+    UserId      INTEGER PRIMARY KEY AUTOINCREMENT,
+    FirstName   TEXT COLLATE NOCASE,
+    LastName    TEXT COLLATE NOCASE,
+    UserName    TEXT COLLATE NOCASE,
+    Passwrd     TEXT);
+CREATE TABLE tRights (                      -- frmUser.loadrights, qUserRight
+    NodeNumber  INTEGER PRIMARY KEY,
+    NodeName    TEXT COLLATE NOCASE,
+    NodeLevel   INTEGER,
+    NodeParent  INTEGER);
+CREATE TABLE tUserRight (                   -- tUserRights.vb (TableName tUserRight)
+    UserRightId INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserId      INTEGER,
+    RightId     INTEGER,
+    Rights      TEXT);
+CREATE TABLE tlog_gen (                     -- tLog_gen.vb, frmCommonSettings, common.getConfig
+    Pk          INTEGER PRIMARY KEY AUTOINCREMENT,
+    log_gen     BOOLEAN,
+    prec        INTEGER,
+    specLst     BOOLEAN);
+CREATE TABLE tLicenseStore (                -- tLicenseStore.vb, frmLicence
+    pk_licno    INTEGER PRIMARY KEY AUTOINCREMENT,
+    CompName    TEXT COLLATE NOCASE,
+    LicType     TEXT COLLATE NOCASE,
+    licKey      TEXT,
+    Licdt       DATETIME,
+    LicStatus   TEXT COLLATE NOCASE,
+    CompanyName TEXT COLLATE NOCASE,
+    Branch      TEXT COLLATE NOCASE,
+    Address     TEXT COLLATE NOCASE,
+    ContactPerson TEXT COLLATE NOCASE,
+    ContactNumber TEXT COLLATE NOCASE,
+    MailId      TEXT COLLATE NOCASE,
+    Version     TEXT COLLATE NOCASE,
+    filePath    TEXT COLLATE NOCASE);
+CREATE TABLE tSystemErrorLog (              -- tSystemErrorLog.vb, common.SystemErrorLog
+    pk_systemeror_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    form_name   TEXT COLLATE NOCASE,
+    fun_name    TEXT COLLATE NOCASE,
+    logdt       DATETIME,
+    errordetail TEXT COLLATE NOCASE);
+CREATE TABLE stud (                         -- tStud.vb, Form3 (TBLSTUD)
+    pk          INTEGER PRIMARY KEY AUTOINCREMENT,
+    name1       TEXT COLLATE NOCASE,
+    no1         INTEGER,
+    total       INTEGER);
+
+-- special lists
+CREATE TABLE tSpecialParameter (            -- tSpecialParameter.vb, frmSpecPara
+    Para_Num    INTEGER PRIMARY KEY AUTOINCREMENT,
+    Para_Name   TEXT COLLATE NOCASE,
+    is_deleted  BOOLEAN);
+CREATE TABLE tSpecialList (                 -- tSpecialList.vb, frmList
+    pk_list     INTEGER PRIMARY KEY AUTOINCREMENT,
+    ListNum     INTEGER,
+    ListName    TEXT COLLATE NOCASE,
+    IsEnable    BOOLEAN,
+    LastRefreshOn DATETIME);
+CREATE TABLE tSpecialListParameter (        -- tSpecialListParameter.vb, frmListPara
+    Id          INTEGER PRIMARY KEY AUTOINCREMENT,
+    ParaNum     INTEGER,
+    ListNum     INTEGER);
+CREATE TABLE tmaxSpecialList (              -- frmList (max_list)
+    pk_max      INTEGER PRIMARY KEY AUTOINCREMENT,
+    max_list    INTEGER);
+
+-- ---------------------------------------------------------------- nodes
+CREATE TABLE tMake (                        -- tMake.vb; product_table names the product table
+    pk_make_id  INTEGER PRIMARY KEY AUTOINCREMENT,
+    make        TEXT COLLATE NOCASE,
+    product_table TEXT COLLATE NOCASE);
+CREATE TABLE tProtocol (                    -- FrmNode (cmbProtocol)
+    pk_protocol_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    protocol    TEXT COLLATE NOCASE);
+CREATE TABLE tCommunication (               -- FrmNode (cmbComport: CommNo / pk_comm_id)
+    pk_comm_id  INTEGER PRIMARY KEY AUTOINCREMENT,
+    commno      TEXT COLLATE NOCASE);
+CREATE TABLE tModem (                       -- Constants.TBLMODEM (no reader in the code)
+    pk_modem_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    modem       TEXT COLLATE NOCASE);
+CREATE TABLE tBaudrate (                    -- Constants.TBLBAUDRATE (no reader in the code)
+    pk_baudrate_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    baudrate    INTEGER);
+CREATE TABLE tNode (                        -- tNode.vb; fk_comm_id is read by FrmNode
+    pk_node_id  INTEGER PRIMARY KEY AUTOINCREMENT,
+    node_name   TEXT COLLATE NOCASE,
+    protocol    TEXT COLLATE NOCASE,
+    fk_make_id  INTEGER,
+    fk_product_id INTEGER,
+    comm_no     TEXT COLLATE NOCASE,
+    commsettings TEXT COLLATE NOCASE,
+    comm_type   TEXT COLLATE NOCASE,
+    slaveaddress INTEGER,
+    deviceaddress INTEGER,
+    devicegroup INTEGER,
+    sourceaddress INTEGER,
+    sourcegroup INTEGER,
+    baudrate    TEXT COLLATE NOCASE,
+    parity      TEXT COLLATE NOCASE,
+    databits    TEXT COLLATE NOCASE,
+    stopbits    TEXT COLLATE NOCASE,
+    phone_no    TEXT COLLATE NOCASE,
+    initstring  TEXT COLLATE NOCASE,
+    hangupstring1 TEXT COLLATE NOCASE,
+    hangupstring2 TEXT COLLATE NOCASE,
+    no_of_stream TEXT COLLATE NOCASE,
+    stream1     TEXT COLLATE NOCASE,
+    stream2     TEXT COLLATE NOCASE,
+    stream3     TEXT COLLATE NOCASE,
+    stream4     TEXT COLLATE NOCASE,
+    delaytime   DOUBLE,
+    no_of_retries INTEGER,
+    timeout     INTEGER,
+    IsUs        BOOLEAN,
+    fk_comm_id  INTEGER);
+
+-- ---------------------------------------------------------------- Bristol (BSAP) definitions
+CREATE TABLE tBristolTypes (                -- tMake.product_table of Bristol; frmNodeConfiguration
+    BristolTypeID INTEGER PRIMARY KEY,      -- shows column 2 and stores BristolTypeID
+    description TEXT COLLATE NOCASE);
+CREATE TABLE tBristolProduct (              -- frmNodeConfiguration (name, codeversion),
+    pk_bristolTypeId INTEGER PRIMARY KEY AUTOINCREMENT,  -- qBristolProduct_Bristoltype (@desc, @CodeVer)
+    name        INTEGER,                    -- tBristolTypes.BristolTypeID
+    codeversion INTEGER,                    -- 1 one stream, 2 more streams, 3 RAS ("New")
+    description TEXT COLLATE NOCASE);       -- first 3 characters of the RTU's project name
+CREATE TABLE tAga (                         -- frmNodeConfiguration cmbAga1-4 (AgaDescription / pk_aga)
+    pk_aga      INTEGER PRIMARY KEY,
+    AgaDescription TEXT COLLATE NOCASE);
+CREATE TABLE tAGAParameter (                -- tAgaParameter.vb; BSAP pages select by aga, SubTag,
+    pk_agaPara  INTEGER PRIMARY KEY AUTOINCREMENT,  -- RefNo and fk_bristolTypeId, ordered by Address
+    fk_bristolTypeId INTEGER,
+    aga         INTEGER,
+    parameter   INTEGER,
+    Tag         INTEGER,
+    RefNo       INTEGER,
+    SubTag      INTEGER,
+    Address     INTEGER,
+    ViewIndex   INTEGER);
+CREATE TABLE tStream (                      -- getListNo: List1..List6 per product, stream and aga
+    pk_stream   INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_bristolTypeId INTEGER,
+    stream_no   INTEGER,
+    aga         INTEGER,
+    List1 INTEGER, List2 INTEGER, List3 INTEGER, List4 INTEGER, List5 INTEGER, List6 INTEGER);
+CREATE TABLE tBristolParameter (            -- Constants.TBLBRISTOLPARAMETER (no reader in the code)
+    pk_bristolPara_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_bristolTypeId INTEGER,
+    parameter   INTEGER,
+    Address     INTEGER);
+CREATE TABLE tBsapUnits (                   -- frmUMeter, frmUIO, frmUMeterAga7, frmusBSAPMain:
+    pk_unit     INTEGER PRIMARY KEY AUTOINCREMENT,  -- Select("Abbrev = '..' and srno=" & code)
+    Abbrev      TEXT COLLATE NOCASE,
+    srno        INTEGER,
+    Name        TEXT COLLATE NOCASE);
+CREATE TABLE tBristolSignal (               -- DilConnection/frmNodeDirectory.3: DTSpecial rows
+    Special_id  INTEGER PRIMARY KEY,
+    signal_desc TEXT COLLATE NOCASE,
+    signal_name TEXT COLLATE NOCASE);
+
+-- ---------------------------------------------------------------- ROC (FloBoss) definitions
+CREATE TABLE tRocTypes (                    -- tMake.product_table of FCD; ROCDescription = product
+    ROCTypeId   INTEGER PRIMARY KEY,
+    ROCDescription TEXT COLLATE NOCASE);
+CREATE TABLE tROCParameters (               -- q_getParameter & co.: Item(0) parameterid,
+    parameterid INTEGER PRIMARY KEY AUTOINCREMENT,  -- Item(1) pointtype, Item(2) parameter
+    pointtype   INTEGER,
+    parameter   INTEGER,
+    roctypeid   INTEGER,
+    length      INTEGER,
+    datatype    TEXT COLLATE NOCASE,        -- UINT8 INT8 BIN INT16 UINT16 INT32 UINT32 FL AC TLP DT6
+    name        TEXT COLLATE NOCASE,
+    description TEXT COLLATE NOCASE);
+CREATE TABLE tROCOpcodePara (               -- q_op_paralengh (opcode 6 and 120 replies), Form2
+    pk_opPara_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    roctypeid   INTEGER,
+    opcode      INTEGER,
+    parameter_no INTEGER,
+    length      INTEGER,
+    datatype    TEXT COLLATE NOCASE,
+    name        TEXT COLLATE NOCASE);
+CREATE TABLE tROCLogicNumber (              -- tROCLogicNumber.vb; I/O logic numbers per ROC type
+    pk_LogicNumber INTEGER PRIMARY KEY AUTOINCREMENT,
+    logicnumber INTEGER,
+    pointtype   INTEGER,
+    Description TEXT COLLATE NOCASE,
+    slotno      INTEGER,
+    srno        INTEGER,
+    RocTypeId   INTEGER,
+    name        TEXT COLLATE NOCASE);
+CREATE TABLE tROCIOLogicNumber (            -- tROCLogicNumber.TableName (same record)
+    pk_LogicNumber INTEGER PRIMARY KEY AUTOINCREMENT,
+    logicnumber INTEGER,
+    pointtype   INTEGER,
+    Description TEXT COLLATE NOCASE,
+    slotno      INTEGER,
+    srno        INTEGER,
+    RocTypeId   INTEGER,
+    name        TEXT COLLATE NOCASE);
+CREATE TABLE tROCEventPointTypes (          -- frmROCEvents (pointtype, abbrev), q_PointType,
+    pk_eventpt  INTEGER PRIMARY KEY AUTOINCREMENT,  -- frmTLP (description, pointtype, abbrev)
+    pointtype   INTEGER,
+    abbrev      TEXT COLLATE NOCASE,
+    description TEXT COLLATE NOCASE);
+CREATE TABLE tROCEventFormat (              -- q_EventFormat: fields of an event record per point
+    pk_eventformat INTEGER PRIMARY KEY AUTOINCREMENT,  -- type (ROC.MagnifyOpcode122Data,
+    pointtype   INTEGER,                    -- frmROCEvents)
+    srno        INTEGER,
+    datalen     INTEGER,
+    datatype    TEXT COLLATE NOCASE,
+    format      INTEGER);
+CREATE TABLE tROCNibble (                   -- frmROCAlarms: Select("abbrev='L' and alarmtype="),
+    pk_nibble   INTEGER PRIMARY KEY AUTOINCREMENT,  -- qAlarm (Highnibble, alarmcode) -> alarm
+    abbrev      TEXT COLLATE NOCASE,
+    alarmtype   INTEGER,
+    alarmcode   INTEGER,
+    description TEXT COLLATE NOCASE);
+
+-- per node values read from the devices
+CREATE TABLE tRocNodeOpPara (               -- tROCNodeOpPara.vb
+    pk_nodeOpPara_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_node_id  INTEGER,
+    opcode      INTEGER,
+    srno        INTEGER,
+    fk_opPara_id INTEGER,
+    last_val    TEXT COLLATE NOCASE,
+    lastupdate  DATETIME);
+CREATE TABLE tROCNodePointPara (            -- tROCNodePointPara.vb (srno is a Double there)
+    pk_nodePointPara_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_node_id  INTEGER,
+    pointtype   INTEGER,
+    logicnumber INTEGER,
+    srno        DOUBLE,
+    fk_Para_id  INTEGER,
+    last_val    TEXT COLLATE NOCASE,
+    lastupdate  DATETIME);
+CREATE TABLE tRocNodePointUpdate (          -- tRocNodePointUpdate.vb
+    pk_node_update_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_node_id  INTEGER,
+    pointtype   INTEGER,
+    logicnumber INTEGER,
+    srno        INTEGER,
+    fk_para_id  INTEGER,
+    lastvalue   DOUBLE,
+    lastrefreshon DATETIME);
+CREATE TABLE tRocNodePointInsert (          -- Constants.TBLROCNODEPOINTINSERT (same record)
+    pk_node_update_id INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_node_id  INTEGER,
+    pointtype   INTEGER,
+    logicnumber INTEGER,
+    srno        INTEGER,
+    fk_para_id  INTEGER,
+    lastvalue   DOUBLE,
+    lastrefreshon DATETIME);
+CREATE TABLE tROCExistIOLogicNum (          -- tROCExistIOLogicNum.vb
+    pk_IO       INTEGER PRIMARY KEY AUTOINCREMENT,
+    fk_node_id  INTEGER,
+    pointtype   INTEGER,
+    type        TEXT COLLATE NOCASE,
+    logicnumber INTEGER,
+    slotno      INTEGER,
+    RocTypeId   INTEGER,
+    IOname      TEXT COLLATE NOCASE);
+
+-- history saved from archives (ROC and BSAP)
+CREATE TABLE tROCColumnHeader (             -- tROCColumnHeader.vb
+    ColumnID    INTEGER PRIMARY KEY AUTOINCREMENT,
+    ColumnName  TEXT COLLATE NOCASE,
+    HistoryTypeID INTEGER,
+    NodeID      INTEGER,
+    StreamNo    INTEGER);
+CREATE TABLE tROCTimeStamp (                -- tROCTimeStamp.vb
+    TimeStampID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Time1       DATETIME,
+    HistoryTypeID INTEGER,
+    NodeID      INTEGER,
+    StreamNo    INTEGER);
+CREATE TABLE tROCData (                     -- tROCData.vb
+    DataID      INTEGER PRIMARY KEY AUTOINCREMENT,
+    ColumnID    INTEGER,
+    TimeStampID INTEGER,
+    HistoryTypeID INTEGER,
+    Value1      DOUBLE);
+
+-- ---------------------------------------------------------------- saved queries
+CREATE TABLE tSavedQuery (                  -- Connection.SavedQuery: name -> SQL, "?" by position
+    name        TEXT PRIMARY KEY COLLATE NOCASE,
+    sql         TEXT);
+
+-- Each saved query: its callers, the parameters they add (in that order) and the columns they read.
+INSERT INTO tSavedQuery (name, sql) VALUES
+-- common.getStatus: ("UserName", name) -> NodeName, rights
+('qUserRight',
+ 'SELECT r.NodeName, ur.Rights AS rights, r.NodeNumber FROM tUser u JOIN tUserRight ur ON ur.UserId = u.UserId JOIN tRights r ON r.NodeNumber = ur.RightId WHERE u.UserName = ? ORDER BY r.NodeNumber'),
+-- ROC forms, DilConnection, frmNodeDirectory, frmViewNode, ROC.vb: (roctypeid, pointtype) ->
+-- Item(0) parameterid, Item(1) pointtype, Item(2) parameter, length, datatype, name
+('q_getParameter',
+ 'SELECT * FROM tROCParameters WHERE roctypeid = ? AND pointtype = ? ORDER BY parameter'),
+-- InsertSystemVariable: (pointtype) -> as q_getParameter; the system variables are read before the
+-- product is known, with the default ROC type 10 (DilConnection, frmNodeDirectory.4)
+('q_getParameter_System',
+ 'SELECT * FROM tROCParameters WHERE pointtype = ? AND roctypeid = 10 ORDER BY parameter'),
+-- opcode 180/181 callers: (roctypeid, pointtype, srno) -> parameterid, parameter, length, datatype
+('q_point_para_length',
+ 'SELECT * FROM tROCParameters WHERE roctypeid = ? AND pointtype = ? AND parameter = ?'),
+-- opcode 6 (and 120) replies: (ROCType, opcode) -> rows in parameter order with parameter_no,
+-- Pk_opPara_id, length, datatype (Form2 also reads srno and fk_opPara_id)
+('q_op_paralengh',
+ 'SELECT pk_opPara_id, roctypeid, opcode, parameter_no, parameter_no AS srno, pk_opPara_id AS fk_opPara_id, length, datatype, name FROM tROCOpcodePara WHERE roctypeid = ? AND opcode = ? ORDER BY parameter_no'),
+-- Form2 (opcode 167 test): (Node_id, pointtype, logicnum) -> srno, fk_para_id, parameter, length, datatype
+('qIOParaLength',
+ 'SELECT n.srno, n.fk_Para_id AS fk_para_id, p.parameter, p.length, p.datatype FROM tROCNodePointPara n JOIN tROCParameters p ON p.parameterid = n.fk_Para_id WHERE n.fk_node_id = ? AND n.pointtype = ? AND n.logicnumber = ? ORDER BY n.srno'),
+-- frmTLP: (roctype, pointtype) -> Name, parameter
+('q_TLP',
+ 'SELECT * FROM tROCParameters WHERE roctypeid = ? AND pointtype = ? ORDER BY parameter'),
+-- frmTLP.LoadPointTypes: (roctype) -> pointtype, abbrev, description of the point types the type has
+('q_PointType',
+ 'SELECT e.pointtype, e.abbrev, e.description FROM tROCEventPointTypes e WHERE e.pointtype IN (SELECT pointtype FROM tROCParameters WHERE roctypeid = ?) ORDER BY e.pointtype'),
+-- frmROCEvents, ROC.MagnifyOpcode122Data: () -> pointtype, datalen, datatype, format in field order
+('q_EventFormat',
+ 'SELECT pointtype, datalen, datatype, format FROM tROCEventFormat ORDER BY pointtype, srno'),
+-- frmROCEvents: (roctypeid, pointype) -> parameter, Name
+('q_EventParameter',
+ 'SELECT * FROM tROCParameters WHERE roctypeid = ? AND pointtype = ? ORDER BY parameter'),
+-- frmROCAlarms: (Highnibble, alarmcode) -> alarm
+('qAlarm',
+ 'SELECT description AS alarm FROM tROCNibble WHERE abbrev = ''H'' AND alarmtype = ? AND alarmcode = ?'),
+-- frmROCArchiveType: (roctypeid) -> pointtype, parameter, abbrev
+('qArchivePointDefinition',
+ 'SELECT p.pointtype, p.parameter, p.name, e.abbrev FROM tROCParameters p LEFT JOIN tROCEventPointTypes e ON e.pointtype = p.pointtype WHERE p.roctypeid = ? ORDER BY p.pointtype, p.parameter'),
+-- frmCalibReport: (node_id) -> the node's I/O
+('q_getIO',
+ 'SELECT * FROM tROCExistIOLogicNum WHERE fk_node_id = ? ORDER BY pointtype, logicnumber'),
+-- (no caller) the node's physical I/O by slot
+('qPhysicalIO',
+ 'SELECT * FROM tROCExistIOLogicNum WHERE fk_node_id = ? ORDER BY slotno, logicnumber'),
+-- frmViewNode.displayNodeInfo: (node_id) -> the tNode columns, make, product_table
+('q_getNodeInfo',
+ 'SELECT n.*, m.make, m.product_table FROM tNode n LEFT JOIN tMake m ON m.pk_make_id = n.fk_make_id WHERE n.pk_node_id = ?'),
+-- (no caller) every node with its make
+('qNode',
+ 'SELECT n.*, m.make, m.product_table FROM tNode n LEFT JOIN tMake m ON m.pk_make_id = n.fk_make_id ORDER BY n.node_name'),
+-- (no caller) Bristol products with their type names
+('qBristolProduct',
+ 'SELECT p.pk_bristolTypeId, p.name, p.codeversion, t.description FROM tBristolProduct p LEFT JOIN tBristolTypes t ON t.BristolTypeID = p.name ORDER BY p.pk_bristolTypeId'),
+-- (no caller) ROC products
+('qRocProduct',
+ 'SELECT * FROM tRocTypes ORDER BY ROCTypeId'),
+-- DilConnection.GetRTUVar: (@desc = first 3 characters of PRJ NAME, @CodeVer) -> Item(0) the BristolType
+('qBristolProduct_Bristoltype',
+ 'SELECT pk_bristolTypeId FROM tBristolProduct WHERE description = ? AND codeversion = ?'),
+-- frmNodeDirectory.2: (BristolType) -> description (TeleCorrector, TeleFlow clear MICROFLOW)
+('qGetBristolProdName',
+ 'SELECT t.description, p.pk_bristolTypeId, p.codeversion FROM tBristolProduct p JOIN tBristolTypes t ON t.BristolTypeID = p.name WHERE p.pk_bristolTypeId = ?'),
+-- frmBSAPMain.MeterVal, frmusBSAPMain.MeterVal: (@bristolType) -> every tAGAParameter row of the
+-- meter type, in address order (the callers pick SubTag and RefNo with Select)
+('qAGA3',  'SELECT * FROM tAGAParameter WHERE aga = 3 AND fk_bristolTypeId = ? ORDER BY Address'),
+('qAGA7',  'SELECT * FROM tAGAParameter WHERE aga = 7 AND fk_bristolTypeId = ? ORDER BY Address'),
+('qAGA9',  'SELECT * FROM tAGAParameter WHERE aga = 9 AND fk_bristolTypeId = ? ORDER BY Address'),
+('qAGA11', 'SELECT * FROM tAGAParameter WHERE aga = 11 AND fk_bristolTypeId = ? ORDER BY Address'),
+-- frmusBSAPMain.5: (@aga, @bristoltype, subtag) -> the logical (on/off, list reference 2) rows
+('q_BooleanOnOff',
+ 'SELECT * FROM tAGAParameter WHERE aga = ? AND fk_bristolTypeId = ? AND SubTag = ? AND RefNo = 2 ORDER BY Address'),
+-- (no caller) the node's history point definitions (point type 8)
+('qGetHistoryPoints',
+ 'SELECT * FROM tROCNodePointPara WHERE fk_node_id = ? AND pointtype = 8 ORDER BY logicnumber, srno'),
+-- (no caller) column headers of saved history: (NodeId, HistoryTypeId, StreamNo)
+('qColumnHeader',
+ 'SELECT * FROM tROCColumnHeader WHERE NodeID = ? AND HistoryTypeID = ? AND StreamNo = ? ORDER BY ColumnID'),
+-- (no caller) saved history: (NodeId, HistoryTypeId, StreamNo) -> time1, ColumnName, value1
+('qHistoricalData',
+ 'SELECT t.Time1 AS time1, c.ColumnName, d.Value1 AS value1, t.TimeStampID, c.ColumnID FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND t.StreamNo = ? ORDER BY t.Time1, c.ColumnID'),
+-- (no caller) one saved column for a graph: (NodeId, HistoryTypeId, ColumnName) -> time1, value1
+('qGraphData',
+ 'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? ORDER BY t.Time1'),
+-- (no caller) the highest saved value of that column: (NodeId, HistoryTypeId, ColumnName)
+('qGraphMaxData',
+ 'SELECT MAX(d.Value1) AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ?'),
+-- frmBsapArchive, frmusbsapArchive: (nodeId, StreamNo, HistoryTypeId) -> MaxTime (a date; no row
+-- when nothing is saved)
+('qMaxTime',
+ 'SELECT Time1 AS MaxTime FROM tROCTimeStamp WHERE NodeID = ? AND StreamNo = ? AND HistoryTypeID = ? ORDER BY Time1 DESC LIMIT 1'),
+-- frmNodeDirectory.2, frmNodeConfiguration (SpDeleteQuery): (nodeid) deletes the node's saved
+-- values; the callers then delete its time stamps and column headers
+('qDeleteHisoryData',
+ 'DELETE FROM tROCData WHERE TimeStampID IN (SELECT TimeStampID FROM tROCTimeStamp WHERE NodeID = ?)'),
+-- frmListPara: (listNum = tSpecialList.pk_list) -> para_num, para_name not yet in the list
+('qUnassignParameter',
+ 'SELECT Para_Num AS para_num, Para_Name AS para_name FROM tSpecialParameter WHERE is_deleted = 0 AND Para_Num NOT IN (SELECT ParaNum FROM tSpecialListParameter WHERE ListNum = ?) ORDER BY Para_Num'),
+-- frmListPara: (listNum) -> para_num, para_name in the list
+('qAssignParameter',
+ 'SELECT s.Para_Num AS para_num, s.Para_Name AS para_name FROM tSpecialListParameter lp JOIN tSpecialParameter s ON s.Para_Num = lp.ParaNum WHERE lp.ListNum = ? ORDER BY lp.Id'),
+-- frmFetchSpecialList: (listNum = pk_list) -> ListName, ListNum, para_name
+('qSpecialListParaName',
+ 'SELECT l.ListName, l.ListNum, s.Para_Name AS para_name, s.Para_Num AS para_num FROM tSpecialList l JOIN tSpecialListParameter lp ON lp.ListNum = l.pk_list JOIN tSpecialParameter s ON s.Para_Num = lp.ParaNum WHERE l.pk_list = ? ORDER BY lp.Id');
+
+-- ---------------------------------------------------------------- seed rows
+
+-- Rights tree (frmUser.loadrights: roots NodeLevel 0 ordered by NodeNumber, children by NodeParent;
+-- a user's Rights string holds one digit per child, in child order). Root names are those that
+-- common.getStatus reads through qUserRight. Children from the Check_Right calls: Node "1000" New
+-- (RMISMain), "0100" Modify, "0010" Connect, "0001" Delete (frmNodeDirectory.7); User "100" Add,
+-- "010" Modify, "001" Delete (frmUser.UserRight); the device pages "10" View and "01" Modify
+-- (frmMeterSetUp.4: only "01" may apply); Archive, Audit, List, Signal Search "1" View.
+INSERT INTO tRights (NodeNumber, NodeName, NodeLevel, NodeParent) VALUES
+(1, 'Node', 0, 0), (2, 'User', 0, 0), (3, 'Meter', 0, 0), (4, 'GC', 0, 0), (5, 'Archive', 0, 0),
+(6, 'Audit', 0, 0), (7, 'PID', 0, 0), (8, 'I/O', 0, 0), (9, 'Alarm', 0, 0), (10, 'Error Curve', 0, 0),
+(11, 'Keypad', 0, 0), (12, 'Constant', 0, 0), (13, 'List', 0, 0), (14, 'Signal Search', 0, 0),
+(15, 'SMS Configuration', 0, 0), (16, 'Aga10', 0, 0), (17, 'Metering Type', 0, 0),
+(101, 'New', 1, 1), (102, 'Modify', 1, 1), (103, 'Connect', 1, 1), (104, 'Delete', 1, 1),
+(201, 'Add', 1, 2), (202, 'Modify', 1, 2), (203, 'Delete', 1, 2),
+(301, 'View', 1, 3), (302, 'Modify', 1, 3),
+(401, 'View', 1, 4), (402, 'Modify', 1, 4),
+(501, 'View', 1, 5),
+(601, 'View', 1, 6),
+(701, 'View', 1, 7), (702, 'Modify', 1, 7),
+(801, 'View', 1, 8), (802, 'Modify', 1, 8),
+(901, 'View', 1, 9), (902, 'Modify', 1, 9),
+(1001, 'View', 1, 10), (1002, 'Modify', 1, 10),
+(1101, 'View', 1, 11), (1102, 'Modify', 1, 11),
+(1201, 'View', 1, 12), (1202, 'Modify', 1, 12),
+(1301, 'View', 1, 13),
+(1401, 'View', 1, 14),
+(1501, 'View', 1, 15), (1502, 'Modify', 1, 15),
+(1601, 'View', 1, 16), (1602, 'Modify', 1, 16),
+(1701, 'View', 1, 17), (1702, 'Modify', 1, 17);
+
+-- Makes (frmNodeConfiguration: "Bristol" reads BristolTypeID from tBristolTypes, "FCD" reads
+-- ROCTypeId from tRocTypes; FrmNode names the same two product tables)
+INSERT INTO tMake (pk_make_id, make, product_table) VALUES
+(1, 'Bristol', 'tBristolTypes'),
+(2, 'FCD', 'tRocTypes');
+
+-- Protocols (frmNodeConfiguration sets "BSAP" for Bristol and "ROC" for FCD)
+INSERT INTO tProtocol (pk_protocol_id, protocol) VALUES (1, 'BSAP'), (2, 'ROC');
+
+-- AGA types (frmBSAPMain.MeterVal handles AGA 3, 7, 9 and 11; the stored key is the AGA number,
+-- as Aga_stream and tStream.aga hold it; labels as "Stream-2(AGA-7)" in frmBSAPMain.2)
+INSERT INTO tAga (pk_aga, AgaDescription) VALUES
+(3, 'AGA-3'), (7, 'AGA-7'), (9, 'AGA-9'), (11, 'AGA-11');
+
+-- Bristol product types (frmNodeDirectory.2: TeleCorrector and TeleFlow clear MICROFLOW, any other
+-- description sets it)
+INSERT INTO tBristolTypes (BristolTypeID, description) VALUES
+(1, 'TeleCorrector'), (2, 'TeleFlow'), (3, 'MicroFlow');
+
+-- Bristol products: one per type and code version (frmNodeConfiguration: "Old" version with one
+-- stream = 1, more streams = 2, "New" = 3; DilConnection: 3 when the project name holds "RAS").
+-- description is the first three characters of the RTU's project name (PRJ NAME / US PRJ NAME)
+-- that qBristolProduct_Bristoltype matches; pk_bristolTypeId is the BristolType of the BSAP pages.
+INSERT INTO tBristolProduct (pk_bristolTypeId, name, codeversion, description) VALUES
+(1, 1, 1, 'TCR'), (2, 1, 2, 'TCR'), (3, 1, 3, 'TCR'),
+(4, 2, 1, 'TFL'), (5, 2, 2, 'TFL'), (6, 2, 3, 'TFL'),
+(7, 3, 1, 'MFL'), (8, 3, 2, 'MFL'), (9, 3, 3, 'MFL');
+
+-- ROC types (DilConnection/frmNodeDirectory.4: model codes 107, 101/103, 500 (FB503/FB504 by
+-- configuration parameter 18), 407; FB104 in the product tests; RocType 10 is the type used until
+-- the product is known and the one frmViewNode reads FB107 I/O with, so FB107 is 10)
+INSERT INTO tRocTypes (ROCTypeId, ROCDescription) VALUES
+(10, 'FB107'), (11, 'FB103'), (12, 'FB104'), (13, 'FB503'), (14, 'FB504'), (15, 'FB407');
+
+-- Common settings (common.getConfig's defaults when no row exists: logging on, precision 4;
+-- special lists off until frmCommonSettings turns them on)
+INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 0);
+
+-- Number of special lists (frmList: "With max_list 5 and 5 lists, Add is disabled")
+INSERT INTO tmaxSpecialList (pk_max, max_list) VALUES (1, 5);
+
+-- BSAP unit codes (frmUMeter, frmUMeterAga7, frmUIO, frmusBSAPMain.6 look up Name by Abbrev and the
+-- code the RTU returns as srno); plain names, code 0 first
+INSERT INTO tBsapUnits (Abbrev, srno, Name) VALUES
+('Length', 0, 'inch'), ('Length', 1, 'mm'),
+('Pressure', 0, 'psi'), ('Pressure', 1, 'kPa'), ('Pressure', 2, 'bar'), ('Pressure', 3, 'inH2O'),
+('Temp', 0, 'degF'), ('Temp', 1, 'degC'),
+('Visc', 0, 'cP'), ('Visc', 1, 'lb/ft-s'),
+('Energy', 0, 'BTU'), ('Energy', 1, 'MJ'),
+('Flow', 0, 'ft3'), ('Flow', 1, 'm3'),
+('Erate', 0, 'BTU/h'), ('Erate', 1, 'MJ/h'),
+('Time', 0, 'hour'), ('Time', 1, 'day'),
+('Accum', 0, 'ft3'), ('Accum', 1, 'm3');
+
+-- Bristol signals read at connect time (DilConnection.GetRTUVar, frmNodeDirectory.3, frmBSAPMain,
+-- frmusBSAPMain, frmTime, frmTeleclock, frmBSAPSMS select DTSpecial rows by these Desc values;
+-- Special_id is the DTSpecial row, signal_name the RTU signal read by name)
+INSERT INTO tBristolSignal (Special_id, signal_desc, signal_name) VALUES
+(1, 'AGA STR1', 'STR1.AGA.TYPE'), (2, 'AGA STR2', 'STR2.AGA.TYPE'),
+(3, 'AGA STR3', 'STR3.AGA.TYPE'), (4, 'AGA STR4', 'STR4.AGA.TYPE'),
+(5, 'US AGA STR1', 'US1.AGA.TYPE'), (6, 'US AGA STR2', 'US2.AGA.TYPE'),
+(7, 'US AGA STR3', 'US3.AGA.TYPE'), (8, 'US AGA STR4', 'US4.AGA.TYPE'),
+(9, 'PRJ NAME', 'PRJ.NAME'), (10, 'US PRJ NAME', 'US.PRJ.NAME'),
+(11, 'TIME', 'SYS.TIME'), (12, 'TeleTime', 'TELE.TIME'), (13, 'SMS Alert', 'SMS.ALERT');
+
+-- Stream lists (frmBSAPMain.getListNo and the BSAP pages read List1..List6 by product, stream and
+-- aga; list 3 falls back to 125 when 0): plain numbering, list n of stream s is s*10+n, for every
+-- product, stream 1-4 and AGA type
+INSERT INTO tStream (fk_bristolTypeId, stream_no, aga, List1, List2, List3, List4, List5, List6)
+SELECT p.pk_bristolTypeId, s.n, a.pk_aga, s.n*10+1, s.n*10+2, s.n*10+3, s.n*10+4, s.n*10+5, s.n*10+6
+FROM tBristolProduct p, tAga a,
+     (SELECT 1 AS n UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4) s
+ORDER BY p.pk_bristolTypeId, s.n, a.pk_aga;
+
+
+COMMIT;
