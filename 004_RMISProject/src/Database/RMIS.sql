@@ -520,4 +520,97 @@ FROM tBristolProduct p, tAga a,
 ORDER BY p.pk_bristolTypeId, s.n, a.pk_aga;
 
 
+-- ---------------------------------------------------------------- ROC device definitions
+-- ROC point types (Constants Pt*; abbreviations that frmTLP.para and frmROCEvents/frmROCArchiveType
+-- show: AIN, AOU, DIN, DOU, PIN, MVS, FLW (FB407 meter, Constants.PtMRV407), AGANEW (meter run
+-- set-up, frmMeterSetUp) and FLWNEW (meter values, frmMeterValue103); the others from the
+-- Constants names)
+INSERT INTO tROCEventPointTypes (pointtype, abbrev, description) VALUES
+(1, 'DIN', 'Discrete Input'), (2, 'DOU', 'Discrete Output'), (3, 'AIN', 'Analog Input'),
+(4, 'AOU', 'Analog Output'), (5, 'PIN', 'Pulse Input'), (6, 'PID', 'PID (FB407)'),
+(7, 'FLW', 'Meter Run Values (FB407)'), (8, 'HST', 'History'), (10, 'MV1', 'Meter Values 1'),
+(12, 'CLK', 'Clock'), (13, 'FLG', 'System Flags'), (15, 'SYS', 'System Variables'),
+(17, 'SFT', 'Soft Points'), (20, 'DIA', 'Diagnostic'), (40, 'MVS', 'MVS'),
+(41, 'RUN', 'Meter Run (FB407)'), (42, 'MV2', 'Meter Values 2'), (46, 'AGANEW', 'Meter Run'),
+(47, 'FLWNEW', 'Meter Run Values'), (48, 'PID', 'PID'), (86, 'EHS', 'Extended History');
+
+-- Opcode 6 (configuration) reply fields, read in parameter order by ROC.MagnifyOpCode6, which
+-- knows INT8, AC and NA: parameters 0-39, one byte each (DilConnection/frmViewNode read 4 = meter
+-- runs, 6 = PIDs, 16 = soft points, 18 = 4 for FB503, 39 = MVS); opcode 120 (history pointers,
+-- shared/protocols.md: 0-3, 6, 11 (240 for FB407/103/104), 12) parameters 0-12, one byte each
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 39)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 6, n.i, 1, 'INT8',
+       CASE n.i WHEN 4 THEN 'Meter Runs' WHEN 6 THEN 'PID Points' WHEN 16 THEN 'Soft Points'
+                WHEN 18 THEN 'Product Option' WHEN 39 THEN 'MVS Points' ELSE 'Parameter ' || n.i END
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 12)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 120, n.i, 1, 'INT8', 'Pointer ' || n.i
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+
+-- ROC parameters read at connect time, for every ROC type (ROC.MagnifyResponseOpcode167 sizes
+-- each value by length and datatype):
+-- point type 15, system variables 0-25 (ROC.ROCSystemVariable(25) reads 0-24, opcode 180 reads
+-- 25): 0 address, 1 group (frmNodeDirectory.4), 2 meter id (AC, frmMeterSetUp.3 "Change MeterId"),
+-- 10 contract hour (frmMeterSetUp.3), 24 model code 107/101/103/500/407 (UINT16), 25 units (0 US)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 25)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 15, n.i, r.ROCTypeId,
+       CASE n.i WHEN 2 THEN 20 WHEN 24 THEN 2 ELSE 1 END,
+       CASE n.i WHEN 2 THEN 'AC' WHEN 24 THEN 'UINT16' ELSE 'UINT8' END,
+       CASE n.i WHEN 0 THEN 'Address' WHEN 1 THEN 'Group' WHEN 2 THEN 'Meter ID'
+                WHEN 10 THEN 'Contract Hour' WHEN 24 THEN 'Device Type' WHEN 25 THEN 'Units'
+                ELSE 'Parameter ' || n.i END,
+       'System Variables'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- point type 12, clock 0-9 (frmClock, frmROCEvents.LoadTime: 0 seconds, 1 minutes, 2 hour, 3 day,
+-- 4 month, 5 two-digit year, 7 day of week, 9 century)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 9)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 12, n.i, r.ROCTypeId, 1, 'UINT8',
+       CASE n.i WHEN 0 THEN 'Seconds' WHEN 1 THEN 'Minutes' WHEN 2 THEN 'Hour' WHEN 3 THEN 'Day'
+                WHEN 4 THEN 'Month' WHEN 5 THEN 'Year' WHEN 7 THEN 'Day of Week'
+                WHEN 9 THEN 'Century' ELSE 'Parameter ' || n.i END,
+       'Clock'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- point type 13, system flags 0-29 (FB103 reads them all by opcode 167; flag 26 is the I/O
+-- configuration, DilConnection.InsertIO103)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 29)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 13, n.i, r.ROCTypeId, 1, 'UINT8',
+       CASE n.i WHEN 26 THEN 'I/O Configuration' ELSE 'Flag ' || n.i END, 'System Flags'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- point type 20, module information 0-11 (ROC.ROCModuleInformation reads parameter 0, the module
+-- type (23, 25, 29 carry I/O), and 11, the module's I/O bitmap, of modules 0-11)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 11)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 20, n.i, r.ROCTypeId, 1, 'UINT8',
+       CASE n.i WHEN 0 THEN 'Module Type' WHEN 11 THEN 'I/O Bitmap' ELSE 'Parameter ' || n.i END,
+       'Diagnostic'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+
+-- I/O logic numbers (DilConnection.InsertIoLogicNum and the InsertIO* builders select a row by
+-- description AI/AO/DI/DO/PI, srno (the digit of "AI1".."DI8" from findSlotWiseIO/findSlotWiseIO1),
+-- slotno and ROC type, and take logicnumber and name): slots 0-7, eight of each kind, logic number
+-- slot*8 + srno - 1; slotno -1 rows are the node-wide points added to every node
+WITH RECURSIVE s(slot) AS (SELECT 0 UNION ALL SELECT slot + 1 FROM s WHERE slot < 7),
+     k(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM k WHERE i < 8),
+     io(description, pointtype) AS (VALUES ('AI', 3), ('AO', 4), ('DI', 1), ('DO', 2), ('PI', 5))
+INSERT INTO tROCLogicNumber (logicnumber, pointtype, Description, slotno, srno, RocTypeId, name)
+SELECT s.slot * 8 + k.i - 1, io.pointtype, io.description, s.slot, k.i, r.ROCTypeId,
+       io.description || ' ' || s.slot || '-' || k.i
+FROM tRocTypes r, s, k, io ORDER BY r.ROCTypeId, s.slot, io.pointtype, k.i;
+INSERT INTO tROCLogicNumber (logicnumber, pointtype, Description, slotno, srno, RocTypeId, name)
+SELECT 0, 15, 'SYS', -1, 0, ROCTypeId, 'System Variables' FROM tRocTypes
+UNION ALL SELECT 0, 12, 'CLK', -1, 0, ROCTypeId, 'Clock' FROM tRocTypes;
+
+-- Alarm texts (frmROCAlarms: low nibble by Select("abbrev='L' and alarmtype="), high nibble and
+-- alarm code through qAlarm); plain texts
+INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
+('L', 0, 0, 'Clear'), ('L', 1, 0, 'Set'),
+('H', 0, 0, 'Low Alarm'), ('H', 0, 1, 'Lo Lo Alarm'), ('H', 0, 2, 'High Alarm'),
+('H', 0, 3, 'Hi Hi Alarm'), ('H', 0, 4, 'Rate Alarm'), ('H', 0, 5, 'Status Change'),
+('H', 0, 6, 'Point Fail'), ('H', 0, 7, 'Manual Mode');
+
 COMMIT;
