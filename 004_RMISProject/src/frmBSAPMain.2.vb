@@ -12,6 +12,85 @@ Partial Public Class frmBSAPMain
     Public Shared para_val() As String
     Public Shared Event Mon As MonEventHandler
 
+    Private Sub frmBSAPMain_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Try
+            ' The events are Shared, so the handlers Load added are taken off again here; a later
+            ' session would otherwise call this disposed form too.
+            RemoveHandler Mon, AddressOf MonitorData
+            RemoveHandler showDis, AddressOf showForms
+            ' On a modem link "+++" and the guard time put the modem in command mode before
+            ' "ath" hangs up; a direct link only closes the port.
+            If modem Then
+                If RMISMain.objComm.PortOpen Then
+                    RMISMain.objComm.Output = "+++"
+                    Do Until wait_for_milli_seconds(1500)
+                    Loop
+                    RMISMain.objComm.Output = "ath" & vbCr
+                    RMISMain.objComm.PortOpen = False
+                End If
+            Else
+                If RMISMain.objComm.PortOpen Then
+                    RMISMain.objComm.PortOpen = False
+                End If
+            End If
+            ' The main window goes back off-line, reversing what Load did.
+            RMISMain.Text = "Remote Management Information System"
+            RMISMain.ToolStripStatusLabel2.Text = ""
+            RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
+            RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
+            RMISMain.ToolStripStatusLabel1.Text = ""
+            RMISMain.NewToolStripButton.Enabled = True
+            RMISMain.NewToolStripMenuItem.Enabled = True
+            RMISMain.OpenToolStripButton.Enabled = True
+            RMISMain.OpenToolStripMenuItem.Enabled = True
+            RMISMain.DirectConnectToolStripMenuItem.Enabled = True
+            RMISMain.ToolStripButton1.Enabled = True
+            RMISMain.DiscToolStrip.Enabled = False
+            connected = False
+            RMISMain.set_right()
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "frmBSAPMain_Disposed", Now)
+        End Try
+    End Sub
+
+    Private Sub frmBSAPMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        IsMonitor = False
+        save_node()
+        ' Closing the hosted page takes it out of PnlLoad.
+        Do Until PnlLoad.Controls.Count = 0
+            objFrm.close()
+            objFrm = Nothing
+        Loop
+    End Sub
+
+    Private Sub frmBSAPMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            AddHandler Mon, AddressOf MonitorData
+            AddHandler showDis, AddressOf showForms
+            Application.DoEvents()
+            ' Disposed turns these main-window items back on.
+            RMISMain.NewToolStripButton.Enabled = False
+            RMISMain.NewToolStripMenuItem.Enabled = False
+            RMISMain.OpenToolStripButton.Enabled = False
+            RMISMain.OpenToolStripMenuItem.Enabled = False
+            RMISMain.DirectConnectToolStripMenuItem.Enabled = False
+            RMISMain.ToolStripButton1.Enabled = False
+            RMISMain.DiscToolStrip.Enabled = True
+            ' The tree must match the loader trvNode_AfterSelect picks by MICROFLOW.
+            If MICROFLOW Then
+                LoadTreeView()
+            Else
+                LoadTreeView_Tele()
+            End If
+            want_logic = False
+            trvNode.ExpandAll()
+            common.ischild = False
+            Timer2.Interval = wait_time
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "frmBSAPMain_Load", Now)
+        End Try
+    End Sub
+
     Public Sub LoadTreeView()
         Dim dr() As DataRow
         Dim i As Integer

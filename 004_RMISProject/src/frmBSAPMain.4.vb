@@ -225,6 +225,8 @@ Partial Public Class frmBSAPMain
 
                 If ParaDr.Length > 0 Then
                     refno = ref
+                    ' Without MICROFLOW, MagnifyResponse finds each record's row by CTag.
+                    CTag = TagNo
                     getListNo(refno)
                 End If
             End If

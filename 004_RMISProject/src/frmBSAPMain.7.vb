@@ -226,7 +226,7 @@ Partial Public Class frmBSAPMain
         End Try
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Try
             ' Stopping the timer first makes each start produce a single Mon event.
@@ -282,7 +282,7 @@ Partial Public Class frmBSAPMain
 
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' The timeout is one-shot. The flag stays set until other code clears it.
         TimeOut = True
         Timer2.Stop()

@@ -24,7 +24,7 @@ Partial Public Class frmBSAPMain
             nodXequip.NodeFont = New Font("Verdana", 9, FontStyle.Bold)
             nodXequip.Tag = common.NodeId
             Dim Xaga() As DataRow
-            With BSAPCommon
+            With New BSAPCommon
                 For intI As Integer = 1 To .no_of_stream
                     ' With no rows in DTSpecial, no stream branches are added at all, and only the
                     ' root and Utilities appear.
