@@ -6,6 +6,10 @@ Partial Public Class frmusBSAPMain
 
     Private Sub frmusBSAPMain_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
+            ' The handlers Load added to the shared events are taken off, so a later session does
+            ' not call this disposed form.
+            RemoveHandler Mon, AddressOf MonitorData
+            RemoveHandler showDis, AddressOf showForms
             ' On a direct link there is no call to hang up, so the port is just closed.
             If common.modem Then
                 If RMISMain.objComm.PortOpen Then
@@ -66,8 +70,7 @@ Partial Public Class frmusBSAPMain
 
     Private Sub frmusBSAPMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Handlers are added on every Load. They are never removed in this file, so each new
-            ' instance adds one more subscriber to the shared events.
+            ' Handlers are added on every Load and removed again in Disposed.
             AddHandler Mon, AddressOf MonitorData
             AddHandler showDis, AddressOf showForms
             Application.DoEvents()
