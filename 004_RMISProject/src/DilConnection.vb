@@ -27,8 +27,8 @@ Public Class DilConnection
     End Sub
 
     Private Sub DilConnection_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-
-
+        ' The shared event would otherwise keep calling this disposed dialog from the next search.
+        RemoveHandler EvnCurrentStatus, AddressOf AddTxt
     End Sub
 
     ''' <summary>
@@ -57,6 +57,7 @@ Public Class DilConnection
         ROCCommon.LastDiscard = False
         ROCCommon.IsLogin = False
 
+        FillBrand()
         If COMdetect() Then
             BtnConnect.Enabled = True
 
@@ -1738,6 +1739,7 @@ b:
         Dim r As DataSet
         Dim sysinfo As DataSet
         Dim pid As Integer
+        Dim Count As Integer
         Dim soft As Integer
         Dim rowcolExIoLogicNum As tROCExistIOLogicNum
         Try
