@@ -110,9 +110,9 @@ Partial Public Class frmTeleIO
                         j = Mid(ctl.Name, 2) 'get index no by escaping 1st charactor of control name
                         ' A bool_val of 1 shows the on label; any other value shows the off label.
                         If bool_val(j) = 1 Then
-                            ctl.Text = Trim(logical_on.Item(j))
+                            ctl.Text = Trim(logical_on(j))
                         Else
-                            ctl.Text = Trim(logical_off.Item(j))
+                            ctl.Text = Trim(logical_off(j))
                         End If
                     End If
                 Next
@@ -120,9 +120,9 @@ Partial Public Class frmTeleIO
                     If TypeOf (ctl) Is CommonControls.Button Then
                         j = Mid(ctl.Name, 2) 'get index no by escaping 1st charactor of control name
                         If bool_val(j) = 1 Then
-                            ctl.Text = Trim(logical_on.Item(j))
+                            ctl.Text = Trim(logical_on(j))
                         Else
-                            ctl.Text = Trim(logical_off.Item(j))
+                            ctl.Text = Trim(logical_off(j))
                         End If
                     End If
                 Next
@@ -153,7 +153,7 @@ Partial Public Class frmTeleIO
         Dim strcmd As String
         ' The point address comes from msd_val_55 at button_num, so button_num must be set before
         ' OK is pressed.
-        strcmd = obj.Write_value(slaveaddress, txtValue.Text, CLng(msd_val_55.Item(button_num)), 1)
+        strcmd = obj.Write_value(slaveaddress, txtValue.Text, CLng(msd_val_55(button_num)), 1)
         LogGen(strcmd, "Write Value" & txtValue.Text)
         Dim Out_buffer As String = ""
         ' Reading Input before sending empties bytes already waiting, so old data is not taken as
@@ -179,7 +179,7 @@ Partial Public Class frmTeleIO
         LogGen(Out_buffer, "Write Value Reply")
         Dim Cmd_send As String
 
-        Cmd_send = obj.get_by_address(slaveaddress, CLng(msd_val_55.Item(button_num)))
+        Cmd_send = obj.get_by_address(slaveaddress, CLng(msd_val_55(button_num)))
         Dim value As String
         Dim index As Integer
         ' Up to four read attempts. Each resends the read command and waits for a reply longer
@@ -208,7 +208,7 @@ Partial Public Class frmTeleIO
             Out_buffer = Replace(Out_buffer, idx, Chr(16))
             Dim NeedPoll As Boolean
             Dim PollCntr As Integer
-            NeedPoll = Check_NeedPoll(Out_buffer)
+            NeedPoll = frmBSAPMain.Check_NeedPoll(Out_buffer)
 
             ' At most three extra poll rounds while Check_NeedPoll still reports a pending poll;
             ' each round takes the buffer from G_Response.
@@ -216,7 +216,7 @@ Partial Public Class frmTeleIO
                 If NeedPoll = True Then
                     Out_buffer = G_Response
                     UP_ACK_Routing()
-                    NeedPoll = Check_NeedPoll(Out_buffer)
+                    NeedPoll = frmBSAPMain.Check_NeedPoll(Out_buffer)
                 Else
                     Exit For
                 End If
@@ -229,9 +229,9 @@ Partial Public Class frmTeleIO
                 value = frmBSAPMain.MagnifyAddressResponse(Out_buffer)
                 ' A value of 1 shows the on label; any other reply value shows the off label.
                 If value = 1 Then
-                    button.Text = Trim(logical_on.Item(button_num))
+                    button.Text = Trim(logical_on(button_num))
                 Else
-                    button.Text = Trim(logical_off.Item(button_num))
+                    button.Text = Trim(logical_off(button_num))
                 End If
                 Exit For
             End If

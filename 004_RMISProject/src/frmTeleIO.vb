@@ -104,7 +104,6 @@ Partial Public Class frmTeleIO
 
     Dim button As New CommonControls.Button
     Dim button_container As String
-    Dim G_Response As String
     Dim button_num As Integer
     Dim total_para As Integer
     ''' <summary>

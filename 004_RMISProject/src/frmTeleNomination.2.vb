@@ -1,6 +1,5 @@
 #Region " imports system namespaces "
 Imports System
-Imports System.String
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
 Imports System.Globalization.CultureInfo
