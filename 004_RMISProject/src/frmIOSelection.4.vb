@@ -416,4 +416,91 @@ Partial Public Class frmIOSelection
             Call SystemErrorLog(ex, Me.Name, "B12_Click", Now)
         End Try
     End Sub
+    ''' <summary>
+    ''' Reads up to six times, sleeping wait_time ms before each read, until something arrives; one
+    ''' more read catches trailing bytes (as on frmFetchSpecialList).
+    ''' </summary>
+    Private Function wait_function() As String
+        Dim wait_string As String = ""
+        Dim iter_for_wait_string As Integer
+        While Len(wait_string) <= 0 And iter_for_wait_string <= 5
+            Application.DoEvents()
+            System.Threading.Thread.Sleep(wait_time)
+            wait_string = RMISMain.objComm.Input
+            Application.DoEvents()
+            iter_for_wait_string = iter_for_wait_string + 1
+        End While
+        wait_function = wait_string & RMISMain.objComm.Input
+    End Function
+
+    ''' <summary>
+    ''' Sends the changed values in batches of five (Write_Mul_value), then reads the page again.
+    ''' </summary>
+    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        Dim new_val(200) As String
+        Dim msd_addr(200) As String
+        Dim change As Integer
+        Dim index As Integer
+        Try
+            Me.UseWaitCursor = True
+            Prg1.Visible = True
+            Prg1.Value = 0
+            Prg1.Value += 20
+            For Each container As Control In New Control() {Panel13, Panel12, Panel11, Panel15, Panel14, Panel10, Panel6, Panel7, Panel8, Panel9, Panel25, Panel26, Panel21, Panel20, Panel19, Panel18, Panel17, Panel16, Panel22, Panel23, Panel27, Panel28}
+                For Each ctl As Control In container.Controls
+                    If TypeOf ctl Is CommonControls.Textbox And Mid(ctl.Name, 1, 1) = "T" Then
+                        index = CInt(Mid(ctl.Name, 2))
+                        If ctl.Text <> Trim(para_val(index)) Then
+                            new_val(change) = ctl.Text
+                            msd_addr(change) = msd_val(index)
+                            change = change + 1
+                        End If
+                    End If
+                Next
+            Next
+            If change <> 0 And connected Then
+                If MsgBox("Do you want to apply change?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    frmBSAPMain.trvNode.Enabled = False
+                    Application.DoEvents()
+                    Dim msg, reply As String
+                    For index = 0 To change - 1 Step 5
+                        Do Until wait_for_milli_seconds(wait_time)
+                        Loop
+                        msg = obj.Write_Mul_value(slaveaddress, new_val, msd_addr, 0, index, index + 5, Math.Min(5, change - index))
+                        LogGen(msg, "Change Value from Msd address" & index & " TO " & index + 5)
+                        reply = RMISMain.objComm.Input
+                        RMISMain.objComm.Output = msg
+                        reply = wait_function()
+                        LogGen(reply, "Reply")
+                        If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0
+                        Prg1.Value += 20
+                    Next
+                    frmBSAPMain.SelectData()
+                    If connected Then
+                        LoadIO()
+                        MsgBox("Changed")
+                    End If
+                Else
+                    LoadIO()
+                End If
+            End If
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnApply_Click", Now)
+        End Try
+        Prg1.Value = Prg1.Maximum
+        Prg1.Visible = False
+        Me.UseWaitCursor = False
+        frmBSAPMain.trvNode.Enabled = True
+        Application.DoEvents()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Panel33.Visible = False
+        Panel1.Enabled = True
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        frmBSAPMain.Enabled = True
+        Me.Close()
+    End Sub
 End Class

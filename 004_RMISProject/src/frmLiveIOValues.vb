@@ -216,4 +216,89 @@ Public Class frmLiveIOValues
 
     End Sub
 
+    ''' <summary>
+    ''' Sends the changed values in batches of five (Write_Mul_value), then reads the page again.
+    ''' </summary>
+    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        Dim new_val(200) As String
+        Dim msd_addr(200) As String
+        Dim change As Integer
+        Dim index As Integer
+        Try
+            Me.UseWaitCursor = True
+            prg1.Visible = True
+            prg1.Value = 0
+            prg1.Value += 20
+            For Each container As Control In New Control() {GroupBox1, GroupBox2, GroupBox3, GroupBox4, GroupBox5, GroupBox6, GroupBox7, GroupBox9, GroupBox11, GroupBox12, GroupBox13, GroupBox14, GroupBox15}
+                For Each ctl As Control In container.Controls
+                    If TypeOf ctl Is CommonControls.Textbox And Mid(ctl.Name, 1, 1) = "T" Then
+                        index = CInt(Mid(ctl.Name, 2))
+                        If ctl.Text <> Trim(para_val(index)) Then
+                            new_val(change) = ctl.Text
+                            msd_addr(change) = msd_val(index)
+                            change = change + 1
+                        End If
+                    End If
+                Next
+            Next
+            If change <> 0 And connected Then
+                If MsgBox("Do you want to apply change?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    frmBSAPMain.trvNode.Enabled = False
+                    Application.DoEvents()
+                    Dim msg, reply As String
+                    For index = 0 To change - 1 Step 5
+                        Do Until wait_for_milli_seconds(wait_time)
+                        Loop
+                        msg = obj.Write_Mul_value(slaveaddress, new_val, msd_addr, 0, index, index + 5, Math.Min(5, change - index))
+                        LogGen(msg, "Change Value from Msd address" & index & " TO " & index + 5)
+                        reply = RMISMain.objComm.Input
+                        RMISMain.objComm.Output = msg
+                        reply = ""
+                        TimeOut = False
+                        Timer1.Start()
+                        Do While Len(reply) <= 0 And Not TimeOut
+                            Application.DoEvents()
+                            reply = RMISMain.objComm.Input
+                        Loop
+                        Do
+                        Loop Until wait_for_milli_seconds(250)
+                        reply = reply & RMISMain.objComm.Input
+                        TimeOut = False
+                        Timer1.Stop()
+                        LogGen(reply, "Reply")
+                        If prg1.Value + 20 >= prg1.Maximum Then prg1.Value = 0
+                        prg1.Value += 20
+                    Next
+                    frmBSAPMain.SelectData()
+                    If connected Then
+                        LoadLiveIO()
+                        MsgBox("Changed")
+                    End If
+                Else
+                    LoadLiveIO()
+                End If
+            End If
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnApply_Click", Now)
+        End Try
+        prg1.Value = prg1.Maximum
+        prg1.Visible = False
+        Me.UseWaitCursor = False
+        frmBSAPMain.trvNode.Enabled = True
+        Application.DoEvents()
+    End Sub
+
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        If connected Then
+            Me.UseWaitCursor = True
+            frmBSAPMain.SelectData()
+            LoadLiveIO()
+            Me.UseWaitCursor = False
+        End If
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        frmBSAPMain.Enabled = True
+        Me.Close()
+    End Sub
 End Class

@@ -282,4 +282,17 @@ Public Class frmStreamSelection
         System.Windows.Forms.Application.DoEvents()
     End Sub
 
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        If connected Then
+            Me.UseWaitCursor = True
+            frmBSAPMain.SelectData()
+            LoadStream()
+            Me.UseWaitCursor = False
+        End If
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        frmBSAPMain.Enabled = True
+        Me.Close()
+    End Sub
 End Class
