@@ -894,4 +894,687 @@ Partial Class frmBSAPMeter
         Me.TableLayoutPanel1.Controls.Add(Me.Label34, 0, 3)
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.T63 = New CommonControls.Textbox()
+        Me.T62 = New CommonControls.Textbox()
+        Me.Label25 = New CommonControls.Label()
+        Me.Label26 = New CommonControls.Label()
+        Me.T60 = New CommonControls.Textbox()
+        Me.T61 = New CommonControls.Textbox()
+        Me.Label27 = New CommonControls.Label()
+        Me.Label28 = New CommonControls.Label()
+        Me.T59 = New CommonControls.Textbox()
+        Me.T58 = New CommonControls.Textbox()
+        Me.Label29 = New CommonControls.Label()
+        Me.Label30 = New CommonControls.Label()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label37 = New CommonControls.Label()
+        Me.T71 = New CommonControls.Textbox()
+        Me.Label36 = New CommonControls.Label()
+        Me.T70 = New CommonControls.Textbox()
+        Me.Label35 = New CommonControls.Label()
+        Me.T69 = New CommonControls.Textbox()
+        Me.Label34 = New CommonControls.Label()
+        Me.T68 = New CommonControls.Textbox()
+        Me.Label33 = New CommonControls.Label()
+        Me.T67 = New CommonControls.Textbox()
+        Me.Label32 = New CommonControls.Label()
+        Me.T66 = New CommonControls.Textbox()
+        Me.Label31 = New CommonControls.Label()
+        Me.T65 = New CommonControls.Textbox()
+        Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label42 = New CommonControls.Label()
+        Me.T86 = New CommonControls.Textbox()
+        Me.Label43 = New CommonControls.Label()
+        Me.T85 = New CommonControls.Textbox()
+        Me.Label44 = New CommonControls.Label()
+        Me.T84 = New CommonControls.Textbox()
+        Me.Label45 = New CommonControls.Label()
+        Me.T83 = New CommonControls.Textbox()
+        Me.Label46 = New CommonControls.Label()
+        Me.T82 = New CommonControls.Textbox()
+        Me.Label47 = New CommonControls.Label()
+        Me.T81 = New CommonControls.Textbox()
+        Me.Label48 = New CommonControls.Label()
+        Me.T80 = New CommonControls.Textbox()
+        Me.Label49 = New CommonControls.Label()
+        Me.T79 = New CommonControls.Textbox()
+        Me.Label50 = New CommonControls.Label()
+        Me.T78 = New CommonControls.Textbox()
+        Me.Label51 = New CommonControls.Label()
+        Me.T77 = New CommonControls.Textbox()
+        Me.Label52 = New CommonControls.Label()
+        Me.T76 = New CommonControls.Textbox()
+        Me.Label41 = New CommonControls.Label()
+        Me.T75 = New CommonControls.Textbox()
+        Me.Label40 = New CommonControls.Label()
+        Me.T74 = New CommonControls.Textbox()
+        Me.Label39 = New CommonControls.Label()
+        Me.T73 = New CommonControls.Textbox()
+        Me.Label38 = New CommonControls.Label()
+        Me.T72 = New CommonControls.Textbox()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.GroupBox10 = New CommonControls.GroupBox()
+        Me.Label58 = New CommonControls.Label()
+        Me.Label59 = New CommonControls.Label()
+        Me.L8 = New CommonControls.Label()
+        Me.L6 = New CommonControls.Label()
+        Me.L4 = New CommonControls.Label()
+        Me.T7 = New CommonControls.Textbox()
+        Me.T5 = New CommonControls.Textbox()
+        Me.T3 = New CommonControls.Textbox()
+        Me.Label65 = New CommonControls.Label()
+        Me.Label66 = New CommonControls.Label()
+        Me.lblDP = New CommonControls.Label()
+        Me.T8 = New CommonControls.Textbox()
+        Me.T6 = New CommonControls.Textbox()
+        Me.T4 = New CommonControls.Textbox()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.GroupBox1 = New CommonControls.GroupBox()
+        Me.L16 = New CommonControls.Label()
+        Me.L13 = New CommonControls.Label()
+        Me.T13 = New CommonControls.Textbox()
+        Me.T16 = New CommonControls.Textbox()
+        Me.T15 = New CommonControls.Textbox()
+        Me.lbl3 = New CommonControls.Label()
+        Me.lbl2 = New CommonControls.Label()
+        Me.lbl1 = New CommonControls.Label()
+        Me.T14 = New CommonControls.Textbox()
+        Me.Panel3 = New CommonControls.Panel()
+        Me.Label68 = New CommonControls.Label()
+        Me.Label75 = New CommonControls.Label()
+        Me.T1 = New CommonControls.Textbox()
+        Me.T2 = New CommonControls.Textbox()
+        Me.L2 = New CommonControls.Label()
+        Me.L1 = New CommonControls.Label()
+        Me.Panel2 = New CommonControls.Panel()
+        Me.Label63 = New CommonControls.Label()
+        Me.L18 = New CommonControls.Label()
+        Me.Label60 = New CommonControls.Label()
+        Me.T18 = New CommonControls.Textbox()
+        Me.T10 = New CommonControls.Textbox()
+        Me.lblViscosity = New CommonControls.Label()
+        Me.T11 = New CommonControls.Textbox()
+        Me.L11 = New CommonControls.Label()
+        Me.L10 = New CommonControls.Label()
+        Me.Panel5 = New CommonControls.Panel()
+        Me.lbl4 = New CommonControls.Label()
+        Me.T20 = New CommonControls.Textbox()
+        Me.L20 = New CommonControls.Label()
+        Me.Label78 = New CommonControls.Label()
+        Me.T17 = New CommonControls.Textbox()
+        Me.L17 = New CommonControls.Label()
+        Me.Label64 = New CommonControls.Label()
+        Me.T12 = New CommonControls.Textbox()
+        Me.L12 = New CommonControls.Label()
+        Me.btnClose = New CommonControls.Button()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.GroupBox18 = New CommonControls.GroupBox()
+        Me.A4 = New CommonControls.Textbox()
+        Me.A3 = New CommonControls.Textbox()
+        Me.Label56 = New CommonControls.Label()
+        Me.Label57 = New CommonControls.Label()
+        Me.P4 = New CommonControls.Label()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
+        Me.Label73 = New CommonControls.Label()
+        Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.Label74 = New CommonControls.Label()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.Label76 = New CommonControls.Label()
+        Me.PictureBox8 = New System.Windows.Forms.PictureBox()
+        Me.L15 = New CommonControls.Label()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New CommonControls.Panel()
+        Me.Label77 = New CommonControls.Label()
+        Me.L15_9 = New CommonControls.Label()
+        Me.T15_9 = New CommonControls.Textbox()
+        Me.Panel1 = New CommonControls.Panel()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.T57 = New CommonControls.Textbox()
+        Me.T56 = New CommonControls.Textbox()
+        Me.Label15 = New CommonControls.Label()
+        Me.Label16 = New CommonControls.Label()
+        Me.T55 = New CommonControls.Textbox()
+        Me.T54 = New CommonControls.Textbox()
+        Me.Label17 = New CommonControls.Label()
+        Me.Label18 = New CommonControls.Label()
+        Me.T53 = New CommonControls.Textbox()
+        Me.T52 = New CommonControls.Textbox()
+        Me.Label23 = New CommonControls.Label()
+        Me.Label24 = New CommonControls.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.T51 = New CommonControls.Textbox()
+        Me.T50 = New CommonControls.Textbox()
+        Me.Label9 = New CommonControls.Label()
+        Me.Label10 = New CommonControls.Label()
+        Me.T49 = New CommonControls.Textbox()
+        Me.T48 = New CommonControls.Textbox()
+        Me.Label11 = New CommonControls.Label()
+        Me.Label12 = New CommonControls.Label()
+        Me.T46 = New CommonControls.Textbox()
+        Me.T47 = New CommonControls.Textbox()
+        Me.Label13 = New CommonControls.Label()
+        Me.Label14 = New CommonControls.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.T45 = New CommonControls.Textbox()
+        Me.T44 = New CommonControls.Textbox()
+        Me.Label3 = New CommonControls.Label()
+        Me.Label4 = New CommonControls.Label()
+        Me.T43 = New CommonControls.Textbox()
+        Me.T42 = New CommonControls.Textbox()
+        Me.Label5 = New CommonControls.Label()
+        Me.Label6 = New CommonControls.Label()
+        Me.T41 = New CommonControls.Textbox()
+        Me.T40 = New CommonControls.Textbox()
+        Me.Label7 = New CommonControls.Label()
+        Me.Label8 = New CommonControls.Label()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.T39 = New CommonControls.Textbox()
+        Me.T38 = New CommonControls.Textbox()
+        Me.Label1 = New CommonControls.Label()
+        Me.Label2 = New CommonControls.Label()
+        Me.T37 = New CommonControls.Textbox()
+        Me.T36 = New CommonControls.Textbox()
+        Me.Label19 = New CommonControls.Label()
+        Me.Label20 = New CommonControls.Label()
+        Me.T35 = New CommonControls.Textbox()
+        Me.T34 = New CommonControls.Textbox()
+        Me.Label21 = New CommonControls.Label()
+        Me.Label22 = New CommonControls.Label()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.P3 = New CommonControls.Label()
+        Me.Panel8 = New CommonControls.Panel()
+        Me.btnCancel = New CommonControls.Button()
+        Me.btnOk = New CommonControls.Button()
+        Me.lblParameter = New CommonControls.Label()
+        Me.cmbValue = New CommonControls.ComboBox()
+        Me.txtValue = New CommonControls.Textbox()
+        Me.GroupBox7 = New CommonControls.GroupBox()
+        Me.T27 = New CommonControls.Textbox()
+        Me.T26 = New CommonControls.Textbox()
+        Me.T25 = New CommonControls.Textbox()
+        Me.Label55 = New CommonControls.Label()
+        Me.Label54 = New CommonControls.Label()
+        Me.Label53 = New CommonControls.Label()
+        Me.G9 = New CommonControls.GroupBox()
+        Me.B9 = New CommonControls.Button()
+        Me.G1 = New CommonControls.GroupBox()
+        Me.B1 = New CommonControls.Button()
+        Me.G3 = New CommonControls.GroupBox()
+        Me.B3 = New CommonControls.Button()
+        Me.G5 = New CommonControls.GroupBox()
+        Me.B5 = New CommonControls.Button()
+        Me.G2 = New CommonControls.GroupBox()
+        Me.B2 = New CommonControls.Button()
+        Me.G4 = New CommonControls.GroupBox()
+        Me.B4 = New CommonControls.Button()
+        Me.G6 = New CommonControls.GroupBox()
+        Me.B6 = New CommonControls.Button()
+        Me.G8 = New CommonControls.GroupBox()
+        Me.B8 = New CommonControls.Button()
+        Me.G7 = New CommonControls.GroupBox()
+        Me.B7 = New CommonControls.Button()
+        Me.G10 = New CommonControls.GroupBox()
+        Me.B10 = New CommonControls.Button()
+        Me.B18 = New CommonControls.Button()
+        Me.B15 = New CommonControls.Button()
+        Me.B14 = New CommonControls.Button()
+        Me.B17 = New CommonControls.Button()
+        Me.B16 = New CommonControls.Button()
+        Me.G30 = New CommonControls.GroupBox()
+        Me.B30 = New CommonControls.Button()
+        Me.G29 = New CommonControls.GroupBox()
+        Me.B29 = New CommonControls.Button()
+        Me.btnApply = New CommonControls.Button()
+        Me.btnAuto = New CommonControls.Button()
+        Me.GroupBox6 = New CommonControls.GroupBox()
+        Me.Prg1 = New System.Windows.Forms.ProgressBar()
+        Me.T9 = New CommonControls.Textbox()
+        Me.Label61 = New CommonControls.Label()
+        Me.pnlWait = New CommonControls.Panel()
+        Me.Label62 = New CommonControls.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.GroupBox8 = New CommonControls.GroupBox()
+        Me.Label71 = New CommonControls.Label()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.Label70 = New CommonControls.Label()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.Label69 = New CommonControls.Label()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.Label67 = New CommonControls.Label()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.GroupBox11 = New CommonControls.GroupBox()
+        Me.Label72 = New CommonControls.Label()
+        Me.SuspendLayout()
+        Me.lbl1.Location = New System.Drawing.Point(6, 18)
+        Me.T13.Location = New System.Drawing.Point(142, 18)
+        Me.L13.Location = New System.Drawing.Point(248, 18)
+        Me.lbl2.Location = New System.Drawing.Point(6, 45)
+        Me.T14.Location = New System.Drawing.Point(142, 45)
+        Me.lbl3.Location = New System.Drawing.Point(6, 72)
+        Me.T15.Location = New System.Drawing.Point(142, 72)
+        Me.L15.Location = New System.Drawing.Point(248, 72)
+        Me.T16.Location = New System.Drawing.Point(26, 99)
+        Me.L16.Location = New System.Drawing.Point(132, 99)
+        Me.GroupBox1.Controls.Add(Me.lbl1)
+        Me.GroupBox1.Controls.Add(Me.T13)
+        Me.GroupBox1.Controls.Add(Me.L13)
+        Me.GroupBox1.Controls.Add(Me.lbl2)
+        Me.GroupBox1.Controls.Add(Me.T14)
+        Me.GroupBox1.Controls.Add(Me.lbl3)
+        Me.GroupBox1.Controls.Add(Me.T15)
+        Me.GroupBox1.Controls.Add(Me.L15)
+        Me.GroupBox1.Controls.Add(Me.T16)
+        Me.GroupBox1.Controls.Add(Me.L16)
+        Me.B6.Location = New System.Drawing.Point(6, 18)
+        Me.G6.Controls.Add(Me.B6)
+        Me.lblDP.Location = New System.Drawing.Point(6, 18)
+        Me.T3.Location = New System.Drawing.Point(142, 18)
+        Me.Label58.Location = New System.Drawing.Point(6, 45)
+        Me.T4.Location = New System.Drawing.Point(142, 45)
+        Me.L4.Location = New System.Drawing.Point(248, 45)
+        Me.Label59.Location = New System.Drawing.Point(6, 72)
+        Me.T5.Location = New System.Drawing.Point(142, 72)
+        Me.Label65.Location = New System.Drawing.Point(6, 99)
+        Me.T6.Location = New System.Drawing.Point(142, 99)
+        Me.L6.Location = New System.Drawing.Point(248, 99)
+        Me.Label66.Location = New System.Drawing.Point(6, 126)
+        Me.T7.Location = New System.Drawing.Point(142, 126)
+        Me.T8.Location = New System.Drawing.Point(26, 153)
+        Me.L8.Location = New System.Drawing.Point(132, 153)
+        Me.GroupBox10.Controls.Add(Me.lblDP)
+        Me.GroupBox10.Controls.Add(Me.T3)
+        Me.GroupBox10.Controls.Add(Me.Label58)
+        Me.GroupBox10.Controls.Add(Me.T4)
+        Me.GroupBox10.Controls.Add(Me.L4)
+        Me.GroupBox10.Controls.Add(Me.Label59)
+        Me.GroupBox10.Controls.Add(Me.T5)
+        Me.GroupBox10.Controls.Add(Me.Label65)
+        Me.GroupBox10.Controls.Add(Me.T6)
+        Me.GroupBox10.Controls.Add(Me.L6)
+        Me.GroupBox10.Controls.Add(Me.Label66)
+        Me.GroupBox10.Controls.Add(Me.T7)
+        Me.GroupBox10.Controls.Add(Me.T8)
+        Me.GroupBox10.Controls.Add(Me.L8)
+        Me.Label61.Location = New System.Drawing.Point(6, 6)
+        Me.T9.Location = New System.Drawing.Point(142, 6)
+        Me.Panel7.Controls.Add(Me.Label61)
+        Me.Panel7.Controls.Add(Me.T9)
+        Me.Label56.Location = New System.Drawing.Point(6, 18)
+        Me.A3.Location = New System.Drawing.Point(142, 18)
+        Me.P3.Location = New System.Drawing.Point(248, 18)
+        Me.Label57.Location = New System.Drawing.Point(6, 45)
+        Me.A4.Location = New System.Drawing.Point(142, 45)
+        Me.P4.Location = New System.Drawing.Point(248, 45)
+        Me.GroupBox18.Controls.Add(Me.Label56)
+        Me.GroupBox18.Controls.Add(Me.A3)
+        Me.GroupBox18.Controls.Add(Me.P3)
+        Me.GroupBox18.Controls.Add(Me.Label57)
+        Me.GroupBox18.Controls.Add(Me.A4)
+        Me.GroupBox18.Controls.Add(Me.P4)
+        Me.PictureBox5.Location = New System.Drawing.Point(6, 18)
+        Me.Label73.Location = New System.Drawing.Point(28, 18)
+        Me.PictureBox6.Location = New System.Drawing.Point(6, 44)
+        Me.Label74.Location = New System.Drawing.Point(28, 44)
+        Me.PictureBox7.Location = New System.Drawing.Point(6, 70)
+        Me.Label76.Location = New System.Drawing.Point(28, 70)
+        Me.PictureBox8.Location = New System.Drawing.Point(6, 96)
+        Me.Label72.Location = New System.Drawing.Point(28, 96)
+        Me.GroupBox11.Controls.Add(Me.PictureBox5)
+        Me.GroupBox11.Controls.Add(Me.Label73)
+        Me.GroupBox11.Controls.Add(Me.PictureBox6)
+        Me.GroupBox11.Controls.Add(Me.Label74)
+        Me.GroupBox11.Controls.Add(Me.PictureBox7)
+        Me.GroupBox11.Controls.Add(Me.Label76)
+        Me.GroupBox11.Controls.Add(Me.PictureBox8)
+        Me.GroupBox11.Controls.Add(Me.Label72)
+        Me.B3.Location = New System.Drawing.Point(6, 18)
+        Me.G3.Controls.Add(Me.B3)
+        Me.B4.Location = New System.Drawing.Point(6, 18)
+        Me.G4.Controls.Add(Me.B4)
+        Me.B5.Location = New System.Drawing.Point(6, 18)
+        Me.G5.Controls.Add(Me.B5)
+        Me.Label68.Location = New System.Drawing.Point(6, 6)
+        Me.T1.Location = New System.Drawing.Point(142, 6)
+        Me.L1.Location = New System.Drawing.Point(248, 6)
+        Me.Label75.Location = New System.Drawing.Point(6, 33)
+        Me.T2.Location = New System.Drawing.Point(142, 33)
+        Me.L2.Location = New System.Drawing.Point(248, 33)
+        Me.Panel3.Controls.Add(Me.Label68)
+        Me.Panel3.Controls.Add(Me.T1)
+        Me.Panel3.Controls.Add(Me.L1)
+        Me.Panel3.Controls.Add(Me.Label75)
+        Me.Panel3.Controls.Add(Me.T2)
+        Me.Panel3.Controls.Add(Me.L2)
+        Me.Label77.Location = New System.Drawing.Point(6, 6)
+        Me.T15_9.Location = New System.Drawing.Point(142, 6)
+        Me.L15_9.Location = New System.Drawing.Point(248, 6)
+        Me.Panel6.Controls.Add(Me.Label77)
+        Me.Panel6.Controls.Add(Me.T15_9)
+        Me.Panel6.Controls.Add(Me.L15_9)
+        Me.lbl4.Location = New System.Drawing.Point(6, 6)
+        Me.T20.Location = New System.Drawing.Point(142, 6)
+        Me.L20.Location = New System.Drawing.Point(248, 6)
+        Me.Label78.Location = New System.Drawing.Point(6, 33)
+        Me.T17.Location = New System.Drawing.Point(142, 33)
+        Me.L17.Location = New System.Drawing.Point(248, 33)
+        Me.Label64.Location = New System.Drawing.Point(6, 60)
+        Me.T12.Location = New System.Drawing.Point(142, 60)
+        Me.L12.Location = New System.Drawing.Point(248, 60)
+        Me.Panel5.Controls.Add(Me.lbl4)
+        Me.Panel5.Controls.Add(Me.T20)
+        Me.Panel5.Controls.Add(Me.L20)
+        Me.Panel5.Controls.Add(Me.Label78)
+        Me.Panel5.Controls.Add(Me.T17)
+        Me.Panel5.Controls.Add(Me.L17)
+        Me.Panel5.Controls.Add(Me.Label64)
+        Me.Panel5.Controls.Add(Me.T12)
+        Me.Panel5.Controls.Add(Me.L12)
+        Me.PictureBox1.Location = New System.Drawing.Point(6, 18)
+        Me.Label67.Location = New System.Drawing.Point(28, 18)
+        Me.PictureBox2.Location = New System.Drawing.Point(6, 44)
+        Me.Label69.Location = New System.Drawing.Point(28, 44)
+        Me.PictureBox3.Location = New System.Drawing.Point(6, 70)
+        Me.Label70.Location = New System.Drawing.Point(28, 70)
+        Me.PictureBox4.Location = New System.Drawing.Point(6, 96)
+        Me.Label71.Location = New System.Drawing.Point(28, 96)
+        Me.GroupBox8.Controls.Add(Me.PictureBox1)
+        Me.GroupBox8.Controls.Add(Me.Label67)
+        Me.GroupBox8.Controls.Add(Me.PictureBox2)
+        Me.GroupBox8.Controls.Add(Me.Label69)
+        Me.GroupBox8.Controls.Add(Me.PictureBox3)
+        Me.GroupBox8.Controls.Add(Me.Label70)
+        Me.GroupBox8.Controls.Add(Me.PictureBox4)
+        Me.GroupBox8.Controls.Add(Me.Label71)
+        Me.B1.Location = New System.Drawing.Point(6, 18)
+        Me.G1.Controls.Add(Me.B1)
+        Me.B2.Location = New System.Drawing.Point(6, 18)
+        Me.G2.Controls.Add(Me.B2)
+        Me.B9.Location = New System.Drawing.Point(6, 18)
+        Me.G9.Controls.Add(Me.B9)
+        Me.Prg1.Location = New System.Drawing.Point(4, 28)
+        Me.pnlWait.Controls.Add(Me.Prg1)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Size = New System.Drawing.Size(641, 493)
+        Me.TabPage4.Text = "Inputs"
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(324, 180)
+        Me.GroupBox10.Text = "Diff Pressure Flow"
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(130, 20)
+        Me.Label58.Text = "Parameter 4"
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(130, 20)
+        Me.Label59.Text = "Parameter 5"
+        Me.L8.Name = "L8"
+        Me.L8.Size = New System.Drawing.Size(70, 20)
+        Me.L8.Text = ""
+        Me.L6.Name = "L6"
+        Me.L6.Size = New System.Drawing.Size(70, 20)
+        Me.L6.Text = ""
+        Me.L4.Name = "L4"
+        Me.L4.Size = New System.Drawing.Size(70, 20)
+        Me.L4.Text = ""
+        Me.T7.Name = "T7"
+        Me.T7.Size = New System.Drawing.Size(100, 21)
+        Me.T5.Name = "T5"
+        Me.T5.Size = New System.Drawing.Size(100, 21)
+        Me.T3.Name = "T3"
+        Me.T3.Size = New System.Drawing.Size(100, 21)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(130, 20)
+        Me.Label65.Text = "Parameter 6"
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(130, 20)
+        Me.Label66.Text = "Parameter 7"
+        Me.lblDP.Name = "lblDP"
+        Me.lblDP.Size = New System.Drawing.Size(130, 20)
+        Me.lblDP.Text = "Diff Pressure"
+        Me.T8.Name = "T8"
+        Me.T8.Size = New System.Drawing.Size(100, 21)
+        Me.T6.Name = "T6"
+        Me.T6.Size = New System.Drawing.Size(100, 21)
+        Me.T4.Name = "T4"
+        Me.T4.Size = New System.Drawing.Size(100, 21)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Size = New System.Drawing.Size(641, 493)
+        Me.TabPage5.Text = "Advanced"
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(324, 126)
+        Me.GroupBox1.Text = "Meter Run"
+        Me.L16.Name = "L16"
+        Me.L16.Size = New System.Drawing.Size(70, 20)
+        Me.L16.Text = ""
+        Me.L13.Name = "L13"
+        Me.L13.Size = New System.Drawing.Size(70, 20)
+        Me.L13.Text = ""
+        Me.T13.Name = "T13"
+        Me.T13.Size = New System.Drawing.Size(100, 21)
+        Me.T16.Name = "T16"
+        Me.T16.Size = New System.Drawing.Size(100, 21)
+        Me.T15.Name = "T15"
+        Me.T15.Size = New System.Drawing.Size(100, 21)
+        Me.lbl3.Name = "lbl3"
+        Me.lbl3.Size = New System.Drawing.Size(130, 20)
+        Me.lbl3.Text = "Low DP CutOff"
+        Me.lbl2.Name = "lbl2"
+        Me.lbl2.Size = New System.Drawing.Size(130, 20)
+        Me.lbl2.Text = "Orifice Diameter"
+        Me.lbl1.Name = "lbl1"
+        Me.lbl1.Size = New System.Drawing.Size(130, 20)
+        Me.lbl1.Text = "Pipe Diameter"
+        Me.T14.Name = "T14"
+        Me.T14.Size = New System.Drawing.Size(100, 21)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(324, 60)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(130, 20)
+        Me.Label68.Text = "Parameter 1"
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(130, 20)
+        Me.Label75.Text = "Parameter 2"
+        Me.T1.Name = "T1"
+        Me.T1.Size = New System.Drawing.Size(100, 21)
+        Me.T2.Name = "T2"
+        Me.T2.Size = New System.Drawing.Size(100, 21)
+        Me.L2.Name = "L2"
+        Me.L2.Size = New System.Drawing.Size(70, 20)
+        Me.L2.Text = ""
+        Me.L1.Name = "L1"
+        Me.L1.Size = New System.Drawing.Size(70, 20)
+        Me.L1.Text = ""
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(260, 90)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(130, 20)
+        Me.Label63.Text = "Base Pressure"
+        Me.L18.Name = "L18"
+        Me.L18.Size = New System.Drawing.Size(130, 20)
+        Me.L18.Text = ""
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(324, 87)
+        Me.lbl4.Name = "lbl4"
+        Me.lbl4.Size = New System.Drawing.Size(130, 20)
+        Me.lbl4.Text = "Isentropic Coefficient"
+        Me.T20.Name = "T20"
+        Me.T20.Size = New System.Drawing.Size(100, 21)
+        Me.L20.Name = "L20"
+        Me.L20.Size = New System.Drawing.Size(70, 20)
+        Me.L20.Text = ""
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(130, 20)
+        Me.Label78.Text = "Parameter 17"
+        Me.T17.Name = "T17"
+        Me.T17.Size = New System.Drawing.Size(100, 21)
+        Me.L17.Name = "L17"
+        Me.L17.Size = New System.Drawing.Size(70, 20)
+        Me.L17.Text = ""
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(130, 20)
+        Me.Label64.Text = "Parameter 12"
+        Me.T12.Name = "T12"
+        Me.T12.Size = New System.Drawing.Size(100, 21)
+        Me.L12.Name = "L12"
+        Me.L12.Size = New System.Drawing.Size(70, 20)
+        Me.L12.Text = ""
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(248, 33)
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.Size = New System.Drawing.Size(324, 72)
+        Me.GroupBox18.Text = "UnCorr. Volume"
+        Me.A4.Name = "A4"
+        Me.A4.Size = New System.Drawing.Size(100, 21)
+        Me.A3.Name = "A3"
+        Me.A3.Size = New System.Drawing.Size(100, 21)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(130, 20)
+        Me.Label56.Text = "Parameter 3"
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(130, 20)
+        Me.Label57.Text = "Parameter 4"
+        Me.P4.Name = "P4"
+        Me.P4.Size = New System.Drawing.Size(70, 20)
+        Me.P4.Text = "P4"
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(16, 16)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(130, 20)
+        Me.Label73.Text = "High High"
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(16, 16)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(130, 20)
+        Me.Label74.Text = "High"
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(16, 16)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(130, 20)
+        Me.Label76.Text = "Low"
+        Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Size = New System.Drawing.Size(16, 16)
+        Me.L15.Name = "L15"
+        Me.L15.Size = New System.Drawing.Size(70, 20)
+        Me.L15.Text = ""
+        Me.Panel4.Name = "Panel4"
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(324, 33)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(130, 20)
+        Me.Label77.Text = "USM Uncorr"
+        Me.L15_9.Name = "L15_9"
+        Me.L15_9.Size = New System.Drawing.Size(70, 20)
+        Me.L15_9.Text = ""
+        Me.T15_9.Name = "T15_9"
+        Me.T15_9.Size = New System.Drawing.Size(100, 21)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(668, 560)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Size = New System.Drawing.Size(649, 519)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(641, 493)
+        Me.TabPage1.Text = "General"
+        Me.P3.Name = "P3"
+        Me.P3.Size = New System.Drawing.Size(70, 20)
+        Me.P3.Text = "P3"
+        Me.G9.Name = "G9"
+        Me.G9.Size = New System.Drawing.Size(122, 49)
+        Me.G9.Text = "Flow Direction"
+        Me.B9.Name = "B9"
+        Me.B9.Size = New System.Drawing.Size(110, 25)
+        Me.B9.Text = "???"
+        Me.G1.Name = "G1"
+        Me.G1.Size = New System.Drawing.Size(122, 49)
+        Me.G1.Text = "Tap Location"
+        Me.B1.Name = "B1"
+        Me.B1.Size = New System.Drawing.Size(110, 25)
+        Me.B1.Text = "???"
+        Me.G3.Name = "G3"
+        Me.G3.Size = New System.Drawing.Size(122, 49)
+        Me.G3.Text = "Orifice Material"
+        Me.B3.Name = "B3"
+        Me.B3.Size = New System.Drawing.Size(110, 25)
+        Me.B3.Text = "???"
+        Me.G5.Name = "G5"
+        Me.G5.Size = New System.Drawing.Size(122, 49)
+        Me.G5.Text = "Stacked DP"
+        Me.B5.Name = "B5"
+        Me.B5.Size = New System.Drawing.Size(110, 25)
+        Me.B5.Text = "???"
+        Me.G2.Name = "G2"
+        Me.G2.Size = New System.Drawing.Size(122, 49)
+        Me.G2.Text = "Tap Type"
+        Me.B2.Name = "B2"
+        Me.B2.Size = New System.Drawing.Size(110, 25)
+        Me.B2.Text = "???"
+        Me.G4.Name = "G4"
+        Me.G4.Size = New System.Drawing.Size(122, 49)
+        Me.G4.Text = "Pipe Material"
+        Me.B4.Name = "B4"
+        Me.B4.Size = New System.Drawing.Size(110, 25)
+        Me.B4.Text = "???"
+        Me.G6.Name = "G6"
+        Me.G6.Size = New System.Drawing.Size(122, 49)
+        Me.G6.Text = "Tap Location"
+        Me.B6.Name = "B6"
+        Me.B6.Size = New System.Drawing.Size(110, 25)
+        Me.B6.Text = "???"
+        Me.Prg1.Name = "Prg1"
+        Me.Prg1.Size = New System.Drawing.Size(129, 12)
+        Me.T9.Name = "T9"
+        Me.T9.Size = New System.Drawing.Size(100, 21)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(130, 20)
+        Me.Label61.Text = "Parameter 9"
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(164, 122)
+        Me.GroupBox8.Text = ""
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(130, 20)
+        Me.Label71.Text = "Low Low"
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(16, 16)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(130, 20)
+        Me.Label70.Text = "Low"
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(16, 16)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(130, 20)
+        Me.Label69.Text = "High"
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(16, 16)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(130, 20)
+        Me.Label67.Text = "High High"
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(16, 16)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(164, 122)
+        Me.GroupBox11.Text = ""
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(130, 20)
+        Me.Label72.Text = "Low Low"
+        Me.PictureBox1.BackColor = System.Drawing.Color.HotPink
+        Me.PictureBox2.BackColor = System.Drawing.Color.Pink
+        Me.PictureBox3.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.PictureBox4.BackColor = System.Drawing.Color.PaleGreen
+        Me.PictureBox5.BackColor = System.Drawing.Color.HotPink
+        Me.PictureBox6.BackColor = System.Drawing.Color.Pink
+        Me.PictureBox7.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.PictureBox8.BackColor = System.Drawing.Color.PaleGreen
+        Me.Panel4.Visible = False
+        Me.Panel6.Visible = False
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class
