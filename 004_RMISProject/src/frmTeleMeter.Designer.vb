@@ -883,4 +883,629 @@ Partial Class frmTeleMeter
         Me.G5.Controls.Add(Me.B5)
 
     End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.T34 = New CommonControls.Textbox()
+        Me.Label40 = New CommonControls.Label()
+        Me.T33 = New CommonControls.Textbox()
+        Me.Label39 = New CommonControls.Label()
+        Me.T32 = New CommonControls.Textbox()
+        Me.Label38 = New CommonControls.Label()
+        Me.T31 = New CommonControls.Textbox()
+        Me.Label37 = New CommonControls.Label()
+        Me.T30 = New CommonControls.Textbox()
+        Me.Label36 = New CommonControls.Label()
+        Me.T24 = New CommonControls.Textbox()
+        Me.Label35 = New CommonControls.Label()
+        Me.T23 = New CommonControls.Textbox()
+        Me.Label34 = New CommonControls.Label()
+        Me.T22 = New CommonControls.Textbox()
+        Me.Label33 = New CommonControls.Label()
+        Me.T21 = New CommonControls.Textbox()
+        Me.Label32 = New CommonControls.Label()
+        Me.T20 = New CommonControls.Textbox()
+        Me.Label31 = New CommonControls.Label()
+        Me.T12 = New CommonControls.Textbox()
+        Me.G5 = New CommonControls.GroupBox()
+        Me.B5 = New CommonControls.Button()
+        Me.G4 = New CommonControls.GroupBox()
+        Me.B4 = New CommonControls.Button()
+        Me.G3 = New CommonControls.GroupBox()
+        Me.B3 = New CommonControls.Button()
+        Me.GroupBox5 = New CommonControls.GroupBox()
+        Me.T19 = New CommonControls.Textbox()
+        Me.Label61 = New CommonControls.Label()
+        Me.L84 = New CommonControls.Label()
+        Me.L85 = New CommonControls.Label()
+        Me.T85 = New CommonControls.Textbox()
+        Me.T84 = New CommonControls.Textbox()
+        Me.lbl2 = New CommonControls.Label()
+        Me.lbl1 = New CommonControls.Label()
+        Me.T41 = New CommonControls.Textbox()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Label2 = New CommonControls.Label()
+        Me.Panel3 = New CommonControls.Panel()
+        Me.Label68 = New CommonControls.Label()
+        Me.Label75 = New CommonControls.Label()
+        Me.L5 = New CommonControls.Label()
+        Me.L2 = New CommonControls.Label()
+        Me.T1 = New CommonControls.Textbox()
+        Me.T2 = New CommonControls.Textbox()
+        Me.T6 = New CommonControls.Textbox()
+        Me.L6 = New CommonControls.Label()
+        Me.T5 = New CommonControls.Textbox()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.Label3 = New CommonControls.Label()
+        Me.Label4 = New CommonControls.Label()
+        Me.T78 = New CommonControls.Textbox()
+        Me.Label19 = New CommonControls.Label()
+        Me.Label20 = New CommonControls.Label()
+        Me.Label21 = New CommonControls.Label()
+        Me.Label22 = New CommonControls.Label()
+        Me.T83 = New CommonControls.Textbox()
+        Me.T82 = New CommonControls.Textbox()
+        Me.T81 = New CommonControls.Textbox()
+        Me.T80 = New CommonControls.Textbox()
+        Me.T79 = New CommonControls.Textbox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.T48 = New CommonControls.Textbox()
+        Me.Label5 = New CommonControls.Label()
+        Me.Label6 = New CommonControls.Label()
+        Me.Label7 = New CommonControls.Label()
+        Me.Label8 = New CommonControls.Label()
+        Me.Label9 = New CommonControls.Label()
+        Me.Label10 = New CommonControls.Label()
+        Me.T53 = New CommonControls.Textbox()
+        Me.T52 = New CommonControls.Textbox()
+        Me.T51 = New CommonControls.Textbox()
+        Me.T50 = New CommonControls.Textbox()
+        Me.T49 = New CommonControls.Textbox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.T54 = New CommonControls.Textbox()
+        Me.T57 = New CommonControls.Textbox()
+        Me.T59 = New CommonControls.Textbox()
+        Me.T58 = New CommonControls.Textbox()
+        Me.T55 = New CommonControls.Textbox()
+        Me.Label11 = New CommonControls.Label()
+        Me.Label12 = New CommonControls.Label()
+        Me.T56 = New CommonControls.Textbox()
+        Me.Label13 = New CommonControls.Label()
+        Me.Label14 = New CommonControls.Label()
+        Me.Label15 = New CommonControls.Label()
+        Me.Label16 = New CommonControls.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.T60 = New CommonControls.Textbox()
+        Me.T63 = New CommonControls.Textbox()
+        Me.T65 = New CommonControls.Textbox()
+        Me.T64 = New CommonControls.Textbox()
+        Me.T61 = New CommonControls.Textbox()
+        Me.Label17 = New CommonControls.Label()
+        Me.Label18 = New CommonControls.Label()
+        Me.T62 = New CommonControls.Textbox()
+        Me.Label23 = New CommonControls.Label()
+        Me.Label24 = New CommonControls.Label()
+        Me.Label25 = New CommonControls.Label()
+        Me.Label26 = New CommonControls.Label()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.T72 = New CommonControls.Textbox()
+        Me.T75 = New CommonControls.Textbox()
+        Me.T73 = New CommonControls.Textbox()
+        Me.Label55 = New CommonControls.Label()
+        Me.Label62 = New CommonControls.Label()
+        Me.T74 = New CommonControls.Textbox()
+        Me.Label67 = New CommonControls.Label()
+        Me.Label69 = New CommonControls.Label()
+        Me.Label70 = New CommonControls.Label()
+        Me.Label71 = New CommonControls.Label()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.T66 = New CommonControls.Textbox()
+        Me.T69 = New CommonControls.Textbox()
+        Me.T71 = New CommonControls.Textbox()
+        Me.T70 = New CommonControls.Textbox()
+        Me.T67 = New CommonControls.Textbox()
+        Me.Label27 = New CommonControls.Label()
+        Me.Label28 = New CommonControls.Label()
+        Me.T68 = New CommonControls.Textbox()
+        Me.Label29 = New CommonControls.Label()
+        Me.Label30 = New CommonControls.Label()
+        Me.Label53 = New CommonControls.Label()
+        Me.Label54 = New CommonControls.Label()
+        Me.T77 = New CommonControls.Textbox()
+        Me.T76 = New CommonControls.Textbox()
+        Me.G11 = New CommonControls.GroupBox()
+        Me.B11 = New CommonControls.Button()
+        Me.G10 = New CommonControls.GroupBox()
+        Me.B10 = New CommonControls.Button()
+        Me.G9 = New CommonControls.GroupBox()
+        Me.B9 = New CommonControls.Button()
+        Me.G8 = New CommonControls.GroupBox()
+        Me.B8 = New CommonControls.Button()
+        Me.G7 = New CommonControls.GroupBox()
+        Me.B7 = New CommonControls.Button()
+        Me.G6 = New CommonControls.GroupBox()
+        Me.B6 = New CommonControls.Button()
+        Me.Panel8 = New CommonControls.Panel()
+        Me.btnCancel = New CommonControls.Button()
+        Me.btnOk = New CommonControls.Button()
+        Me.lblParameter = New CommonControls.Label()
+        Me.cmbValue = New CommonControls.ComboBox()
+        Me.txtValue = New CommonControls.Textbox()
+        Me.Prg1 = New System.Windows.Forms.ProgressBar()
+        Me.GroupBox12 = New CommonControls.GroupBox()
+        Me.GroupBox11 = New CommonControls.GroupBox()
+        Me.GroupBox8 = New CommonControls.GroupBox()
+        Me.B13 = New CommonControls.Button()
+        Me.B15 = New CommonControls.Button()
+        Me.B14 = New CommonControls.Button()
+        Me.GroupBox13 = New CommonControls.GroupBox()
+        Me.B12 = New CommonControls.Button()
+        Me.L88 = New CommonControls.Label()
+        Me.L87 = New CommonControls.Label()
+        Me.Label80 = New CommonControls.Label()
+        Me.T88 = New CommonControls.Textbox()
+        Me.T87 = New CommonControls.Textbox()
+        Me.Label79 = New CommonControls.Label()
+        Me.GroupBox6 = New CommonControls.GroupBox()
+        Me.btnClose = New CommonControls.Button()
+        Me.btnApply = New CommonControls.Button()
+        Me.btnAuto = New CommonControls.Button()
+        Me.Panel1 = New CommonControls.Panel()
+        Me.TabControlEX1 = New CommonControls.TabControlEX()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.G2 = New CommonControls.GroupBox()
+        Me.B2 = New CommonControls.Button()
+        Me.G1 = New CommonControls.GroupBox()
+        Me.B1 = New CommonControls.Button()
+        Me.GroupBox10 = New CommonControls.GroupBox()
+        Me.T3 = New CommonControls.Textbox()
+        Me.L4 = New CommonControls.Label()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.lblDP = New CommonControls.Label()
+        Me.T4 = New CommonControls.Textbox()
+        Me.Label59 = New CommonControls.Label()
+        Me.Label58 = New CommonControls.Label()
+        Me.Label65 = New CommonControls.Label()
+        Me.Label66 = New CommonControls.Label()
+        Me.GroupBox18 = New CommonControls.GroupBox()
+        Me.L86 = New CommonControls.Label()
+        Me.L46 = New CommonControls.Label()
+        Me.T46 = New CommonControls.Textbox()
+        Me.T86 = New CommonControls.Textbox()
+        Me.Label56 = New CommonControls.Label()
+        Me.Label57 = New CommonControls.Label()
+        Me.Panel2 = New CommonControls.Panel()
+        Me.Label63 = New CommonControls.Label()
+        Me.L13 = New CommonControls.Label()
+        Me.Label60 = New CommonControls.Label()
+        Me.T13 = New CommonControls.Textbox()
+        Me.T16 = New CommonControls.Textbox()
+        Me.lblViscosity = New CommonControls.Label()
+        Me.T17 = New CommonControls.Textbox()
+        Me.L17 = New CommonControls.Label()
+        Me.L16 = New CommonControls.Label()
+        Me.Panel5 = New CommonControls.Panel()
+        Me.Label1 = New CommonControls.Label()
+        Me.T43 = New CommonControls.Textbox()
+        Me.L43 = New CommonControls.Label()
+        Me.lbl4 = New CommonControls.Label()
+        Me.T42 = New CommonControls.Textbox()
+        Me.L42 = New CommonControls.Label()
+        Me.Label78 = New CommonControls.Label()
+        Me.T14 = New CommonControls.Textbox()
+        Me.L14 = New CommonControls.Label()
+        Me.Label64 = New CommonControls.Label()
+        Me.T18 = New CommonControls.Textbox()
+        Me.L18 = New CommonControls.Label()
+        Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label42 = New CommonControls.Label()
+        Me.T40 = New CommonControls.Textbox()
+        Me.Label43 = New CommonControls.Label()
+        Me.T39 = New CommonControls.Textbox()
+        Me.Label44 = New CommonControls.Label()
+        Me.T29 = New CommonControls.Textbox()
+        Me.Label45 = New CommonControls.Label()
+        Me.T28 = New CommonControls.Textbox()
+        Me.Label46 = New CommonControls.Label()
+        Me.T27 = New CommonControls.Textbox()
+        Me.Label47 = New CommonControls.Label()
+        Me.T26 = New CommonControls.Textbox()
+        Me.Label48 = New CommonControls.Label()
+        Me.T25 = New CommonControls.Textbox()
+        Me.Label49 = New CommonControls.Label()
+        Me.T38 = New CommonControls.Textbox()
+        Me.Label50 = New CommonControls.Label()
+        Me.T37 = New CommonControls.Textbox()
+        Me.Label51 = New CommonControls.Label()
+        Me.T36 = New CommonControls.Textbox()
+        Me.Label52 = New CommonControls.Label()
+        Me.T35 = New CommonControls.Textbox()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label41 = New CommonControls.Label()
+        Me.SuspendLayout()
+        Me.lbl1.Location = New System.Drawing.Point(6, 18)
+        Me.T1.Location = New System.Drawing.Point(142, 18)
+        Me.lbl2.Location = New System.Drawing.Point(6, 45)
+        Me.T2.Location = New System.Drawing.Point(142, 45)
+        Me.L2.Location = New System.Drawing.Point(248, 45)
+        Me.Label61.Location = New System.Drawing.Point(6, 72)
+        Me.T19.Location = New System.Drawing.Point(142, 72)
+        Me.Label79.Location = New System.Drawing.Point(6, 99)
+        Me.T87.Location = New System.Drawing.Point(142, 99)
+        Me.L87.Location = New System.Drawing.Point(248, 99)
+        Me.Label80.Location = New System.Drawing.Point(6, 126)
+        Me.T88.Location = New System.Drawing.Point(142, 126)
+        Me.L88.Location = New System.Drawing.Point(248, 126)
+        Me.T84.Location = New System.Drawing.Point(26, 153)
+        Me.L84.Location = New System.Drawing.Point(132, 153)
+        Me.T85.Location = New System.Drawing.Point(26, 180)
+        Me.L85.Location = New System.Drawing.Point(132, 180)
+        Me.GroupBox5.Controls.Add(Me.lbl1)
+        Me.GroupBox5.Controls.Add(Me.T1)
+        Me.GroupBox5.Controls.Add(Me.lbl2)
+        Me.GroupBox5.Controls.Add(Me.T2)
+        Me.GroupBox5.Controls.Add(Me.L2)
+        Me.GroupBox5.Controls.Add(Me.Label61)
+        Me.GroupBox5.Controls.Add(Me.T19)
+        Me.GroupBox5.Controls.Add(Me.Label79)
+        Me.GroupBox5.Controls.Add(Me.T87)
+        Me.GroupBox5.Controls.Add(Me.L87)
+        Me.GroupBox5.Controls.Add(Me.Label80)
+        Me.GroupBox5.Controls.Add(Me.T88)
+        Me.GroupBox5.Controls.Add(Me.L88)
+        Me.GroupBox5.Controls.Add(Me.T84)
+        Me.GroupBox5.Controls.Add(Me.L84)
+        Me.GroupBox5.Controls.Add(Me.T85)
+        Me.GroupBox5.Controls.Add(Me.L85)
+        Me.B1.Location = New System.Drawing.Point(6, 18)
+        Me.G1.Controls.Add(Me.B1)
+        Me.B2.Location = New System.Drawing.Point(6, 18)
+        Me.G2.Controls.Add(Me.B2)
+        Me.B13.Location = New System.Drawing.Point(6, 18)
+        Me.GroupBox12.Controls.Add(Me.B13)
+        Me.lblDP.Location = New System.Drawing.Point(6, 18)
+        Me.T3.Location = New System.Drawing.Point(142, 18)
+        Me.Label58.Location = New System.Drawing.Point(6, 45)
+        Me.T4.Location = New System.Drawing.Point(142, 45)
+        Me.L4.Location = New System.Drawing.Point(248, 45)
+        Me.Label59.Location = New System.Drawing.Point(6, 72)
+        Me.Label65.Location = New System.Drawing.Point(6, 98)
+        Me.Label66.Location = New System.Drawing.Point(6, 124)
+        Me.GroupBox10.Controls.Add(Me.lblDP)
+        Me.GroupBox10.Controls.Add(Me.T3)
+        Me.GroupBox10.Controls.Add(Me.Label58)
+        Me.GroupBox10.Controls.Add(Me.T4)
+        Me.GroupBox10.Controls.Add(Me.L4)
+        Me.GroupBox10.Controls.Add(Me.Label59)
+        Me.GroupBox10.Controls.Add(Me.Label65)
+        Me.GroupBox10.Controls.Add(Me.Label66)
+        Me.Label56.Location = New System.Drawing.Point(6, 18)
+        Me.T46.Location = New System.Drawing.Point(142, 18)
+        Me.L46.Location = New System.Drawing.Point(248, 18)
+        Me.Label57.Location = New System.Drawing.Point(6, 45)
+        Me.T86.Location = New System.Drawing.Point(142, 45)
+        Me.L86.Location = New System.Drawing.Point(248, 45)
+        Me.GroupBox18.Controls.Add(Me.Label56)
+        Me.GroupBox18.Controls.Add(Me.T46)
+        Me.GroupBox18.Controls.Add(Me.L46)
+        Me.GroupBox18.Controls.Add(Me.Label57)
+        Me.GroupBox18.Controls.Add(Me.T86)
+        Me.GroupBox18.Controls.Add(Me.L86)
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.RowCount = 11
+        Me.TableLayoutPanel1.Controls.Add(Me.Label31, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.T12, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label32, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.T20, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label33, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.T21, 1, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label34, 0, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.T22, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label35, 0, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.T23, 1, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label36, 0, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.T24, 1, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label37, 0, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.T30, 1, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label38, 0, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.T31, 1, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label39, 0, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.T32, 1, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label40, 0, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.T33, 1, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label41, 0, 10)
+        Me.TableLayoutPanel1.Controls.Add(Me.T34, 1, 10)
+        Me.TableLayoutPanel1.AutoSize = True
+        Me.TableLayoutPanel2.ColumnCount = 2
+        Me.TableLayoutPanel2.RowCount = 11
+        Me.TableLayoutPanel2.Controls.Add(Me.Label42, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.T40, 1, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label43, 0, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.T39, 1, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label44, 0, 2)
+        Me.TableLayoutPanel2.Controls.Add(Me.T29, 1, 2)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label45, 0, 3)
+        Me.TableLayoutPanel2.Controls.Add(Me.T28, 1, 3)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label46, 0, 4)
+        Me.TableLayoutPanel2.Controls.Add(Me.T27, 1, 4)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label47, 0, 5)
+        Me.TableLayoutPanel2.Controls.Add(Me.T26, 1, 5)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label48, 0, 6)
+        Me.TableLayoutPanel2.Controls.Add(Me.T25, 1, 6)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label49, 0, 7)
+        Me.TableLayoutPanel2.Controls.Add(Me.T38, 1, 7)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label50, 0, 8)
+        Me.TableLayoutPanel2.Controls.Add(Me.T37, 1, 8)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label51, 0, 9)
+        Me.TableLayoutPanel2.Controls.Add(Me.T36, 1, 9)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label52, 0, 10)
+        Me.TableLayoutPanel2.Controls.Add(Me.T35, 1, 10)
+        Me.TableLayoutPanel2.AutoSize = True
+        Me.B3.Location = New System.Drawing.Point(6, 18)
+        Me.G3.Controls.Add(Me.B3)
+        Me.B4.Location = New System.Drawing.Point(6, 18)
+        Me.G4.Controls.Add(Me.B4)
+        Me.btnAuto.Location = New System.Drawing.Point(6, 18)
+        Me.btnApply.Location = New System.Drawing.Point(122, 18)
+        Me.btnClose.Location = New System.Drawing.Point(238, 18)
+        Me.Prg1.Location = New System.Drawing.Point(354, 18)
+        Me.GroupBox6.Controls.Add(Me.btnAuto)
+        Me.GroupBox6.Controls.Add(Me.btnApply)
+        Me.GroupBox6.Controls.Add(Me.btnClose)
+        Me.GroupBox6.Controls.Add(Me.Prg1)
+        Me.lblParameter.Location = New System.Drawing.Point(6, 6)
+        Me.txtValue.Location = New System.Drawing.Point(6, 32)
+        Me.cmbValue.Location = New System.Drawing.Point(6, 59)
+        Me.btnOk.Location = New System.Drawing.Point(6, 86)
+        Me.btnCancel.Location = New System.Drawing.Point(122, 86)
+        Me.Panel8.Controls.Add(Me.lblParameter)
+        Me.Panel8.Controls.Add(Me.txtValue)
+        Me.Panel8.Controls.Add(Me.cmbValue)
+        Me.Panel8.Controls.Add(Me.btnOk)
+        Me.Panel8.Controls.Add(Me.btnCancel)
+        Me.T34.Name = "T34"
+        Me.T34.Size = New System.Drawing.Size(100, 21)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(130, 20)
+        Me.Label40.Text = "n-Pentane"
+        Me.T33.Name = "T33"
+        Me.T33.Size = New System.Drawing.Size(100, 21)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(130, 20)
+        Me.Label39.Text = "i-Pentane"
+        Me.T32.Name = "T32"
+        Me.T32.Size = New System.Drawing.Size(100, 21)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(130, 20)
+        Me.Label38.Text = "n-Butane"
+        Me.T31.Name = "T31"
+        Me.T31.Size = New System.Drawing.Size(100, 21)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(130, 20)
+        Me.Label37.Text = "i-Butane"
+        Me.T30.Name = "T30"
+        Me.T30.Size = New System.Drawing.Size(100, 21)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(130, 20)
+        Me.Label36.Text = "Propane"
+        Me.T24.Name = "T24"
+        Me.T24.Size = New System.Drawing.Size(100, 21)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(130, 20)
+        Me.Label35.Text = "Ethane"
+        Me.T23.Name = "T23"
+        Me.T23.Size = New System.Drawing.Size(100, 21)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(130, 20)
+        Me.Label34.Text = "Carbon Dioxide"
+        Me.G5.Name = "G5"
+        Me.G5.Text = "Stacked DP"
+        Me.B5.Name = "B5"
+        Me.B5.Size = New System.Drawing.Size(110, 25)
+        Me.B5.Text = "???"
+        Me.G4.Name = "G4"
+        Me.G4.Size = New System.Drawing.Size(122, 49)
+        Me.G4.Text = "Pipe Material"
+        Me.B4.Name = "B4"
+        Me.B4.Size = New System.Drawing.Size(110, 25)
+        Me.B4.Text = "???"
+        Me.G3.Name = "G3"
+        Me.G3.Size = New System.Drawing.Size(122, 49)
+        Me.G3.Text = "Orifice Material"
+        Me.B3.Name = "B3"
+        Me.B3.Size = New System.Drawing.Size(110, 25)
+        Me.B3.Text = "???"
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(324, 207)
+        Me.GroupBox5.Text = "Meter Run"
+        Me.T19.Name = "T19"
+        Me.T19.Size = New System.Drawing.Size(100, 21)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(130, 20)
+        Me.Label61.Text = "Parameter 19"
+        Me.L84.Name = "L84"
+        Me.L84.Size = New System.Drawing.Size(70, 20)
+        Me.L84.Text = ""
+        Me.L85.Name = "L85"
+        Me.L85.Size = New System.Drawing.Size(70, 20)
+        Me.L85.Text = ""
+        Me.T85.Name = "T85"
+        Me.T85.Size = New System.Drawing.Size(100, 21)
+        Me.T84.Name = "T84"
+        Me.T84.Size = New System.Drawing.Size(100, 21)
+        Me.lbl2.Name = "lbl2"
+        Me.lbl2.Size = New System.Drawing.Size(130, 20)
+        Me.lbl2.Text = "Orifice Diameter"
+        Me.lbl1.Name = "lbl1"
+        Me.lbl1.Size = New System.Drawing.Size(130, 20)
+        Me.lbl1.Text = "Pipe Diameter"
+        Me.L2.Name = "L2"
+        Me.L2.Size = New System.Drawing.Size(70, 20)
+        Me.L2.Text = ""
+        Me.T1.Name = "T1"
+        Me.T1.Size = New System.Drawing.Size(100, 21)
+        Me.T2.Name = "T2"
+        Me.T2.Size = New System.Drawing.Size(100, 21)
+        Me.Prg1.Name = "Prg1"
+        Me.Prg1.Size = New System.Drawing.Size(300, 15)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(122, 49)
+        Me.GroupBox12.Text = "Power Mode"
+        Me.B13.Name = "B13"
+        Me.B13.Size = New System.Drawing.Size(110, 25)
+        Me.B13.Text = "???"
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(660, 49)
+        Me.GroupBox6.Text = ""
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(110, 25)
+        Me.btnClose.Text = "&Close"
+        Me.btnApply.Name = "btnApply"
+        Me.btnApply.Size = New System.Drawing.Size(110, 25)
+        Me.btnApply.Text = "&Apply Changes"
+        Me.btnAuto.Name = "btnAuto"
+        Me.btnAuto.Size = New System.Drawing.Size(110, 25)
+        Me.btnAuto.Text = "&Refresh"
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(668, 560)
+        Me.TabControlEX1.Name = "TabControlEX1"
+        Me.TabControlEX1.Size = New System.Drawing.Size(656, 520)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(648, 494)
+        Me.TabPage1.Text = "General"
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Size = New System.Drawing.Size(648, 494)
+        Me.TabPage2.Text = "Inputs"
+        Me.G2.Name = "G2"
+        Me.G2.Size = New System.Drawing.Size(122, 49)
+        Me.G2.Text = "Tap Type"
+        Me.B2.Name = "B2"
+        Me.B2.Size = New System.Drawing.Size(110, 25)
+        Me.B2.Text = "???"
+        Me.G1.Name = "G1"
+        Me.G1.Size = New System.Drawing.Size(122, 49)
+        Me.G1.Text = "Tap Location"
+        Me.B1.Name = "B1"
+        Me.B1.Size = New System.Drawing.Size(110, 25)
+        Me.B1.Text = "???"
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(324, 150)
+        Me.GroupBox10.Text = "Diff Pressure Flow"
+        Me.T3.Name = "T3"
+        Me.T3.Size = New System.Drawing.Size(100, 21)
+        Me.L4.Name = "L4"
+        Me.L4.Size = New System.Drawing.Size(70, 20)
+        Me.L4.Text = ""
+        Me.Panel7.Name = "Panel7"
+        Me.lblDP.Name = "lblDP"
+        Me.lblDP.Size = New System.Drawing.Size(130, 20)
+        Me.lblDP.Text = "Diff Pressure"
+        Me.T4.Name = "T4"
+        Me.T4.Size = New System.Drawing.Size(100, 21)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(130, 20)
+        Me.Label59.Text = ""
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(130, 20)
+        Me.Label58.Text = "Parameter 4"
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(130, 20)
+        Me.Label65.Text = ""
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(130, 20)
+        Me.Label66.Text = ""
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.Size = New System.Drawing.Size(324, 72)
+        Me.GroupBox18.Text = "UnCorr. Volume"
+        Me.L86.Name = "L86"
+        Me.L86.Size = New System.Drawing.Size(70, 20)
+        Me.L86.Text = ""
+        Me.L46.Name = "L46"
+        Me.L46.Size = New System.Drawing.Size(70, 20)
+        Me.L46.Text = ""
+        Me.T46.Name = "T46"
+        Me.T46.Size = New System.Drawing.Size(100, 21)
+        Me.T86.Name = "T86"
+        Me.T86.Size = New System.Drawing.Size(100, 21)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(130, 20)
+        Me.Label56.Text = "Parameter 46"
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(130, 20)
+        Me.Label57.Text = "Parameter 86"
+        Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(130, 20)
+        Me.Label42.Text = "Argon"
+        Me.T40.Name = "T40"
+        Me.T40.Size = New System.Drawing.Size(100, 21)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(130, 20)
+        Me.Label43.Text = "Helium"
+        Me.T39.Name = "T39"
+        Me.T39.Size = New System.Drawing.Size(100, 21)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(130, 20)
+        Me.Label44.Text = "Oxygen"
+        Me.T29.Name = "T29"
+        Me.T29.Size = New System.Drawing.Size(100, 21)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(130, 20)
+        Me.Label45.Text = "CO"
+        Me.T28.Name = "T28"
+        Me.T28.Size = New System.Drawing.Size(100, 21)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(130, 20)
+        Me.Label46.Text = "Hydrogen"
+        Me.T27.Name = "T27"
+        Me.T27.Size = New System.Drawing.Size(100, 21)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(130, 20)
+        Me.Label47.Text = "H2S"
+        Me.T26.Name = "T26"
+        Me.T26.Size = New System.Drawing.Size(100, 21)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(130, 20)
+        Me.Label48.Text = "Water"
+        Me.T25.Name = "T25"
+        Me.T25.Size = New System.Drawing.Size(100, 21)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(130, 20)
+        Me.Label49.Text = "Decane"
+        Me.T38.Name = "T38"
+        Me.T38.Size = New System.Drawing.Size(100, 21)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(130, 20)
+        Me.Label50.Text = "Nanane"
+        Me.T37.Name = "T37"
+        Me.T37.Size = New System.Drawing.Size(100, 21)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(130, 20)
+        Me.Label51.Text = "Octane"
+        Me.T36.Name = "T36"
+        Me.T36.Size = New System.Drawing.Size(100, 21)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(130, 20)
+        Me.Label52.Text = "Heptane"
+        Me.T35.Name = "T35"
+        Me.T35.Size = New System.Drawing.Size(100, 21)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(130, 20)
+        Me.Label41.Text = "Hexane"
+        Me.GroupBox6.Location = New System.Drawing.Point(0, 563)
+        Me.GroupBox6.Size = New System.Drawing.Size(668, 55)
+        Me.Panel8.Location = New System.Drawing.Point(250, 200)
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        InitializeComponentPart2()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class
