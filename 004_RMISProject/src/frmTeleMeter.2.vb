@@ -417,4 +417,8 @@ Partial Public Class frmTeleMeter
             Throw
         End Try
     End Sub
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        frmBSAPMain.Enabled = True
+        Me.Close()
+    End Sub
 End Class

@@ -214,7 +214,7 @@ Public Class frmTotalizer
                             Prg1.Value = 0
                         End If
                         Prg1.Value = Prg1.Value + 20
-                        frmBSAPMain.SelectData()
+                        ReadPage()
                         ' The reload and the "Changed" message happen only if the link is still up
                         ' after SelectData.
                         If connected = True Then
@@ -263,7 +263,7 @@ Public Class frmTotalizer
                 Prg1.Visible = True
                 Prg1.Value = 0
                 Prg1.Value = Prg1.Value + 20
-                frmBSAPMain.SelectData()
+                ReadPage()
                 If Prg1.Value + 20 >= Prg1.Maximum Then
                     Prg1.Value = 0
                 End If
@@ -295,6 +295,14 @@ Public Class frmTotalizer
             SystemErrorLog(ex, Me.Name, "textbox_validation", Now)
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the page's values from the device again; the Tele page (frmTeleTotalizer) reads them
+    ''' through SelectData_Tele.
+    ''' </summary>
+    Protected Overridable Sub ReadPage()
+        frmBSAPMain.SelectData()
     End Sub
 
 End Class
