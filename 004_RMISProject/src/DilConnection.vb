@@ -1739,6 +1739,7 @@ b:
         Dim sysinfo As DataSet
         Dim pid As Integer
         Dim soft As Integer
+        Dim Count As Integer
         Dim rowcolExIoLogicNum As tROCExistIOLogicNum
         Try
 

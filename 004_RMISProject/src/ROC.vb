@@ -17,6 +17,7 @@ Public Class ROC
     ''' call.
     ''' </summary>
     Dim byte1 As Long, byte2 As Long, byte3 As Long, byte4 As Long
+    Dim bias As Integer = 127
 
 #Region "ROC_Functions"
     ''' <summary>
