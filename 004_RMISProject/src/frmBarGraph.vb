@@ -341,6 +341,63 @@ Public Class frmBarGraph
 
 
     End Sub
+    ''' <summary>
+    ''' Draws the chosen column for the month (daily values, one bar a day) or the day (hourly
+    ''' values, one bar an hour) that getDate / getDateTime set.
+    ''' </summary>
+    Private Sub fillGraph()
+        Dim arr As New ArrayList
+        Dim StreamNo As Integer = 1
+        Dim idx, i As Integer
+        Dim fmt() As String = {"d/M/yyyy", "d/M/yyyy HH:mm:ss"}
+        If tcmbParameter.Text = "" Or Str_Dt = "" Then Exit Sub
+        If common.Protocol = "BSAP" AndAlso cmbStream.Text <> "" Then StreamNo = CInt(cmbStream.Text)
+        S_dt = Str_Dt
+        E_dt = End_Dt
+        SDt = DateTime.ParseExact(S_dt, fmt, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None)
+        EDt = DateTime.ParseExact(E_dt, fmt, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None)
+        If HistoryType = 2 Then
+            EDt = EDt.AddDays(1).AddSeconds(-1)
+            ReDim GraphData(EDt.Day - 1, 1)
+            For i = 0 To EDt.Day - 1
+                GraphData(i, 0) = day(i)
+                GraphData(i, 1) = "0"
+            Next
+        Else
+            ReDim GraphData(23, 1)
+            For i = 0 To 23
+                GraphData(i, 0) = hour(i)
+                GraphData(i, 1) = "0"
+            Next
+        End If
+        arr.Add("nodeId") : arr.Add(common.NodeId)
+        arr.Add("StreamNo") : arr.Add(StreamNo)
+        arr.Add("HistoryTypeId") : arr.Add(HistoryType)
+        arr.Add("ColumnName") : arr.Add(tcmbParameter.Text)
+        arr.Add("StartDate") : arr.Add(SDt)
+        arr.Add("EndDate") : arr.Add(EDt)
+        GraphDs = DAL.MakeQuery(Constants.QGRAPHDATA, arr)
+        GraphMax = DAL.MakeQuery(Constants.QGRAPHMAXDATA, arr)
+        For i = 0 To GraphDs.Tables(0).Rows.Count - 1
+            If HistoryType = 2 Then
+                idx = CDate(GraphDs.Tables(0).Rows(i)("time1")).Day - 1
+            Else
+                idx = CDate(GraphDs.Tables(0).Rows(i)("time1")).Hour
+            End If
+            GraphData(idx, 1) = GraphDs.Tables(0).Rows(i)("value1").ToString
+        Next
+        If GraphMax.Tables(0).Rows.Count > 0 AndAlso GraphMax.Tables(0).Rows(0)("MaxData") IsNot DBNull.Value Then
+            HScrollBar1.Maximum = Math.Max(CInt(GraphMax.Tables(0).Rows(0)("MaxData")) - 1, 0)
+        End If
+        If HistoryType = 2 Then
+            AxMSChart1.Plot.Axis(0).AxisTitle.Text = "Date"
+        Else
+            AxMSChart1.Plot.Axis(0).AxisTitle.Text = "Hour"
+        End If
+        AxMSChart1.Plot.Axis(1).AxisTitle.Text = tcmbParameter.Text
+        AxMSChart1.ChartData = GraphData
+    End Sub
+
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Try
             My.Forms.frmBarGraphScaling.ShowDialog()

@@ -135,6 +135,47 @@ Public Class frmGraph
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the saved values of the chosen column for the period of the history view and draws
+    ''' the first DivisonGap + 1 of them; the scroll bar moves the window over the rest.
+    ''' </summary>
+    Public Sub fillGraph()
+        Dim arr As New ArrayList
+        Dim dsMax As DataSet
+        Dim StreamNo As Integer = 1
+        If common.Protocol = "BSAP" AndAlso cmbStream.Text <> "" Then StreamNo = CInt(cmbStream.Text)
+        arr.Add("nodeId") : arr.Add(common.NodeId)
+        arr.Add("StreamNo") : arr.Add(StreamNo)
+        arr.Add("HistoryTypeId") : arr.Add(frmViewHistory.HistoryType)
+        arr.Add("ColumnName") : arr.Add(clmName)
+        arr.Add("StartDate") : arr.Add(frmViewHistory.SDt)
+        arr.Add("EndDate") : arr.Add(frmViewHistory.EDt)
+        ds = DAL.MakeQuery(RMISConstant.Constants.QGRAPHDATA, arr)
+        dsMax = DAL.MakeQuery(RMISConstant.Constants.QGRAPHMAXDATA, arr)
+        prevSize = 0
+        Size = Math.Min(ds.Tables(0).Rows.Count - 1, DivisonGap)
+        HScrollBar1.Minimum = 0
+        If dsMax.Tables(0).Rows.Count > 0 AndAlso dsMax.Tables(0).Rows(0)("MaxData") IsNot DBNull.Value Then
+            HScrollBar1.Maximum = Math.Max(CInt(dsMax.Tables(0).Rows(0)("MaxData")) - 1, 0)
+        Else
+            HScrollBar1.Maximum = 0
+        End If
+        If Size < 0 Then
+            ReDim GraphDATA(0, 1)
+            GraphDATA(0, 0) = ""
+            GraphDATA(0, 1) = "0"
+        Else
+            ReDim GraphDATA(Size, 1)
+            For i As Integer = 0 To Size
+                GraphDATA(i, 0) = ds.Tables(0).Rows(i)("time1") & ""
+                GraphDATA(i, 1) = ds.Tables(0).Rows(i)("value1")
+            Next
+        End If
+        AxMSChart1.Plot.Axis(VtChAxisId.VtChAxisIdX).AxisTitle.Text = "Date Time"
+        AxMSChart1.Plot.Axis(VtChAxisId.VtChAxisIdY).AxisTitle.Text = clmName
+        AxMSChart1.ChartData = GraphDATA
+    End Sub
+
     Private Sub cmbGraphType_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGraphType.SelectedIndexChanged
         Try
             If Me.cmbGraphType.Text = Me.cmbGraphType.Items(0) Then

@@ -266,10 +266,12 @@ Public Class frmROCArchive
                 If NoOfLog = 0 Then NoOfLog = 35
                 no = 1
                 For i = 0 To frmROCArchiveType.chkLst.Items.Count - 1
-                    col_name = frmROCArchiveType.tag(i) & frmROCArchiveType.ptName(i + 1) & " " & frmROCArchiveType.archive_type(i + 1)
-                    lsvArchive.Columns.Add(col_name)
-                    lsvArchive.Columns(i + 2).Width = 150
-                    lsvArchive.Columns(i + 2).TextAlign = HorizontalAlignment.Right
+                    If frmROCArchiveType.chkLst.GetItemChecked(i) = True Then
+                        col_name = frmROCArchiveType.tag(i) & frmROCArchiveType.ptName(i + 1) & " " & frmROCArchiveType.archive_type(i + 1)
+                        lsvArchive.Columns.Add(col_name)
+                        lsvArchive.Columns(lsvArchive.Columns.Count - 1).Width = 150
+                        lsvArchive.Columns(lsvArchive.Columns.Count - 1).TextAlign = HorizontalAlignment.Right
+                    End If
                 Next
 GETTime:
 
@@ -343,12 +345,12 @@ GETTime:
                 Next
 
 
-                fillDailyGrid(NoOfLog)
+                fillExtendedGrid(NoOfLog)
                 ' This is the second and last daily pass. It asks for the remaining 35 -
                 ' NoOfDailyArchiveLog records, starting right after the first block. Example: 20
                 ' logged records gives 15 more from DailyHistoryPointNumber + 20. CheckDTConfig
                 ' lets the jump back to GETTime happen only once.
-                If NoOfHourlyArchiveLog < 35 And CheckDTConfig = False Then
+                If NoOfDailyArchiveLog < 35 And CheckDTConfig = False Then
                     NoOfLog = 35 - NoOfDailyArchiveLog
                     HistoryPointNumber = DailyHistoryPointNumber + NoOfDailyArchiveLog
                     CheckDTConfig = True
@@ -489,7 +491,7 @@ GETTime:
                         Prg1.Value = 0
                     End If
                     Prg1.Value = Prg1.Value + 5
-                    fillHourlyGrid(RecordsPerRequest)
+                    fillExtendedGrid(RecordsPerRequest)
 
                     If Prg1.Value = Prg1.Maximum Then
                         Prg1.Value = 0
@@ -778,6 +780,75 @@ myass:
             Next
             System.Windows.Forms.Application.DoEvents()
 
+        Catch ex As Exception
+
+        End Try
+    End Function
+    ''' <summary>
+    ''' Turns the 126 replies into 60 grid rows, newest minute first: archive_val(point, 1) is the
+    ''' current minute and archive_val(point, 2 + m) the value of minute m, timed by the clock read.
+    ''' </summary>
+    Private Function fillMinutelyGrid()
+        Try
+            Dim curMin, m, k, tmp As Integer
+            Dim baseTime, time As DateTime
+            If totHistoryPoint = 0 Then Exit Function
+            curMin = CInt(archive_val(HistoryPoint(0), 1))
+            baseTime = New DateTime(CInt(y), CInt(Me.m), CInt(d), CInt(hh), 0, 0)
+            no = 1
+            For k = 0 To 59
+                m = curMin - k
+                time = baseTime
+                If m < 0 Then
+                    m = m + 60
+                    time = time.AddHours(-1)
+                End If
+                time = time.AddMinutes(m)
+                LsvItem = New CommonControls.ListViewItem()
+                LsvItem.SubItems.Add(no)
+                LsvItem.SubItems.Add(time)
+                For tmp = 0 To totHistoryPoint - 1
+                    LsvItem.SubItems.Add(archive_val(HistoryPoint(tmp), 2 + m))
+                Next
+                LsvItem.Font = New System.Drawing.Font("Verdana", 9, System.Drawing.FontStyle.Regular)
+                lsvArchive.Items.Add(LsvItem)
+                no = no + 1
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Function
+    ''' <summary>
+    ''' Fills dt (bound to the grid by loadArchive) from the 105 replies: per point, archive_val
+    ''' 5 current value, 6/7 today's min/max, 8-12 and 13-17 their times (second, minute, hour,
+    ''' day, month), 18/19 yesterday's min/max, 20-24 and 25-29 their times.
+    ''' </summary>
+    Private Function fillMinMaxGrid()
+        Try
+            Dim tmp, pt As Integer
+            Dim col_name As String
+            For tmp = 0 To totHistoryPoint - 1
+                pt = HistoryPoint(tmp)
+                col_name = frmROCArchiveType.tag(pt) & frmROCArchiveType.ptName(pt + 1) & " " & frmROCArchiveType.archive_type(pt + 1)
+                dt.Columns.Add(col_name)
+            Next
+            MakeDtStruct()
+            For tmp = 0 To totHistoryPoint - 1
+                pt = HistoryPoint(tmp)
+                dt.Rows(0).Item(tmp + 2) = archive_val(pt, 5)
+                dt.Rows(3).Item(tmp + 2) = archive_val(pt, 11) & "/" & archive_val(pt, 12)
+                dt.Rows(4).Item(tmp + 2) = archive_val(pt, 10) & ":" & archive_val(pt, 9) & ":" & archive_val(pt, 8)
+                dt.Rows(5).Item(tmp + 2) = archive_val(pt, 6)
+                dt.Rows(7).Item(tmp + 2) = archive_val(pt, 16) & "/" & archive_val(pt, 17)
+                dt.Rows(8).Item(tmp + 2) = archive_val(pt, 15) & ":" & archive_val(pt, 14) & ":" & archive_val(pt, 13)
+                dt.Rows(9).Item(tmp + 2) = archive_val(pt, 7)
+                dt.Rows(12).Item(tmp + 2) = archive_val(pt, 23) & "/" & archive_val(pt, 24)
+                dt.Rows(13).Item(tmp + 2) = archive_val(pt, 22) & ":" & archive_val(pt, 21) & ":" & archive_val(pt, 20)
+                dt.Rows(14).Item(tmp + 2) = archive_val(pt, 18)
+                dt.Rows(16).Item(tmp + 2) = archive_val(pt, 28) & "/" & archive_val(pt, 29)
+                dt.Rows(17).Item(tmp + 2) = archive_val(pt, 27) & ":" & archive_val(pt, 26) & ":" & archive_val(pt, 25)
+                dt.Rows(18).Item(tmp + 2) = archive_val(pt, 19)
+            Next
         Catch ex As Exception
 
         End Try

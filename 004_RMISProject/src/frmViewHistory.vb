@@ -118,6 +118,74 @@ Partial Public Class frmViewHistory
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Reads the node's saved history of the chosen type and period into Grid: one column per saved
+    ''' column header, one row per time stamp.
+    ''' </summary>
+    Private Sub CollectData()
+        Dim arr As ArrayList
+        Dim dsMax, dsCol, dsData As DataSet
+        Dim StreamNo As Integer = 1
+        Dim i, r, c As Integer
+        Dim lastTime As String = Nothing
+        Try
+            If common.Protocol = "BSAP" Then StreamNo = CInt(cmbStream.Text)
+            If HistoryType = 1 Then
+                SDt = dtpDate.Value.Date.Add(dtpSTime.Value.TimeOfDay)
+                EDt = dtpEDate.Value.Date.Add(dtpeTime.Value.TimeOfDay)
+            Else
+                SDt = dtpDate.Value.Date
+                EDt = dtpEDate.Value.Date.AddDays(1).AddSeconds(-1)
+            End If
+            S_dt = SDt
+            E_dt = EDt
+            arr = New ArrayList
+            arr.Add("nodeId") : arr.Add(common.NodeId)
+            arr.Add("StreamNo") : arr.Add(StreamNo)
+            arr.Add("HistoryTypeId") : arr.Add(HistoryType)
+            dsMax = DAL.MakeQuery(RMISConstant.Constants.QMAXTIME, arr)
+            If dsMax.Tables(0).Rows.Count = 0 OrElse dsMax.Tables(0).Rows(0)("MaxTime") Is DBNull.Value Then
+                MsgBox("No history is saved for this node")
+            Else
+                dsCol = DAL.MakeQuery(RMISConstant.Constants.QCOLUMNHEADER1, arr)
+                arr.Add("StartDate") : arr.Add(SDt)
+                arr.Add("EndDate") : arr.Add(EDt)
+                dsData = DAL.MakeQuery(RMISConstant.Constants.QHISTORICALDATA, arr)
+                Grid.Rows = 1
+                Grid.Cols = dsCol.Tables(0).Rows.Count + 1
+                Grid.set_TextMatrix(0, 0, "Date Time")
+                For c = 0 To dsCol.Tables(0).Rows.Count - 1
+                    Grid.set_TextMatrix(0, c + 1, dsCol.Tables(0).Rows(c)("ColumnName").ToString)
+                Next
+                r = 0
+                For i = 0 To dsData.Tables(0).Rows.Count - 1
+                    Application.DoEvents()
+                    If to_be_stop Then Exit For
+                    If dsData.Tables(0).Rows(i)("Time1").ToString <> lastTime Then
+                        lastTime = dsData.Tables(0).Rows(i)("Time1").ToString
+                        r = r + 1
+                        Grid.Rows = r + 1
+                        Grid.set_TextMatrix(r, 0, lastTime)
+                    End If
+                    For c = 0 To dsCol.Tables(0).Rows.Count - 1
+                        If dsCol.Tables(0).Rows(c)("ColumnID").ToString = dsData.Tables(0).Rows(i)("ColumnID").ToString Then
+                            Grid.set_TextMatrix(r, c + 1, dsData.Tables(0).Rows(i)("Value1").ToString)
+                        End If
+                    Next
+                Next
+                If r = 0 Then MsgBox("No history is saved for this period")
+            End If
+        Catch ex As Exception
+            common.SystemErrorLog(ex, Me.Name, "CollectData", Now)
+        End Try
+        to_be_stop = False
+        btnCollect.Enabled = True
+        btnSave.Enabled = False
+        btnGraph.Enabled = True
+        btnClose.Enabled = True
+        btnSaveToExcel.Enabled = True
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
