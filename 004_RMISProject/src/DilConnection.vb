@@ -1741,6 +1741,7 @@ b:
         Dim pid As Integer
         Dim Count As Integer
         Dim soft As Integer
+        Dim Count As Integer
         Dim rowcolExIoLogicNum As tROCExistIOLogicNum
         Try
 
