@@ -97,9 +97,9 @@ Partial Public Class frmMVS407
                 com_out = com_out & "0"
             End If
 
-            ' Characters 2 to 4 and 8 come from the last-read value, and characters 5 to 7 come
-            ' from the three check boxes.
-            com_out = Mid(para_val(2), 2, 3)
+            ' Characters 1 to 3 and 8 come from the last-read value, character 4 from R2_4_1 and
+            ' characters 5 to 7 from the three check boxes.
+            com_out = Mid(para_val(2), 1, 3) & com_out
             If R2_3_1.Checked Then
                 com_out = com_out & "1"
             Else
@@ -307,7 +307,7 @@ Partial Public Class frmMVS407
     Private Sub set_right()
 
     End Sub
-    Private Sub TabControlEX1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TabControlEX1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControlEX1.SelectedIndexChanged
         Dim a(10) As String, b(10) As String, com_out As String
         Try
             ' Leaving the Calibration tab writes parameter 3 = 1 ("Normal Poll") so the inputs are

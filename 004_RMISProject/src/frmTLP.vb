@@ -6,7 +6,7 @@ Imports RMISConstant.BusinessRule
 Public Class frmTLP
     Public Shared para(101) As String
     Public ptCount As Integer
-    Public frm As Form
+    Public frm As System.Windows.Forms.Form
     Public txt As CommonControls.Textbox
     Dim LogicDs As DataSet
 
