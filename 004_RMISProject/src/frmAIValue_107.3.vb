@@ -21,10 +21,8 @@ Partial Public Class frmAIValue_107
     Private Sub GetData()
         Dim ArrayOfParams As New ArrayList
         Try
-            ArrayOfParams.Add(34)
-            ArrayOfParams.Add(8)
-            ArrayOfParams.Add(9)
-            ArrayOfParams.Add(10)
+            ArrayOfParams.Add(15)
+            ArrayOfParams.Add(17)
 
             ' frmmain's flags are reset before each exchange, and LoadCalib reads calib_val only
             ' after it.

@@ -590,7 +590,7 @@ Partial Class frmAIValue_107
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(164, 6)
+        Me.Label32.Location = New System.Drawing.Point(8, 32)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(150, 20)
         Me.Label32.TabIndex = 0
@@ -662,13 +662,13 @@ Partial Class frmAIValue_107
         Me.Panel3.Controls.Add(Me.DataGridView1)
         Me.Panel3.Location = New System.Drawing.Point(8, 395)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(796, 248)
+        Me.Panel3.Size = New System.Drawing.Size(582, 300)
         Me.Panel3.TabIndex = 1
         Me.Panel3.Visible = False
         '
         'btnDone
         '
-        Me.btnDone.Location = New System.Drawing.Point(89, 59)
+        Me.btnDone.Location = New System.Drawing.Point(245, 111)
         Me.btnDone.Name = "btnDone"
         Me.btnDone.Size = New System.Drawing.Size(75, 25)
         Me.btnDone.TabIndex = 1
@@ -685,7 +685,7 @@ Partial Class frmAIValue_107
         '
         'btnCancel
         '
-        Me.btnCancel.Location = New System.Drawing.Point(170, 59)
+        Me.btnCancel.Location = New System.Drawing.Point(326, 111)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(75, 25)
         Me.btnCancel.TabIndex = 3
@@ -693,7 +693,7 @@ Partial Class frmAIValue_107
         '
         'btnCalib
         '
-        Me.btnCalib.Location = New System.Drawing.Point(8, 59)
+        Me.btnCalib.Location = New System.Drawing.Point(164, 111)
         Me.btnCalib.Name = "btnCalib"
         Me.btnCalib.Size = New System.Drawing.Size(75, 25)
         Me.btnCalib.TabIndex = 4
@@ -701,30 +701,30 @@ Partial Class frmAIValue_107
         '
         'T31
         '
-        Me.T31.Location = New System.Drawing.Point(320, 6)
+        Me.T31.Location = New System.Drawing.Point(164, 32)
         Me.T31.Name = "T31"
         Me.T31.Size = New System.Drawing.Size(100, 21)
         Me.T31.TabIndex = 5
         '
         'L31_1
         '
-        Me.L31_1.Location = New System.Drawing.Point(476, 33)
+        Me.L31_1.Location = New System.Drawing.Point(164, 85)
         Me.L31_1.Name = "L31_1"
-        Me.L31_1.Size = New System.Drawing.Size(150, 20)
+        Me.L31_1.Size = New System.Drawing.Size(60, 20)
         Me.L31_1.TabIndex = 6
         Me.L31_1.Text = ""
         '
         'L31
         '
-        Me.L31.Location = New System.Drawing.Point(164, 33)
+        Me.L31.Location = New System.Drawing.Point(164, 59)
         Me.L31.Name = "L31"
-        Me.L31.Size = New System.Drawing.Size(150, 20)
+        Me.L31.Size = New System.Drawing.Size(60, 20)
         Me.L31.TabIndex = 7
         Me.L31.Text = ""
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(8, 33)
+        Me.Label39.Location = New System.Drawing.Point(8, 59)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(150, 20)
         Me.Label39.TabIndex = 8
@@ -732,7 +732,7 @@ Partial Class frmAIValue_107
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(320, 33)
+        Me.Label40.Location = New System.Drawing.Point(8, 85)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(150, 20)
         Me.Label40.TabIndex = 9
@@ -740,7 +740,7 @@ Partial Class frmAIValue_107
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(632, 33)
+        Me.Label41.Location = New System.Drawing.Point(8, 111)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(150, 20)
         Me.Label41.TabIndex = 10
@@ -748,7 +748,7 @@ Partial Class frmAIValue_107
         '
         'DataGridView1
         '
-        Me.DataGridView1.Location = New System.Drawing.Point(8, 90)
+        Me.DataGridView1.Location = New System.Drawing.Point(8, 142)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(560, 150)
         Me.DataGridView1.TabIndex = 11
@@ -1343,7 +1343,7 @@ Partial Class frmAIValue_107
         Me.Panel2.Controls.Add(Me.GroupBox14)
         Me.Panel2.Location = New System.Drawing.Point(8, 6)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(350, 150)
+        Me.Panel2.Size = New System.Drawing.Size(345, 155)
         Me.Panel2.TabIndex = 4
         '
         'GroupBox14
@@ -1356,14 +1356,14 @@ Partial Class frmAIValue_107
         Me.GroupBox14.Controls.Add(Me.btnDPZero)
         Me.GroupBox14.Location = New System.Drawing.Point(8, 37)
         Me.GroupBox14.Name = "GroupBox14"
-        Me.GroupBox14.Size = New System.Drawing.Size(328, 105)
+        Me.GroupBox14.Size = New System.Drawing.Size(323, 110)
         Me.GroupBox14.TabIndex = 1
         Me.GroupBox14.Text = "Calibration"
         Me.GroupBox14.TabStop = False
         '
         'btnDPZero
         '
-        Me.btnDPZero.Location = New System.Drawing.Point(93, 72)
+        Me.btnDPZero.Location = New System.Drawing.Point(8, 77)
         Me.btnDPZero.Name = "btnDPZero"
         Me.btnDPZero.Size = New System.Drawing.Size(86, 25)
         Me.btnDPZero.TabIndex = 0
@@ -1373,13 +1373,13 @@ Partial Class frmAIValue_107
         '
         Me.L8.Location = New System.Drawing.Point(164, 46)
         Me.L8.Name = "L8"
-        Me.L8.Size = New System.Drawing.Size(150, 20)
+        Me.L8.Size = New System.Drawing.Size(60, 20)
         Me.L8.TabIndex = 1
         Me.L8.Text = ""
         '
         'btnDPCalib
         '
-        Me.btnDPCalib.Location = New System.Drawing.Point(8, 72)
+        Me.btnDPCalib.Location = New System.Drawing.Point(230, 46)
         Me.btnDPCalib.Name = "btnDPCalib"
         Me.btnDPCalib.Size = New System.Drawing.Size(79, 25)
         Me.btnDPCalib.TabIndex = 2
@@ -1397,7 +1397,7 @@ Partial Class frmAIValue_107
         '
         Me.L3.Location = New System.Drawing.Point(164, 20)
         Me.L3.Name = "L3"
-        Me.L3.Size = New System.Drawing.Size(150, 20)
+        Me.L3.Size = New System.Drawing.Size(60, 20)
         Me.L3.TabIndex = 4
         Me.L3.Text = ""
         '
@@ -1414,7 +1414,7 @@ Partial Class frmAIValue_107
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox7)
         Me.Controls.Add(Me.Panel3)
-        Me.ClientSize = New System.Drawing.Size(823, 651)
+        Me.ClientSize = New System.Drawing.Size(823, 703)
         Me.Name = "frmAIValue_107"
         Me.Text = "AI Values"
         Me.GroupBox14.ResumeLayout(False)

@@ -102,7 +102,7 @@ Public Class frmCalibReport
 
                     frmmain.Second_Req = True
                     tot_para = tot_para - p
-                    start = p
+                    start = start + p
                     frmmain.count = frmmain.count + 1
                 End While
 

@@ -403,7 +403,7 @@ Partial Class frmMVS407
         Me.Panel2.Controls.Add(Me.GroupBox14)
         Me.Panel2.Location = New System.Drawing.Point(8, 6)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(350, 290)
+        Me.Panel2.Size = New System.Drawing.Size(366, 295)
         Me.Panel2.TabIndex = 0
         '
         'Label28
@@ -440,14 +440,14 @@ Partial Class frmMVS407
         Me.GroupBox14.Controls.Add(Me.btnTempZero)
         Me.GroupBox14.Location = New System.Drawing.Point(8, 63)
         Me.GroupBox14.Name = "GroupBox14"
-        Me.GroupBox14.Size = New System.Drawing.Size(328, 219)
+        Me.GroupBox14.Size = New System.Drawing.Size(344, 224)
         Me.GroupBox14.TabIndex = 2
         Me.GroupBox14.Text = "Calibration"
         Me.GroupBox14.TabStop = False
         '
         'btnTemp
         '
-        Me.btnTemp.Location = New System.Drawing.Point(8, 155)
+        Me.btnTemp.Location = New System.Drawing.Point(114, 129)
         Me.btnTemp.Name = "btnTemp"
         Me.btnTemp.Size = New System.Drawing.Size(114, 25)
         Me.btnTemp.TabIndex = 0
@@ -455,7 +455,7 @@ Partial Class frmMVS407
         '
         'btnSPCalibrate
         '
-        Me.btnSPCalibrate.Location = New System.Drawing.Point(114, 124)
+        Me.btnSPCalibrate.Location = New System.Drawing.Point(8, 129)
         Me.btnSPCalibrate.Name = "btnSPCalibrate"
         Me.btnSPCalibrate.Size = New System.Drawing.Size(100, 25)
         Me.btnSPCalibrate.TabIndex = 1
@@ -463,7 +463,7 @@ Partial Class frmMVS407
         '
         'btnDPCalib
         '
-        Me.btnDPCalib.Location = New System.Drawing.Point(8, 124)
+        Me.btnDPCalib.Location = New System.Drawing.Point(230, 98)
         Me.btnDPCalib.Name = "btnDPCalib"
         Me.btnDPCalib.Size = New System.Drawing.Size(100, 25)
         Me.btnDPCalib.TabIndex = 2
@@ -497,7 +497,7 @@ Partial Class frmMVS407
         '
         Me.L10.Location = New System.Drawing.Point(164, 98)
         Me.L10.Name = "L10"
-        Me.L10.Size = New System.Drawing.Size(150, 20)
+        Me.L10.Size = New System.Drawing.Size(60, 20)
         Me.L10.TabIndex = 6
         Me.L10.Text = ""
         '
@@ -505,7 +505,7 @@ Partial Class frmMVS407
         '
         Me.L9.Location = New System.Drawing.Point(164, 72)
         Me.L9.Name = "L9"
-        Me.L9.Size = New System.Drawing.Size(150, 20)
+        Me.L9.Size = New System.Drawing.Size(60, 20)
         Me.L9.TabIndex = 7
         Me.L9.Text = ""
         '
@@ -513,7 +513,7 @@ Partial Class frmMVS407
         '
         Me.L8.Location = New System.Drawing.Point(164, 46)
         Me.L8.Name = "L8"
-        Me.L8.Size = New System.Drawing.Size(150, 20)
+        Me.L8.Size = New System.Drawing.Size(60, 20)
         Me.L8.TabIndex = 8
         Me.L8.Text = ""
         '
@@ -521,7 +521,7 @@ Partial Class frmMVS407
         '
         Me.L3.Location = New System.Drawing.Point(164, 20)
         Me.L3.Name = "L3"
-        Me.L3.Size = New System.Drawing.Size(150, 20)
+        Me.L3.Size = New System.Drawing.Size(60, 20)
         Me.L3.TabIndex = 9
         Me.L3.Text = ""
         '
@@ -531,7 +531,7 @@ Partial Class frmMVS407
         '
         'DataGridView1
         '
-        Me.DataGridView1.Location = New System.Drawing.Point(8, 64)
+        Me.DataGridView1.Location = New System.Drawing.Point(8, 90)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(560, 150)
         Me.DataGridView1.TabIndex = 0
@@ -565,7 +565,7 @@ Partial Class frmMVS407
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(164, 6)
+        Me.Label32.Location = New System.Drawing.Point(8, 32)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(150, 20)
         Me.Label32.TabIndex = 1
@@ -593,30 +593,30 @@ Partial Class frmMVS407
         Me.Panel3.Controls.Add(Me.DataGridView1)
         Me.Panel3.Location = New System.Drawing.Point(8, 469)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(727, 222)
+        Me.Panel3.Size = New System.Drawing.Size(582, 248)
         Me.Panel3.TabIndex = 2
         Me.Panel3.Visible = False
         '
         'T31
         '
-        Me.T31.Location = New System.Drawing.Point(320, 6)
+        Me.T31.Location = New System.Drawing.Point(164, 32)
         Me.T31.Name = "T31"
         Me.T31.Size = New System.Drawing.Size(100, 21)
         Me.T31.TabIndex = 2
         '
         'L31_1
         '
-        Me.L31_1.Location = New System.Drawing.Point(320, 33)
+        Me.L31_1.Location = New System.Drawing.Point(230, 59)
         Me.L31_1.Name = "L31_1"
-        Me.L31_1.Size = New System.Drawing.Size(150, 20)
+        Me.L31_1.Size = New System.Drawing.Size(60, 20)
         Me.L31_1.TabIndex = 3
         Me.L31_1.Text = ""
         '
         'L31
         '
-        Me.L31.Location = New System.Drawing.Point(164, 33)
+        Me.L31.Location = New System.Drawing.Point(164, 59)
         Me.L31.Name = "L31"
-        Me.L31.Size = New System.Drawing.Size(150, 20)
+        Me.L31.Size = New System.Drawing.Size(60, 20)
         Me.L31.TabIndex = 4
         Me.L31.Text = ""
         '
@@ -630,7 +630,7 @@ Partial Class frmMVS407
         '
         'btnCancel
         '
-        Me.btnCancel.Location = New System.Drawing.Point(638, 33)
+        Me.btnCancel.Location = New System.Drawing.Point(458, 59)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(75, 25)
         Me.btnCancel.TabIndex = 6
@@ -638,7 +638,7 @@ Partial Class frmMVS407
         '
         'btnCalib
         '
-        Me.btnCalib.Location = New System.Drawing.Point(476, 33)
+        Me.btnCalib.Location = New System.Drawing.Point(296, 59)
         Me.btnCalib.Name = "btnCalib"
         Me.btnCalib.Size = New System.Drawing.Size(75, 25)
         Me.btnCalib.TabIndex = 7
@@ -650,7 +650,7 @@ Partial Class frmMVS407
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(8, 33)
+        Me.Label35.Location = New System.Drawing.Point(8, 59)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(150, 20)
         Me.Label35.TabIndex = 8
@@ -658,7 +658,7 @@ Partial Class frmMVS407
         '
         'btnDone
         '
-        Me.btnDone.Location = New System.Drawing.Point(557, 33)
+        Me.btnDone.Location = New System.Drawing.Point(377, 59)
         Me.btnDone.Name = "btnDone"
         Me.btnDone.Size = New System.Drawing.Size(75, 25)
         Me.btnDone.TabIndex = 9
@@ -675,7 +675,7 @@ Partial Class frmMVS407
         '
         'btnDPZero
         '
-        Me.btnDPZero.Location = New System.Drawing.Point(128, 155)
+        Me.btnDPZero.Location = New System.Drawing.Point(8, 160)
         Me.btnDPZero.Name = "btnDPZero"
         Me.btnDPZero.Size = New System.Drawing.Size(107, 25)
         Me.btnDPZero.TabIndex = 11
@@ -683,7 +683,7 @@ Partial Class frmMVS407
         '
         'btnSPZero
         '
-        Me.btnSPZero.Location = New System.Drawing.Point(8, 186)
+        Me.btnSPZero.Location = New System.Drawing.Point(121, 160)
         Me.btnSPZero.Name = "btnSPZero"
         Me.btnSPZero.Size = New System.Drawing.Size(107, 25)
         Me.btnSPZero.TabIndex = 12
@@ -707,7 +707,7 @@ Partial Class frmMVS407
         '
         'btnTempZero
         '
-        Me.btnTempZero.Location = New System.Drawing.Point(121, 186)
+        Me.btnTempZero.Location = New System.Drawing.Point(8, 191)
         Me.btnTempZero.Name = "btnTempZero"
         Me.btnTempZero.Size = New System.Drawing.Size(121, 25)
         Me.btnTempZero.TabIndex = 13
@@ -1345,7 +1345,7 @@ Partial Class frmMVS407
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.Panel3)
-        Me.ClientSize = New System.Drawing.Size(855, 699)
+        Me.ClientSize = New System.Drawing.Size(855, 725)
         Me.Name = "frmMVS407"
         Me.Text = "MVS Values"
         Me.GroupBox13.ResumeLayout(False)

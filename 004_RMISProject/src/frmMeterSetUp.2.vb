@@ -18,13 +18,13 @@ Partial Public Class frmMeterSetUp
     Public Shared para_val(101) As String
     Public Shared sys_val(100) As String
 
-    Private Sub frmMeterSetUp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMeterSetUp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Restores the main title and clears the child flag that the load step set.
         RMISMain.Text = "Remote Management Information System"
         common.ischild = False
     End Sub
 
-    Private Sub frmMeterSetUp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMeterSetUp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The main window title carries the selected node while this form is open.
             RMISMain.Text = "Remote Management Information System " & common.Node.Text

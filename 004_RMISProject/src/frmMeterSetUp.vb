@@ -57,10 +57,10 @@ Partial Public Class frmMeterSetUp
 	Private components As System.ComponentModel.IContainer
 #End Region
     ''' <summary>
-    ''' This is per-instance state and starts as Nothing. Each new window gets its own copy, so
-    ''' nothing stored here survives closing the window.
+    ''' This is per-instance state. Each new window gets its own copy, so nothing stored here
+    ''' survives closing the window.
     ''' </summary>
-    Private obj As ROC
+    Private obj As New ROC
     ''' <summary>
     ''' This DataSet is Shared, so there is only one copy for the whole application, not one per
     ''' window. Two open instances of this form read and overwrite the same DataSet. The value also

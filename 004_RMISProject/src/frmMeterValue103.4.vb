@@ -441,7 +441,7 @@ Partial Public Class frmMeterValue103
         End Try
     End Sub
 
-    Private Sub frmMeterValue103_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMeterValue103_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Restores the main window title and clears the child-form flag when this form closes.
         My.Forms.RMISMain.Text = "Remote Management Information System"

@@ -15,7 +15,7 @@ Imports RMIS.PreDefineFunctions
 Partial Public Class frmMeterValue103
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMeterValue103_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMeterValue103_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
             Me.SetStyle(ControlStyles.UserPaint, True)

@@ -167,10 +167,9 @@ Partial Public Class frmMeterValue103
 
 #Region "Variable Declare"
     ''' <summary>
-    ''' This field is per window, unlike the Shared fields below. It starts as Nothing, so any code
-    ''' that uses it must run after it has been assigned.
+    ''' This field is per window, unlike the Shared fields below.
     ''' </summary>
-    Private obj As ROC
+    Private obj As New ROC
     ''' <summary>
     ''' Shared means there is one copy for the whole program, not one per window. Two open
     ''' frmMeterValue103 windows read and write the same value, and the value stays after a window

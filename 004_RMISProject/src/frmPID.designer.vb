@@ -1033,7 +1033,7 @@ Partial Class frmPID
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(8, 211)
+        Me.Label24.Location = New System.Drawing.Point(8, 237)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(150, 20)
         Me.Label24.TabIndex = 5
@@ -1041,7 +1041,7 @@ Partial Class frmPID
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(164, 184)
+        Me.Label23.Location = New System.Drawing.Point(8, 210)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(150, 20)
         Me.Label23.TabIndex = 6
@@ -1049,7 +1049,7 @@ Partial Class frmPID
         '
         'T4
         '
-        Me.T4.Location = New System.Drawing.Point(320, 184)
+        Me.T4.Location = New System.Drawing.Point(164, 210)
         Me.T4.Name = "T4"
         Me.T4.Size = New System.Drawing.Size(100, 21)
         Me.T4.TabIndex = 7
