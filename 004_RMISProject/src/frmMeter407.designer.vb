@@ -815,7 +815,7 @@ Partial Class frmMeter407
         Me.GroupBox24.Name = "GroupBox24"
         Me.GroupBox24.Size = New System.Drawing.Size(344, 75)
         Me.GroupBox24.TabIndex = 3
-        Me.GroupBox24.Text = "Parameter 12"
+        Me.GroupBox24.Text = "Orifice Material"
         Me.GroupBox24.TabStop = False
         '
         'Label34
@@ -828,11 +828,11 @@ Partial Class frmMeter407
         '
         'R12_2
         '
-        Me.R12_2.Location = New System.Drawing.Point(160, 20)
+        Me.R12_2.Location = New System.Drawing.Point(223, 20)
         Me.R12_2.Name = "R12_2"
         Me.R12_2.Size = New System.Drawing.Size(70, 20)
         Me.R12_2.TabIndex = 1
-        Me.R12_2.Text = "2"
+        Me.R12_2.Text = "Carbon"
         '
         'Label35
         '
@@ -851,19 +851,19 @@ Partial Class frmMeter407
         '
         'R12_1
         '
-        Me.R12_1.Location = New System.Drawing.Point(84, 20)
+        Me.R12_1.Location = New System.Drawing.Point(147, 20)
         Me.R12_1.Name = "R12_1"
         Me.R12_1.Size = New System.Drawing.Size(70, 20)
         Me.R12_1.TabIndex = 4
-        Me.R12_1.Text = "1"
+        Me.R12_1.Text = "Monel"
         '
         'R12_0
         '
         Me.R12_0.Location = New System.Drawing.Point(8, 20)
         Me.R12_0.Name = "R12_0"
-        Me.R12_0.Size = New System.Drawing.Size(70, 20)
+        Me.R12_0.Size = New System.Drawing.Size(133, 20)
         Me.R12_0.TabIndex = 5
-        Me.R12_0.Text = "0"
+        Me.R12_0.Text = "Stainless Steel"
         '
         'GroupBox23
         '

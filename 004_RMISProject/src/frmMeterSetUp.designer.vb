@@ -1001,7 +1001,7 @@ Partial Class frmMeterSetUp
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(150, 20)
         Me.Label16.TabIndex = 6
-        Me.Label16.Text = ""
+        Me.Label16.Text = "Parameter 45"
         '
         'Label17
         '
@@ -1009,7 +1009,7 @@ Partial Class frmMeterSetUp
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(150, 20)
         Me.Label17.TabIndex = 7
-        Me.Label17.Text = ""
+        Me.Label17.Text = "Parameter 47"
         '
         'Label21
         '
@@ -1017,7 +1017,7 @@ Partial Class frmMeterSetUp
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(150, 20)
         Me.Label21.TabIndex = 8
-        Me.Label21.Text = "Parameter 45"
+        Me.Label21.Text = "Parameter 44"
         '
         'GroupBox8
         '
@@ -1474,11 +1474,11 @@ Partial Class frmMeterSetUp
         Me.GroupBox16.Controls.Add(Me.R4_3_0)
         Me.GroupBox16.Controls.Add(Me.R4_3_1)
         Me.GroupBox16.Controls.Add(Me.Panel2)
-        Me.GroupBox16.Location = New System.Drawing.Point(356, 276)
+        Me.GroupBox16.Location = New System.Drawing.Point(377, 276)
         Me.GroupBox16.Name = "GroupBox16"
-        Me.GroupBox16.Size = New System.Drawing.Size(225, 88)
+        Me.GroupBox16.Size = New System.Drawing.Size(232, 88)
         Me.GroupBox16.TabIndex = 12
-        Me.GroupBox16.Text = "Option Bits 2-3"
+        Me.GroupBox16.Text = "Pressure Tap"
         Me.GroupBox16.TabStop = False
         '
         'Panel2
@@ -1487,40 +1487,40 @@ Partial Class frmMeterSetUp
         Me.Panel2.Controls.Add(Me.R4_2_1)
         Me.Panel2.Location = New System.Drawing.Point(8, 46)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(203, 34)
+        Me.Panel2.Size = New System.Drawing.Size(210, 34)
         Me.Panel2.TabIndex = 0
         '
         'R4_2_0
         '
         Me.R4_2_0.Location = New System.Drawing.Point(8, 6)
         Me.R4_2_0.Name = "R4_2_0"
-        Me.R4_2_0.Size = New System.Drawing.Size(91, 20)
+        Me.R4_2_0.Size = New System.Drawing.Size(98, 20)
         Me.R4_2_0.TabIndex = 0
-        Me.R4_2_0.Text = "Bit 2 Off"
+        Me.R4_2_0.Text = "DownStream"
         '
         'R4_2_1
         '
-        Me.R4_2_1.Location = New System.Drawing.Point(105, 6)
+        Me.R4_2_1.Location = New System.Drawing.Point(112, 6)
         Me.R4_2_1.Name = "R4_2_1"
         Me.R4_2_1.Size = New System.Drawing.Size(84, 20)
         Me.R4_2_1.TabIndex = 1
-        Me.R4_2_1.Text = "Bit 2 On"
+        Me.R4_2_1.Text = "UpStream"
         '
         'R4_3_1
         '
-        Me.R4_3_1.Location = New System.Drawing.Point(105, 20)
+        Me.R4_3_1.Location = New System.Drawing.Point(84, 20)
         Me.R4_3_1.Name = "R4_3_1"
         Me.R4_3_1.Size = New System.Drawing.Size(84, 20)
         Me.R4_3_1.TabIndex = 1
-        Me.R4_3_1.Text = "Bit 3 On"
+        Me.R4_3_1.Text = "Absolute"
         '
         'R4_3_0
         '
         Me.R4_3_0.Location = New System.Drawing.Point(8, 20)
         Me.R4_3_0.Name = "R4_3_0"
-        Me.R4_3_0.Size = New System.Drawing.Size(91, 20)
+        Me.R4_3_0.Size = New System.Drawing.Size(70, 20)
         Me.R4_3_0.TabIndex = 2
-        Me.R4_3_0.Text = "Bit 3 Off"
+        Me.R4_3_0.Text = "Gauge"
         '
         'GroupBox15
         '
@@ -1528,26 +1528,26 @@ Partial Class frmMeterSetUp
         Me.GroupBox15.Controls.Add(Me.R2_2_1)
         Me.GroupBox15.Location = New System.Drawing.Point(182, 276)
         Me.GroupBox15.Name = "GroupBox15"
-        Me.GroupBox15.Size = New System.Drawing.Size(168, 48)
+        Me.GroupBox15.Size = New System.Drawing.Size(189, 48)
         Me.GroupBox15.TabIndex = 13
-        Me.GroupBox15.Text = "Configuration Bit 2"
+        Me.GroupBox15.Text = "Limit Meter Events"
         Me.GroupBox15.TabStop = False
         '
         'R2_2_0
         '
         Me.R2_2_0.Location = New System.Drawing.Point(8, 20)
         Me.R2_2_0.Name = "R2_2_0"
-        Me.R2_2_0.Size = New System.Drawing.Size(70, 20)
+        Me.R2_2_0.Size = New System.Drawing.Size(84, 20)
         Me.R2_2_0.TabIndex = 0
-        Me.R2_2_0.Text = "Off"
+        Me.R2_2_0.Text = "Disabled"
         '
         'R2_2_1
         '
-        Me.R2_2_1.Location = New System.Drawing.Point(84, 20)
+        Me.R2_2_1.Location = New System.Drawing.Point(98, 20)
         Me.R2_2_1.Name = "R2_2_1"
-        Me.R2_2_1.Size = New System.Drawing.Size(70, 20)
+        Me.R2_2_1.Size = New System.Drawing.Size(77, 20)
         Me.R2_2_1.TabIndex = 1
-        Me.R2_2_1.Text = "On"
+        Me.R2_2_1.Text = "Enabled"
         '
         'GroupBox14
         '
@@ -1557,7 +1557,7 @@ Partial Class frmMeterSetUp
         Me.GroupBox14.Name = "GroupBox14"
         Me.GroupBox14.Size = New System.Drawing.Size(168, 48)
         Me.GroupBox14.TabIndex = 14
-        Me.GroupBox14.Text = "Parameter 58"
+        Me.GroupBox14.Text = "Force Recalculation"
         Me.GroupBox14.TabStop = False
         '
         'R58_0
@@ -1566,7 +1566,7 @@ Partial Class frmMeterSetUp
         Me.R58_0.Name = "R58_0"
         Me.R58_0.Size = New System.Drawing.Size(70, 20)
         Me.R58_0.TabIndex = 0
-        Me.R58_0.Text = "0"
+        Me.R58_0.Text = "Clear"
         '
         'R58_1
         '
@@ -1574,7 +1574,7 @@ Partial Class frmMeterSetUp
         Me.R58_1.Name = "R58_1"
         Me.R58_1.Size = New System.Drawing.Size(70, 20)
         Me.R58_1.TabIndex = 1
-        Me.R58_1.Text = "1"
+        Me.R58_1.Text = "Set"
         '
         'GroupBox13
         '
@@ -1588,7 +1588,7 @@ Partial Class frmMeterSetUp
         Me.GroupBox13.Name = "GroupBox13"
         Me.GroupBox13.Size = New System.Drawing.Size(344, 75)
         Me.GroupBox13.TabIndex = 15
-        Me.GroupBox13.Text = "Parameter 9"
+        Me.GroupBox13.Text = "Pipe Material"
         Me.GroupBox13.TabStop = False
         '
         'Label28
@@ -1597,15 +1597,15 @@ Partial Class frmMeterSetUp
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(150, 20)
         Me.Label28.TabIndex = 0
-        Me.Label28.Text = "Parameter 8"
+        Me.Label28.Text = "Ref Temperature"
         '
         'R9_2
         '
-        Me.R9_2.Location = New System.Drawing.Point(160, 20)
+        Me.R9_2.Location = New System.Drawing.Point(223, 20)
         Me.R9_2.Name = "R9_2"
         Me.R9_2.Size = New System.Drawing.Size(70, 20)
         Me.R9_2.TabIndex = 1
-        Me.R9_2.Text = "2"
+        Me.R9_2.Text = "Carbon"
         '
         'Label29
         '
@@ -1624,19 +1624,19 @@ Partial Class frmMeterSetUp
         '
         'R9_1
         '
-        Me.R9_1.Location = New System.Drawing.Point(84, 20)
+        Me.R9_1.Location = New System.Drawing.Point(147, 20)
         Me.R9_1.Name = "R9_1"
         Me.R9_1.Size = New System.Drawing.Size(70, 20)
         Me.R9_1.TabIndex = 4
-        Me.R9_1.Text = "1"
+        Me.R9_1.Text = "Monel"
         '
         'R9_0
         '
         Me.R9_0.Location = New System.Drawing.Point(8, 20)
         Me.R9_0.Name = "R9_0"
-        Me.R9_0.Size = New System.Drawing.Size(70, 20)
+        Me.R9_0.Size = New System.Drawing.Size(133, 20)
         Me.R9_0.TabIndex = 5
-        Me.R9_0.Text = "0"
+        Me.R9_0.Text = "Stainless Steel"
         '
         'GroupBox12
         '
@@ -1650,7 +1650,7 @@ Partial Class frmMeterSetUp
         Me.GroupBox12.Name = "GroupBox12"
         Me.GroupBox12.Size = New System.Drawing.Size(344, 75)
         Me.GroupBox12.TabIndex = 16
-        Me.GroupBox12.Text = "Parameter 12"
+        Me.GroupBox12.Text = "Orifice Material"
         Me.GroupBox12.TabStop = False
         '
         'Label27
@@ -1659,15 +1659,15 @@ Partial Class frmMeterSetUp
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(150, 20)
         Me.Label27.TabIndex = 0
-        Me.Label27.Text = "Parameter 11"
+        Me.Label27.Text = "Ref Temperature"
         '
         'R12_2
         '
-        Me.R12_2.Location = New System.Drawing.Point(160, 20)
+        Me.R12_2.Location = New System.Drawing.Point(223, 20)
         Me.R12_2.Name = "R12_2"
         Me.R12_2.Size = New System.Drawing.Size(70, 20)
         Me.R12_2.TabIndex = 1
-        Me.R12_2.Text = "2"
+        Me.R12_2.Text = "Carbon"
         '
         'Label26
         '
@@ -1686,19 +1686,19 @@ Partial Class frmMeterSetUp
         '
         'R12_1
         '
-        Me.R12_1.Location = New System.Drawing.Point(84, 20)
+        Me.R12_1.Location = New System.Drawing.Point(147, 20)
         Me.R12_1.Name = "R12_1"
         Me.R12_1.Size = New System.Drawing.Size(70, 20)
         Me.R12_1.TabIndex = 4
-        Me.R12_1.Text = "1"
+        Me.R12_1.Text = "Monel"
         '
         'R12_0
         '
         Me.R12_0.Location = New System.Drawing.Point(8, 20)
         Me.R12_0.Name = "R12_0"
-        Me.R12_0.Size = New System.Drawing.Size(70, 20)
+        Me.R12_0.Size = New System.Drawing.Size(133, 20)
         Me.R12_0.TabIndex = 5
-        Me.R12_0.Text = "0"
+        Me.R12_0.Text = "Stainless Steel"
         '
         'GroupBox11
         '

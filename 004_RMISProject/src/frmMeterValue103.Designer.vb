@@ -2307,7 +2307,7 @@ Partial Class frmMeterValue103
         Me.R12_2.Name = "R12_2"
         Me.R12_2.Size = New System.Drawing.Size(70, 20)
         Me.R12_2.TabIndex = 1
-        Me.R12_2.Text = "R12_2"
+        Me.R12_2.Text = "Carbon"
         '
         'Label35
         '
@@ -2319,26 +2319,26 @@ Partial Class frmMeterValue103
         '
         'T11
         '
-        Me.T11.Location = New System.Drawing.Point(181, 116)
+        Me.T11.Location = New System.Drawing.Point(223, 116)
         Me.T11.Name = "T11"
         Me.T11.Size = New System.Drawing.Size(100, 21)
         Me.T11.TabIndex = 3
         '
         'R12_1
         '
-        Me.R12_1.Location = New System.Drawing.Point(98, 116)
+        Me.R12_1.Location = New System.Drawing.Point(147, 116)
         Me.R12_1.Name = "R12_1"
-        Me.R12_1.Size = New System.Drawing.Size(77, 20)
+        Me.R12_1.Size = New System.Drawing.Size(70, 20)
         Me.R12_1.TabIndex = 4
-        Me.R12_1.Text = "Enabled"
+        Me.R12_1.Text = "Monel"
         '
         'R12_0
         '
         Me.R12_0.Location = New System.Drawing.Point(8, 116)
         Me.R12_0.Name = "R12_0"
-        Me.R12_0.Size = New System.Drawing.Size(84, 20)
+        Me.R12_0.Size = New System.Drawing.Size(133, 20)
         Me.R12_0.TabIndex = 5
-        Me.R12_0.Text = "Disabled"
+        Me.R12_0.Text = "Stainless Steel"
         '
         'GroupBox25
         '
