@@ -243,6 +243,7 @@ Public Class frmmain
                 objFrm = New frmPIValue
             ElseIf grp = "MVS" And common.Product = "FB407" Then
                 frmMVS407.MVSDs = ds : frmMVS407.MVSPt = curPt : frmMVS407.MVSLogicNum = curLogic
+                frmMVS407.MVSTotPara = ds.Tables(0).Rows.Count : frmMVS407.MVSStart = 0
                 openMenu()
                 objFrm = New frmMVS407
             ElseIf grp = "MVS" Then
@@ -663,6 +664,8 @@ Public Class frmmain
             frmClock.para_val = vals
         ElseIf common.Node.Parent.Text = "MVS" And common.Product <> "FB407" Then
             frmMVS.para_val = vals
+        ElseIf common.Node.Parent.Text = "MVS" Then
+            frmMVS407.para_val = vals
         ElseIf common.Node.Parent.Text = "PID" And common.Product = "FB407" Then
             frmPID407.para_val = vals
         ElseIf common.Node.Parent.Text = "PID" Then
