@@ -1741,7 +1741,6 @@ b:
         Dim pid As Integer
         Dim Count As Integer
         Dim soft As Integer
-        Dim Count As Integer
         Dim rowcolExIoLogicNum As tROCExistIOLogicNum
         Try
 
