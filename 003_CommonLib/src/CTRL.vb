@@ -380,7 +380,7 @@ Public Class CTRL
         Try
             MyResult = True
             ControlFound = False
-            For Each c In frm.Controls
+            For Each c In FieldControls(frm)
                 er.SetError(c, "")
                 If TypeOf c Is Panel Or TypeOf c Is GroupBox Or TypeOf c Is TabPage Then
                     ' VB And evaluates both sides, so every container is still checked and marked
@@ -501,7 +501,7 @@ Public Class CTRL
         Try
             subResult = True
 
-            For Each c In subctrl.Controls
+            For Each c In FieldControls(subctrl)
                 er.SetError(c, "")
                 ' A TabControl or TabPage turns IsTab on for everything below it. Panels and group
                 ' boxes pass on whatever they received.
@@ -1022,6 +1022,19 @@ Public Class CTRL
             Throw
         End Try
 
+    End Function
+
+    ''' <summary>
+    ''' The children of a container without the error icons that Mono's ErrorProvider adds to it:
+    ''' there SetError puts a window in the parent's Controls, so walking Controls while calling
+    ''' SetError on each child would never end.
+    ''' </summary>
+    Private Shared Function FieldControls(ByVal parent As Control) As ArrayList
+        Dim list As New ArrayList
+        For Each c As Control In parent.Controls
+            If c.GetType.DeclaringType IsNot GetType(ErrorProvider) Then list.Add(c)
+        Next
+        Return list
     End Function
 
     Public Shared Sub TabFocus(ByVal FocusControl As Control)

@@ -1,0 +1,162 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Xml
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a fresh database beside the program, the device stand-ins on free
+''' loopback ports with COMn pointed at them, message boxes answered and recorded, and a pump for
+''' the forms' timers. Tests start behind the licence check, at frmLogin or RMISMain.
+''' </summary>
+Public Module TestSupport
+
+    ''' <summary>The texts of the message boxes shown since the last Reset, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>How the next message boxes are answered (Yes answers a Yes/No box, OK an OK box).</summary>
+    Public Answer As DialogResult = DialogResult.Yes
+
+    Private watcher As Timer
+    Private ReadOnly boxType As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
+
+    ''' <summary>The checkout's root folder (the one holding 004_RMISProject).</summary>
+    Public Function RepoRoot() As String
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(dir, "004_RMISProject"))
+            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Return dir
+    End Function
+
+    ''' <summary>
+    ''' A new Database/RMIS.db beside the program (Application.StartupPath) made from RMIS.sql,
+    ''' cleared messages, and the message box watcher running on this thread.
+    ''' </summary>
+    Public Sub Reset()
+        Dim dbDir As String = Path.Combine(Application.StartupPath, "Database")
+        Directory.CreateDirectory(dbDir)
+        Dim target As String = Path.Combine(dbDir, "RMIS.db")
+        Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
+        If File.Exists(target) Then File.Delete(target)
+        Dim psi As New ProcessStartInfo("sqlite3", "-bail """ & target & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True}
+        Using p As Process = Process.Start(psi)
+            p.StandardInput.Write(File.ReadAllText(Path.Combine(RepoRoot, "004_RMISProject", "src", "Database", "RMIS.sql")))
+            p.StandardInput.Close()
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("RMIS.sql did not load")
+        End Using
+        Messages.Clear()
+        Answer = DialogResult.Yes
+        If watcher Is Nothing Then
+            watcher = New Timer With {.Interval = 50}
+            AddHandler watcher.Tick, AddressOf CloseMessageBoxes
+            watcher.Start()
+        End If
+    End Sub
+
+    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In Application.OpenForms
+            If frm.GetType() Is boxType Then
+                Messages.Add(CStr(boxType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
+                Dim buttons = CType(boxType.GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MessageBoxButtons)
+                frm.DialogResult = If(buttons = MessageBoxButtons.OK, DialogResult.OK, Answer)
+                frm.Close()
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the message loop for the given time, so the forms' timers and events run.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Runs the message loop until the condition holds or the time is up; returns the condition.</summary>
+    Public Function PumpUntil(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 20000) As Boolean
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do Until condition() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return condition()
+    End Function
+
+    ''' <summary>Points COMn of the program's config (the test assembly's .config) at a value.</summary>
+    Public Sub SetPort(ByVal n As Integer, ByVal value As String)
+        Dim file As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+        Dim doc As New XmlDocument
+        doc.Load(file)
+        Dim settings As XmlNode = doc.SelectSingleNode("/configuration/appSettings")
+        Dim entry As XmlElement = CType(settings.SelectSingleNode("add[@key='COM" & n & "']"), XmlElement)
+        If entry Is Nothing Then
+            entry = doc.CreateElement("add")
+            entry.SetAttribute("key", "COM" & n)
+            settings.AppendChild(entry)
+        End If
+        entry.SetAttribute("value", value)
+        doc.Save(file)
+    End Sub
+
+    ''' <summary>A free TCP port on 127.0.0.1.</summary>
+    Public Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return port
+    End Function
+
+    ''' <summary>Starts the BSAP stand-in on a free port with the given data file and points COM1 at it.</summary>
+    Public Function StartBsap(ByVal dataFile As String) As StandIn
+        Return New StandIn("BsapDevice.exe", 1, dataFile, "")
+    End Function
+
+    ''' <summary>Starts the ROC stand-in on a free port with the given data file and points COM2 at it.</summary>
+    Public Function StartRoc(ByVal dataFile As String) As StandIn
+        Return New StandIn("RocDevice.exe", 2, dataFile, """" & Path.Combine(Application.StartupPath, "Database", "RMIS.db") & """")
+    End Function
+
+    ''' <summary>A data file under the stand-ins' folder (stubs/BsapDevice or stubs/RocDevice).</summary>
+    Public Function StubFile(ByVal folder As String, ByVal name As String) As String
+        Return Path.Combine(RepoRoot, "stubs", folder, name)
+    End Function
+
+    ''' <summary>A device stand-in process, stopped on Dispose.</summary>
+    Public Class StandIn
+        Implements IDisposable
+        Public ReadOnly Port As Integer
+        Private ReadOnly proc As Process
+
+        Public Sub New(ByVal exe As String, ByVal comPort As Integer, ByVal dataFile As String, ByVal extra As String)
+            Port = FreePort()
+            Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & Port & " """ & dataFile & """ " & extra) With {
+                .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+            proc = Process.Start(psi)
+            proc.BeginOutputReadLine()
+            proc.BeginErrorReadLine()
+            Dim until As Date = Now.AddSeconds(20)
+            Do
+                Try
+                    Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
+                    End Using
+                    Exit Do
+                Catch ex As Net.Sockets.SocketException
+                    If Now > until OrElse proc.HasExited Then Throw New InvalidOperationException(exe & " did not start")
+                    Threading.Thread.Sleep(100)
+                End Try
+            Loop
+            SetPort(comPort, "127.0.0.1:" & Port)
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not proc.HasExited Then proc.Kill()
+            proc.WaitForExit()
+            If RMISProject.RMISMain.objComm.PortOpen Then RMISProject.RMISMain.objComm.PortOpen = False
+        End Sub
+    End Class
+End Module
