@@ -1,0 +1,225 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmUGasComponents
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As CommonControls.Label
+    Friend WithEvents T1 As CommonControls.Textbox
+    Friend WithEvents Label2 As CommonControls.Label
+    Friend WithEvents T2 As CommonControls.Textbox
+    Friend WithEvents Label3 As CommonControls.Label
+    Friend WithEvents T3 As CommonControls.Textbox
+    Friend WithEvents Label4 As CommonControls.Label
+    Friend WithEvents T4 As CommonControls.Textbox
+    Friend WithEvents Label5 As CommonControls.Label
+    Friend WithEvents T5 As CommonControls.Textbox
+    Friend WithEvents Label6 As CommonControls.Label
+    Friend WithEvents T6 As CommonControls.Textbox
+    Friend WithEvents Label7 As CommonControls.Label
+    Friend WithEvents T7 As CommonControls.Textbox
+    Friend WithEvents Label8 As CommonControls.Label
+    Friend WithEvents T8 As CommonControls.Textbox
+    Friend WithEvents Label9 As CommonControls.Label
+    Friend WithEvents T9 As CommonControls.Textbox
+    Friend WithEvents Label10 As CommonControls.Label
+    Friend WithEvents T10 As CommonControls.Textbox
+    Friend WithEvents Label11 As CommonControls.Label
+    Friend WithEvents T11 As CommonControls.Textbox
+    Friend WithEvents Label12 As CommonControls.Label
+    Friend WithEvents T12 As CommonControls.Textbox
+    Friend WithEvents GroupBox6 As CommonControls.GroupBox
+    Friend WithEvents btnAuto As CommonControls.Button
+    Friend WithEvents btnApply As CommonControls.Button
+    Friend WithEvents btnClose As CommonControls.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label1 = New CommonControls.Label()
+        Me.T1 = New CommonControls.Textbox()
+        Me.Label2 = New CommonControls.Label()
+        Me.T2 = New CommonControls.Textbox()
+        Me.Label3 = New CommonControls.Label()
+        Me.T3 = New CommonControls.Textbox()
+        Me.Label4 = New CommonControls.Label()
+        Me.T4 = New CommonControls.Textbox()
+        Me.Label5 = New CommonControls.Label()
+        Me.T5 = New CommonControls.Textbox()
+        Me.Label6 = New CommonControls.Label()
+        Me.T6 = New CommonControls.Textbox()
+        Me.Label7 = New CommonControls.Label()
+        Me.T7 = New CommonControls.Textbox()
+        Me.Label8 = New CommonControls.Label()
+        Me.T8 = New CommonControls.Textbox()
+        Me.Label9 = New CommonControls.Label()
+        Me.T9 = New CommonControls.Textbox()
+        Me.Label10 = New CommonControls.Label()
+        Me.T10 = New CommonControls.Textbox()
+        Me.Label11 = New CommonControls.Label()
+        Me.T11 = New CommonControls.Textbox()
+        Me.Label12 = New CommonControls.Label()
+        Me.T12 = New CommonControls.Textbox()
+        Me.GroupBox6 = New CommonControls.GroupBox()
+        Me.btnAuto = New CommonControls.Button()
+        Me.btnApply = New CommonControls.Button()
+        Me.btnClose = New CommonControls.Button()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.SuspendLayout()
+        Me.TableLayoutPanel1.Controls.Add(Me.Label1)
+        Me.TableLayoutPanel1.Controls.Add(Me.T1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label2)
+        Me.TableLayoutPanel1.Controls.Add(Me.T2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label3)
+        Me.TableLayoutPanel1.Controls.Add(Me.T3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label4)
+        Me.TableLayoutPanel1.Controls.Add(Me.T4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label5)
+        Me.TableLayoutPanel1.Controls.Add(Me.T5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label6)
+        Me.TableLayoutPanel1.Controls.Add(Me.T6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label7)
+        Me.TableLayoutPanel1.Controls.Add(Me.T7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label8)
+        Me.TableLayoutPanel1.Controls.Add(Me.T8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label9)
+        Me.TableLayoutPanel1.Controls.Add(Me.T9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label10)
+        Me.TableLayoutPanel1.Controls.Add(Me.T10)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label11)
+        Me.TableLayoutPanel1.Controls.Add(Me.T11)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label12)
+        Me.TableLayoutPanel1.Controls.Add(Me.T12)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(6, 6)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(368, 336)
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.RowCount = 12
+        Me.TableLayoutPanel1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(0, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(200, 20)
+        Me.Label1.Text = "Methane (mol %)"
+        Me.T1.Location = New System.Drawing.Point(0, 0)
+        Me.T1.Name = "T1"
+        Me.T1.Size = New System.Drawing.Size(100, 21)
+        Me.Label2.Location = New System.Drawing.Point(0, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(200, 20)
+        Me.Label2.Text = "Ethane (mol %)"
+        Me.T2.Location = New System.Drawing.Point(0, 0)
+        Me.T2.Name = "T2"
+        Me.T2.Size = New System.Drawing.Size(100, 21)
+        Me.Label3.Location = New System.Drawing.Point(0, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(200, 20)
+        Me.Label3.Text = "Propane (mol %)"
+        Me.T3.Location = New System.Drawing.Point(0, 0)
+        Me.T3.Name = "T3"
+        Me.T3.Size = New System.Drawing.Size(100, 21)
+        Me.Label4.Location = New System.Drawing.Point(0, 0)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(200, 20)
+        Me.Label4.Text = "i-Butane (mol %)"
+        Me.T4.Location = New System.Drawing.Point(0, 0)
+        Me.T4.Name = "T4"
+        Me.T4.Size = New System.Drawing.Size(100, 21)
+        Me.Label5.Location = New System.Drawing.Point(0, 0)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(200, 20)
+        Me.Label5.Text = "n-Butane (mol %)"
+        Me.T5.Location = New System.Drawing.Point(0, 0)
+        Me.T5.Name = "T5"
+        Me.T5.Size = New System.Drawing.Size(100, 21)
+        Me.Label6.Location = New System.Drawing.Point(0, 0)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(200, 20)
+        Me.Label6.Text = "i-Pentane (mol %)"
+        Me.T6.Location = New System.Drawing.Point(0, 0)
+        Me.T6.Name = "T6"
+        Me.T6.Size = New System.Drawing.Size(100, 21)
+        Me.Label7.Location = New System.Drawing.Point(0, 0)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(200, 20)
+        Me.Label7.Text = "n-Pentane (mol %)"
+        Me.T7.Location = New System.Drawing.Point(0, 0)
+        Me.T7.Name = "T7"
+        Me.T7.Size = New System.Drawing.Size(100, 21)
+        Me.Label8.Location = New System.Drawing.Point(0, 0)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(200, 20)
+        Me.Label8.Text = "Hexane+ (mol %)"
+        Me.T8.Location = New System.Drawing.Point(0, 0)
+        Me.T8.Name = "T8"
+        Me.T8.Size = New System.Drawing.Size(100, 21)
+        Me.Label9.Location = New System.Drawing.Point(0, 0)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(200, 20)
+        Me.Label9.Text = "Nitrogen (mol %)"
+        Me.T9.Location = New System.Drawing.Point(0, 0)
+        Me.T9.Name = "T9"
+        Me.T9.Size = New System.Drawing.Size(100, 21)
+        Me.Label10.Location = New System.Drawing.Point(0, 0)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(200, 20)
+        Me.Label10.Text = "Carbon Dioxide (mol %)"
+        Me.T10.Location = New System.Drawing.Point(0, 0)
+        Me.T10.Name = "T10"
+        Me.T10.Size = New System.Drawing.Size(100, 21)
+        Me.Label11.Location = New System.Drawing.Point(0, 0)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(200, 20)
+        Me.Label11.Text = "Heating Value"
+        Me.T11.Location = New System.Drawing.Point(0, 0)
+        Me.T11.Name = "T11"
+        Me.T11.Size = New System.Drawing.Size(100, 21)
+        Me.Label12.Location = New System.Drawing.Point(0, 0)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(200, 20)
+        Me.Label12.Text = "Specific Gravity"
+        Me.T12.Location = New System.Drawing.Point(0, 0)
+        Me.T12.Name = "T12"
+        Me.T12.Size = New System.Drawing.Size(100, 21)
+        Me.GroupBox6.Controls.Add(Me.btnAuto)
+        Me.GroupBox6.Controls.Add(Me.btnApply)
+        Me.GroupBox6.Controls.Add(Me.btnClose)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 348)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(368, 50)
+        Me.GroupBox6.Text = ""
+        Me.btnAuto.Location = New System.Drawing.Point(6, 18)
+        Me.btnAuto.Name = "btnAuto"
+        Me.btnAuto.Size = New System.Drawing.Size(110, 25)
+        Me.btnAuto.Text = "&Refresh"
+        Me.btnApply.Location = New System.Drawing.Point(122, 18)
+        Me.btnApply.Name = "btnApply"
+        Me.btnApply.Size = New System.Drawing.Size(110, 25)
+        Me.btnApply.Text = "&Apply Changes"
+        Me.btnClose.Location = New System.Drawing.Point(238, 18)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(110, 25)
+        Me.btnClose.Text = "&Close"
+        '
+        'frmUGasComponents
+        '
+        Me.ClientSize = New System.Drawing.Size(380, 406)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.GroupBox6)
+        Me.Name = "frmUGasComponents"
+        Me.Text = "Gas Components"
+        Me.ResumeLayout(False)
+    End Sub
+End Class
