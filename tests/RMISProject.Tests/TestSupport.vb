@@ -16,7 +16,7 @@ Public Module TestSupport
     ''' <summary>How the next message boxes are answered (Yes answers a Yes/No box, OK an OK box).</summary>
     Public Answer As DialogResult = DialogResult.Yes
 
-    Private watcher As Timer
+    Private watcher As System.Windows.Forms.Timer
     Private ReadOnly boxType As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
 
     ''' <summary>The checkout's root folder (the one holding 004_RMISProject).</summary>
@@ -49,7 +49,7 @@ Public Module TestSupport
         Messages.Clear()
         Answer = DialogResult.Yes
         If watcher Is Nothing Then
-            watcher = New Timer With {.Interval = 50}
+            watcher = New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler watcher.Tick, AddressOf CloseMessageBoxes
             watcher.Start()
         End If
