@@ -7,7 +7,8 @@ Imports System.Xml
 ''' <summary>
 ''' What the tests share: a fresh database beside the program, the device stand-ins on free
 ''' loopback ports with COMn pointed at them, message boxes answered and recorded, and a pump for
-''' the forms' timers. Tests start behind the licence check, at frmLogin or RMISMain.
+''' the forms' timers. Tests start behind the licence check, at frmLogin or RMISMain. RMISMain is
+''' hidden, never closed, in a test: its FormClosed ends the process.
 ''' </summary>
 Public Module TestSupport
 
@@ -18,6 +19,13 @@ Public Module TestSupport
 
     Private watcher As System.Windows.Forms.Timer
     Private ReadOnly boxType As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
+
+    ''' <summary>The program's default form instances (My.Forms), as its own code reaches them.</summary>
+    Friend ReadOnly Property Forms() As RMISProject.My.MyProject.MyForms
+        Get
+            Return RMISProject.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>The checkout's root folder (the one holding 004_RMISProject).</summary>
     Public Function RepoRoot() As String
