@@ -613,4 +613,25 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 ('H', 0, 3, 'Hi Hi Alarm'), ('H', 0, 4, 'Rate Alarm'), ('H', 0, 5, 'Status Change'),
 ('H', 0, 6, 'Point Fail'), ('H', 0, 7, 'Manual Mode');
 
+-- == mainwindow seeds ==
+
+
+-- == node seeds ==
+
+
+-- == bsapmain seeds ==
+
+
+-- == bsappages seeds ==
+
+
+-- == uspages seeds ==
+
+
+-- == rocmain seeds ==
+
+
+-- == rocpages seeds ==
+
+
 COMMIT;
