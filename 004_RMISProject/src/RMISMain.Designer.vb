@@ -167,7 +167,7 @@ Partial Class RMISMain
         '
         'ConfigurationToolStripMenuItem
         '
-        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CommonSettingsToolStripMenuItem})
+        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CommonSettingsToolStripMenuItem, Me.SystemVariableToolStripMenuItem})
         Me.ConfigurationToolStripMenuItem.Name = "ConfigurationToolStripMenuItem"
         Me.ConfigurationToolStripMenuItem.Size = New System.Drawing.Size(81, 20)
         Me.ConfigurationToolStripMenuItem.Text = "&Configuration"
@@ -377,6 +377,7 @@ Partial Class RMISMain
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CommonSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SystemVariableToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("&System Variable", Nothing, AddressOf SystemVariableToolStripMenuItem_Click)
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents DiscToolStrip As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
