@@ -37,11 +37,11 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
-    ''' A new Database/RMIS.db beside the program (Application.StartupPath) made from RMIS.sql,
+    ''' A new Database/RMIS.db beside the program (the AppDomain base folder, where BaseDataLayer looks) made from RMIS.sql,
     ''' cleared messages, and the message box watcher running on this thread.
     ''' </summary>
     Public Sub Reset()
-        Dim dbDir As String = Path.Combine(Application.StartupPath, "Database")
+        Dim dbDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database")
         Directory.CreateDirectory(dbDir)
         Dim target As String = Path.Combine(dbDir, "RMIS.db")
         Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
@@ -126,7 +126,7 @@ Public Module TestSupport
 
     ''' <summary>Starts the ROC stand-in on a free port with the given data file and points COM2 at it.</summary>
     Public Function StartRoc(ByVal dataFile As String) As StandIn
-        Return New StandIn("RocDevice.exe", 2, dataFile, """" & Path.Combine(Application.StartupPath, "Database", "RMIS.db") & """")
+        Return New StandIn("RocDevice.exe", 2, dataFile, """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db") & """")
     End Function
 
     ''' <summary>A data file under the stand-ins' folder (stubs/BsapDevice or stubs/RocDevice).</summary>
