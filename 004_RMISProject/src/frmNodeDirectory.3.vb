@@ -140,7 +140,9 @@ bristol_rtu_offline:
                 If to_be_disconn Then GoTo bristol_rtu_offline
                 ' The config is saved only after the RTU variables have been read successfully.
                 SaveNewConfig()
-                Me.Hide()
+                ' Close ends ShowDialog as Hide does on Windows; under Mono, Hide leaves the main
+                ' window disabled.
+                Me.Close()
                 If IsUs Then
                     frmusBSAPMain.MdiParent = RMISMain
                     frmusBSAPMain.Show()

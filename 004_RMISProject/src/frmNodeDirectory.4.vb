@@ -164,7 +164,9 @@ Partial Public Class frmNodeDirectory
                 If to_be_disconn Then GoTo DisConnect
 
                 'Display main menu
-                Me.Hide()
+                ' Close ends ShowDialog as Hide does on Windows; under Mono, Hide leaves the main
+                ' window disabled.
+                Me.Close()
                 frmmain.MdiParent = RMISMain
                 frmmain.Show()
                 Return True

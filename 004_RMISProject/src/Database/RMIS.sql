@@ -137,7 +137,8 @@ CREATE TABLE tNode (                        -- tNode.vb; fk_comm_id is read by F
 
 -- ---------------------------------------------------------------- Bristol (BSAP) definitions
 CREATE TABLE tBristolTypes (                -- tMake.product_table of Bristol; frmNodeConfiguration
-    BristolTypeID INTEGER PRIMARY KEY,      -- shows column 2 and stores BristolTypeID
+    BristolTypeID INT PRIMARY KEY,          -- shows column 2 and stores BristolTypeID (INT: read back
+                                            -- as Int32, as Jet's Long, so SelectedValue = CInt(..) finds it)
     description TEXT COLLATE NOCASE);
 CREATE TABLE tBristolProduct (              -- frmNodeConfiguration (name, codeversion),
     pk_bristolTypeId INTEGER PRIMARY KEY AUTOINCREMENT,  -- qBristolProduct_Bristoltype (@desc, @CodeVer)
@@ -145,7 +146,7 @@ CREATE TABLE tBristolProduct (              -- frmNodeConfiguration (name, codev
     codeversion INTEGER,                    -- 1 one stream, 2 more streams, 3 RAS ("New")
     description TEXT COLLATE NOCASE);       -- first 3 characters of the RTU's project name
 CREATE TABLE tAga (                         -- frmNodeConfiguration cmbAga1-4 (AgaDescription / pk_aga)
-    pk_aga      INTEGER PRIMARY KEY,
+    pk_aga      INT PRIMARY KEY,            -- INT: Int32, as cmbAga1-4.SelectedValue = CInt(..) compares
     AgaDescription TEXT COLLATE NOCASE);
 CREATE TABLE tAGAParameter (                -- tAgaParameter.vb; BSAP pages select by aga, SubTag,
     pk_agaPara  INTEGER PRIMARY KEY AUTOINCREMENT,  -- RefNo and fk_bristolTypeId, ordered by Address
