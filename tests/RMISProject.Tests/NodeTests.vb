@@ -18,7 +18,7 @@ Public Class NodeTests
     End Sub
 
     Private Shared Function Scalar(ByVal sql As String) As Long
-        Using c As New SqliteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "Database", "RMIS.db"))
+        Using c As New SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
             c.Open()
             Using cmd As New SqliteCommand(sql, c)
                 Return CLng(cmd.ExecuteScalar())
