@@ -11,6 +11,8 @@
 '                                 most 6 (logical only). A US unit holds "US AGA STRn" signals and no
 '                                 value for the non-US AGA stream signals: that is what makes it US.
 '   list|number|msd,msd,...       list contents in list order (addresses 1, 2, ...)
+'   listat|number|address|msd,... entries from that address on, added to the list (0, no signal, fills
+'                                 any gap), so that one list can gather the entries of several pages
 '   archive|number|file name|field,field,...
 '   arecord|archive number|yyyy-MM-dd HH:mm:ss|local id|global id|value,value,...
 '   audit|flags|name|yyyy-MM-dd HH:mm:ss|new value|old value|units|local id|global id
@@ -94,6 +96,15 @@ Public Class Store
                         If m.Trim() <> "" Then l.Add(CInt(m))
                     Next
                     s.Lists(CInt(f(1))) = l
+                Case "listat"
+                    Dim l As List(Of Integer) = Nothing
+                    If Not s.Lists.TryGetValue(CInt(f(1)), l) Then l = New List(Of Integer) : s.Lists(CInt(f(1))) = l
+                    Dim at As Integer = CInt(f(2))
+                    For Each m As String In f(3).Split(","c)
+                        Do While l.Count < at : l.Add(0) : Loop
+                        l(at - 1) = CInt(m)
+                        at += 1
+                    Next
                 Case "archive"
                     Dim a As New ArchiveFile
                     a.Number = CInt(f(1))

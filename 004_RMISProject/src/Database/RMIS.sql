@@ -157,7 +157,9 @@ CREATE TABLE tAGAParameter (                -- tAgaParameter.vb; BSAP pages sele
     RefNo       INTEGER,
     SubTag      INTEGER,
     Address     INTEGER,
-    ViewIndex   INTEGER);
+    ViewIndex   INTEGER,
+    on_text     TEXT,                       -- a US unit's on/off captions of RefNo 2 rows
+    off_text    TEXT);                      -- (frmusBSAPMain.MagnifyResponse via q_BooleanOnOff)
 CREATE TABLE tStream (                      -- getListNo: List1..List6 per product, stream and aga
     pk_stream   INTEGER PRIMARY KEY AUTOINCREMENT,
     fk_bristolTypeId INTEGER,
@@ -627,6 +629,33 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == uspages seeds ==
+-- US pages (frmusBSAPMain.SelectData, the Meter pages of a stream on the US products, code version
+-- 3): Alarm Configuration (SubTag 7), Compressibility Setup (13), Gas Components (33), Communication
+-- Settings (34), GC Range Setup (35). ViewIndex is the number in the page's control names (T12 shows
+-- para_val(12), B1 bool_val(1)); parameter repeats it. The values (RefNo 1) are read from the
+-- stream's List1 from Address 201 on, the on/off points (RefNo 2, captions on_text/off_text) from its
+-- List2 from Address 401 on (stand-in: bristol-us.txt, "uspages data"). Each row of r: SubTag,
+-- RefNo, number of fields, first Address, on and off captions.
+WITH RECURSIVE
+r(SubTag, RefNo, n, a, on_text, off_text) AS (VALUES
+(7, 1, 35, 201, NULL, NULL), (13, 1, 31, 236, NULL, NULL), (33, 1, 12, 267, NULL, NULL),
+(34, 1, 6, 279, NULL, NULL), (35, 1, 33, 285, NULL, NULL),
+(7, 2, 5, 401, 'Enable', 'Disable'), (13, 2, 1, 406, 'Method 1', 'Method 2'),
+(33, 2, 1, 407, 'Live GC', 'Fixed'), (34, 2, 1, 408, 'Enable', 'Disable')),
+v(SubTag, RefNo, i) AS (SELECT SubTag, RefNo, 1 FROM r
+ UNION ALL SELECT v.SubTag, v.RefNo, v.i + 1 FROM v JOIN r USING (SubTag, RefNo) WHERE v.i < r.n)
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, RefNo, SubTag, Address, ViewIndex, on_text, off_text)
+SELECT p.pk_bristolTypeId, g.aga, v.i, v.RefNo, v.SubTag, r.a + v.i - 1, v.i, r.on_text, r.off_text
+FROM v JOIN r USING (SubTag, RefNo), tBristolProduct p, (SELECT 3 AS aga UNION ALL SELECT 7) g
+WHERE p.codeversion = 3 ORDER BY p.pk_bristolTypeId, g.aga, v.SubTag, v.RefNo, v.i;
+-- SMS configuration (frmBSAPMain.SMSVal: aga 3, SubTag 38) on the other products: the values
+-- (RefNo 3) from stream 1's List3 and the on/off points (RefNo 4) from its List4, from Address 1 on
+-- (stand-in: bristol.txt, "uspages data"); the captions come from the RTU.
+WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 4)
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, RefNo, SubTag, Address, ViewIndex)
+SELECT p.pk_bristolTypeId, 3, n.i, r.RefNo, 38, n.i, n.i
+FROM tBristolProduct p, n, (SELECT 3 AS RefNo, 4 AS last UNION ALL SELECT 4, 2) r
+WHERE p.codeversion <> 3 AND n.i <= r.last ORDER BY p.pk_bristolTypeId, r.RefNo, n.i;
 
 
 -- == rocmain seeds ==
