@@ -73,7 +73,7 @@ Partial Class frmBSAPSMS
         Me.Panel8.Controls.Add(Me.cmbValue)
         Me.Panel8.Controls.Add(Me.btnOk)
         Me.Panel8.Controls.Add(Me.btnCancel)
-        Me.Panel8.Location = New System.Drawing.Point(70, 80)
+        Me.Panel8.Location = New System.Drawing.Point(70, 40)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.Size = New System.Drawing.Size(240, 117)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -98,7 +98,7 @@ Partial Class frmBSAPSMS
         Me.Panel1.Controls.Add(Me.GroupBox1)
         Me.Panel1.Location = New System.Drawing.Point(6, 6)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(368, 260)
+        Me.Panel1.Size = New System.Drawing.Size(380, 216)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1)
         Me.TableLayoutPanel1.Controls.Add(Me.T1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label2)
@@ -109,7 +109,7 @@ Partial Class frmBSAPSMS
         Me.TableLayoutPanel1.Controls.Add(Me.T4)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(368, 120)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(380, 114)
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.RowCount = 4
         Me.TableLayoutPanel1.AutoSize = True
@@ -145,15 +145,15 @@ Partial Class frmBSAPSMS
         Me.GroupBox1.Controls.Add(Me.B1)
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.B2)
-        Me.GroupBox1.Location = New System.Drawing.Point(0, 130)
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 120)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(368, 90)
+        Me.GroupBox1.Size = New System.Drawing.Size(374, 90)
         Me.GroupBox1.Text = "SMS Alerts"
         Me.Label5.Location = New System.Drawing.Point(10, 22)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(150, 20)
         Me.Label5.Text = "Alarm SMS"
-        Me.B1.Location = New System.Drawing.Point(166, 20)
+        Me.B1.Location = New System.Drawing.Point(206, 20)
         Me.B1.Name = "B1"
         Me.B1.Size = New System.Drawing.Size(110, 25)
         Me.B1.Text = "???"
@@ -162,7 +162,7 @@ Partial Class frmBSAPSMS
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(150, 20)
         Me.Label6.Text = "Daily Report SMS"
-        Me.B2.Location = New System.Drawing.Point(166, 50)
+        Me.B2.Location = New System.Drawing.Point(206, 50)
         Me.B2.Name = "B2"
         Me.B2.Size = New System.Drawing.Size(110, 25)
         Me.B2.Text = "???"
@@ -170,9 +170,9 @@ Partial Class frmBSAPSMS
         Me.GroupBox6.Controls.Add(Me.btnAuto)
         Me.GroupBox6.Controls.Add(Me.btnApply)
         Me.GroupBox6.Controls.Add(Me.btnClose)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 272)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 228)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(368, 50)
+        Me.GroupBox6.Size = New System.Drawing.Size(380, 50)
         Me.GroupBox6.Text = ""
         Me.btnAuto.Location = New System.Drawing.Point(6, 18)
         Me.btnAuto.Name = "btnAuto"
@@ -189,7 +189,7 @@ Partial Class frmBSAPSMS
         '
         'frmBSAPSMS
         '
-        Me.ClientSize = New System.Drawing.Size(380, 330)
+        Me.ClientSize = New System.Drawing.Size(392, 284)
         Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox6)

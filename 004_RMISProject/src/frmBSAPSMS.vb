@@ -1,6 +1,6 @@
 ''' <summary>
 ''' SMS configuration (tree page "SMS config", shown when IsSMS; SubTag 38). frmBSAPMain.SelectData
-''' reads the values (list 3, reference 3) and the on/off points (list 4, reference 4) before the
+''' reads the values (List3, reference 3) and the on/off points (List4, reference 4) before the
 ''' form opens: textbox Tn shows para_val(n), button Bn the on or off text of bool_val(n). Apply
 ''' writes the changed values; a button opens the on/off choice that Ok writes.
 ''' </summary>
@@ -21,7 +21,7 @@ Public Class frmBSAPSMS
         Try
             RMISMain.Text = "Remote Management Information System " & Node.Text
             ischild = True
-            loadGC()
+            loadPara()
             loadBoolean()
             Timer1.Interval = wait_time
         Catch ex As Exception
@@ -34,7 +34,7 @@ Public Class frmBSAPSMS
         ischild = False
     End Sub
 
-    Private Sub loadGC()
+    Private Sub loadPara()
         para_val = frmBSAPMain.para_val
         msd_val = frmBSAPMain.msd_val
         For Each Tbox As Control In TableLayoutPanel1.Controls
@@ -42,20 +42,6 @@ Public Class frmBSAPSMS
                 Tbox.Text = para_val(CInt(Mid(Tbox.Name, 2)))
             End If
         Next
-    End Sub
-
-    Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
-        Try
-            If connected Then
-                Me.UseWaitCursor = True
-                frmBSAPMain.SelectData()
-                loadGC()
-                loadBoolean()
-                Me.UseWaitCursor = False
-            End If
-        Catch ex As Exception
-            SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
-        End Try
     End Sub
 
     Private Sub loadBoolean()
@@ -72,6 +58,68 @@ Public Class frmBSAPSMS
                 End If
             End If
         Next
+    End Sub
+
+    Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
+        Try
+            If connected Then
+                Me.UseWaitCursor = True
+                frmBSAPMain.SelectData()
+                loadPara()
+                loadBoolean()
+                Me.UseWaitCursor = False
+            End If
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the values that differ from the ones read, at most five to a request, then reads the
+    ''' page again.
+    ''' </summary>
+    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        Try
+            Dim changed_val(200), changed_msd(200) As String
+            Dim changed_count, i, freq As Integer
+            Dim cmd, data As String
+            For Each ctrl As Control In TableLayoutPanel1.Controls
+                If TypeOf (ctrl) Is CommonControls.Textbox Then
+                    i = CInt(Mid(ctrl.Name, 2))
+                    If ctrl.Text <> Trim(para_val(i)) Then
+                        changed_val(changed_count) = ctrl.Text
+                        changed_msd(changed_count) = msd_val(i)
+                        changed_count += 1
+                    End If
+                End If
+            Next ctrl
+            If changed_count <> 0 And connected Then
+                If MsgBox("Do you want to apply change?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    Me.UseWaitCursor = True
+                    frmBSAPMain.trvNode.Enabled = False
+                    For i = 0 To changed_count - 1 Step 5
+                        freq = Math.Min(5, changed_count - i)
+                        Do While wait_for_milli_seconds(wait_time) = False
+                        Loop
+                        cmd = obj.Write_Mul_value(slaveaddress, changed_val, changed_msd, 0, i, i + freq, freq)
+                        LogGen(cmd, "Change meter Value Request")
+                        data = SendReceive(cmd)
+                        LogGen(data, "Reply")
+                    Next
+                    frmBSAPMain.SelectData()
+                    If connected Then
+                        loadPara()
+                        MsgBox("Changed")
+                    End If
+                Else
+                    loadPara()
+                End If
+            End If
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnApply_Click", Now)
+        End Try
+        Me.UseWaitCursor = False
+        frmBSAPMain.trvNode.Enabled = True
     End Sub
 
     ''' <summary>
@@ -149,54 +197,6 @@ Public Class frmBSAPSMS
         Panel1.Enabled = True
         Panel8.Visible = False
         Me.UseWaitCursor = False
-    End Sub
-
-    ''' <summary>
-    ''' Writes the values that differ from the ones read, at most five to a request, then reads the
-    ''' page again.
-    ''' </summary>
-    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
-        Try
-            Dim changed_val(200), changed_msd(200) As String
-            Dim changed_count, i, freq As Integer
-            Dim cmd, data As String
-            For Each ctrl As Control In TableLayoutPanel1.Controls
-                If TypeOf (ctrl) Is CommonControls.Textbox Then
-                    i = CInt(Mid(ctrl.Name, 2))
-                    If ctrl.Text <> Trim(para_val(i)) Then
-                        changed_val(changed_count) = ctrl.Text
-                        changed_msd(changed_count) = msd_val(i)
-                        changed_count += 1
-                    End If
-                End If
-            Next ctrl
-            If changed_count <> 0 And connected Then
-                If MsgBox("Do you want to apply change?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    Me.UseWaitCursor = True
-                    frmBSAPMain.trvNode.Enabled = False
-                    For i = 0 To changed_count - 1 Step 5
-                        freq = Math.Min(5, changed_count - i)
-                        Do While wait_for_milli_seconds(wait_time) = False
-                        Loop
-                        cmd = obj.Write_Mul_value(slaveaddress, changed_val, changed_msd, 0, i, i + freq, freq)
-                        LogGen(cmd, "Change meter Value Request")
-                        data = SendReceive(cmd)
-                        LogGen(data, "Reply")
-                    Next
-                    frmBSAPMain.SelectData()
-                    If connected Then
-                        loadGC()
-                        MsgBox("Changed")
-                    End If
-                Else
-                    loadGC()
-                End If
-            End If
-        Catch ex As Exception
-            SystemErrorLog(ex, Me.Name, "btnApply_Click", Now)
-        End Try
-        Me.UseWaitCursor = False
-        frmBSAPMain.trvNode.Enabled = True
     End Sub
 
     ''' <summary>

@@ -14,6 +14,12 @@ Partial Class frmUCommSettings
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Friend WithEvents Panel8 As CommonControls.Panel
+    Friend WithEvents lblParameter As CommonControls.Label
+    Friend WithEvents cmbValue As CommonControls.ComboBox
+    Friend WithEvents btnOk As CommonControls.Button
+    Friend WithEvents btnCancel As CommonControls.Button
+    Friend WithEvents Panel1 As CommonControls.Panel
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As CommonControls.Label
     Friend WithEvents T1 As CommonControls.Textbox
@@ -27,6 +33,9 @@ Partial Class frmUCommSettings
     Friend WithEvents T5 As CommonControls.Textbox
     Friend WithEvents Label6 As CommonControls.Label
     Friend WithEvents T6 As CommonControls.Textbox
+    Friend WithEvents GroupBox1 As CommonControls.GroupBox
+    Friend WithEvents Label7 As CommonControls.Label
+    Friend WithEvents B1 As CommonControls.Button
     Friend WithEvents GroupBox6 As CommonControls.GroupBox
     Friend WithEvents btnAuto As CommonControls.Button
     Friend WithEvents btnApply As CommonControls.Button
@@ -36,6 +45,12 @@ Partial Class frmUCommSettings
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Panel8 = New CommonControls.Panel()
+        Me.lblParameter = New CommonControls.Label()
+        Me.cmbValue = New CommonControls.ComboBox()
+        Me.btnOk = New CommonControls.Button()
+        Me.btnCancel = New CommonControls.Button()
+        Me.Panel1 = New CommonControls.Panel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label1 = New CommonControls.Label()
         Me.T1 = New CommonControls.Textbox()
@@ -49,12 +64,45 @@ Partial Class frmUCommSettings
         Me.T5 = New CommonControls.Textbox()
         Me.Label6 = New CommonControls.Label()
         Me.T6 = New CommonControls.Textbox()
+        Me.GroupBox1 = New CommonControls.GroupBox()
+        Me.Label7 = New CommonControls.Label()
+        Me.B1 = New CommonControls.Button()
         Me.GroupBox6 = New CommonControls.GroupBox()
         Me.btnAuto = New CommonControls.Button()
         Me.btnApply = New CommonControls.Button()
         Me.btnClose = New CommonControls.Button()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
+        Me.Panel8.Controls.Add(Me.lblParameter)
+        Me.Panel8.Controls.Add(Me.cmbValue)
+        Me.Panel8.Controls.Add(Me.btnOk)
+        Me.Panel8.Controls.Add(Me.btnCancel)
+        Me.Panel8.Location = New System.Drawing.Point(70, 40)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(240, 117)
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Visible = False
+        Me.lblParameter.Location = New System.Drawing.Point(6, 6)
+        Me.lblParameter.Name = "lblParameter"
+        Me.lblParameter.Size = New System.Drawing.Size(220, 20)
+        Me.lblParameter.Text = ""
+        Me.cmbValue.Location = New System.Drawing.Point(6, 32)
+        Me.cmbValue.Name = "cmbValue"
+        Me.cmbValue.Size = New System.Drawing.Size(130, 21)
+        Me.cmbValue.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.btnOk.Location = New System.Drawing.Point(6, 80)
+        Me.btnOk.Name = "btnOk"
+        Me.btnOk.Size = New System.Drawing.Size(110, 25)
+        Me.btnOk.Text = "&Ok"
+        Me.btnCancel.Location = New System.Drawing.Point(122, 80)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(110, 25)
+        Me.btnCancel.Text = "&Cancel"
+        Me.Panel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Location = New System.Drawing.Point(6, 6)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(380, 240)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1)
         Me.TableLayoutPanel1.Controls.Add(Me.T1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label2)
@@ -67,9 +115,9 @@ Partial Class frmUCommSettings
         Me.TableLayoutPanel1.Controls.Add(Me.T5)
         Me.TableLayoutPanel1.Controls.Add(Me.Label6)
         Me.TableLayoutPanel1.Controls.Add(Me.T6)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(6, 6)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(368, 174)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(380, 168)
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.RowCount = 6
         Me.TableLayoutPanel1.AutoSize = True
@@ -115,12 +163,27 @@ Partial Class frmUCommSettings
         Me.T6.Location = New System.Drawing.Point(0, 0)
         Me.T6.Name = "T6"
         Me.T6.Size = New System.Drawing.Size(100, 21)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.B1)
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 174)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(374, 60)
+        Me.GroupBox1.Text = "Ports"
+        Me.Label7.Location = New System.Drawing.Point(10, 22)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(150, 20)
+        Me.Label7.Text = "Port 2"
+        Me.B1.Location = New System.Drawing.Point(206, 20)
+        Me.B1.Name = "B1"
+        Me.B1.Size = New System.Drawing.Size(110, 25)
+        Me.B1.Text = "???"
+        Me.B1.Tag = "Port 2"
         Me.GroupBox6.Controls.Add(Me.btnAuto)
         Me.GroupBox6.Controls.Add(Me.btnApply)
         Me.GroupBox6.Controls.Add(Me.btnClose)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 186)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 252)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(368, 50)
+        Me.GroupBox6.Size = New System.Drawing.Size(380, 50)
         Me.GroupBox6.Text = ""
         Me.btnAuto.Location = New System.Drawing.Point(6, 18)
         Me.btnAuto.Name = "btnAuto"
@@ -137,8 +200,9 @@ Partial Class frmUCommSettings
         '
         'frmUCommSettings
         '
-        Me.ClientSize = New System.Drawing.Size(380, 244)
-        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.ClientSize = New System.Drawing.Size(392, 308)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox6)
         Me.Name = "frmUCommSettings"
         Me.Text = "Communication Settings"

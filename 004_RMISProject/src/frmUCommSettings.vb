@@ -1,12 +1,19 @@
 ''' <summary>
-''' Communication settings of a US unit (tree page "Communication Settings", SubTag 34). frmusBSAPMain.SelectData
-''' reads the page's list before the form opens; each textbox Tn shows para_val(n), and Apply
-''' writes the changed values back to the unit.
+''' Communication settings of a US unit (tree page "Communication Settings", SubTag 34).
+''' frmusBSAPMain.SelectData reads the page's values (List1) and on/off point (List2) before the
+''' form opens: textbox Tn shows para_val(n), button Bn the on or off text of bool_val(n). Apply
+''' writes the changed values; the button opens the on/off choice that Ok writes.
 ''' </summary>
 Public Class frmUCommSettings
 
     Dim para_val(200) As String
     Dim msd_val(200) As String
+    Dim msd_val_55(200) As String
+    Dim bool_val(200) As String
+    Dim logicalon(50) As String
+    Dim logicaloff(50) As String
+    Dim button As New CommonControls.Button
+    Dim button_num As Integer
     Dim obj As New BSAP
     Dim TimeOut As Boolean = False
 
@@ -14,7 +21,8 @@ Public Class frmUCommSettings
         Try
             RMISMain.Text = "Remote Management Information System " & Node.Text
             ischild = True
-            loadGC()
+            loadPara()
+            loadBoolean()
             Timer1.Interval = wait_time
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "frmUCommSettings_Load", Now)
@@ -26,7 +34,7 @@ Public Class frmUCommSettings
         ischild = False
     End Sub
 
-    Private Sub loadGC()
+    Private Sub loadPara()
         para_val = frmusBSAPMain.para_val
         msd_val = frmusBSAPMain.msd_val
         For Each Tbox As Control In TableLayoutPanel1.Controls
@@ -36,12 +44,29 @@ Public Class frmUCommSettings
         Next
     End Sub
 
+    Private Sub loadBoolean()
+        msd_val_55 = frmusBSAPMain.msd_val_55
+        bool_val = frmusBSAPMain.bool_val
+        logicalon = frmusBSAPMain.logicalOn
+        logicaloff = frmusBSAPMain.logicalOff
+        For Each btn As Control In GroupBox1.Controls
+            If TypeOf (btn) Is CommonControls.Button Then
+                If bool_val(CInt(Mid(btn.Name, 2))) = 1 Then
+                    btn.Text = Trim(logicalon(CInt(Mid(btn.Name, 2))))
+                Else
+                    btn.Text = Trim(logicaloff(CInt(Mid(btn.Name, 2))))
+                End If
+            End If
+        Next
+    End Sub
+
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
         Try
             If connected Then
                 Me.UseWaitCursor = True
                 frmusBSAPMain.SelectData()
-                loadGC()
+                loadPara()
+                loadBoolean()
                 Me.UseWaitCursor = False
             End If
         Catch ex As Exception
@@ -83,11 +108,11 @@ Public Class frmUCommSettings
                     Next
                     frmusBSAPMain.SelectData()
                     If connected Then
-                        loadGC()
+                        loadPara()
                         MsgBox("Changed")
                     End If
                 Else
-                    loadGC()
+                    loadPara()
                 End If
             End If
         Catch ex As Exception
@@ -95,6 +120,83 @@ Public Class frmUCommSettings
         End Try
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens the on/off choice for the clicked point; the rest of the form waits until Ok or
+    ''' Cancel.
+    ''' </summary>
+    Private Sub B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1.Click
+        If connected Then
+            button = sender
+            button_num = CInt(Mid(button.Name, 2))
+            Panel1.Enabled = False
+            Panel8.Visible = True
+            lblParameter.Text = button.Tag
+            cmbValue.Items.Clear()
+            cmbValue.Items.Add(Trim(logicalon(button_num)))
+            cmbValue.Items.Add(Trim(logicaloff(button_num)))
+            cmbValue.Text = button.Text
+        End If
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Panel1.Enabled = True
+        Panel8.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Writes the chosen state (on 1, off 0), reads it back from the same address (up to four
+    ''' tries) and shows it on the button. With no good reply the link is taken off-line.
+    ''' </summary>
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Dim count As Integer
+        Dim data As String
+        Try
+            Me.UseWaitCursor = True
+            data = obj.Write_value(slaveaddress, IIf(cmbValue.SelectedIndex = 0, "1", "0"), msd_val_55(button_num), 1)
+            LogGen(data, "Write Value")
+            data = SendReceive(data)
+            LogGen(data, "Write Value Reply")
+            For count = 0 To 3
+                data = SendReceive(obj.get_by_address(slaveaddress, msd_val_55(button_num)))
+                LogGen(data, "Reply Data")
+                If frmusBSAPMain.Check_NeedPoll(data) Then
+                    data = frmusBSAPMain.G_Response
+                    frmusBSAPMain.UP_ACK_Routing()
+                End If
+                data = Replace(data, Chr(16) & Chr(16), Chr(16))
+                If Len(data) > 18 Then
+                    If frmusBSAPMain.MagnifyAddressResponse(data) = 1 Then
+                        button.Text = Trim(logicalon(button_num))
+                    Else
+                        button.Text = Trim(logicaloff(button_num))
+                    End If
+                    Exit For
+                End If
+            Next
+            If count > 3 Then
+                MsgBox("Error occured in communication", MsgBoxStyle.OkOnly)
+                connected = False
+                RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
+                RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
+                If RMISMain.objComm.PortOpen Then
+                    If modem Then
+                        ' The modem needs its guard time after "+++" before "ath" hangs up.
+                        RMISMain.objComm.Output = "+++"
+                        Do Until wait_for_milli_seconds(1500)
+                        Loop
+                        RMISMain.objComm.Output = "ath" & vbCr
+                    End If
+                    RMISMain.objComm.PortOpen = False
+                End If
+            End If
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+        End Try
+        Panel1.Enabled = True
+        Panel8.Visible = False
+        Me.UseWaitCursor = False
     End Sub
 
     ''' <summary>

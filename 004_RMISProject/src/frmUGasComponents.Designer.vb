@@ -14,6 +14,12 @@ Partial Class frmUGasComponents
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Friend WithEvents Panel8 As CommonControls.Panel
+    Friend WithEvents lblParameter As CommonControls.Label
+    Friend WithEvents cmbValue As CommonControls.ComboBox
+    Friend WithEvents btnOk As CommonControls.Button
+    Friend WithEvents btnCancel As CommonControls.Button
+    Friend WithEvents Panel1 As CommonControls.Panel
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As CommonControls.Label
     Friend WithEvents T1 As CommonControls.Textbox
@@ -39,6 +45,9 @@ Partial Class frmUGasComponents
     Friend WithEvents T11 As CommonControls.Textbox
     Friend WithEvents Label12 As CommonControls.Label
     Friend WithEvents T12 As CommonControls.Textbox
+    Friend WithEvents GroupBox1 As CommonControls.GroupBox
+    Friend WithEvents Label13 As CommonControls.Label
+    Friend WithEvents B1 As CommonControls.Button
     Friend WithEvents GroupBox6 As CommonControls.GroupBox
     Friend WithEvents btnAuto As CommonControls.Button
     Friend WithEvents btnApply As CommonControls.Button
@@ -48,6 +57,12 @@ Partial Class frmUGasComponents
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Panel8 = New CommonControls.Panel()
+        Me.lblParameter = New CommonControls.Label()
+        Me.cmbValue = New CommonControls.ComboBox()
+        Me.btnOk = New CommonControls.Button()
+        Me.btnCancel = New CommonControls.Button()
+        Me.Panel1 = New CommonControls.Panel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label1 = New CommonControls.Label()
         Me.T1 = New CommonControls.Textbox()
@@ -73,12 +88,45 @@ Partial Class frmUGasComponents
         Me.T11 = New CommonControls.Textbox()
         Me.Label12 = New CommonControls.Label()
         Me.T12 = New CommonControls.Textbox()
+        Me.GroupBox1 = New CommonControls.GroupBox()
+        Me.Label13 = New CommonControls.Label()
+        Me.B1 = New CommonControls.Button()
         Me.GroupBox6 = New CommonControls.GroupBox()
         Me.btnAuto = New CommonControls.Button()
         Me.btnApply = New CommonControls.Button()
         Me.btnClose = New CommonControls.Button()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
+        Me.Panel8.Controls.Add(Me.lblParameter)
+        Me.Panel8.Controls.Add(Me.cmbValue)
+        Me.Panel8.Controls.Add(Me.btnOk)
+        Me.Panel8.Controls.Add(Me.btnCancel)
+        Me.Panel8.Location = New System.Drawing.Point(70, 40)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(240, 117)
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Visible = False
+        Me.lblParameter.Location = New System.Drawing.Point(6, 6)
+        Me.lblParameter.Name = "lblParameter"
+        Me.lblParameter.Size = New System.Drawing.Size(220, 20)
+        Me.lblParameter.Text = ""
+        Me.cmbValue.Location = New System.Drawing.Point(6, 32)
+        Me.cmbValue.Name = "cmbValue"
+        Me.cmbValue.Size = New System.Drawing.Size(130, 21)
+        Me.cmbValue.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.btnOk.Location = New System.Drawing.Point(6, 80)
+        Me.btnOk.Name = "btnOk"
+        Me.btnOk.Size = New System.Drawing.Size(110, 25)
+        Me.btnOk.Text = "&Ok"
+        Me.btnCancel.Location = New System.Drawing.Point(122, 80)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(110, 25)
+        Me.btnCancel.Text = "&Cancel"
+        Me.Panel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Location = New System.Drawing.Point(6, 6)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(380, 402)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1)
         Me.TableLayoutPanel1.Controls.Add(Me.T1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label2)
@@ -103,9 +151,9 @@ Partial Class frmUGasComponents
         Me.TableLayoutPanel1.Controls.Add(Me.T11)
         Me.TableLayoutPanel1.Controls.Add(Me.Label12)
         Me.TableLayoutPanel1.Controls.Add(Me.T12)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(6, 6)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(368, 336)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(380, 330)
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.RowCount = 12
         Me.TableLayoutPanel1.AutoSize = True
@@ -193,12 +241,27 @@ Partial Class frmUGasComponents
         Me.T12.Location = New System.Drawing.Point(0, 0)
         Me.T12.Name = "T12"
         Me.T12.Size = New System.Drawing.Size(100, 21)
+        Me.GroupBox1.Controls.Add(Me.Label13)
+        Me.GroupBox1.Controls.Add(Me.B1)
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 336)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(374, 60)
+        Me.GroupBox1.Text = "Composition"
+        Me.Label13.Location = New System.Drawing.Point(10, 22)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(150, 20)
+        Me.Label13.Text = "Composition Source"
+        Me.B1.Location = New System.Drawing.Point(206, 20)
+        Me.B1.Name = "B1"
+        Me.B1.Size = New System.Drawing.Size(110, 25)
+        Me.B1.Text = "???"
+        Me.B1.Tag = "Composition Source"
         Me.GroupBox6.Controls.Add(Me.btnAuto)
         Me.GroupBox6.Controls.Add(Me.btnApply)
         Me.GroupBox6.Controls.Add(Me.btnClose)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 348)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 414)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(368, 50)
+        Me.GroupBox6.Size = New System.Drawing.Size(380, 50)
         Me.GroupBox6.Text = ""
         Me.btnAuto.Location = New System.Drawing.Point(6, 18)
         Me.btnAuto.Name = "btnAuto"
@@ -215,8 +278,9 @@ Partial Class frmUGasComponents
         '
         'frmUGasComponents
         '
-        Me.ClientSize = New System.Drawing.Size(380, 406)
-        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.ClientSize = New System.Drawing.Size(392, 470)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox6)
         Me.Name = "frmUGasComponents"
         Me.Text = "Gas Components"
