@@ -320,9 +320,9 @@ Partial Public Class frmUAlarmConfig
             If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0
             Prg1.Value += 20
 
-            ' For example, start_count 10 and end_count 40 give indices 1 to 30. Controls with
+            ' For example, start_count 1 and end_count 35 give indices 1 to 35. Controls with
             ' indices outside that range are read but never compared.
-            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count
+            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count + 1
             For cntr = 1 To total_para
                 ' An index with no textbox takes the stored value, so it never counts as changed.
                 If para(cntr) = Nothing Then

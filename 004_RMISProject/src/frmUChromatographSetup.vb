@@ -141,7 +141,7 @@ Public Class frmUChromatographSetup
             Prg1.Value = Prg1.Value + 20
             ' Only indices 1 to total_para are compared below; a textbox with a higher index is
             ' never sent.
-            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count
+            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count + 1
 
             For c = 1 To total_para
                 ' In VB, an empty string equals Nothing, so a cleared textbox takes the meter

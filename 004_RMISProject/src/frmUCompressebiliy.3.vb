@@ -44,7 +44,7 @@ Partial Public Class frmUCompressebiliy
                     value(num) = ctrl.Text
                 End If
             Next ctrl
-            For Each ctrl As Control In Panel1.Controls
+            For Each ctrl As Control In Panel2.Controls
                 If TypeOf (ctrl) Is CommonControls.Textbox Then
                     Dim num As Integer = CInt(Mid(ctrl.Name, 2))
                     value(num) = ctrl.Text
@@ -71,7 +71,7 @@ Partial Public Class frmUCompressebiliy
 
             ' The parameter count comes from the main form's range. Slots 1 to total_para are the
             ' ones compared.
-            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count
+            total_para = frmusBSAPMain.end_count - frmusBSAPMain.start_count + 1
 
             For i = 1 To total_para
                 ' Slots with no control stay Nothing. They take the current value so they count as
