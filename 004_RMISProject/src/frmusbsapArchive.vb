@@ -187,6 +187,9 @@ Public Class frmusbsapArchive
       ' Collapses each doubled Chr(16) into one with the count argument of 1. Every Mid offset
       ' below assumes the reply has already been collapsed this way.
       Response = Replace(Response, pat, rep1, 1)
+      ' Without MICROFLOW the count and definition replies carry one leading byte, dropped as
+      ' frmBsapArchive does; the data replies are read in place.
+      If Not BSAPCommon.MICROFLOW Then Response = Mid(Response, 2)
       If Prg1.Value = Prg1.Maximum Then
         Prg1.Value = 0
       End If
@@ -256,6 +259,7 @@ Public Class frmusbsapArchive
             pat = Chr(16) & Chr(16)
             rep1 = Chr(16)
             Response = Replace(Response, pat, rep1, 1)
+            If Not BSAPCommon.MICROFLOW Then Response = Mid(Response, 2)
             res = Response
             File_name = Mid(Response, 22, 9)
             no_of_field = Asc(Mid(Response, 19, 1)) + Asc(Mid(Response, 20, 1)) * 256
@@ -565,6 +569,7 @@ Public Class frmusbsapArchive
       pat = Chr(16) & Chr(16)
       rep1 = Chr(16)
       Response = Replace(Response, pat, rep1, 1)
+      If Not BSAPCommon.MICROFLOW Then Response = Mid(Response, 2)
       LogGen(Response, "Archive Response")
 
       res = Response
@@ -626,6 +631,7 @@ Public Class frmusbsapArchive
             pat = Chr(16) & Chr(16)
             rep1 = Chr(16)
             Response = Replace(Response, pat, rep1, 1)
+            If Not BSAPCommon.MICROFLOW Then Response = Mid(Response, 2)
             res = Response
             File_name = Mid(Response, 22, 9)
             no_of_field = Asc(Mid(Response, 19, 1)) + Asc(Mid(Response, 20, 1)) * 256
