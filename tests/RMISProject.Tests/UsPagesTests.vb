@@ -1,0 +1,356 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+' Jobs 17-19 of a BSAP session against the BSAP stand-in: the US pages and the SMS configuration,
+' the archives (with their save to history) and the audit, the fetch list, the special list fetch
+' and the system variables. The values are the "uspages data" of stubs/BsapDevice/bristol-us.txt
+' and the example data of bristol.txt.
+Public Class UsPagesTests
+
+    ''' <summary>A stand-in data file as a MicroFlow unit answers it (replies start at DLE).</summary>
+    Private Shared Function AsMicroflow(ByVal name As String) As String
+        Dim file As String = Path.Combine(Path.GetTempPath(), "uspages-" & name)
+        IO.File.WriteAllText(file, IO.File.ReadAllText(StubFile("BsapDevice", name)).Replace("microflow|no", "microflow|yes"))
+        Return file
+    End Function
+
+    ''' <summary>
+    ''' The session window as Search Node (node 999999) or the node directory leaves it once the RTU
+    ''' answered: port open, product, streams and their AGA STRn rows.
+    ''' </summary>
+    Private Shared Function OpenSession(ByVal microflow As Boolean, ByVal us As Boolean, ByVal product As Integer, ByVal node As Integer, ByVal ParamArray agas() As String) As Form
+        RMISMain.objComm.CommPort = 1
+        RMISMain.objComm.Settings = "9600,N,8,1"
+        If Not RMISMain.objComm.PortOpen Then RMISMain.objComm.PortOpen = True
+        common.connected = True
+        common.NodeId = node
+        common.NodeName = "RTU-1"
+        common.G_IsAdmin = True
+        common.wait_time = 100
+        common.Precision = 4
+        BSAPCommon.slaveaddress = "1"
+        BSAPCommon.MICROFLOW = microflow
+        BSAPCommon.IsUs = us
+        BSAPCommon.IsSMS = Not us
+        BSAPCommon.BristolType = product
+        BSAPCommon.no_of_stream = agas.Length
+        common.DTSpecial = New DataTable
+        For Each col As String In {"Address", "SignalName", "Value", "MSD", "Unit", "DataType", "OnText", "OffText", "DefSignal", "Desc"}
+            common.DTSpecial.Columns.Add(col)
+        Next
+        common.DTSpecial.Rows.Add(0)
+        For i As Integer = 0 To agas.Length - 1
+            BSAPCommon.Aga_stream(i) = agas(i)
+            common.DTSpecial.Rows.Add(i + 1, "", agas(i), 0, "", "", "", "", "", If(us, "US ", "") & "AGA STR" & (i + 1))
+        Next
+        Forms.RMISMain.Show()
+        Dim session As Form = If(us, CType(Forms.frmusBSAPMain, Form), Forms.frmBSAPMain)
+        session.MdiParent = Forms.RMISMain
+        session.Show()
+        Return session
+    End Function
+
+    ''' <summary>Selects the tree node at a path ("Stream-1(AGA-3)>Meter>Gas Components"); returns the page shown.</summary>
+    Private Shared Function Pick(ByVal session As Form, ByVal path As String) As Form
+        Dim tree As TreeView = CType(Field(session, "trvNode"), TreeView)
+        Dim nodes As TreeNodeCollection = tree.Nodes(0).Nodes
+        Dim node As TreeNode = Nothing
+        For Each text As String In path.Split(">"c)
+            node = nodes.Cast(Of TreeNode).First(Function(n) n.Text = text)
+            nodes = node.Nodes
+        Next
+        tree.SelectedNode = node
+        Pump(200)
+        Return Field(session, "PnlLoad").Controls.OfType(Of Form).Last()
+    End Function
+
+    Private Shared Function Field(ByVal page As Form, ByVal name As String) As Control
+        Return page.Controls.Find(name, True).First()
+    End Function
+
+    Private Shared Sub Click(ByVal page As Form, ByVal name As String)
+        CType(Field(page, name), Button).PerformClick()
+    End Sub
+
+    ''' <summary>An RTU signal's value, read by address as the pages read a point back.</summary>
+    Private Shared Function Rtu(ByVal signal As String) As String
+        Dim msd As Integer = (From f In {"bristol.txt", "bristol-us.txt"} From l In IO.File.ReadAllLines(StubFile("BsapDevice", f))
+                              Where l.StartsWith("signal|" & signal & "|") Select CInt(l.Split("|"c)(2))).First()
+        Dim reply As String = RMISMain.objComm.Input
+        RMISMain.objComm.Output = New BSAP().get_by_address(1, msd)
+        reply = ""
+        PumpUntil(Function()
+                      reply &= RMISMain.objComm.Input
+                      Return Len(reply) > 18
+                  End Function, 5000)
+        Pump(100)
+        Return Forms.frmBSAPMain.MagnifyAddressResponse(Replace(reply & RMISMain.objComm.Input, Chr(16) & Chr(16), Chr(16)))
+    End Function
+
+    ''' <summary>The page shows the RTU's value in a field; a new value applied reaches the RTU and the page reads it back.</summary>
+    Private Shared Sub Applies(ByVal page As Form, ByVal name As String, ByVal signal As String, ByVal value As String)
+        Dim box As Control = Field(page, name)
+        Assert.Equal(Rtu(signal), box.Text)
+        box.Text = value
+        TestSupport.Messages.Clear()
+        Click(page, "btnApply")
+        Assert.Equal({"Do you want to apply change?", "Changed"}, TestSupport.Messages)
+        Assert.Equal(value, Rtu(signal))
+        Assert.Equal(value, box.Text)
+    End Sub
+
+    ''' <summary>An on/off button offers the other state; Ok writes it to the point and shows the state read back.</summary>
+    Private Shared Sub Toggles(ByVal page As Form, ByVal name As String, ByVal signal As String)
+        Dim button As Button = CType(Field(page, name), Button)
+        Dim was As String = Rtu(signal)
+        button.PerformClick()
+        Dim choice As ComboBox = CType(Field(page, "cmbValue"), ComboBox)
+        choice.SelectedIndex = If(was = "1", 1, 0)
+        Dim expected As String = CStr(choice.SelectedItem)
+        Click(page, "btnOk")
+        Assert.Equal(If(was = "1", "0", "1"), Rtu(signal))
+        Assert.Equal(expected, button.Text)
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String) As Long
+        Using c As New SqliteConnection("Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
+            c.Open()
+            Using cmd As New SqliteCommand(sql, c)
+                Return CLng(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub UsPagesShowTheUnitAndWriteToIt()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol-us.txt"))
+            Dim s As Form = OpenSession(False, True, 6, 999999, "3", "7")
+            ' The last parameter of a page (T35, T33) and the base pressure (T3) are written too.
+            Dim alarm As Form = Pick(s, "Stream-1(AGA-3)>Meter>Alarm Configuration")
+            Assert.Equal(Rtu("@GV.U1_ALM_DP_RD"), Field(alarm, "T1").Text)
+            Assert.Equal("INH2O", Trim(Field(alarm, "l1").Text))
+            Applies(alarm, "T35", "@GV.U1_ALM_FREQ_LOLO", "7")
+            Toggles(alarm, "B1", "@GV.U1_ALM_DP_EN")
+            Click(alarm, "btnClose")
+            Dim gc As Form = Pick(s, "Stream-1(AGA-3)>Meter>Compressibility Setup")
+            Assert.Equal("AGA8 Detail", Field(gc, "C1").Text)
+            Applies(gc, "T3", "@GV.U1_GC_BASE_P", "14.65")
+            Toggles(gc, "B1", "@GV.U1_GC_GROSS_MODE")
+            Click(gc, "btnClose")
+            Dim gas As Form = Pick(s, "Stream-1(AGA-3)>Meter>Gas Components")
+            Applies(gas, "T12", "@GV.U1_GAS_SG", "0.61")
+            Toggles(gas, "B1", "@GV.U1_GAS_LIVE_GC")
+            Click(gas, "btnClose")
+            Dim comm As Form = Pick(s, "Stream-1(AGA-3)>Meter>Communication Settings")
+            Applies(comm, "T6", "@GV.U1_COM_DELAY", "60")
+            Toggles(comm, "B1", "@GV.U1_COM_P2_EN")
+            Click(comm, "btnClose")
+            Applies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub SmsConfigurationShowsTheUnitAndWritesToIt()
+        TestSupport.Reset()
+        Using dev = StartBsap(AsMicroflow("bristol.txt"))
+            Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
+            Dim sms As Form = Pick(s, "Utilities>SMS>Configuration")
+            Assert.IsType(Of frmBSAPSMS)(sms)
+            Assert.Equal("30", Field(sms, "T1").Text)
+            Applies(sms, "T4", "@GV.SMS_REPORT_HR", "9")
+            Toggles(sms, "B2", "@GV.SMS_REPORT")
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub AnOnOffPointWithoutReplyTakesTheLinkOffLine()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol-us.txt"))
+            Dim s As Form = OpenSession(False, True, 6, 999999, "3", "7")
+            Dim gas As Form = Pick(s, "Stream-1(AGA-3)>Meter>Gas Components")
+            Click(gas, "B1")
+            ' The stand-in answers slave 1 only, so the write and the four read-backs go unanswered.
+            BSAPCommon.slaveaddress = "2"
+            CType(Field(gas, "cmbValue"), ComboBox).SelectedIndex = 0
+            Click(gas, "btnOk")
+            Assert.Equal({"Error occured in communication"}, TestSupport.Messages)
+            Assert.False(common.connected)
+            Assert.False(RMISMain.objComm.PortOpen)
+            Assert.Equal("OFF-LINE", Forms.RMISMain.ToolStripStatusLabel3.Text)
+            Assert.True(Field(gas, "Panel1").Enabled)
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub GasComponentsAreReadOnlyWithoutTheGcRight()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol-us.txt"))
+            Dim s As Form = OpenSession(False, True, 6, 999999, "3", "7")
+            common.G_IsAdmin = False
+            common.G_GCStatus = "10"
+            Try
+                Dim gas As Form = Pick(s, "Stream-1(AGA-3)>Meter>Gas Components")
+                Assert.False(Field(gas, "btnApply").Enabled)
+                Dim before As String = Rtu("@GV.U1_GAS_LIVE_GC")
+                Click(gas, "B1")
+                Assert.False(Field(gas, "Panel8").Visible)
+                Assert.Equal(before, Rtu("@GV.U1_GAS_LIVE_GC"))
+            Finally
+                common.G_IsAdmin = True
+                s.Close()
+            End Try
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub DailyArchiveIsSavedToHistoryOnlyFromADirectorySession()
+        TestSupport.Reset()
+        Scalar("INSERT INTO tNode (pk_node_id, node_name, protocol, fk_make_id, fk_product_id, comm_no, no_of_stream, stream1, stream2) VALUES (1, 'RTU-1', 'BSAP', 1, 5, 'COM1', '2', '3', '7'); SELECT 0")
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
+            ' Search Node (node 999999): read, not saved.
+            Dim s As Form = OpenSession(False, False, 5, 999999, "3", "7")
+            Dim archive As frmBsapArchive = CType(Pick(s, "Stream-1(AGA-3)>Historical Data>Daily Archive"), frmBsapArchive)
+            archive.chkStartDate.Checked = False
+            archive.btnCollect.PerformClick()
+            Assert.Equal("Collected", TestSupport.Messages.Last)
+            Assert.Equal(6, archive.lsvArchive.Items.Count)
+            Assert.Equal("45.1", archive.lsvArchive.Items(0).SubItems(4).Text)
+            Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tROCData"))
+            ' The export is a tab-separated file: the header and one line a record.
+            Dim file As String = Path.GetTempFileName()
+            IO.File.Delete(file)
+            archive.Save_Excel_File(file)
+            Dim lines() As String = IO.File.ReadAllLines(file)
+            Assert.Equal(7, lines.Length)
+            Assert.Equal({"Globla ID", "Local ID", "DP", "SP", "TEMP", "FLOW"}, lines(0).Split(ChrW(9)).Skip(1).Take(6).Select(Function(t) Trim(t)))
+            Assert.Equal("45.1", lines(1).Split(ChrW(9))(3))
+            s.Close()
+
+            ' A node directory session (node 1) saves the daily records, which the history view shows.
+            s = OpenSession(False, False, 5, 1, "3", "7")
+            archive = CType(Pick(s, "Stream-1(AGA-3)>Historical Data>Daily Archive"), frmBsapArchive)
+            archive.chkStartDate.Checked = False
+            archive.btnCollect.PerformClick()
+            Assert.Equal(6L, Scalar("SELECT COUNT(*) FROM tROCTimeStamp WHERE NodeID = 1 AND HistoryTypeID = 2 AND StreamNo = 1"))
+            Assert.Equal(24L, Scalar("SELECT COUNT(*) FROM tROCData WHERE HistoryTypeID = 2"))
+            s.Close()
+        End Using
+        Dim history As frmViewHistory = Forms.frmViewHistory
+        history.Show()
+        history.RDaily.Checked = True
+        history.dtpDate.Value = New Date(2024, 5, 1)
+        history.dtpEDate.Value = New Date(2024, 5, 2)
+        history.btnCollect.PerformClick()
+        Assert.Equal(7, history.Grid.Rows)
+        Assert.Equal("DP", history.Grid.get_TextMatrix(0, 1))
+        Assert.Equal("45.1", history.Grid.get_TextMatrix(1, 1))
+        history.Close()
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub UsArchiveAndAuditAreRead()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol-us.txt"))
+            Dim s As Form = OpenSession(False, True, 6, 999999, "3", "7")
+            Dim archive As frmusbsapArchive = CType(Pick(s, "Stream-1(AGA-3)>Historical Data>Daily Archive"), frmusbsapArchive)
+            archive.chkStartDate.Checked = False
+            archive.btnCollect.PerformClick()
+            Assert.Equal("Collected", TestSupport.Messages.Last)
+            Assert.Equal({"50400", "50120"}, archive.lsvArchive.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+            Dim audit As frmUSBsapAudit = CType(Pick(s, "Utilities>Collection>Audit"), frmUSBsapAudit)
+            audit.btnCollect.PerformClick()
+            Assert.Contains(audit.lsvAudit.Items.Cast(Of ListViewItem), Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(t) t.Text.Contains("@GV.M1_DP")))
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub AuditIsListedAndExported()
+        TestSupport.Reset()
+        Using dev = StartBsap(AsMicroflow("bristol.txt"))
+            Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
+            Dim audit As frmBsapAudit = CType(Pick(s, "Utilities>Collection>Audit"), frmBsapAudit)
+            audit.btnCollect.PerformClick()
+            Assert.Equal("Collected", TestSupport.Messages.Last)
+            Assert.Equal(6, audit.lsvAudit.Items.Count)
+            Dim file As String = Path.GetTempFileName()
+            IO.File.Delete(file)
+            audit.Save_Excel_File(file)
+            Dim lines() As String = IO.File.ReadAllLines(file)
+            Assert.Equal(7, lines.Length)
+            Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub FetchListShowsTheListOfTheUnit()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
+            Dim s As Form = OpenSession(False, False, 5, 999999, "3", "7")
+            Dim fetch As frmUFetchList = CType(Pick(s, "Utilities>Collection>Fetch List"), frmUFetchList)
+            fetch.txtList.Text = "2"
+            fetch.btnCollect.PerformClick()
+            Assert.Equal("List Fetched", TestSupport.Messages.Last)
+            Assert.Equal(6, fetch.lsvGrid.Rows)
+            Assert.Equal({"@GV.S2_PRESS", "340.1", "PSIG"}, {2, 3, 4}.Select(Function(c) Trim(fetch.lsvGrid.get_TextMatrix(1, c))))
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub SpecialListFetchShowsTheListUnderItsParameterNames()
+        TestSupport.Reset()
+        Scalar("INSERT INTO tSpecialParameter (Para_Name, is_deleted) VALUES ('Stream 2 Pressure', 0), ('Stream 2 Temperature', 0);" &
+               "INSERT INTO tSpecialList (ListNum, ListName, IsEnable) VALUES (2, 'Meter 2', 1);" &
+               "INSERT INTO tSpecialListParameter (ParaNum, ListNum) VALUES (1, 1), (2, 1); SELECT 0")
+        common.IsSpecLSt = True
+        Using dev = StartBsap(AsMicroflow("bristol.txt"))
+            Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
+            Dim special As frmFetchSpecialList = CType(Pick(s, "Utilities>Collection>Special List>Special List-1 (Meter 2)"), frmFetchSpecialList)
+            Assert.True(PumpUntil(Function() special.lsvGrid.get_TextMatrix(1, 3) <> ""))
+            Assert.Equal("Meter 2", special.lblListName.Text)
+            Assert.Equal({"Stream 2 Pressure", "340.1"}, {2, 3}.Select(Function(c) Trim(special.lsvGrid.get_TextMatrix(1, c))))
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub SystemVariableIsEditedOnTheConnectedUnit()
+        TestSupport.Reset()
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
+            Dim s As Form = OpenSession(False, False, 5, 999999, "3", "7")
+            ' The TIME row as GetRTUVar reads it at connect time.
+            common.DTSpecial.Rows.Add(3, "@GV.TIME", "43200", 111, "SEC", "Real", "", "", "@GV.TIME", "TIME")
+            Forms.RMISMain.SystemVariableToolStripMenuItem.PerformClick()
+            Dim sysvar As frmBBSysVar = Forms.frmBBSysVar
+            Assert.Equal(3, sysvar.lsvSysVar.Items.Count)
+            Dim row As ListViewItem = sysvar.lsvSysVar.Items(2)
+            Assert.Equal({"TIME", "43200", "Real"}, {3, 4, 5}.Select(Function(c) row.SubItems(c).Text))
+            row.Selected = True
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(sysvar.lsvSysVar, {EventArgs.Empty})
+            Assert.True(sysvar.Panel2.Visible)
+            sysvar.txtValue.Text = "40000"
+            sysvar.btnOk.PerformClick()
+            Assert.Equal("40000", Rtu("@GV.TIME"))
+            Assert.Equal("40000", row.SubItems(4).Text)
+            sysvar.Close()
+            s.Close()
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+End Class
