@@ -247,8 +247,9 @@ Partial Public Class frmBSAPMain
 
             Dim nodUti As TreeNode = nodTopNode.Nodes.Add("Utilities")
             ' trvNode_AfterSelect compares level 1 tags against CheckNode.Util to keep the monitor
-            ' panel hidden for this branch.
-            nodUti.Tag = CheckNode.Util
+            ' panel hidden for this branch, and reads the tag of a page's grandparent as a stream
+            ' number, so the tag is the number -1 (as in LoadTreeView_Tele), not the enum's name.
+            nodUti.Tag = CInt(CheckNode.Util)
             Dim nodCol As TreeNode = nodUti.Nodes.Add("Collection")
             nodCol.Tag = CheckNode.Util
             If G_IsAdmin = False And Check_Right(G_AuditStatus, "1") = False Then

@@ -65,6 +65,13 @@ Public Class UsPagesTests
         Return Field(session, "PnlLoad").Controls.OfType(Of Form).Last()
     End Function
 
+    ''' <summary>Closes the session; a Search Node session then asks whether to save the node: no.</summary>
+    Private Shared Sub CloseSession(ByVal session As Form)
+        TestSupport.Answer = DialogResult.No
+        session.Close()
+        TestSupport.Answer = DialogResult.Yes
+    End Sub
+
     Private Shared Function Field(ByVal page As Form, ByVal name As String) As Control
         Return page.Controls.Find(name, True).First()
     End Function
@@ -148,7 +155,7 @@ Public Class UsPagesTests
             Toggles(comm, "B1", "@GV.U1_COM_P2_EN")
             Click(comm, "btnClose")
             Applies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -163,7 +170,7 @@ Public Class UsPagesTests
             Assert.Equal("30", Field(sms, "T1").Text)
             Applies(sms, "T4", "@GV.SMS_REPORT_HR", "9")
             Toggles(sms, "B2", "@GV.SMS_REPORT")
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -184,7 +191,7 @@ Public Class UsPagesTests
             Assert.False(RMISMain.objComm.PortOpen)
             Assert.Equal("OFF-LINE", Forms.RMISMain.ToolStripStatusLabel3.Text)
             Assert.True(Field(gas, "Panel1").Enabled)
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -205,7 +212,7 @@ Public Class UsPagesTests
                 Assert.Equal(before, Rtu("@GV.U1_GAS_LIVE_GC"))
             Finally
                 common.G_IsAdmin = True
-                s.Close()
+                CloseSession(s)
             End Try
         End Using
         Forms.RMISMain.Hide()
@@ -233,7 +240,7 @@ Public Class UsPagesTests
             Assert.Equal(7, lines.Length)
             Assert.Equal({"Globla ID", "Local ID", "DP", "SP", "TEMP", "FLOW"}, lines(0).Split(ChrW(9)).Skip(1).Take(6).Select(Function(t) Trim(t)))
             Assert.Equal("45.1", lines(1).Split(ChrW(9))(3))
-            s.Close()
+            CloseSession(s)
 
             ' A node directory session (node 1) saves the daily records, which the history view shows.
             s = OpenSession(False, False, 5, 1, "3", "7")
@@ -242,7 +249,7 @@ Public Class UsPagesTests
             archive.btnCollect.PerformClick()
             Assert.Equal(6L, Scalar("SELECT COUNT(*) FROM tROCTimeStamp WHERE NodeID = 1 AND HistoryTypeID = 2 AND StreamNo = 1"))
             Assert.Equal(24L, Scalar("SELECT COUNT(*) FROM tROCData WHERE HistoryTypeID = 2"))
-            s.Close()
+            CloseSession(s)
         End Using
         Dim history As frmViewHistory = Forms.frmViewHistory
         history.Show()
@@ -270,7 +277,7 @@ Public Class UsPagesTests
             Dim audit As frmUSBsapAudit = CType(Pick(s, "Utilities>Collection>Audit"), frmUSBsapAudit)
             audit.btnCollect.PerformClick()
             Assert.Contains(audit.lsvAudit.Items.Cast(Of ListViewItem), Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(t) t.Text.Contains("@GV.M1_DP")))
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -290,7 +297,7 @@ Public Class UsPagesTests
             Dim lines() As String = IO.File.ReadAllLines(file)
             Assert.Equal(7, lines.Length)
             Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -306,7 +313,7 @@ Public Class UsPagesTests
             Assert.Equal("List Fetched", TestSupport.Messages.Last)
             Assert.Equal(6, fetch.lsvGrid.Rows)
             Assert.Equal({"@GV.S2_PRESS", "340.1", "PSIG"}, {2, 3, 4}.Select(Function(c) Trim(fetch.lsvGrid.get_TextMatrix(1, c))))
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -316,15 +323,22 @@ Public Class UsPagesTests
         TestSupport.Reset()
         Scalar("INSERT INTO tSpecialParameter (Para_Name, is_deleted) VALUES ('Stream 2 Pressure', 0), ('Stream 2 Temperature', 0);" &
                "INSERT INTO tSpecialList (ListNum, ListName, IsEnable) VALUES (2, 'Meter 2', 1);" &
-               "INSERT INTO tSpecialListParameter (ParaNum, ListNum) VALUES (1, 1), (2, 1); SELECT 0")
-        common.IsSpecLSt = True
+               "INSERT INTO tSpecialListParameter (ParaNum, ListNum) VALUES (1, 1), (2, 1); UPDATE tlog_gen SET specLst = 1; SELECT 0")
         Using dev = StartBsap(AsMicroflow("bristol.txt"))
             Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
-            Dim special As frmFetchSpecialList = CType(Pick(s, "Utilities>Collection>Special List>Special List-1 (Meter 2)"), frmFetchSpecialList)
-            Assert.True(PumpUntil(Function() special.lsvGrid.get_TextMatrix(1, 3) <> ""))
+            ' The page starts reading by itself and goes on reading the list until Stop.
+            Dim special As frmFetchSpecialList = Nothing
+            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler stopper.Tick, Sub()
+                                         If special IsNot Nothing AndAlso special.lsvGrid.get_TextMatrix(1, 3) <> "" Then special.btnStop.PerformClick()
+                                     End Sub
+            stopper.Start()
+            special = CType(Pick(s, "Utilities>Collection>Special List>Special List-1 (Meter 2)"), frmFetchSpecialList)
+            Assert.True(PumpUntil(Function() special.btnCollect.Enabled AndAlso special.lsvGrid.get_TextMatrix(1, 3) <> ""))
+            stopper.Stop()
             Assert.Equal("Meter 2", special.lblListName.Text)
             Assert.Equal({"Stream 2 Pressure", "340.1"}, {2, 3}.Select(Function(c) Trim(special.lsvGrid.get_TextMatrix(1, c))))
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
@@ -349,7 +363,7 @@ Public Class UsPagesTests
             Assert.Equal("40000", Rtu("@GV.TIME"))
             Assert.Equal("40000", row.SubItems(4).Text)
             sysvar.Close()
-            s.Close()
+            CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
     End Sub
