@@ -231,7 +231,7 @@ Public Class frmFetchList
                 G_Response = Response
 
                 Application.DoEvents()
-                Response = objComm.Input
+                Response = Response & objComm.Input
                 LogGen(Response, "Reply")
 
 
