@@ -1,0 +1,93 @@
+' The device stand-ins answer the frames the program's own BSAP and ROC code builds, through the
+' serial port replacement, and the program's own parsing reads the answers.
+Public Class DeviceTests
+
+    <Fact>
+    Public Sub RocLoginAndParameterReadAreParsedByDilConnection()
+        TestSupport.Reset()
+        Using unit As TestSupport.StandIn = TestSupport.StartRoc(TestSupport.StubFile("RocDevice", "fb107.txt"))
+            RMISMain.objComm.CommPort = 2
+            RMISMain.objComm.PortOpen = True
+            Dim search As New DilConnection
+            Dim frames As New ROC
+            ROCCommon.LastDiscard = False
+            ' A wrong password gets the error reply (opcode 255); the right one the login reply.
+            ROCCommon.IsLogin = True
+            search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd + 1))
+            Assert.Equal(255, ROCCommon.ROCOpCode)
+            Assert.True(ROCCommon.NoResponse)
+            ROCCommon.IsLogin = True
+            search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd))
+            Assert.Equal(17, ROCCommon.ROCOpCode)
+            ' System variables 0-24 (opcode 167), each sized by tROCParameters, update the node's rows.
+            common.NodeId = 999999
+            ROCCommon.RocType = 10
+            search.DeleteNodePara(common.NodeId)
+            search.InsertSystemVariable()
+            search.R_ReqResp(frames.ROCSystemVariable(25))
+            Dim rows As DataRowCollection = DAL.MakeSelectQuery(RMISConstant.Constants.TBLROCNODEPOINTPARA, "fk_node_id=999999 and pointtype=15 and srno in (2, 24)", "srno").Tables(0).Rows
+            Assert.Equal("FB107 Station 1", Trim(rows(0).Item("last_val")))
+            Assert.Equal("107", rows(1).Item("last_val"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BsapPollSignOnAndReadsByNameFindTheUnit()
+        TestSupport.Reset()
+        Using unit As TestSupport.StandIn = TestSupport.StartBsap(TestSupport.StubFile("BsapDevice", "bristol.txt"))
+            RMISMain.objComm.CommPort = 1
+            RMISMain.objComm.PortOpen = True
+            BSAPCommon.MICROFLOW = False
+            Dim search As New DilConnection
+            Assert.True(search.BSAPOnline())
+            Assert.Equal({1, 4}, {BSAPCommon.version_hi, BSAPCommon.version_lo})
+            Assert.False(BSAPCommon.IsUs)
+            Assert.Equal(2, BSAPCommon.no_of_stream)
+            Assert.Equal("TFL_2STR_V1", BSAPCommon.ProgName)
+            Assert.Equal(5, BSAPCommon.BristolType)
+            ' Closing the session asks whether to save the found node: no.
+            TestSupport.Answer = DialogResult.No
+            Forms.frmBSAPMain.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BsapListComesPageByPageAndAWriteIsReadBack()
+        TestSupport.Reset()
+        ' A MicroFlow unit (replies without the leading byte, as Fetch List reads them) whose list 5
+        ' holds eight signals (text as type 43 hex, as Fetch List reads it): a page of six, then the
+        ' rest from the next address.
+        Dim data As String = IO.Path.Combine(IO.Path.GetTempPath(), "stubtests-microflow.txt")
+        IO.File.WriteAllLines(data, {"microflow|yes", "address|1", "list|5|11,12,13,14,15,16,17,18",
+            "signal|M.DP|11|analog|45.25|INH2O", "signal|M.SP|12|analog|352.5|PSIG", "signal|M.TEMP|13|analog|60.2|DEGF",
+            "signal|M.FLOW|14|analog|1250.75|MCF/D", "signal|M.ORIFICE|15|analog|2.5|IN", "signal|M.PIPE|16|analog|4.026|IN",
+            "signal|M.HIGH|17|logical|1||ALARM|NORMAL", "signal|M.ID|18|67|METER-01"})
+        Using unit As TestSupport.StandIn = TestSupport.StartBsap(data)
+            RMISMain.objComm.CommPort = 1
+            RMISMain.objComm.PortOpen = True
+            common.getConfig()
+            common.connected = True
+            BSAPCommon.MICROFLOW = True
+            BSAPCommon.slaveaddress = 1
+            Using fetch As New frmFetchList
+                fetch.Show()
+                fetch.txtlist.Text = "5"
+                fetch.btnCollect.PerformClick()
+                Assert.Equal({"List Fetched"}, TestSupport.Messages)
+                Assert.Equal(9, fetch.lsvGrid.Rows)
+                Assert.Equal({"15", "5", "M.ORIFICE", "2.5"}, {fetch.lsvGrid.get_TextMatrix(5, 0), fetch.lsvGrid.get_TextMatrix(5, 1), fetch.lsvGrid.get_TextMatrix(5, 2), fetch.lsvGrid.get_TextMatrix(5, 3)})
+                Assert.Equal({"M.HIGH", "1"}, {fetch.lsvGrid.get_TextMatrix(7, 2), fetch.lsvGrid.get_TextMatrix(7, 3)})
+                Assert.Equal("METER-01", fetch.lsvGrid.get_TextMatrix(8, 3))
+                ' A double click on a row opens its edit panel; Ok writes the value (MSD 15) and reads
+                ' it back by address into the grid.
+                fetch.lsvGrid.Row = 5
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fetch.lsvGrid.Controls(0), {EventArgs.Empty})
+                Assert.Equal("2.5", fetch.txtValue.Text)
+                fetch.txtValue.Text = "2.75"
+                fetch.btnOk.PerformClick()
+                Assert.Equal("2.75", fetch.lsvGrid.get_TextMatrix(5, 3))
+            End Using
+            BSAPCommon.MICROFLOW = False
+        End Using
+    End Sub
+End Class
