@@ -165,7 +165,7 @@ Public Class frmUser
                     Add_Rights(CInt(dsUsers.Tables(0).Rows(0)("UserId")))
                 End If
 
-                common.getStatus(txtUname.Text)
+                common.getStatus(frmLogin.txtUname.Text)
                 common.set_Right()
                 RMISMain.set_right()
 

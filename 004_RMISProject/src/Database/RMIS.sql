@@ -480,8 +480,8 @@ INSERT INTO tRocTypes (ROCTypeId, ROCDescription) VALUES
 (10, 'FB107'), (11, 'FB103'), (12, 'FB104'), (13, 'FB503'), (14, 'FB504'), (15, 'FB407');
 
 -- Common settings (common.getConfig's defaults when no row exists: logging on, precision 4;
--- special lists off until frmCommonSettings turns them on)
-INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 0);
+-- special lists on: frmCommonSettings keeps their check box hidden, so the flag comes from here)
+INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 1);
 
 -- Number of special lists (frmList: "With max_list 5 and 5 lists, Add is disabled")
 INSERT INTO tmaxSpecialList (pk_max, max_list) VALUES (1, 5);
