@@ -167,4 +167,18 @@ Public Module TestSupport
             If RMISProject.RMISMain.objComm.PortOpen Then RMISProject.RMISMain.objComm.PortOpen = False
         End Sub
     End Class
+
+    ''' <summary>Answers the next showing of a form's file dialog: enters the file name and presses Open/Save.</summary>
+    Public Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String)
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim answer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    Dim box = CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox)
+                                    If box Is Nothing OrElse Not box.Visible Then Return
+                                    answer.Stop()
+                                    box.Text = fileName
+                                    CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                                End Sub
+        answer.Start()
+    End Sub
 End Module
