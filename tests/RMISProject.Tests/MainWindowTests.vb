@@ -35,7 +35,7 @@ Public Class MainWindowTests
     End Sub
 
     Private Shared Function Scalar(ByVal sql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "Database", "RMIS.db"))
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
             cn.Open()
             Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
                 Return cmd.ExecuteScalar()
