@@ -235,6 +235,11 @@ Partial Public Class frmusBSAPMain
                 ' 13 and 14 are read, or a doubled byte earlier in the frame would shift their
                 ' positions.
                 val = Replace(val, messagee, Chr(16), 1)
+                ' Without MICROFLOW the reply carries one leading byte, dropped as frmUFetchList
+                ' does, so that the offsets below line up.
+                If Not BSAPCommon.MICROFLOW Then
+                    val = Mid(val, 2)
+                End If
                 Response = val
                 ' Replies of 18 characters or fewer count as failures. After a good reply i is 1,
                 ' so the fourth short reply in a row drops the link. From the start it takes the

@@ -466,11 +466,12 @@ INSERT INTO tBristolTypes (BristolTypeID, description) VALUES
 
 -- Bristol products: one per type and code version (frmNodeConfiguration: "Old" version with one
 -- stream = 1, more streams = 2, "New" = 3; DilConnection: 3 when the project name holds "RAS").
--- description is the first three characters of the RTU's project name (PRJ NAME / US PRJ NAME)
--- that qBristolProduct_Bristoltype matches; pk_bristolTypeId is the BristolType of the BSAP pages.
+-- description is the product code in the RTU's project name (PRJ NAME characters 1-3, US PRJ NAME
+-- characters 5-7) that qBristolProduct_Bristoltype matches (TeleFlow: MRK and RAS, GetRTUVar's "Mark"
+-- and "RAS" types); pk_bristolTypeId is the BristolType of the BSAP pages.
 INSERT INTO tBristolProduct (pk_bristolTypeId, name, codeversion, description) VALUES
 (1, 1, 1, 'TCR'), (2, 1, 2, 'TCR'), (3, 1, 3, 'TCR'),
-(4, 2, 1, 'TFL'), (5, 2, 2, 'TFL'), (6, 2, 3, 'TFL'),
+(4, 2, 1, 'MRK'), (5, 2, 2, 'MRK'), (6, 2, 3, 'RAS'),
 (7, 3, 1, 'MFL'), (8, 3, 2, 'MFL'), (9, 3, 3, 'MFL');
 
 -- ROC types (DilConnection/frmNodeDirectory.4: model codes 107, 101/103, 500 (FB503/FB504 by
@@ -487,28 +488,31 @@ INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 0);
 INSERT INTO tmaxSpecialList (pk_max, max_list) VALUES (1, 5);
 
 -- BSAP unit codes (frmUMeter, frmUMeterAga7, frmUIO, frmusBSAPMain.6 look up Name by Abbrev and the
--- code the RTU returns as srno); plain names, code 0 first
+-- code the RTU returns as srno); plain names, code 0 first; Flow and Accum names hold a "/"
+-- (frmusBSAPMain.6 shows the part before it as the volume unit), and it joins the Erate name with
+-- "/" and the Time name
 INSERT INTO tBsapUnits (Abbrev, srno, Name) VALUES
 ('Length', 0, 'inch'), ('Length', 1, 'mm'),
 ('Pressure', 0, 'psi'), ('Pressure', 1, 'kPa'), ('Pressure', 2, 'bar'), ('Pressure', 3, 'inH2O'),
 ('Temp', 0, 'degF'), ('Temp', 1, 'degC'),
 ('Visc', 0, 'cP'), ('Visc', 1, 'lb/ft-s'),
 ('Energy', 0, 'BTU'), ('Energy', 1, 'MJ'),
-('Flow', 0, 'ft3'), ('Flow', 1, 'm3'),
-('Erate', 0, 'BTU/h'), ('Erate', 1, 'MJ/h'),
+('Flow', 0, 'ft3/h'), ('Flow', 1, 'm3/h'),
+('Erate', 0, 'BTU'), ('Erate', 1, 'MJ'),
 ('Time', 0, 'hour'), ('Time', 1, 'day'),
-('Accum', 0, 'ft3'), ('Accum', 1, 'm3');
+('Accum', 0, 'ft3/d'), ('Accum', 1, 'm3/d');
 
 -- Bristol signals read at connect time (DilConnection.GetRTUVar, frmNodeDirectory.3, frmBSAPMain,
 -- frmusBSAPMain, frmTime, frmTeleclock, frmBSAPSMS select DTSpecial rows by these Desc values;
--- Special_id is the DTSpecial row, signal_name the RTU signal read by name)
+-- Special_id is the DTSpecial row, signal_name the RTU signal read by name, a global variable
+-- named @GV.<name> as Form4 reads @GV.ESV2_TRAVELTIME)
 INSERT INTO tBristolSignal (Special_id, signal_desc, signal_name) VALUES
-(1, 'AGA STR1', 'STR1.AGA.TYPE'), (2, 'AGA STR2', 'STR2.AGA.TYPE'),
-(3, 'AGA STR3', 'STR3.AGA.TYPE'), (4, 'AGA STR4', 'STR4.AGA.TYPE'),
-(5, 'US AGA STR1', 'US1.AGA.TYPE'), (6, 'US AGA STR2', 'US2.AGA.TYPE'),
-(7, 'US AGA STR3', 'US3.AGA.TYPE'), (8, 'US AGA STR4', 'US4.AGA.TYPE'),
-(9, 'PRJ NAME', 'PRJ.NAME'), (10, 'US PRJ NAME', 'US.PRJ.NAME'),
-(11, 'TIME', 'SYS.TIME'), (12, 'TeleTime', 'TELE.TIME'), (13, 'SMS Alert', 'SMS.ALERT');
+(1, 'AGA STR1', '@GV.AGA_STR1'), (2, 'AGA STR2', '@GV.AGA_STR2'),
+(3, 'AGA STR3', '@GV.AGA_STR3'), (4, 'AGA STR4', '@GV.AGA_STR4'),
+(5, 'US AGA STR1', '@GV.US_AGA_STR1'), (6, 'US AGA STR2', '@GV.US_AGA_STR2'),
+(7, 'US AGA STR3', '@GV.US_AGA_STR3'), (8, 'US AGA STR4', '@GV.US_AGA_STR4'),
+(9, 'PRJ NAME', '@GV.PRJ_NAME'), (10, 'US PRJ NAME', '@GV.US_PRJ_NAME'),
+(11, 'TIME', '@GV.TIME'), (12, 'TeleTime', '@GV.TELE_TIME'), (13, 'SMS Alert', '@GV.SMS_ALERT');
 
 -- Stream lists (frmBSAPMain.getListNo and the BSAP pages read List1..List6 by product, stream and
 -- aga; list 3 falls back to 125 when 0): plain numbering, list n of stream s is s*10+n, for every
@@ -620,6 +624,22 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == bsapmain seeds ==
+-- Stream monitor parameters (frmBSAPMain.MonitorData: MeterVal's SubTag 14 for AGA-3, 15 for AGA-7,
+-- RefNo 1; frmusBSAPMain.MonitorData: SummaryVal's SubTag 37, RefNo 1), read from List1 of the
+-- stream (tStream: list 11 for stream 1, 21 for stream 2). Address is the position in that list,
+-- ViewIndex the monitor box T<n> (and para_val(n)) the value goes to: AGA-3 DP Live is T3, AGA-7
+-- frequency para_val(15); US DP / frequency T3. For the two products the stand-in's example
+-- units report: MRK with two streams (5) and RAS (6).
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, Tag, RefNo, SubTag, Address, ViewIndex) VALUES
+(5, 3, 1, 1, 1, 14, 1, 3), (5, 3, 2, 1, 1, 14, 2, 1), (5, 3, 3, 1, 1, 14, 3, 2),
+(5, 3, 4, 1, 1, 14, 4, 5), (5, 3, 5, 1, 1, 14, 5, 9), (5, 3, 6, 1, 1, 14, 6, 17),
+(5, 3, 7, 1, 1, 14, 7, 7),
+(5, 7, 1, 1, 1, 15, 1, 15), (5, 7, 2, 1, 1, 15, 2, 1), (5, 7, 3, 1, 1, 15, 3, 2),
+(5, 7, 4, 1, 1, 15, 4, 100), (5, 7, 5, 1, 1, 15, 5, 5),
+(6, 3, 1, 1, 1, 37, 1, 3), (6, 3, 2, 1, 1, 37, 2, 2), (6, 3, 3, 1, 1, 37, 3, 4),
+(6, 3, 4, 1, 1, 37, 4, 8),
+(6, 7, 1, 1, 1, 37, 1, 3), (6, 7, 2, 1, 1, 37, 2, 2), (6, 7, 3, 1, 1, 37, 3, 4),
+(6, 7, 4, 1, 1, 37, 4, 8);
 
 
 -- == bsappages seeds ==
