@@ -43,7 +43,7 @@ Public Class DeviceTests
             Assert.Equal({1, 4}, {BSAPCommon.version_hi, BSAPCommon.version_lo})
             Assert.False(BSAPCommon.IsUs)
             Assert.Equal(2, BSAPCommon.no_of_stream)
-            Assert.Equal("TFL_2STR_V1", BSAPCommon.ProgName)
+            Assert.Equal("MRK_2STR_V1", BSAPCommon.ProgName)
             Assert.Equal(5, BSAPCommon.BristolType)
             ' Closing the session asks whether to save the found node: no.
             TestSupport.Answer = DialogResult.No
