@@ -374,8 +374,8 @@ Public Class frmBarGraph
         arr.Add("StreamNo") : arr.Add(StreamNo)
         arr.Add("HistoryTypeId") : arr.Add(HistoryType)
         arr.Add("ColumnName") : arr.Add(tcmbParameter.Text)
-        arr.Add("StartDate") : arr.Add(SDt)
-        arr.Add("EndDate") : arr.Add(EDt)
+        arr.Add("StartDate") : arr.Add(Format(SDt, "yyyy-MM-dd HH:mm:ss"))
+        arr.Add("EndDate") : arr.Add(Format(EDt, "yyyy-MM-dd HH:mm:ss"))
         GraphDs = DAL.MakeQuery(Constants.QGRAPHDATA, arr)
         GraphMax = DAL.MakeQuery(Constants.QGRAPHMAXDATA, arr)
         For i = 0 To GraphDs.Tables(0).Rows.Count - 1

@@ -148,8 +148,8 @@ Public Class frmGraph
         arr.Add("StreamNo") : arr.Add(StreamNo)
         arr.Add("HistoryTypeId") : arr.Add(frmViewHistory.HistoryType)
         arr.Add("ColumnName") : arr.Add(clmName)
-        arr.Add("StartDate") : arr.Add(frmViewHistory.SDt)
-        arr.Add("EndDate") : arr.Add(frmViewHistory.EDt)
+        arr.Add("StartDate") : arr.Add(Format(frmViewHistory.SDt, "yyyy-MM-dd HH:mm:ss"))
+        arr.Add("EndDate") : arr.Add(Format(frmViewHistory.EDt, "yyyy-MM-dd HH:mm:ss"))
         ds = DAL.MakeQuery(RMISConstant.Constants.QGRAPHDATA, arr)
         dsMax = DAL.MakeQuery(RMISConstant.Constants.QGRAPHMAXDATA, arr)
         prevSize = 0

@@ -164,7 +164,9 @@ Partial Public Class frmNodeDirectory
                 If to_be_disconn Then GoTo DisConnect
 
                 'Display main menu
-                Me.Hide()
+                ' Closing (not hiding) ends the modal directory: under Mono a hidden modal dialog
+                ' leaves the main window disabled.
+                Me.Close()
                 frmmain.MdiParent = RMISMain
                 frmmain.Show()
                 Return True

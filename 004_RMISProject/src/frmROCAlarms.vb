@@ -248,7 +248,7 @@ Public Class frmROCAlarms
                     Else
                         new_log_no = new_log_no - length
                         log_no = new_log_no
-                        no_of_log = new_log_no
+                        no_of_log = new_log_no + length
                     End If
                     ROCCommon.ROCTotPara = no_of_log
                     If Prg1.Value = Prg1.Maximum Then

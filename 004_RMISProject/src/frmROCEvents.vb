@@ -604,7 +604,7 @@ Public Class frmROCEvents
 
                         LastRead_No = LastRead_No - groupcount
                         startChkRec = LastRead_No
-                        logcount = LastRead_No
+                        logcount = LastRead_No + groupcount
 
                     End If
 

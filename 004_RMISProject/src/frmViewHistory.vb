@@ -148,8 +148,8 @@ Partial Public Class frmViewHistory
                 MsgBox("No history is saved for this node")
             Else
                 dsCol = DAL.MakeQuery(RMISConstant.Constants.QCOLUMNHEADER1, arr)
-                arr.Add("StartDate") : arr.Add(SDt)
-                arr.Add("EndDate") : arr.Add(EDt)
+                arr.Add("StartDate") : arr.Add(Format(SDt, "yyyy-MM-dd HH:mm:ss"))
+                arr.Add("EndDate") : arr.Add(Format(EDt, "yyyy-MM-dd HH:mm:ss"))
                 dsData = DAL.MakeQuery(RMISConstant.Constants.QHISTORICALDATA, arr)
                 Grid.Rows = 1
                 Grid.Cols = dsCol.Tables(0).Rows.Count + 1

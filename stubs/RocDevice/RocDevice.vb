@@ -10,14 +10,15 @@
 '   param|point type|logic number|parameter|value
 '                                e.g. param|15|0|24|107 (model code), param|15|0|25|1 (0 = US units)
 '   op|opcode|parameter|value    values of the opcode 6, 120 and 165 replies (fields from the database)
-'   alarm|yyyy-MM-dd HH:mm:ss|type|code|tag|value
+'   alarm|yyyy-MM-dd HH:mm:ss|type|code|tag|value   type: high nibble alarm type, low nibble 1 set, 0 clear
 '   event|yyyy-MM-dd HH:mm:ss|point type|parameter|old value|new value
 '   hourly|yyyy-MM-dd HH:mm|value,value,...   one value per history point (opcode 130, 105)
 '   daily|yyyy-MM-dd HH:mm|value,value,...
 '   minute|history point|value,value,...      the last 60 minute values of a point (opcode 126)
 '   htag|history point|tag|code               history point tag and its 16-bit code (opcode 107)
 ' Unset values read as 0 (text as blanks). Writes (opcodes 8, 181) change the values in memory only.
-' History time stamps go out as 4 bytes: minute, hour, day, month.
+' Hourly and daily time stamps go out as seconds since 1970 (4 bytes, the unit's own clock);
+' min/max times as second, minute, hour, day, month.
 
 Public Class Entry
     Public Stamp As Date
@@ -277,6 +278,10 @@ Public Class Device
         o.Add(CByte(t.Minute)) : o.Add(CByte(t.Hour)) : o.Add(CByte(t.Day)) : o.Add(CByte(t.Month))
     End Sub
 
+    Private Shared Sub AddSeconds(ByVal o As List(Of Byte), ByVal t As Date)
+        o.AddRange(BitConverter.GetBytes(CUInt((t - New Date(1970, 1, 1)).TotalSeconds)))
+    End Sub
+
     Private Shared Sub AddTime6(ByVal o As List(Of Byte), ByVal t As Date)
         o.Add(CByte(t.Second)) : o.Add(CByte(t.Minute)) : o.Add(CByte(t.Hour))
         o.Add(CByte(t.Day)) : o.Add(CByte(t.Month)) : o.Add(CByte(t.Year Mod 100))
@@ -355,28 +360,39 @@ Public Class Device
                     at += 3 + d.Length
                 Next
             Case 121, 122
-                ' count, first index (2), total (2), then the records from that index.
+                ' count, first index (2), current log pointer = records logged (2), then the records
+                ' first + count - 1 down to first, newest first; slots not yet logged are empty (0).
                 Dim cnt As Integer = data(0), first As Integer = data(1) + data(2) * 256
                 Dim total As Integer = If(op = 121, st.Alarms.Count, st.Events.Count)
-                Dim m As Integer = Math.Max(0, Math.Min(cnt, total - first))
-                o.Add(CByte(m)) : o.Add(CByte(first And 255)) : o.Add(CByte(first >> 8))
+                o.Add(CByte(cnt)) : o.Add(CByte(first And 255)) : o.Add(CByte(first >> 8))
                 o.Add(CByte(total And 255)) : o.Add(CByte(total >> 8))
-                For k As Integer = first To first + m - 1
+                For k As Integer = first + cnt - 1 To first Step -1
                     If op = 121 Then
-                        ' alarm type, alarm code, time (6), tag (10), value
+                        ' alarm type (high nibble type, low nibble 1 set / 0 clear), alarm code,
+                        ' time (6), tag (10), value
+                        If k >= total Then o.AddRange(New Byte(21) {}) : Continue For
                         Dim a As AlarmRec = st.Alarms(k)
                         o.Add(CByte(a.Type)) : o.Add(CByte(a.Code))
                         AddTime6(o, a.Stamp)
                         o.AddRange(Encode(New Definition With {.Length = 10, .DataType = "AC"}, a.Tag))
                         o.AddRange(BitConverter.GetBytes(a.Value))
                     Else
-                        ' point type, parameter, time (6), old value, new value, 6 spare
+                        ' point type, parameter, time (6), logic number, operator ID (3), old and
+                        ' new value (4 each, as the parameter is defined), 2 spare
+                        If k >= total Then o.AddRange(New Byte(21) {}) : Continue For
                         Dim e As EventRec = st.Events(k)
+                        Dim d As Definition = defs.Parameter(e.PointType, e.Parameter)
+                        If d Is Nothing OrElse d.Length > 4 Then d = New Definition With {.Length = 4, .DataType = "FL"}
                         o.Add(CByte(e.PointType)) : o.Add(CByte(e.Parameter))
                         AddTime6(o, e.Stamp)
-                        o.AddRange(BitConverter.GetBytes(e.OldValue))
-                        o.AddRange(BitConverter.GetBytes(e.NewValue))
-                        o.AddRange(New Byte(5) {})
+                        o.Add(0)
+                        o.AddRange(Encode(New Definition With {.Length = 3, .DataType = "AC"}, st.Logins.Keys.First()))
+                        For Each v As Single In {e.OldValue, e.NewValue}
+                            Dim b(3) As Byte
+                            Array.Copy(Encode(d, v.ToString("R", Inv)), b, d.Length)
+                            o.AddRange(b)
+                        Next
+                        o.AddRange(New Byte(1) {})
                     End If
                 Next
             Case 126
@@ -390,7 +406,8 @@ Public Class Device
                 Next
             Case 130
                 ' request: extended flag, point (254 = time stamps), count, entry pointer (2)
-                ' reply: extended flag, point, count, then 4-byte time stamps or one float per entry
+                ' reply: extended flag, point, count, then per entry its time stamp (seconds since
+                ' 1970, 4 bytes) or one float
                 Dim pnt As Integer = data(1), cnt As Integer = data(2), entry As Integer = data(3) + data(4) * 256
                 Dim log As List(Of Entry) = If(entry >= DailyBase, st.Daily, st.Hourly)
                 Dim first As Integer = If(entry >= DailyBase, entry - DailyBase, entry)
@@ -398,17 +415,21 @@ Public Class Device
                 For k As Integer = first To first + cnt - 1
                     Dim e As Entry = If(k < log.Count, log(k), Nothing)
                     If pnt = 254 Then
-                        If e Is Nothing Then o.AddRange(New Byte(3) {}) Else AddStamp(o, e.Stamp)
+                        If e Is Nothing Then o.AddRange(New Byte(3) {}) Else AddSeconds(o, e.Stamp)
                     Else
                         Dim v As Single = If(e IsNot Nothing AndAlso pnt < e.Values.Count, e.Values(pnt), 0.0F)
                         o.AddRange(BitConverter.GetBytes(v))
                     End If
                 Next
             Case 105
-                ' history point, current value, today's min and max with their times, yesterday's
-                ' min and max with their times, the last hour's value (from the hourly records)
+                ' history point, its archive type, the logged point (type, logic number, parameter),
+                ' current value, today's min and max (since midnight) and their times (second,
+                ' minute, hour, day, month), yesterday's likewise, the last hour's value (from the
+                ' hourly records)
                 Dim pnt As Integer = data(n - 1)
-                o.Add(CByte(pnt))
+                Dim tlp() As String = If(st.Value(8, pnt, 1), "0,0,0").Split(","c)
+                o.Add(CByte(pnt)) : o.Add(CByte(CInt(Val(st.Value(8, pnt, 2))) And 255))
+                For Each f As String In tlp : o.Add(CByte(CInt(Val(f)) And 255)) : Next
                 Dim last As Date = If(st.Hourly.Count > 0, st.Hourly(st.Hourly.Count - 1).Stamp.Date, st.Clock.Date)
                 Dim cur As Single = 0
                 If st.Hourly.Count > 0 AndAlso pnt < st.Hourly(st.Hourly.Count - 1).Values.Count Then cur = st.Hourly(st.Hourly.Count - 1).Values(pnt)
@@ -423,8 +444,9 @@ Public Class Device
                     Next
                     o.AddRange(BitConverter.GetBytes(If(mn Is Nothing, 0.0F, mn.Values(pnt))))
                     o.AddRange(BitConverter.GetBytes(If(mx Is Nothing, 0.0F, mx.Values(pnt))))
-                    If mn Is Nothing Then o.AddRange(New Byte(3) {}) Else AddStamp(o, mn.Stamp)
-                    If mx Is Nothing Then o.AddRange(New Byte(3) {}) Else AddStamp(o, mx.Stamp)
+                    For Each e As Entry In {mn, mx}
+                        If e Is Nothing Then o.AddRange(New Byte(4) {}) Else o.Add(CByte(e.Stamp.Second)) : AddStamp(o, e.Stamp)
+                    Next
                 Next
                 o.AddRange(BitConverter.GetBytes(cur))
             Case 107

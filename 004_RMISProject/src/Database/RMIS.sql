@@ -384,18 +384,20 @@ INSERT INTO tSavedQuery (name, sql) VALUES
 -- (no caller) the node's history point definitions (point type 8)
 ('qGetHistoryPoints',
  'SELECT * FROM tROCNodePointPara WHERE fk_node_id = ? AND pointtype = 8 ORDER BY logicnumber, srno'),
--- (no caller) column headers of saved history: (NodeId, HistoryTypeId, StreamNo)
+-- frmViewHistory.CollectData: (NodeId, StreamNo, HistoryTypeId) -> ColumnID, ColumnName
 ('qColumnHeader',
- 'SELECT * FROM tROCColumnHeader WHERE NodeID = ? AND HistoryTypeID = ? AND StreamNo = ? ORDER BY ColumnID'),
--- (no caller) saved history: (NodeId, HistoryTypeId, StreamNo) -> time1, ColumnName, value1
+ 'SELECT * FROM tROCColumnHeader WHERE NodeID = ? AND StreamNo = ? AND HistoryTypeID = ? ORDER BY ColumnID'),
+-- frmViewHistory.CollectData: (NodeId, StreamNo, HistoryTypeId, from, to as yyyy-MM-dd HH:mm:ss)
+-- -> Time1, ColumnID, Value1 in time order
 ('qHistoricalData',
- 'SELECT t.Time1 AS time1, c.ColumnName, d.Value1 AS value1, t.TimeStampID, c.ColumnID FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND t.StreamNo = ? ORDER BY t.Time1, c.ColumnID'),
--- (no caller) one saved column for a graph: (NodeId, HistoryTypeId, ColumnName) -> time1, value1
+ 'SELECT t.Time1 AS Time1, c.ColumnName, d.Value1 AS Value1, t.TimeStampID, c.ColumnID FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND t.Time1 BETWEEN ? AND ? ORDER BY t.Time1, c.ColumnID'),
+-- frmGraph.fillGraph, frmBarGraph.fillGraph: (NodeId, StreamNo, HistoryTypeId, ColumnName, from,
+-- to) -> time1, value1 of that column in time order
 ('qGraphData',
- 'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? ORDER BY t.Time1'),
--- (no caller) the highest saved value of that column: (NodeId, HistoryTypeId, ColumnName)
+ 'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ? ORDER BY t.Time1'),
+-- the same parameters -> MaxData, the number of those values (the graphs' scroll range)
 ('qGraphMaxData',
- 'SELECT MAX(d.Value1) AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ?'),
+ 'SELECT COUNT(*) AS MaxData FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ?'),
 -- frmBsapArchive, frmusbsapArchive: (nodeId, StreamNo, HistoryTypeId) -> MaxTime (a date; no row
 -- when nothing is saved)
 ('qMaxTime',
@@ -629,6 +631,68 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == rocmain seeds ==
+-- History points (frmmain.HistorySetup reads every parameter of point types 8 and 86 into
+-- tROCNodePointPara; frmROCArchiveType.LoadPoints takes them in groups of four ordered by srno:
+-- +1 the logged point as a TLP "type,logic,parameter", +2 the archive type (findArchiveType: 64-66
+-- FST, 128 Avg, 129 accumulate with averaging type 10-13, 130 current value, 134 total), +3 the
+-- averaging type; point type 86 leaves out its parameters 0 and 1)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT p.pt, p.parameter, r.ROCTypeId, p.length, p.datatype, p.name, p.description
+FROM tRocTypes r,
+     (SELECT 8 AS pt, 0 AS parameter, 10 AS length, 'AC' AS datatype, 'Point Tag' AS name, 'History' AS description
+      UNION ALL SELECT 8, 1, 3, 'TLP', 'History Log Point', 'History'
+      UNION ALL SELECT 8, 2, 1, 'UINT8', 'Archive Type', 'History'
+      UNION ALL SELECT 8, 3, 1, 'UINT8', 'Averaging Type', 'History'
+      UNION ALL SELECT 86, 0, 1, 'UINT8', 'Extended Points', 'Extended History'
+      UNION ALL SELECT 86, 1, 1, 'UINT8', 'Sample Interval', 'Extended History'
+      UNION ALL SELECT 86, 2, 10, 'AC', 'Point Tag', 'Extended History'
+      UNION ALL SELECT 86, 3, 3, 'TLP', 'History Log Point', 'Extended History'
+      UNION ALL SELECT 86, 4, 1, 'UINT8', 'Archive Type', 'Extended History'
+      UNION ALL SELECT 86, 5, 1, 'UINT8', 'Averaging Type', 'Extended History') p
+ORDER BY r.ROCTypeId, p.pt, p.parameter;
+
+-- Opcode replies decoded field by field through q_op_paralengh (frmmain routes them to
+-- frmROCArchive.archive_val): 126 minute history (fillMinutelyGrid: 0 history point, 1 current
+-- minute, 2-61 the values of minutes 0-59); 105 min/max (fillMinMaxGrid: 0 history point, 1
+-- archive type, 2-4 the logged point type, logic number, parameter, 5 current value, 6/7 today's
+-- min/max since the contract hour, 8-12 and 13-17 their times (second, minute, hour, day, month),
+-- 18/19 yesterday's min/max, 20-24 and 25-29 their times, 30 the last period's value); 165 (FB407
+-- history configuration, frmROCArchiveType reads DtHistory as pairs: archive type, logged point)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 61)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 126, n.i, CASE WHEN n.i < 2 THEN 1 ELSE 4 END,
+       CASE WHEN n.i < 2 THEN 'INT8' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'History Point' WHEN 1 THEN 'Current Minute' ELSE 'Minute ' || (n.i - 2) END
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 30)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 105, n.i, CASE WHEN n.i IN (5, 6, 7, 18, 19, 30) THEN 4 ELSE 1 END,
+       CASE WHEN n.i IN (5, 6, 7, 18, 19, 30) THEN 'FL' ELSE 'INT8' END,
+       CASE n.i WHEN 0 THEN 'History Point' WHEN 1 THEN 'Archive Type' WHEN 2 THEN 'Point Type'
+                WHEN 3 THEN 'Logic Number' WHEN 4 THEN 'Parameter' WHEN 5 THEN 'Current Value'
+                WHEN 6 THEN 'Minimum Today' WHEN 7 THEN 'Maximum Today' WHEN 18 THEN 'Minimum Yesterday'
+                WHEN 19 THEN 'Maximum Yesterday' WHEN 30 THEN 'Last Period Value' ELSE 'Time ' || n.i END
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 31)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT 15, 165, n.i, CASE n.i % 2 WHEN 0 THEN 1 ELSE 3 END, CASE n.i % 2 WHEN 0 THEN 'INT8' ELSE 'TLP' END,
+       CASE n.i % 2 WHEN 0 THEN 'Archive Type ' ELSE 'History Log Point ' END || (n.i / 2 + 1)
+FROM n ORDER BY n.i;
+
+-- Event record fields (q_EventFormat; ROC.MagnifyOpcode122Data reads a point type byte, then the
+-- rows of that point type; frmROCEvents.fillDataGrid takes 14 values a record: +1 parameter,
+-- +2-+7 second, minute, hour, day, month, year, +8 logic number, +9 the ID (operator), +10/+11 old
+-- and new value, typed by the parameter for format 2 (a parameter change), 22 bytes in all);
+-- point type 0 is an empty log slot (format 5, nothing shown)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 12)
+INSERT INTO tROCEventFormat (pointtype, srno, datalen, datatype, format)
+SELECT t.pointtype, n.i,
+       CASE n.i WHEN 8 THEN 3 WHEN 9 THEN 4 WHEN 10 THEN 4 ELSE 1 END,
+       CASE n.i WHEN 8 THEN 'AC' WHEN 9 THEN 'FL' WHEN 10 THEN 'FL' ELSE 'INT8' END,
+       CASE t.pointtype WHEN 0 THEN 5 ELSE 2 END
+FROM (SELECT 0 AS pointtype UNION SELECT pointtype FROM tROCEventPointTypes) t, n
+ORDER BY t.pointtype, n.i;
+
 
 
 -- == rocpages seeds ==
