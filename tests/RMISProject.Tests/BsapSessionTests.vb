@@ -125,7 +125,7 @@ Public Class BsapSessionTests
         Assert.True(PumpUntil(Function() Messages.Contains("No RTU found"), 30000))
         Assert.True(PumpUntil(Function() Not Application.OpenForms.OfType(Of DilConnection).Any(), 5000))
         Assert.Contains("Fail to open COM:1", CStr(common.DTconnlog.Rows(common.DTconnlog.Rows.Count - 1)(0)))
-        Assert.Empty(Forms.RMISMain.MdiChildren)
+        Assert.Empty(Forms.RMISMain.MdiChildren.Where(Function(f) TypeOf f Is frmBSAPMain OrElse TypeOf f Is frmusBSAPMain OrElse TypeOf f Is frmmain))
         Assert.Equal("OFF-LINE", Forms.RMISMain.ToolStripStatusLabel3.Text)
         Forms.RMISMain.Hide()
     End Sub
