@@ -119,10 +119,11 @@ Public Class BSAPCommon
 End Class
 
 ''' <summary>
-''' Tags of the session trees' group nodes, apart from the stream numbers that tag stream nodes.
+''' Tags of the session trees' group nodes, apart from the stream numbers that tag stream nodes;
+''' numbers, as trvNode_AfterSelect reads a level-3 node's stream number from its grandparent's tag.
 ''' </summary>
-Public Enum CheckNode
-    Util = -1
-    Analysis = -2
-    SMS = -3
-End Enum
+Public Class CheckNode
+    Public Const Util As Integer = -1
+    Public Const Analysis As Integer = -2
+    Public Const SMS As Integer = -3
+End Class

@@ -449,7 +449,7 @@ Public Class frmIOSummary
                                 ' Byte-4 entries are shown as "Signal Not Found" with an empty
                                 ' value and unit. lsvGrid_DoubleClick refuses to edit rows with
                                 ' that text.
-                                If Hex(Asc(Mid(old_message, k, 1))) = 4 Then
+                                If Hex(Asc(Mid(old_message, search_no, 1))) = 4 Then
                                     signal_desc = "Signal Not Found"
                                     Float_Data = ""
                                     unit_desc = ""

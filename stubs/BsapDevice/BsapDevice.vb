@@ -5,6 +5,10 @@
 '   microflow|yes|no              yes: replies start at DLE; no: one leading byte first (the code drops it)
 '   address|1                     slave address (the poll reply carries it as NSB)
 '   version|hi|lo                 the two version bytes of the GetVersion reply
+'   logictexts|always|asked       always (default): a logical record's name is followed by its ON and
+'                                 OFF texts; asked: only in list replies whose request asks for them
+'                                 (F1/F9), as a US unit answers (frmusBSAPMain reads them otherwise
+'                                 from its database)
 '   signal|name|msd|type|value|units|on text|off text
 '                                 type: logical, alarm (logical alarm), analog, analogalarm, system,
 '                                 string, or the type code; units at most 6 characters, on/off text at
@@ -56,6 +60,7 @@ Public Class Store
     Public Address As Integer = 1
     Public VersionHi As Integer = 1
     Public VersionLo As Integer = 0
+    Public TextsAsked As Boolean = False
     Public Signals As New List(Of Signal)
     Public Lists As New Dictionary(Of Integer, List(Of Integer))
     Public Archives As New Dictionary(Of Integer, ArchiveFile)
@@ -75,6 +80,8 @@ Public Class Store
                     s.Microflow = (f(1).ToLowerInvariant() = "yes")
                 Case "address"
                     s.Address = CInt(f(1))
+                Case "logictexts"
+                    s.TextsAsked = (f(1).ToLowerInvariant() = "asked")
                 Case "version"
                     s.VersionHi = CInt(f(1))
                     s.VersionLo = CInt(f(2))
@@ -311,11 +318,11 @@ Public Class Device
     End Function
 
     ' The name (00-ended) that follows a record, then for logical signals the 6-char ON and OFF texts.
-    Private Shared Function NameTail(ByVal g As Signal) As List(Of Byte)
+    Private Shared Function NameTail(ByVal g As Signal, Optional ByVal texts As Boolean = True) As List(Of Byte)
         Dim b As New List(Of Byte)
         b.AddRange(Latin1.GetBytes(g.Name))
         b.Add(0)
-        If (g.Type And 3) = 0 Then
+        If (g.Type And 3) = 0 And texts Then
             b.AddRange(Fixed(g.OnText, 6, 0))
             b.AddRange(Fixed(g.OffText, 6, 0))
         End If
@@ -358,12 +365,12 @@ Public Class Device
                 Else
                     recs.Add(0)
                     recs.AddRange(Record(g))
-                    recs.AddRange(NameTail(g))
+                    recs.AddRange(NameTail(g, logic Or Not st.TextsAsked))
                 End If
                 n += 1
             ElseIf g IsNot Nothing Then
                 recs.AddRange(Record(g))
-                If (g.Type And 3) = 0 Then recs.AddRange(NameTail(g))
+                If (g.Type And 3) = 0 Then recs.AddRange(NameTail(g, logic Or Not st.TextsAsked))
                 n += 1
             End If
             idx += 1

@@ -156,7 +156,9 @@ CREATE TABLE tAGAParameter (                -- tAgaParameter.vb; BSAP pages sele
     RefNo       INTEGER,
     SubTag      INTEGER,
     Address     INTEGER,
-    ViewIndex   INTEGER);
+    ViewIndex   INTEGER,
+    on_text     TEXT,                       -- a US unit's on/off captions of RefNo 2 rows
+    off_text    TEXT);                      -- (frmusBSAPMain.MagnifyResponse via q_BooleanOnOff)
 CREATE TABLE tStream (                      -- getListNo: List1..List6 per product, stream and aga
     pk_stream   INTEGER PRIMARY KEY AUTOINCREMENT,
     fk_bristolTypeId INTEGER,
@@ -623,7 +625,171 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == bsappages seeds ==
-
+-- BSAP pages (frmBSAPMain.SelectData/SelectData_Tele, frmusBSAPMain.SelectData and the pages they
+-- host): tAGAParameter rows, one per field a page shows. ViewIndex is the index the page reads
+-- (the number in its control names: T12 reads para_val(12), B5 bool_val(5)); Address is the
+-- field's place in the stream's list (tStream: List1 for RefNo 1, List2 for the on/off points of
+-- RefNo 2, stream 1's List5/List6 for RefNo 5/6); parameter repeats ViewIndex. The loaders read
+-- one SubTag's rows in address order and take the first and last as the range to read, so the
+-- addresses of one SubTag and RefNo follow each other. SubTags are the numbers the loaders pass:
+-- meter 14/15/16 (AGA-3/7/9, MeterVal's tag_no), 22 (ISO, read again after Apply), 7 (alarms),
+-- 13 (GC), 17 constants, 19 keypad, 18 totalizer, 32 error curve, 39 AGA-10, 26/27 AI/AO slots,
+-- 28/29 DI/DO slots, 6 PID, 46 nomination, 5 clock, 23 I/O selection, 42 live I/O, 41 stream
+-- selection; on a US unit 14/15 flow calculation and 2 I/O configuration. The layouts differ by
+-- product: MF (MicroFlow products 7, 8: frmBSAPMeter, frmKeyPad, frmIOSlot, frmBsapPID, frmTime
+-- ...), TL (TeleCorrector/TeleFlow 1, 2, 4, 5: frmTeleMeter, frmTeleIO, frmTelePID, frmTeleclock
+-- ...), US (the "RAS" products of code version 3: 3, 6, 9: frmUMeter, frmUMeterAga7, frmUIO).
+-- A US unit's on/off points take their captions from the row (on_text, off_text), the others
+-- from the RTU. Each row of r below: layout, aga, SubTag, RefNo, first and last ViewIndex, first Address.
+-- The clock's fields (frmTime 21-32, frmTeleclock 1-12: year, month, day, hour, minute, second to
+-- set, then the same of the RTU's clock) are the same addresses in both layouts. The stand-in's
+-- lists (stubs/BsapDevice/bristol.txt, bristol-us.txt, "bsappages data") hold these addresses.
+WITH RECURSIVE
+r(layout, aga, SubTag, RefNo, v, v1, a) AS (VALUES
+('MF', 3, 14, 1, 1, 9, 1),
+('MF', 3, 14, 1, 12, 17, 10),
+('MF', 3, 14, 1, 20, 20, 16),
+('MF', 3, 14, 1, 25, 27, 17),
+('MF', 7, 15, 1, 1, 9, 1),
+('MF', 7, 15, 1, 12, 17, 10),
+('MF', 7, 15, 1, 20, 20, 16),
+('MF', 7, 15, 1, 25, 27, 17),
+('MF', 9, 16, 1, 1, 9, 1),
+('MF', 9, 16, 1, 12, 17, 10),
+('MF', 9, 16, 1, 20, 20, 16),
+('MF', 9, 16, 1, 25, 27, 17),
+('MF', 3, 22, 1, 10, 11, 20),
+('MF', 3, 22, 1, 18, 18, 22),
+('MF', 7, 22, 1, 10, 11, 20),
+('MF', 7, 22, 1, 18, 18, 22),
+('MF', 9, 22, 1, 10, 11, 20),
+('MF', 9, 22, 1, 18, 18, 22),
+('MF', 3, 7, 1, 34, 63, 23),
+('MF', 7, 7, 1, 34, 63, 23),
+('MF', 9, 7, 1, 34, 63, 23),
+('MF', 3, 13, 1, 65, 86, 53),
+('MF', 7, 13, 1, 65, 86, 53),
+('MF', 9, 13, 1, 65, 86, 53),
+('MF', 3, 14, 2, 1, 6, 1),
+('MF', 3, 14, 2, 9, 9, 7),
+('MF', 7, 15, 2, 1, 6, 1),
+('MF', 7, 15, 2, 9, 9, 7),
+('MF', 9, 16, 2, 1, 6, 1),
+('MF', 9, 16, 2, 9, 9, 7),
+('MF', 3, 22, 2, 7, 8, 8),
+('MF', 3, 22, 2, 10, 10, 10),
+('MF', 3, 22, 2, 29, 30, 11),
+('MF', 7, 22, 2, 7, 8, 8),
+('MF', 7, 22, 2, 10, 10, 10),
+('MF', 7, 22, 2, 29, 30, 11),
+('MF', 9, 22, 2, 7, 8, 8),
+('MF', 9, 22, 2, 10, 10, 10),
+('MF', 9, 22, 2, 29, 30, 11),
+('MF', 3, 7, 2, 14, 18, 13),
+('MF', 7, 7, 2, 14, 18, 13),
+('MF', 9, 7, 2, 14, 18, 13),
+('MF', 3, 17, 1, 1, 13, 75),
+('MF', 3, 19, 1, 1, 12, 88),
+('MF', 7, 19, 1, 1, 9, 75),
+('MF', 9, 19, 1, 1, 9, 75),
+('MF', 3, 18, 1, 87, 98, 100),
+('MF', 7, 18, 1, 87, 104, 84),
+('MF', 9, 18, 1, 87, 104, 84),
+('MF', 7, 32, 1, 1, 20, 102),
+('MF', 9, 39, 1, 1, 11, 102),
+('MF', 3, 26, 1, 1, 17, 112),
+('MF', 7, 26, 1, 1, 17, 112),
+('MF', 9, 26, 1, 1, 17, 112),
+('MF', 3, 27, 1, 1, 17, 129),
+('MF', 7, 27, 1, 1, 17, 129),
+('MF', 9, 27, 1, 1, 17, 129),
+('MF', 3, 28, 2, 19, 24, 18),
+('MF', 7, 28, 2, 19, 24, 18),
+('MF', 9, 28, 2, 19, 24, 18),
+('MF', 3, 29, 2, 25, 28, 24),
+('MF', 7, 29, 2, 25, 26, 28),
+('MF', 9, 29, 2, 25, 28, 24),
+('MF', 3, 6, 1, 1, 13, 146),
+('MF', 7, 6, 1, 1, 13, 122),
+('MF', 9, 6, 1, 1, 13, 113),
+('MF', 3, 6, 2, 12, 13, 30),
+('MF', 7, 6, 2, 12, 13, 18),
+('MF', 9, 6, 2, 12, 13, 18),
+('MF', 3, 5, 1, 21, 32, 159),
+('MF', 7, 5, 1, 21, 32, 135),
+('MF', 9, 5, 1, 21, 32, 126),
+('MF', 3, 23, 5, 1, 20, 1),
+('MF', 3, 23, 5, 26, 27, 21),
+('MF', 3, 23, 6, 1, 12, 1),
+('MF', 3, 42, 5, 1, 27, 23),
+('MF', 3, 42, 5, 32, 35, 50),
+('MF', 3, 41, 5, 1, 4, 54),
+('TL', 3, 14, 1, 1, 6, 171),
+('TL', 3, 14, 1, 12, 14, 177),
+('TL', 3, 14, 1, 16, 43, 180),
+('TL', 3, 14, 1, 46, 46, 208),
+('TL', 3, 14, 1, 84, 88, 209),
+('TL', 7, 15, 1, 1, 6, 147),
+('TL', 7, 15, 1, 12, 14, 153),
+('TL', 7, 15, 1, 16, 43, 156),
+('TL', 7, 15, 1, 46, 46, 184),
+('TL', 7, 15, 1, 84, 88, 185),
+('TL', 3, 7, 1, 48, 83, 214),
+('TL', 7, 7, 1, 48, 83, 190),
+('TL', 3, 14, 2, 1, 5, 32),
+('TL', 3, 14, 2, 13, 15, 37),
+('TL', 7, 15, 2, 1, 5, 20),
+('TL', 7, 15, 2, 13, 15, 25),
+('TL', 3, 7, 2, 6, 12, 40),
+('TL', 7, 7, 2, 6, 12, 28),
+('TL', 3, 17, 1, 1, 13, 250),
+('TL', 7, 19, 1, 1, 1, 226),
+('TL', 7, 19, 1, 3, 9, 227),
+('TL', 3, 18, 1, 87, 98, 263),
+('TL', 7, 18, 1, 87, 104, 234),
+('TL', 7, 32, 1, 1, 20, 252),
+('TL', 3, 26, 1, 1, 24, 275),
+('TL', 7, 26, 1, 1, 24, 272),
+('TL', 3, 28, 2, 1, 10, 47),
+('TL', 7, 28, 2, 1, 10, 35),
+('TL', 3, 29, 2, 11, 12, 57),
+('TL', 7, 29, 2, 11, 12, 45),
+('TL', 3, 6, 1, 1, 7, 299),
+('TL', 3, 6, 1, 10, 17, 306),
+('TL', 3, 6, 1, 23, 24, 314),
+('TL', 7, 6, 1, 1, 7, 296),
+('TL', 7, 6, 1, 10, 17, 303),
+('TL', 7, 6, 1, 23, 24, 311),
+('TL', 3, 6, 2, 1, 1, 59),
+('TL', 3, 6, 2, 3, 6, 60),
+('TL', 7, 6, 2, 1, 1, 47),
+('TL', 7, 6, 2, 3, 6, 48),
+('TL', 3, 46, 1, 1, 13, 316),
+('TL', 3, 46, 1, 15, 22, 329),
+('TL', 7, 46, 1, 1, 13, 313),
+('TL', 7, 46, 1, 15, 22, 326),
+('TL', 3, 46, 2, 1, 7, 64),
+('TL', 7, 46, 2, 1, 7, 52),
+('TL', 3, 5, 1, 1, 12, 159),
+('TL', 7, 5, 1, 1, 12, 135),
+('US', 3, 14, 2, 1, 5, 6),
+('US', 3, 2, 2, 1, 5, 11),
+('US', 7, 2, 2, 1, 5, 1),
+('US', 3, 14, 1, 1, 38, 16),
+('US', 7, 15, 1, 1, 17, 6),
+('US', 3, 2, 1, 1, 29, 54),
+('US', 3, 2, 1, 31, 31, 83),
+('US', 7, 2, 1, 1, 29, 23),
+('US', 7, 2, 1, 31, 31, 52)),
+f(layout, aga, SubTag, RefNo, v, v1, a) AS (
+    SELECT * FROM r UNION ALL SELECT layout, aga, SubTag, RefNo, v + 1, v1, a + 1 FROM f WHERE v < v1),
+p(layout, product) AS (VALUES ('MF', 7), ('MF', 8), ('TL', 1), ('TL', 2), ('TL', 4), ('TL', 5),
+    ('US', 3), ('US', 6), ('US', 9))
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, RefNo, SubTag, Address, ViewIndex, on_text, off_text)
+SELECT p.product, f.aga, f.v, f.RefNo, f.SubTag, f.a, f.v,
+       CASE WHEN f.layout = 'US' AND f.RefNo = 2 THEN 'ON' END, CASE WHEN f.layout = 'US' AND f.RefNo = 2 THEN 'OFF' END
+FROM f JOIN p ON p.layout = f.layout
+ORDER BY p.product, f.aga, f.SubTag, f.RefNo, f.a;
 
 -- == uspages seeds ==
 
