@@ -167,9 +167,8 @@ Partial Public Class frmTeleMeter
                 Loop
                 tempstr = Chr(16) & Chr(16)
 
-                ' The first character is dropped. After that, only a reply longer than 18
-                ' characters counts as data; anything shorter is retried.
-                Response = Mid(Response, 2)
+                ' Only a reply longer than 18 characters counts as data; anything shorter is
+                ' retried.
                 If Len(Response) > 18 Then
                     Response = Replace(Response, tempstr, Chr(16))
                     returnValue = frmBSAPMain.MagnifyAddressResponse(Response)

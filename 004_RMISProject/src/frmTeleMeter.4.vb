@@ -209,7 +209,7 @@ Partial Public Class frmTeleMeter
                         Next
                         If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0
                         Prg1.Value = Prg1.Value + 20
-                        frmBSAPMain.SelectData()
+                        frmBSAPMain.SelectData_Tele()
                         If common.connected Then
                             If common.connected Then
                                 If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0

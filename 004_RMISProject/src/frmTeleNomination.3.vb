@@ -325,7 +325,6 @@ Partial Public Class frmTeleNomination
                     ' G_Response from the poll rounds has not been de-stuffed yet, so the collapse
                     ' is repeated here.
                     Response_val = Replace(Response_val, rep, Chr(16))
-                    Response_val = Mid(Response_val, 2)
                     response_1 = frmBSAPMain.MagnifyAddressResponse(Response_val)
                     ' response_1 is a String compared with the number 1, so VB converts it to a
                     ' number. "1" shows the on text and any other number shows the off text. A

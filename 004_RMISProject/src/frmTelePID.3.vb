@@ -120,8 +120,6 @@ Partial Public Class frmTelePID
                 ' Replies of 18 characters or fewer count as a failed read and retry the loop.
                 If Len(Response_value) > 18 Then
                     Response_value = Replace(Response_value, searchstring, Chr(16))
-                    ' The first character is dropped before the reply is decoded.
-                    Response_value = Mid(Response_value, 2)
                     new_value = frmBSAPMain.MagnifyAddressResponse(Response_value)
                     ' Only a decoded value equal to 1 shows the on label; any other value shows
                     ' the off label.
