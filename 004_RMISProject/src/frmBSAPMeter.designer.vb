@@ -1626,7 +1626,7 @@ Partial Class frmBSAPMeter
         Me.G2.Location = New System.Drawing.Point(12, 295)
         Me.Panel6.Location = New System.Drawing.Point(140, 230)
         Me.Panel4.Location = New System.Drawing.Point(140, 270)
-        Me.GroupBox8.Location = New System.Drawing.Point(470, 183)
+        Me.GroupBox8.Location = New System.Drawing.Point(470, 230)
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()
