@@ -632,6 +632,158 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == rocpages seeds ==
+-- ROC point parameters the session pages read and write with opcodes 167/180/181 (frmmain.ReadPoint
+-- reads parameters 0 to count-1, so each point type is numbered without gaps up to the highest
+-- parameter its page uses). Lengths and datatypes follow each page's use of the value: text boxes
+-- of tags and units are AC, values the page reads bit by bit with Mid() are BIN, the radio-button
+-- choices 0/1/2 are UINT8, values shown /20 and written *20 are UINT16 (INT16 for raw A/D
+-- counts), the "..." point pickers (frmTLP) are TLP, the rest FL. Names from the pages' labels.
+-- AI (3), frmAIValue_107 (labels "(n)"; calibration: 17 raw input, 25-29 zero/mid/span values,
+-- 31 set value, 34 calibration mode, 35 calibration type)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 35)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 3, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (15, 16, 34, 35) THEN 1
+            WHEN n.i IN (2, 3, 4, 5, 17, 18, 20, 21, 22, 23, 24) THEN 2 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (15, 16) THEN 'BIN' WHEN n.i IN (34, 35) THEN 'UINT8'
+            WHEN n.i IN (4, 5, 17, 20, 21, 22, 23, 24) THEN 'INT16' WHEN n.i IN (2, 3, 18) THEN 'UINT16'
+            ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Units' WHEN 2 THEN 'Scan Period' WHEN 3 THEN 'Filter'
+                WHEN 4 THEN 'Adjusted A/D 0%' WHEN 5 THEN 'Adjusted A/D 100%' WHEN 6 THEN 'Low Reading EU'
+                WHEN 7 THEN 'High Reading EU' WHEN 8 THEN 'Low Alarm EU' WHEN 9 THEN 'High Alarm EU'
+                WHEN 10 THEN 'Low Low Alarm EU' WHEN 11 THEN 'High High Alarm EU' WHEN 12 THEN 'Rate Alarm EU'
+                WHEN 13 THEN 'Alarm Deadband' WHEN 14 THEN 'Filtered EU' WHEN 15 THEN 'Mode'
+                WHEN 16 THEN 'Alarm Code' WHEN 17 THEN 'Raw A/D Input' WHEN 18 THEN 'Actual Scan'
+                WHEN 19 THEN 'Fault Value EU' WHEN 31 THEN 'Calibration Set Value'
+                WHEN 34 THEN 'Calibration Mode' WHEN 35 THEN 'Calibration Type' ELSE 'Parameter ' || n.i END,
+       'Analog Input'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- PI (5), frmPIValue (labels "(n)"; 2, 3 and 20 radio choices, 4 filter count, 5 scan period /20,
+-- 14 mode and 15 alarm code bits)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 21)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 5, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (2, 3, 4, 14, 15, 20) THEN 1 WHEN n.i = 5 THEN 2 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (14, 15) THEN 'BIN' WHEN n.i IN (2, 3, 4, 20) THEN 'UINT8'
+            WHEN n.i = 5 THEN 'UINT16' WHEN n.i = 16 THEN 'UINT32' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Units' WHEN 4 THEN 'Filter' WHEN 5 THEN 'Scan Period'
+                WHEN 6 THEN 'Conversion' WHEN 7 THEN 'Low Alarm' WHEN 8 THEN 'High Alarm'
+                WHEN 9 THEN 'Low Low Alarm' WHEN 10 THEN 'High High Alarm' WHEN 11 THEN 'Rate Alarm'
+                WHEN 12 THEN 'Alarm Deadband' WHEN 13 THEN 'EU Value' WHEN 14 THEN 'Mode'
+                WHEN 15 THEN 'Alarm Code' WHEN 16 THEN 'Accumulated Value' WHEN 17 THEN 'Current Rate'
+                WHEN 18 THEN 'Today''s Total' WHEN 19 THEN 'Yesterday''s Total' WHEN 21 THEN 'Frequency'
+                ELSE 'Parameter ' || n.i END,
+       'Pulse Input'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- Soft points (17), frmsoftpoint/frmsoftpoint407: 0 tag, 2-21 data
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 21)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 17, n.i, r.ROCTypeId,
+       CASE n.i WHEN 0 THEN 10 WHEN 1 THEN 2 ELSE 4 END,
+       CASE n.i WHEN 0 THEN 'AC' WHEN 1 THEN 'UINT16' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Integer Flag' ELSE 'Data ' || (n.i - 1) END,
+       'Soft Points'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- MVS (40), frmMVS/frmMVS407/frmCalibReport (labels "(n)"): 2, 5, 34, 35, 40, 41, 46, 47 bits,
+-- 1 sensor address, 3 poll mode, 13-27 calibration values, 28/29 calibration command, 30 set
+-- value, 31-33 live readings while calibrating
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 51)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 40, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 2, 3, 5, 28, 29, 34, 35, 40, 41, 46, 47) THEN 1 ELSE 4 END,
+       CASE WHEN n.i = 0 THEN 'AC' WHEN n.i IN (1, 3, 28, 29) THEN 'UINT8'
+            WHEN n.i IN (2, 5, 34, 35, 40, 41, 46, 47) THEN 'BIN' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Sensor Tag' WHEN 1 THEN 'Sensor Address' WHEN 2 THEN 'Options'
+                WHEN 3 THEN 'Poll Mode' WHEN 4 THEN 'Interface Revision' WHEN 5 THEN 'Status'
+                WHEN 7 THEN 'Sensor Voltage' WHEN 8 THEN 'Differential Pressure' WHEN 9 THEN 'Static Pressure'
+                WHEN 10 THEN 'Temperature' WHEN 28 THEN 'Calibration Command' WHEN 29 THEN 'Calibration Step'
+                WHEN 30 THEN 'Calibration Set Value' WHEN 34 THEN 'DP Mode' WHEN 35 THEN 'DP Alarm Code'
+                WHEN 36 THEN 'DP Low Alarm' WHEN 37 THEN 'DP High Alarm' WHEN 38 THEN 'DP Deadband'
+                WHEN 39 THEN 'DP Fault Value' WHEN 40 THEN 'AP Mode' WHEN 41 THEN 'AP Alarm Code'
+                WHEN 42 THEN 'AP Low Alarm' WHEN 43 THEN 'AP High Alarm' WHEN 44 THEN 'AP Deadband'
+                WHEN 45 THEN 'AP Fault Value' WHEN 46 THEN 'PT Mode' WHEN 47 THEN 'PT Alarm Code'
+                WHEN 48 THEN 'PT Low Alarm' WHEN 49 THEN 'PT High Alarm' WHEN 50 THEN 'PT Deadband'
+                WHEN 51 THEN 'PT Fault Value' ELSE 'Parameter ' || n.i END,
+       'MVS'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- Meter run set-up (46), frmMeterSetUp/frmMeterValue103, and its tag, options and 51-53 on
+-- frmMeterValues: 2-4, 54, 86 bits, 9, 12, 46, 57, 58 choices, 47-50 and 59 input points
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 90)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 46, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i = 1 THEN 30 WHEN n.i IN (2, 3, 4, 9, 12, 46, 54, 57, 58, 86) THEN 1
+            WHEN n.i IN (47, 48, 49, 50, 59) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (2, 3, 4, 54, 86) THEN 'BIN'
+            WHEN n.i IN (9, 12, 46, 57, 58) THEN 'UINT8' WHEN n.i IN (47, 48, 49, 50, 59) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Point Description' WHEN 2 THEN 'Calculation Method'
+                WHEN 3 THEN 'Calculation Options' WHEN 4 THEN 'Options' WHEN 47 THEN 'Input Point'
+                WHEN 48 THEN 'Input Point' WHEN 49 THEN 'Input Point' WHEN 50 THEN 'Input Point'
+                WHEN 54 THEN 'Alarm Status' WHEN 59 THEN 'Input Point' ELSE 'Parameter ' || n.i END,
+       'Meter Run'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- Meter run values (47), frmMeterValues: values 0-71
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 71)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 47, n.i, r.ROCTypeId, 4, 'FL', 'Value ' || n.i, 'Meter Run Values'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- PID (48), frmPID: 1 mode bits, 5, 15, 26, 27 points, 30 control type
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 34)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 48, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 30) THEN 1 WHEN n.i IN (5, 15, 26, 27) THEN 3 ELSE 4 END,
+       CASE WHEN n.i = 0 THEN 'AC' WHEN n.i = 1 THEN 'BIN' WHEN n.i = 30 THEN 'UINT8'
+            WHEN n.i IN (5, 15, 26, 27) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Mode' WHEN 5 THEN 'Primary Input Point'
+                WHEN 15 THEN 'Override Input Point' WHEN 26 THEN 'Output Point' WHEN 27 THEN 'DO Close Point'
+                WHEN 30 THEN 'Control Type' ELSE 'Parameter ' || n.i END,
+       'PID'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 PID (6), frmPID407: 1 mode bits, 2 instance, 3/16/25/28 shown /20, 4, 5, 7, 9, 10, 12
+-- points, 8 and 13 "L"/"G"
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 36)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 6, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 2, 8, 13) THEN 1 WHEN n.i IN (3, 16, 25, 28) THEN 2
+            WHEN n.i IN (4, 5, 7, 9, 10, 12) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 8, 13) THEN 'AC' WHEN n.i = 1 THEN 'BIN' WHEN n.i = 2 THEN 'UINT8'
+            WHEN n.i IN (3, 16, 25, 28) THEN 'UINT16' WHEN n.i IN (4, 5, 7, 9, 10, 12) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Mode' WHEN 2 THEN 'Instance' WHEN 3 THEN 'Set Point 1'
+                WHEN 25 THEN 'Set Point 2' WHEN 16 THEN 'Proportional Band' WHEN 28 THEN 'PV Filter'
+                ELSE 'Parameter ' || n.i END,
+       'PID (FB407)'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter run (7), frmMeter407 para_val and frmMeterVal407: 3, 4, 14 bits, 8 shown /20,
+-- 12, 43, 44 choices, 13 the description frmMeterVal407 shows, 46-48 input points
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 53)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 7, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i = 13 THEN 20 WHEN n.i IN (3, 4, 12, 14, 43, 44) THEN 1 WHEN n.i = 8 THEN 2
+            WHEN n.i IN (46, 47, 48) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 13) THEN 'AC' WHEN n.i IN (3, 4, 14) THEN 'BIN' WHEN n.i IN (12, 43, 44) THEN 'UINT8'
+            WHEN n.i = 8 THEN 'UINT16' WHEN n.i IN (46, 47, 48) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 3 THEN 'Calculation Options' WHEN 4 THEN 'Options'
+                WHEN 13 THEN 'Description' WHEN 14 THEN 'Alarm Status' WHEN 21 THEN 'Low Flow Cutoff'
+                WHEN 46 THEN 'Input Point' WHEN 47 THEN 'Input Point' WHEN 48 THEN 'Input Point'
+                ELSE 'Parameter ' || n.i END,
+       'Meter Run Values (FB407)'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter values 1 (10), frmMeter407 meter_para and frmMeterVal407: 1 tag, 2 bits, 5 choice
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 19)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 10, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (2, 5) THEN 1 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i = 2 THEN 'BIN' WHEN n.i = 5 THEN 'UINT8' ELSE 'FL' END,
+       CASE n.i WHEN 1 THEN 'Point Tag' WHEN 2 THEN 'Calculation Method' ELSE 'Value ' || n.i END,
+       'Meter Values 1'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter values 2 (42), frmMeterVal407: values 1-27
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 27)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 42, n.i, r.ROCTypeId, 4, 'FL', 'Value ' || n.i, 'Meter Values 2'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- Clock (12) parameter 10, the daylight saving flag frmClock shows (R10_0/R10_1)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 12, 10, ROCTypeId, 1, 'UINT8', 'Daylight Saving', 'Clock' FROM tRocTypes;
 
 
 COMMIT;
