@@ -15,6 +15,7 @@ Public Class Definitions
     Private rocTypeId As Object
     Private opTable As String
     Private opCodeColumn As String
+    Private opTypeColumn As String
 
     Public Sub New(ByVal dbPath As String, ByVal product As String)
         con = New SqliteConnection("Data Source=" & dbPath & ";Read Only=True")
@@ -33,6 +34,7 @@ Public Class Definitions
                 opTable = t
                 For Each c As String In Columns(t)
                     If c.ToLowerInvariant() = "opcode" Or c.ToLowerInvariant() = "fk_opcode" Then opCodeColumn = c
+                    If c.ToLowerInvariant().Contains("roctype") Then opTypeColumn = c
                 Next
             End If
         Next
@@ -59,6 +61,11 @@ Public Class Definitions
         If opCodeColumn IsNot Nothing Then
             sql &= " WHERE " & opCodeColumn & " = @p0"
             args.Add(opcode)
+            ' One set of fields per ROC type: this product's.
+            If opTypeColumn IsNot Nothing And rocTypeId IsNot Nothing Then
+                sql &= " AND " & opTypeColumn & " = @p1"
+                args.Add(rocTypeId)
+            End If
         End If
         Return Read(sql & " ORDER BY parameter_no", args.ToArray())
     End Function

@@ -138,7 +138,7 @@ Public Class Store
                 Case 4 : Return CStr(c.Month)
                 Case 5 : Return CStr(c.Year Mod 100)
                 Case 6 : Return CStr((c.Year Mod 100) Mod 4)
-                Case 7 : Return CStr(CInt(c.DayOfWeek))
+                Case 7 : Return CStr(CInt(c.DayOfWeek) + 1) ' 1 = Sunday, as frmClock reads it
                 Case 8, 9 : Return CStr(c.Year \ 100)
             End Select
         End If
