@@ -245,7 +245,7 @@ Partial Class frmPIValue
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(270, 284)
+        Me.Label12.Location = New System.Drawing.Point(282, 226)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(60, 20)
         Me.Label12.TabIndex = 4

@@ -533,7 +533,6 @@ Public Class frmmain
                     Put167(k, Asc(Mid(full_response, 2, 1)), vals)
                 End If
             Case 180
-                DilConnection.MagnifyResponse(Res)
                 Put180(Res)
             Case 120
                 vals = obj.MagnifyArchiveResponse(Res, GetOpParaLength(120))
