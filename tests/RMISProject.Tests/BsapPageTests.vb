@@ -6,7 +6,7 @@ Imports System.Reflection
 ' of SubTag s the value s.n (14.003) and switch on/off points on at odd fields.
 Public Class BsapPageTests
 
-    ''' <summary>A stand-in data file as a MicroFlow or US unit answers it (no leading byte).</summary>
+    ''' <summary>A stand-in data file as a MicroFlow unit answers it (no leading byte).</summary>
     Private Shared Function AsMicroflow(ByVal name As String) As String
         Dim file As String = Path.Combine(Path.GetTempPath(), "bsappages-" & name)
         IO.File.WriteAllText(file, IO.File.ReadAllText(StubFile("BsapDevice", name)).Replace("microflow|no", "microflow|yes"))

@@ -70,18 +70,20 @@ Public Class BsapSessionTests
             Assert.NotNull(Find(top.Nodes(1).Nodes, "Error Curve"))
             Assert.NotNull(Find(top.Nodes(0).Nodes, "Daily Archive"))
 
-            ' A stream shows its monitor panel, filled from list 11 (stream 1) or 21 (stream 2).
+            ' A stream shows its monitor panel, filled from list 11 (stream 1) or 21 (stream 2): the
+            ' meter (SubTag 14/15), totalizer (18) and clock (5) fields of the Tele pages. The clock
+            ' is read last and its Tele fields are 1-12, so T3 shows the RTU's day.
             session.trvNode.SelectedNode = top.Nodes(0)
             Assert.True(session.Panel2.Visible)
-            Assert.Equal("45.25", session.T3.Text)
-            Assert.Equal("INH2O", session.L3.Text.Trim())
-            Assert.Equal("352.5", session.T1.Text)
-            Assert.Equal("1250.75", session.T5.Text)
+            Assert.Equal("2", session.T3.Text)
+            Assert.Equal("14.017", session.T17.Text)
+            Assert.Equal("18.088", session.T88.Text)
+            Assert.Equal("MCF", session.L88.Text.Trim())
             ' Stream 1's refresh may still be due: the panel shows stream 2 by the next refresh.
             session.trvNode.SelectedNode = top.Nodes(1)
-            Assert.True(PumpUntil(Function() session.T3.Text = "215.4", 10000))
+            Assert.True(PumpUntil(Function() session.T17.Text = "15.017", 10000))
             Assert.Equal("Frequency", session.lblDP.Text)
-            Assert.Equal("1000", session.T100.Text)
+            Assert.Equal("18.1", session.T100.Text)
 
             ' Signal Search opens in the session's panel and reads a signal by its name.
             session.trvNode.SelectedNode = Find(top.Nodes, "Signal Search")

@@ -629,18 +629,13 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == bsapmain seeds ==
--- Stream monitor parameters (frmBSAPMain.MonitorData: MeterVal's SubTag 14 for AGA-3, 15 for AGA-7,
--- RefNo 1; frmusBSAPMain.MonitorData: SummaryVal's SubTag 37, RefNo 1), read from List1 of the
--- stream (tStream: list 11 for stream 1, 21 for stream 2). Address is the position in that list,
--- ViewIndex the monitor box T<n> (and para_val(n)) the value goes to: AGA-3 DP Live is T3, AGA-7
--- frequency para_val(15); US DP / frequency T3. For the two products the stand-in's example
--- units report: MRK with two streams (5) and RAS (6).
+-- Stream monitor parameters of a US unit (frmusBSAPMain.MonitorData: SummaryVal's SubTag 37,
+-- RefNo 1), read from List1 of the stream (tStream: list 11 for stream 1, 21 for stream 2).
+-- Address is the position in that list, ViewIndex the monitor box T<n> the value goes to (DP or
+-- frequency T3). For the US product the stand-in's example unit reports: RAS (6). The non-US
+-- monitor (frmBSAPMain.MonitorData) reads the meter, totalizer and clock rows of the pages
+-- (SubTag 14/15, 18, 5; "bsappages seeds"): it has no rows of its own.
 INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, Tag, RefNo, SubTag, Address, ViewIndex) VALUES
-(5, 3, 1, 1, 1, 14, 1, 3), (5, 3, 2, 1, 1, 14, 2, 1), (5, 3, 3, 1, 1, 14, 3, 2),
-(5, 3, 4, 1, 1, 14, 4, 5), (5, 3, 5, 1, 1, 14, 5, 9), (5, 3, 6, 1, 1, 14, 6, 17),
-(5, 3, 7, 1, 1, 14, 7, 7),
-(5, 7, 1, 1, 1, 15, 1, 15), (5, 7, 2, 1, 1, 15, 2, 1), (5, 7, 3, 1, 1, 15, 3, 2),
-(5, 7, 4, 1, 1, 15, 4, 100), (5, 7, 5, 1, 1, 15, 5, 5),
 (6, 3, 1, 1, 1, 37, 1, 3), (6, 3, 2, 1, 1, 37, 2, 2), (6, 3, 3, 1, 1, 37, 3, 4),
 (6, 3, 4, 1, 1, 37, 4, 8),
 (6, 7, 1, 1, 1, 37, 1, 3), (6, 7, 2, 1, 1, 37, 2, 2), (6, 7, 3, 1, 1, 37, 3, 4),
