@@ -38,9 +38,23 @@ Public Module TestSupport
 
     ''' <summary>
     ''' A new Database/RMIS.db beside the program (the AppDomain base folder, where BaseDataLayer looks) made from RMIS.sql,
-    ''' cleared messages, and the message box watcher running on this thread.
+    ''' the settings read from it, cleared messages, no window left in the main window, and the
+    ''' message box watcher running on this thread.
     ''' </summary>
     Public Sub Reset()
+        If watcher Is Nothing Then
+            watcher = New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler watcher.Tick, AddressOf CloseMessageBoxes
+            watcher.Start()
+        End If
+        ' Windows an earlier test left in the main window are closed first, declining to save.
+        Answer = DialogResult.No
+        For Each child As Form In Forms.RMISMain.MdiChildren
+            Try
+                child.Close()
+            Catch ex As Exception
+            End Try
+        Next
         Dim dbDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database")
         Directory.CreateDirectory(dbDir)
         Dim target As String = Path.Combine(dbDir, "RMIS.db")
@@ -54,13 +68,9 @@ Public Module TestSupport
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New InvalidOperationException("RMIS.sql did not load")
         End Using
+        RMISProject.common.getConfig()
         Messages.Clear()
         Answer = DialogResult.Yes
-        If watcher Is Nothing Then
-            watcher = New System.Windows.Forms.Timer With {.Interval = 50}
-            AddHandler watcher.Tick, AddressOf CloseMessageBoxes
-            watcher.Start()
-        End If
     End Sub
 
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
