@@ -387,18 +387,20 @@ INSERT INTO tSavedQuery (name, sql) VALUES
 -- (no caller) the node's history point definitions (point type 8)
 ('qGetHistoryPoints',
  'SELECT * FROM tROCNodePointPara WHERE fk_node_id = ? AND pointtype = 8 ORDER BY logicnumber, srno'),
--- (no caller) column headers of saved history: (NodeId, HistoryTypeId, StreamNo)
+-- frmViewHistory.CollectData: (NodeId, StreamNo, HistoryTypeId) -> ColumnID, ColumnName
 ('qColumnHeader',
- 'SELECT * FROM tROCColumnHeader WHERE NodeID = ? AND HistoryTypeID = ? AND StreamNo = ? ORDER BY ColumnID'),
--- (no caller) saved history: (NodeId, HistoryTypeId, StreamNo) -> time1, ColumnName, value1
+ 'SELECT * FROM tROCColumnHeader WHERE NodeID = ? AND StreamNo = ? AND HistoryTypeID = ? ORDER BY ColumnID'),
+-- frmViewHistory.CollectData: (NodeId, StreamNo, HistoryTypeId, from, to as yyyy-MM-dd HH:mm:ss)
+-- -> Time1, ColumnID, Value1 in time order
 ('qHistoricalData',
- 'SELECT t.Time1 AS time1, c.ColumnName, d.Value1 AS value1, t.TimeStampID, c.ColumnID FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND t.StreamNo = ? ORDER BY t.Time1, c.ColumnID'),
--- (no caller) one saved column for a graph: (NodeId, HistoryTypeId, ColumnName) -> time1, value1
+ 'SELECT t.Time1 AS Time1, c.ColumnName, d.Value1 AS Value1, t.TimeStampID, c.ColumnID FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND t.Time1 BETWEEN ? AND ? ORDER BY t.Time1, c.ColumnID'),
+-- frmGraph.fillGraph, frmBarGraph.fillGraph: (NodeId, StreamNo, HistoryTypeId, ColumnName, from,
+-- to) -> time1, value1 of that column in time order
 ('qGraphData',
- 'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? ORDER BY t.Time1'),
--- (no caller) the highest saved value of that column: (NodeId, HistoryTypeId, ColumnName)
+ 'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ? ORDER BY t.Time1'),
+-- the same parameters -> MaxData, the number of those values (the graphs' scroll range)
 ('qGraphMaxData',
- 'SELECT MAX(d.Value1) AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.HistoryTypeID = ? AND c.ColumnName = ?'),
+ 'SELECT COUNT(*) AS MaxData FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ?'),
 -- frmBsapArchive, frmusbsapArchive: (nodeId, StreamNo, HistoryTypeId) -> MaxTime (a date; no row
 -- when nothing is saved)
 ('qMaxTime',
@@ -469,11 +471,12 @@ INSERT INTO tBristolTypes (BristolTypeID, description) VALUES
 
 -- Bristol products: one per type and code version (frmNodeConfiguration: "Old" version with one
 -- stream = 1, more streams = 2, "New" = 3; DilConnection: 3 when the project name holds "RAS").
--- description is the first three characters of the RTU's project name (PRJ NAME / US PRJ NAME)
--- that qBristolProduct_Bristoltype matches; pk_bristolTypeId is the BristolType of the BSAP pages.
+-- description is the product code in the RTU's project name (PRJ NAME characters 1-3, US PRJ NAME
+-- characters 5-7) that qBristolProduct_Bristoltype matches (TeleFlow: MRK and RAS, GetRTUVar's "Mark"
+-- and "RAS" types); pk_bristolTypeId is the BristolType of the BSAP pages.
 INSERT INTO tBristolProduct (pk_bristolTypeId, name, codeversion, description) VALUES
 (1, 1, 1, 'TCR'), (2, 1, 2, 'TCR'), (3, 1, 3, 'TCR'),
-(4, 2, 1, 'TFL'), (5, 2, 2, 'TFL'), (6, 2, 3, 'TFL'),
+(4, 2, 1, 'MRK'), (5, 2, 2, 'MRK'), (6, 2, 3, 'RAS'),
 (7, 3, 1, 'MFL'), (8, 3, 2, 'MFL'), (9, 3, 3, 'MFL');
 
 -- ROC types (DilConnection/frmNodeDirectory.4: model codes 107, 101/103, 500 (FB503/FB504 by
@@ -483,35 +486,38 @@ INSERT INTO tRocTypes (ROCTypeId, ROCDescription) VALUES
 (10, 'FB107'), (11, 'FB103'), (12, 'FB104'), (13, 'FB503'), (14, 'FB504'), (15, 'FB407');
 
 -- Common settings (common.getConfig's defaults when no row exists: logging on, precision 4;
--- special lists off until frmCommonSettings turns them on)
-INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 0);
+-- special lists on: frmCommonSettings keeps their check box hidden, so the flag comes from here)
+INSERT INTO tlog_gen (Pk, log_gen, prec, specLst) VALUES (1, 1, 4, 1);
 
 -- Number of special lists (frmList: "With max_list 5 and 5 lists, Add is disabled")
 INSERT INTO tmaxSpecialList (pk_max, max_list) VALUES (1, 5);
 
 -- BSAP unit codes (frmUMeter, frmUMeterAga7, frmUIO, frmusBSAPMain.6 look up Name by Abbrev and the
--- code the RTU returns as srno); plain names, code 0 first
+-- code the RTU returns as srno); plain names, code 0 first; Flow and Accum names hold a "/"
+-- (frmusBSAPMain.6 shows the part before it as the volume unit), and it joins the Erate name with
+-- "/" and the Time name
 INSERT INTO tBsapUnits (Abbrev, srno, Name) VALUES
 ('Length', 0, 'inch'), ('Length', 1, 'mm'),
 ('Pressure', 0, 'psi'), ('Pressure', 1, 'kPa'), ('Pressure', 2, 'bar'), ('Pressure', 3, 'inH2O'),
 ('Temp', 0, 'degF'), ('Temp', 1, 'degC'),
 ('Visc', 0, 'cP'), ('Visc', 1, 'lb/ft-s'),
 ('Energy', 0, 'BTU'), ('Energy', 1, 'MJ'),
-('Flow', 0, 'ft3'), ('Flow', 1, 'm3'),
-('Erate', 0, 'BTU/h'), ('Erate', 1, 'MJ/h'),
+('Flow', 0, 'ft3/h'), ('Flow', 1, 'm3/h'),
+('Erate', 0, 'BTU'), ('Erate', 1, 'MJ'),
 ('Time', 0, 'hour'), ('Time', 1, 'day'),
-('Accum', 0, 'ft3'), ('Accum', 1, 'm3');
+('Accum', 0, 'ft3/d'), ('Accum', 1, 'm3/d');
 
 -- Bristol signals read at connect time (DilConnection.GetRTUVar, frmNodeDirectory.3, frmBSAPMain,
 -- frmusBSAPMain, frmTime, frmTeleclock, frmBSAPSMS select DTSpecial rows by these Desc values;
--- Special_id is the DTSpecial row, signal_name the RTU signal read by name)
+-- Special_id is the DTSpecial row, signal_name the RTU signal read by name, a global variable
+-- named @GV.<name> as Form4 reads @GV.ESV2_TRAVELTIME)
 INSERT INTO tBristolSignal (Special_id, signal_desc, signal_name) VALUES
-(1, 'AGA STR1', 'STR1.AGA.TYPE'), (2, 'AGA STR2', 'STR2.AGA.TYPE'),
-(3, 'AGA STR3', 'STR3.AGA.TYPE'), (4, 'AGA STR4', 'STR4.AGA.TYPE'),
-(5, 'US AGA STR1', 'US1.AGA.TYPE'), (6, 'US AGA STR2', 'US2.AGA.TYPE'),
-(7, 'US AGA STR3', 'US3.AGA.TYPE'), (8, 'US AGA STR4', 'US4.AGA.TYPE'),
-(9, 'PRJ NAME', 'PRJ.NAME'), (10, 'US PRJ NAME', 'US.PRJ.NAME'),
-(11, 'TIME', 'SYS.TIME'), (12, 'TeleTime', 'TELE.TIME'), (13, 'SMS Alert', 'SMS.ALERT');
+(1, 'AGA STR1', '@GV.AGA_STR1'), (2, 'AGA STR2', '@GV.AGA_STR2'),
+(3, 'AGA STR3', '@GV.AGA_STR3'), (4, 'AGA STR4', '@GV.AGA_STR4'),
+(5, 'US AGA STR1', '@GV.US_AGA_STR1'), (6, 'US AGA STR2', '@GV.US_AGA_STR2'),
+(7, 'US AGA STR3', '@GV.US_AGA_STR3'), (8, 'US AGA STR4', '@GV.US_AGA_STR4'),
+(9, 'PRJ NAME', '@GV.PRJ_NAME'), (10, 'US PRJ NAME', '@GV.US_PRJ_NAME'),
+(11, 'TIME', '@GV.TIME'), (12, 'TeleTime', '@GV.TELE_TIME'), (13, 'SMS Alert', '@GV.SMS_ALERT');
 
 -- Stream lists (frmBSAPMain.getListNo and the BSAP pages read List1..List6 by product, stream and
 -- aga; list 3 falls back to 125 when 0): plain numbering, list n of stream s is s*10+n, for every
@@ -623,10 +629,185 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 
 
 -- == bsapmain seeds ==
+-- Stream monitor parameters of a US unit (frmusBSAPMain.MonitorData: SummaryVal's SubTag 37,
+-- RefNo 1), read from List1 of the stream (tStream: list 11 for stream 1, 21 for stream 2).
+-- Address is the position in that list, ViewIndex the monitor box T<n> the value goes to (DP or
+-- frequency T3). For the US product the stand-in's example unit reports: RAS (6). The non-US
+-- monitor (frmBSAPMain.MonitorData) reads the meter, totalizer and clock rows of the pages
+-- (SubTag 14/15, 18, 5; "bsappages seeds"): it has no rows of its own.
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, Tag, RefNo, SubTag, Address, ViewIndex) VALUES
+(6, 3, 1, 1, 1, 37, 1, 3), (6, 3, 2, 1, 1, 37, 2, 2), (6, 3, 3, 1, 1, 37, 3, 4),
+(6, 3, 4, 1, 1, 37, 4, 8),
+(6, 7, 1, 1, 1, 37, 1, 3), (6, 7, 2, 1, 1, 37, 2, 2), (6, 7, 3, 1, 1, 37, 3, 4),
+(6, 7, 4, 1, 1, 37, 4, 8);
 
 
 -- == bsappages seeds ==
-
+-- BSAP pages (frmBSAPMain.SelectData/SelectData_Tele, frmusBSAPMain.SelectData and the pages they
+-- host): tAGAParameter rows, one per field a page shows. ViewIndex is the index the page reads
+-- (the number in its control names: T12 reads para_val(12), B5 bool_val(5)); Address is the
+-- field's place in the stream's list (tStream: List1 for RefNo 1, List2 for the on/off points of
+-- RefNo 2, stream 1's List5/List6 for RefNo 5/6); parameter repeats ViewIndex. The loaders read
+-- one SubTag's rows in address order and take the first and last as the range to read, so the
+-- addresses of one SubTag and RefNo follow each other. SubTags are the numbers the loaders pass:
+-- meter 14/15/16 (AGA-3/7/9, MeterVal's tag_no), 22 (ISO, read again after Apply), 7 (alarms),
+-- 13 (GC), 17 constants, 19 keypad, 18 totalizer, 32 error curve, 39 AGA-10, 26/27 AI/AO slots,
+-- 28/29 DI/DO slots, 6 PID, 46 nomination, 5 clock, 23 I/O selection, 42 live I/O, 41 stream
+-- selection; on a US unit 14/15 flow calculation and 2 I/O configuration. The layouts differ by
+-- product: MF (MicroFlow products 7, 8: frmBSAPMeter, frmKeyPad, frmIOSlot, frmBsapPID, frmTime
+-- ...), TL (TeleCorrector/TeleFlow 1, 2, 4, 5: frmTeleMeter, frmTeleIO, frmTelePID, frmTeleclock
+-- ...), US (the "RAS" products of code version 3: 3, 6, 9: frmUMeter, frmUMeterAga7, frmUIO).
+-- A US unit's on/off points take their captions from the row (on_text, off_text), the others
+-- from the RTU. Each row of r below: layout, aga, SubTag, RefNo, first and last ViewIndex, first Address.
+-- The clock's fields (frmTime 21-32, frmTeleclock 1-12: year, month, day, hour, minute, second to
+-- set, then the same of the RTU's clock) are the same addresses in both layouts. The stand-in's
+-- lists (stubs/BsapDevice/bristol.txt, bristol-us.txt, "bsappages data") hold these addresses.
+WITH RECURSIVE
+r(layout, aga, SubTag, RefNo, v, v1, a) AS (VALUES
+('MF', 3, 14, 1, 1, 9, 1),
+('MF', 3, 14, 1, 12, 17, 10),
+('MF', 3, 14, 1, 20, 20, 16),
+('MF', 3, 14, 1, 25, 27, 17),
+('MF', 7, 15, 1, 1, 9, 1),
+('MF', 7, 15, 1, 12, 17, 10),
+('MF', 7, 15, 1, 20, 20, 16),
+('MF', 7, 15, 1, 25, 27, 17),
+('MF', 9, 16, 1, 1, 9, 1),
+('MF', 9, 16, 1, 12, 17, 10),
+('MF', 9, 16, 1, 20, 20, 16),
+('MF', 9, 16, 1, 25, 27, 17),
+('MF', 3, 22, 1, 10, 11, 20),
+('MF', 3, 22, 1, 18, 18, 22),
+('MF', 7, 22, 1, 10, 11, 20),
+('MF', 7, 22, 1, 18, 18, 22),
+('MF', 9, 22, 1, 10, 11, 20),
+('MF', 9, 22, 1, 18, 18, 22),
+('MF', 3, 7, 1, 34, 63, 23),
+('MF', 7, 7, 1, 34, 63, 23),
+('MF', 9, 7, 1, 34, 63, 23),
+('MF', 3, 13, 1, 65, 86, 53),
+('MF', 7, 13, 1, 65, 86, 53),
+('MF', 9, 13, 1, 65, 86, 53),
+('MF', 3, 14, 2, 1, 6, 1),
+('MF', 3, 14, 2, 9, 9, 7),
+('MF', 7, 15, 2, 1, 6, 1),
+('MF', 7, 15, 2, 9, 9, 7),
+('MF', 9, 16, 2, 1, 6, 1),
+('MF', 9, 16, 2, 9, 9, 7),
+('MF', 3, 22, 2, 7, 8, 8),
+('MF', 3, 22, 2, 10, 10, 10),
+('MF', 3, 22, 2, 29, 30, 11),
+('MF', 7, 22, 2, 7, 8, 8),
+('MF', 7, 22, 2, 10, 10, 10),
+('MF', 7, 22, 2, 29, 30, 11),
+('MF', 9, 22, 2, 7, 8, 8),
+('MF', 9, 22, 2, 10, 10, 10),
+('MF', 9, 22, 2, 29, 30, 11),
+('MF', 3, 7, 2, 14, 18, 13),
+('MF', 7, 7, 2, 14, 18, 13),
+('MF', 9, 7, 2, 14, 18, 13),
+('MF', 3, 17, 1, 1, 13, 75),
+('MF', 3, 19, 1, 1, 12, 88),
+('MF', 7, 19, 1, 1, 9, 75),
+('MF', 9, 19, 1, 1, 9, 75),
+('MF', 3, 18, 1, 87, 98, 100),
+('MF', 7, 18, 1, 87, 104, 84),
+('MF', 9, 18, 1, 87, 104, 84),
+('MF', 7, 32, 1, 1, 20, 102),
+('MF', 9, 39, 1, 1, 11, 102),
+('MF', 3, 26, 1, 1, 17, 112),
+('MF', 7, 26, 1, 1, 17, 112),
+('MF', 9, 26, 1, 1, 17, 112),
+('MF', 3, 27, 1, 1, 17, 129),
+('MF', 7, 27, 1, 1, 17, 129),
+('MF', 9, 27, 1, 1, 17, 129),
+('MF', 3, 28, 2, 19, 24, 18),
+('MF', 7, 28, 2, 19, 24, 18),
+('MF', 9, 28, 2, 19, 24, 18),
+('MF', 3, 29, 2, 25, 28, 24),
+('MF', 7, 29, 2, 25, 26, 24),
+('MF', 9, 29, 2, 25, 28, 24),
+('MF', 3, 6, 1, 1, 13, 146),
+('MF', 7, 6, 1, 1, 13, 122),
+('MF', 9, 6, 1, 1, 13, 113),
+('MF', 3, 6, 2, 12, 13, 28),
+('MF', 7, 6, 2, 12, 13, 18),
+('MF', 9, 6, 2, 12, 13, 18),
+('MF', 3, 5, 1, 21, 32, 159),
+('MF', 7, 5, 1, 21, 32, 135),
+('MF', 9, 5, 1, 21, 32, 126),
+('MF', 3, 23, 5, 1, 20, 1),
+('MF', 3, 23, 5, 26, 27, 21),
+('MF', 3, 23, 6, 1, 12, 1),
+('MF', 3, 42, 5, 1, 27, 23),
+('MF', 3, 42, 5, 32, 35, 50),
+('MF', 3, 41, 5, 1, 4, 54),
+('TL', 3, 14, 1, 1, 6, 171),
+('TL', 3, 14, 1, 12, 14, 177),
+('TL', 3, 14, 1, 16, 43, 180),
+('TL', 3, 14, 1, 46, 46, 208),
+('TL', 3, 14, 1, 84, 88, 209),
+('TL', 7, 15, 1, 1, 6, 147),
+('TL', 7, 15, 1, 12, 14, 153),
+('TL', 7, 15, 1, 16, 43, 156),
+('TL', 7, 15, 1, 46, 46, 184),
+('TL', 7, 15, 1, 84, 88, 185),
+('TL', 3, 7, 1, 48, 83, 214),
+('TL', 7, 7, 1, 48, 83, 190),
+('TL', 3, 14, 2, 1, 5, 30),
+('TL', 3, 14, 2, 13, 15, 35),
+('TL', 7, 15, 2, 1, 5, 20),
+('TL', 7, 15, 2, 13, 15, 25),
+('TL', 3, 7, 2, 6, 12, 38),
+('TL', 7, 7, 2, 6, 12, 28),
+('TL', 3, 17, 1, 1, 13, 250),
+('TL', 7, 19, 1, 1, 1, 226),
+('TL', 7, 19, 1, 3, 9, 227),
+('TL', 3, 18, 1, 87, 98, 263),
+('TL', 7, 18, 1, 87, 104, 234),
+('TL', 7, 32, 1, 1, 20, 252),
+('TL', 3, 26, 1, 1, 24, 275),
+('TL', 7, 26, 1, 1, 24, 272),
+('TL', 3, 28, 2, 1, 10, 45),
+('TL', 7, 28, 2, 1, 10, 35),
+('TL', 3, 29, 2, 11, 12, 55),
+('TL', 7, 29, 2, 11, 12, 45),
+('TL', 3, 6, 1, 1, 7, 299),
+('TL', 3, 6, 1, 10, 17, 306),
+('TL', 3, 6, 1, 23, 24, 314),
+('TL', 7, 6, 1, 1, 7, 296),
+('TL', 7, 6, 1, 10, 17, 303),
+('TL', 7, 6, 1, 23, 24, 311),
+('TL', 3, 6, 2, 1, 1, 57),
+('TL', 3, 6, 2, 3, 6, 58),
+('TL', 7, 6, 2, 1, 1, 47),
+('TL', 7, 6, 2, 3, 6, 48),
+('TL', 3, 46, 1, 1, 13, 316),
+('TL', 3, 46, 1, 15, 22, 329),
+('TL', 7, 46, 1, 1, 13, 313),
+('TL', 7, 46, 1, 15, 22, 326),
+('TL', 3, 46, 2, 1, 7, 62),
+('TL', 7, 46, 2, 1, 7, 52),
+('TL', 3, 5, 1, 1, 12, 159),
+('TL', 7, 5, 1, 1, 12, 135),
+('US', 3, 14, 2, 1, 5, 6),
+('US', 3, 2, 2, 1, 5, 11),
+('US', 7, 2, 2, 1, 5, 1),
+('US', 3, 14, 1, 1, 38, 16),
+('US', 7, 15, 1, 1, 17, 6),
+('US', 3, 2, 1, 1, 29, 54),
+('US', 3, 2, 1, 31, 31, 83),
+('US', 7, 2, 1, 1, 29, 23),
+('US', 7, 2, 1, 31, 31, 52)),
+f(layout, aga, SubTag, RefNo, v, v1, a) AS (
+    SELECT * FROM r UNION ALL SELECT layout, aga, SubTag, RefNo, v + 1, v1, a + 1 FROM f WHERE v < v1),
+p(layout, product) AS (VALUES ('MF', 7), ('MF', 8), ('TL', 1), ('TL', 2), ('TL', 4), ('TL', 5),
+    ('US', 3), ('US', 6), ('US', 9))
+INSERT INTO tAGAParameter (fk_bristolTypeId, aga, parameter, RefNo, SubTag, Address, ViewIndex, on_text, off_text)
+SELECT p.product, f.aga, f.v, f.RefNo, f.SubTag, f.a, f.v,
+       CASE WHEN f.layout = 'US' AND f.RefNo = 2 THEN 'ON' END, CASE WHEN f.layout = 'US' AND f.RefNo = 2 THEN 'OFF' END
+FROM f JOIN p ON p.layout = f.layout
+ORDER BY p.product, f.aga, f.SubTag, f.RefNo, f.a;
 
 -- == uspages seeds ==
 -- US pages (frmusBSAPMain.SelectData, the Meter pages of a stream on the US products, code version
@@ -659,9 +840,223 @@ WHERE p.codeversion <> 3 AND n.i <= r.last ORDER BY p.pk_bristolTypeId, r.RefNo,
 
 
 -- == rocmain seeds ==
+-- History points (frmmain.HistorySetup reads every parameter of point types 8 and 86 into
+-- tROCNodePointPara; frmROCArchiveType.LoadPoints takes them in groups of four ordered by srno:
+-- +1 the logged point as a TLP "type,logic,parameter", +2 the archive type (findArchiveType: 64-66
+-- FST, 128 Avg, 129 accumulate with averaging type 10-13, 130 current value, 134 total), +3 the
+-- averaging type; point type 86 leaves out its parameters 0 and 1)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT p.pt, p.parameter, r.ROCTypeId, p.length, p.datatype, p.name, p.description
+FROM tRocTypes r,
+     (SELECT 8 AS pt, 0 AS parameter, 10 AS length, 'AC' AS datatype, 'Point Tag' AS name, 'History' AS description
+      UNION ALL SELECT 8, 1, 3, 'TLP', 'History Log Point', 'History'
+      UNION ALL SELECT 8, 2, 1, 'UINT8', 'Archive Type', 'History'
+      UNION ALL SELECT 8, 3, 1, 'UINT8', 'Averaging Type', 'History'
+      UNION ALL SELECT 86, 0, 1, 'UINT8', 'Extended Points', 'Extended History'
+      UNION ALL SELECT 86, 1, 1, 'UINT8', 'Sample Interval', 'Extended History'
+      UNION ALL SELECT 86, 2, 10, 'AC', 'Point Tag', 'Extended History'
+      UNION ALL SELECT 86, 3, 3, 'TLP', 'History Log Point', 'Extended History'
+      UNION ALL SELECT 86, 4, 1, 'UINT8', 'Archive Type', 'Extended History'
+      UNION ALL SELECT 86, 5, 1, 'UINT8', 'Averaging Type', 'Extended History') p
+ORDER BY r.ROCTypeId, p.pt, p.parameter;
+
+-- Opcode replies decoded field by field through q_op_paralengh (frmmain routes them to
+-- frmROCArchive.archive_val): 126 minute history (fillMinutelyGrid: 0 history point, 1 current
+-- minute, 2-61 the values of minutes 0-59); 105 min/max (fillMinMaxGrid: 0 history point, 1
+-- archive type, 2-4 the logged point type, logic number, parameter, 5 current value, 6/7 today's
+-- min/max since the contract hour, 8-12 and 13-17 their times (second, minute, hour, day, month),
+-- 18/19 yesterday's min/max, 20-24 and 25-29 their times, 30 the last period's value); 165 (FB407
+-- history configuration, frmROCArchiveType reads DtHistory as pairs: archive type, logged point)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 61)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 126, n.i, CASE WHEN n.i < 2 THEN 1 ELSE 4 END,
+       CASE WHEN n.i < 2 THEN 'INT8' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'History Point' WHEN 1 THEN 'Current Minute' ELSE 'Minute ' || (n.i - 2) END
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 30)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT r.ROCTypeId, 105, n.i, CASE WHEN n.i IN (5, 6, 7, 18, 19, 30) THEN 4 ELSE 1 END,
+       CASE WHEN n.i IN (5, 6, 7, 18, 19, 30) THEN 'FL' ELSE 'INT8' END,
+       CASE n.i WHEN 0 THEN 'History Point' WHEN 1 THEN 'Archive Type' WHEN 2 THEN 'Point Type'
+                WHEN 3 THEN 'Logic Number' WHEN 4 THEN 'Parameter' WHEN 5 THEN 'Current Value'
+                WHEN 6 THEN 'Minimum Today' WHEN 7 THEN 'Maximum Today' WHEN 18 THEN 'Minimum Yesterday'
+                WHEN 19 THEN 'Maximum Yesterday' WHEN 30 THEN 'Last Period Value' ELSE 'Time ' || n.i END
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 31)
+INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
+SELECT 15, 165, n.i, CASE n.i % 2 WHEN 0 THEN 1 ELSE 3 END, CASE n.i % 2 WHEN 0 THEN 'INT8' ELSE 'TLP' END,
+       CASE n.i % 2 WHEN 0 THEN 'Archive Type ' ELSE 'History Log Point ' END || (n.i / 2 + 1)
+FROM n ORDER BY n.i;
+
+-- Event record fields (q_EventFormat; ROC.MagnifyOpcode122Data reads a point type byte, then the
+-- rows of that point type; frmROCEvents.fillDataGrid takes 14 values a record: +1 parameter,
+-- +2-+7 second, minute, hour, day, month, year, +8 logic number, +9 the ID (operator), +10/+11 old
+-- and new value, typed by the parameter for format 2 (a parameter change), 22 bytes in all);
+-- point type 0 is an empty log slot (format 5, nothing shown)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 12)
+INSERT INTO tROCEventFormat (pointtype, srno, datalen, datatype, format)
+SELECT t.pointtype, n.i,
+       CASE n.i WHEN 8 THEN 3 WHEN 9 THEN 4 WHEN 10 THEN 4 ELSE 1 END,
+       CASE n.i WHEN 8 THEN 'AC' WHEN 9 THEN 'FL' WHEN 10 THEN 'FL' ELSE 'INT8' END,
+       CASE t.pointtype WHEN 0 THEN 5 ELSE 2 END
+FROM (SELECT 0 AS pointtype UNION SELECT pointtype FROM tROCEventPointTypes) t, n
+ORDER BY t.pointtype, n.i;
+
 
 
 -- == rocpages seeds ==
+-- ROC point parameters the session pages read and write with opcodes 167/180/181 (frmmain.ReadPoint
+-- reads parameters 0 to count-1, so each point type is numbered without gaps up to the highest
+-- parameter its page uses). Lengths and datatypes follow each page's use of the value: text boxes
+-- of tags and units are AC, values the page reads bit by bit with Mid() are BIN, the radio-button
+-- choices 0/1/2 are UINT8, values shown /20 and written *20 are UINT16 (INT16 for raw A/D
+-- counts), the "..." point pickers (frmTLP) are TLP, the rest FL. Names from the pages' labels.
+-- AI (3), frmAIValue_107 (labels "(n)"; calibration: 17 raw input, 25-29 zero/mid/span values,
+-- 31 set value, 34 calibration mode, 35 calibration type)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 35)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 3, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (15, 16, 34, 35) THEN 1
+            WHEN n.i IN (2, 3, 4, 5, 17, 18, 20, 21, 22, 23, 24) THEN 2 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (15, 16) THEN 'BIN' WHEN n.i IN (34, 35) THEN 'UINT8'
+            WHEN n.i IN (4, 5, 17, 20, 21, 22, 23, 24) THEN 'INT16' WHEN n.i IN (2, 3, 18) THEN 'UINT16'
+            ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Units' WHEN 2 THEN 'Scan Period' WHEN 3 THEN 'Filter'
+                WHEN 4 THEN 'Adjusted A/D 0%' WHEN 5 THEN 'Adjusted A/D 100%' WHEN 6 THEN 'Low Reading EU'
+                WHEN 7 THEN 'High Reading EU' WHEN 8 THEN 'Low Alarm EU' WHEN 9 THEN 'High Alarm EU'
+                WHEN 10 THEN 'Low Low Alarm EU' WHEN 11 THEN 'High High Alarm EU' WHEN 12 THEN 'Rate Alarm EU'
+                WHEN 13 THEN 'Alarm Deadband' WHEN 14 THEN 'Filtered EU' WHEN 15 THEN 'Mode'
+                WHEN 16 THEN 'Alarm Code' WHEN 17 THEN 'Raw A/D Input' WHEN 18 THEN 'Actual Scan'
+                WHEN 19 THEN 'Fault Value EU' WHEN 31 THEN 'Calibration Set Value'
+                WHEN 34 THEN 'Calibration Mode' WHEN 35 THEN 'Calibration Type' ELSE 'Parameter ' || n.i END,
+       'Analog Input'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- PI (5), frmPIValue (labels "(n)"; 2, 3 and 20 radio choices, 4 filter count, 5 scan period /20,
+-- 14 mode and 15 alarm code bits)
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 21)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 5, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (2, 3, 4, 14, 15, 20) THEN 1 WHEN n.i = 5 THEN 2 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (14, 15) THEN 'BIN' WHEN n.i IN (2, 3, 4, 20) THEN 'UINT8'
+            WHEN n.i = 5 THEN 'UINT16' WHEN n.i = 16 THEN 'UINT32' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Units' WHEN 4 THEN 'Filter' WHEN 5 THEN 'Scan Period'
+                WHEN 6 THEN 'Conversion' WHEN 7 THEN 'Low Alarm' WHEN 8 THEN 'High Alarm'
+                WHEN 9 THEN 'Low Low Alarm' WHEN 10 THEN 'High High Alarm' WHEN 11 THEN 'Rate Alarm'
+                WHEN 12 THEN 'Alarm Deadband' WHEN 13 THEN 'EU Value' WHEN 14 THEN 'Mode'
+                WHEN 15 THEN 'Alarm Code' WHEN 16 THEN 'Accumulated Value' WHEN 17 THEN 'Current Rate'
+                WHEN 18 THEN 'Today''s Total' WHEN 19 THEN 'Yesterday''s Total' WHEN 21 THEN 'Frequency'
+                ELSE 'Parameter ' || n.i END,
+       'Pulse Input'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- Soft points (17), frmsoftpoint/frmsoftpoint407: 0 tag, 2-21 data
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 21)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 17, n.i, r.ROCTypeId,
+       CASE n.i WHEN 0 THEN 10 WHEN 1 THEN 2 ELSE 4 END,
+       CASE n.i WHEN 0 THEN 'AC' WHEN 1 THEN 'UINT16' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Integer Flag' ELSE 'Data ' || (n.i - 1) END,
+       'Soft Points'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- MVS (40), frmMVS/frmMVS407/frmCalibReport (labels "(n)"): 2, 5, 34, 35, 40, 41, 46, 47 bits,
+-- 1 sensor address, 3 poll mode, 13-27 calibration values, 28/29 calibration command, 30 set
+-- value, 31-33 live readings while calibrating
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 51)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 40, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 2, 3, 5, 28, 29, 34, 35, 40, 41, 46, 47) THEN 1 ELSE 4 END,
+       CASE WHEN n.i = 0 THEN 'AC' WHEN n.i IN (1, 3, 28, 29) THEN 'UINT8'
+            WHEN n.i IN (2, 5, 34, 35, 40, 41, 46, 47) THEN 'BIN' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Sensor Tag' WHEN 1 THEN 'Sensor Address' WHEN 2 THEN 'Options'
+                WHEN 3 THEN 'Poll Mode' WHEN 4 THEN 'Interface Revision' WHEN 5 THEN 'Status'
+                WHEN 7 THEN 'Sensor Voltage' WHEN 8 THEN 'Differential Pressure' WHEN 9 THEN 'Static Pressure'
+                WHEN 10 THEN 'Temperature' WHEN 28 THEN 'Calibration Command' WHEN 29 THEN 'Calibration Step'
+                WHEN 30 THEN 'Calibration Set Value' WHEN 34 THEN 'DP Mode' WHEN 35 THEN 'DP Alarm Code'
+                WHEN 36 THEN 'DP Low Alarm' WHEN 37 THEN 'DP High Alarm' WHEN 38 THEN 'DP Deadband'
+                WHEN 39 THEN 'DP Fault Value' WHEN 40 THEN 'AP Mode' WHEN 41 THEN 'AP Alarm Code'
+                WHEN 42 THEN 'AP Low Alarm' WHEN 43 THEN 'AP High Alarm' WHEN 44 THEN 'AP Deadband'
+                WHEN 45 THEN 'AP Fault Value' WHEN 46 THEN 'PT Mode' WHEN 47 THEN 'PT Alarm Code'
+                WHEN 48 THEN 'PT Low Alarm' WHEN 49 THEN 'PT High Alarm' WHEN 50 THEN 'PT Deadband'
+                WHEN 51 THEN 'PT Fault Value' ELSE 'Parameter ' || n.i END,
+       'MVS'
+FROM tRocTypes r, n ORDER BY r.ROCTypeId, n.i;
+-- Meter run set-up (46), frmMeterSetUp/frmMeterValue103, and its tag, options and 51-53 on
+-- frmMeterValues: 2-4, 54, 86 bits, 9, 12, 46, 57, 58 choices, 47-50 and 59 input points
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 90)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 46, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i = 1 THEN 30 WHEN n.i IN (2, 3, 4, 9, 12, 46, 54, 57, 58, 86) THEN 1
+            WHEN n.i IN (47, 48, 49, 50, 59) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i IN (2, 3, 4, 54, 86) THEN 'BIN'
+            WHEN n.i IN (9, 12, 46, 57, 58) THEN 'UINT8' WHEN n.i IN (47, 48, 49, 50, 59) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Point Description' WHEN 2 THEN 'Calculation Method'
+                WHEN 3 THEN 'Calculation Options' WHEN 4 THEN 'Options' WHEN 47 THEN 'Input Point'
+                WHEN 48 THEN 'Input Point' WHEN 49 THEN 'Input Point' WHEN 50 THEN 'Input Point'
+                WHEN 54 THEN 'Alarm Status' WHEN 59 THEN 'Input Point' ELSE 'Parameter ' || n.i END,
+       'Meter Run'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- Meter run values (47), frmMeterValues: values 0-71
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 71)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 47, n.i, r.ROCTypeId, 4, 'FL', 'Value ' || n.i, 'Meter Run Values'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- PID (48), frmPID: 1 mode bits, 5, 15, 26, 27 points, 30 control type
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 34)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 48, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 30) THEN 1 WHEN n.i IN (5, 15, 26, 27) THEN 3 ELSE 4 END,
+       CASE WHEN n.i = 0 THEN 'AC' WHEN n.i = 1 THEN 'BIN' WHEN n.i = 30 THEN 'UINT8'
+            WHEN n.i IN (5, 15, 26, 27) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Mode' WHEN 5 THEN 'Primary Input Point'
+                WHEN 15 THEN 'Override Input Point' WHEN 26 THEN 'Output Point' WHEN 27 THEN 'DO Close Point'
+                WHEN 30 THEN 'Control Type' ELSE 'Parameter ' || n.i END,
+       'PID'
+FROM tRocTypes r, n WHERE r.ROCDescription <> 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 PID (6), frmPID407: 1 mode bits, 2 instance, 3/16/25/28 shown /20, 4, 5, 7, 9, 10, 12
+-- points, 8 and 13 "L"/"G"
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 36)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 6, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i IN (1, 2, 8, 13) THEN 1 WHEN n.i IN (3, 16, 25, 28) THEN 2
+            WHEN n.i IN (4, 5, 7, 9, 10, 12) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 8, 13) THEN 'AC' WHEN n.i = 1 THEN 'BIN' WHEN n.i = 2 THEN 'UINT8'
+            WHEN n.i IN (3, 16, 25, 28) THEN 'UINT16' WHEN n.i IN (4, 5, 7, 9, 10, 12) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 1 THEN 'Mode' WHEN 2 THEN 'Instance' WHEN 3 THEN 'Set Point 1'
+                WHEN 25 THEN 'Set Point 2' WHEN 16 THEN 'Proportional Band' WHEN 28 THEN 'PV Filter'
+                ELSE 'Parameter ' || n.i END,
+       'PID (FB407)'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter run (7), frmMeter407 para_val and frmMeterVal407: 3, 4, 14 bits, 8 shown /20,
+-- 12, 43, 44 choices, 13 the description frmMeterVal407 shows, 46-48 input points
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 53)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 7, n.i, r.ROCTypeId,
+       CASE WHEN n.i = 0 THEN 10 WHEN n.i = 13 THEN 20 WHEN n.i IN (3, 4, 12, 14, 43, 44) THEN 1 WHEN n.i = 8 THEN 2
+            WHEN n.i IN (46, 47, 48) THEN 3 ELSE 4 END,
+       CASE WHEN n.i IN (0, 13) THEN 'AC' WHEN n.i IN (3, 4, 14) THEN 'BIN' WHEN n.i IN (12, 43, 44) THEN 'UINT8'
+            WHEN n.i = 8 THEN 'UINT16' WHEN n.i IN (46, 47, 48) THEN 'TLP' ELSE 'FL' END,
+       CASE n.i WHEN 0 THEN 'Point Tag' WHEN 3 THEN 'Calculation Options' WHEN 4 THEN 'Options'
+                WHEN 13 THEN 'Description' WHEN 14 THEN 'Alarm Status' WHEN 21 THEN 'Low Flow Cutoff'
+                WHEN 46 THEN 'Input Point' WHEN 47 THEN 'Input Point' WHEN 48 THEN 'Input Point'
+                ELSE 'Parameter ' || n.i END,
+       'Meter Run Values (FB407)'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter values 1 (10), frmMeter407 meter_para and frmMeterVal407: 1 tag, 2 bits, 5 choice
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 19)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 10, n.i, r.ROCTypeId,
+       CASE WHEN n.i IN (0, 1) THEN 10 WHEN n.i IN (2, 5) THEN 1 ELSE 4 END,
+       CASE WHEN n.i IN (0, 1) THEN 'AC' WHEN n.i = 2 THEN 'BIN' WHEN n.i = 5 THEN 'UINT8' ELSE 'FL' END,
+       CASE n.i WHEN 1 THEN 'Point Tag' WHEN 2 THEN 'Calculation Method' ELSE 'Value ' || n.i END,
+       'Meter Values 1'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- FB407 meter values 2 (42), frmMeterVal407: values 1-27
+WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 27)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 42, n.i, r.ROCTypeId, 4, 'FL', 'Value ' || n.i, 'Meter Values 2'
+FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
+-- Clock (12) parameter 10, the daylight saving flag frmClock shows (R10_0/R10_1)
+INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
+SELECT 12, 10, ROCTypeId, 1, 'UINT8', 'Daylight Saving', 'Clock' FROM tRocTypes;
 
 
 COMMIT;
