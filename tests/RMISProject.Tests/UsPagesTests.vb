@@ -235,7 +235,8 @@ Public Class UsPagesTests
             ' The export is a tab-separated file: the header and one line a record.
             Dim file As String = Path.GetTempFileName()
             IO.File.Delete(file)
-            archive.Save_Excel_File(file)
+            TestSupport.AnswerFileDialog(archive.SaveFileDialog1, file)
+            archive.btnSave.PerformClick()
             Dim lines() As String = IO.File.ReadAllLines(file)
             Assert.Equal(7, lines.Length)
             Assert.Equal({"Globla ID", "Local ID", "DP", "SP", "TEMP", "FLOW"}, lines(0).Split(ChrW(9)).Skip(1).Take(6).Select(Function(t) Trim(t)))
@@ -258,7 +259,7 @@ Public Class UsPagesTests
         history.dtpEDate.Value = New Date(2024, 5, 2)
         history.btnCollect.PerformClick()
         Assert.Equal(7, history.Grid.Rows)
-        Assert.Equal("DP", history.Grid.get_TextMatrix(0, 1))
+        Assert.Equal("DP", Trim(history.Grid.get_TextMatrix(0, 1)))
         Assert.Equal("45.1", history.Grid.get_TextMatrix(1, 1))
         history.Close()
         Forms.RMISMain.Hide()
@@ -293,7 +294,8 @@ Public Class UsPagesTests
             Assert.Equal(6, audit.lsvAudit.Items.Count)
             Dim file As String = Path.GetTempFileName()
             IO.File.Delete(file)
-            audit.Save_Excel_File(file)
+            TestSupport.AnswerFileDialog(audit.SaveFileDialog1, file)
+            audit.btnSave.PerformClick()
             Dim lines() As String = IO.File.ReadAllLines(file)
             Assert.Equal(7, lines.Length)
             Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
@@ -324,6 +326,7 @@ Public Class UsPagesTests
         Scalar("INSERT INTO tSpecialParameter (Para_Name, is_deleted) VALUES ('Stream 2 Pressure', 0), ('Stream 2 Temperature', 0);" &
                "INSERT INTO tSpecialList (ListNum, ListName, IsEnable) VALUES (2, 'Meter 2', 1);" &
                "INSERT INTO tSpecialListParameter (ParaNum, ListNum) VALUES (1, 1), (2, 1); UPDATE tlog_gen SET specLst = 1; SELECT 0")
+        common.getConfig()
         Using dev = StartBsap(AsMicroflow("bristol.txt"))
             Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
             ' The page starts reading by itself and goes on reading the list until Stop.
