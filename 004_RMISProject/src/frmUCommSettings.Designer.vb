@@ -102,7 +102,7 @@ Partial Class frmUCommSettings
         Me.Panel1.Controls.Add(Me.GroupBox1)
         Me.Panel1.Location = New System.Drawing.Point(6, 6)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(380, 240)
+        Me.Panel1.Size = New System.Drawing.Size(400, 258)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1)
         Me.TableLayoutPanel1.Controls.Add(Me.T1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label2)
@@ -181,9 +181,9 @@ Partial Class frmUCommSettings
         Me.GroupBox6.Controls.Add(Me.btnAuto)
         Me.GroupBox6.Controls.Add(Me.btnApply)
         Me.GroupBox6.Controls.Add(Me.btnClose)
-        Me.GroupBox6.Location = New System.Drawing.Point(6, 252)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 270)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(380, 50)
+        Me.GroupBox6.Size = New System.Drawing.Size(400, 50)
         Me.GroupBox6.Text = ""
         Me.btnAuto.Location = New System.Drawing.Point(6, 18)
         Me.btnAuto.Name = "btnAuto"
@@ -200,7 +200,7 @@ Partial Class frmUCommSettings
         '
         'frmUCommSettings
         '
-        Me.ClientSize = New System.Drawing.Size(392, 308)
+        Me.ClientSize = New System.Drawing.Size(412, 328)
         Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.GroupBox6)
