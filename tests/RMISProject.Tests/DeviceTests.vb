@@ -8,26 +8,28 @@ Public Class DeviceTests
         Using unit As TestSupport.StandIn = TestSupport.StartRoc(TestSupport.StubFile("RocDevice", "fb107.txt"))
             RMISMain.objComm.CommPort = 2
             RMISMain.objComm.PortOpen = True
-            Dim search As New DilConnection
-            Dim frames As New ROC
-            ROCCommon.LastDiscard = False
-            ' A wrong password gets the error reply (opcode 255); the right one the login reply.
-            ROCCommon.IsLogin = True
-            search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd + 1))
-            Assert.Equal(255, ROCCommon.ROCOpCode)
-            Assert.True(ROCCommon.NoResponse)
-            ROCCommon.IsLogin = True
-            search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd))
-            Assert.Equal(17, ROCCommon.ROCOpCode)
-            ' System variables 0-24 (opcode 167), each sized by tROCParameters, update the node's rows.
-            common.NodeId = 999999
-            ROCCommon.RocType = 10
-            search.DeleteNodePara(common.NodeId)
-            search.InsertSystemVariable()
-            search.R_ReqResp(frames.ROCSystemVariable(25))
-            Dim rows As DataRowCollection = DAL.MakeSelectQuery(RMISConstant.Constants.TBLROCNODEPOINTPARA, "fk_node_id=999999 and pointtype=15 and srno in (2, 24)", "srno").Tables(0).Rows
-            Assert.Equal("FB107 Station 1", Trim(rows(0).Item("last_val")))
-            Assert.Equal("107", rows(1).Item("last_val"))
+            ' The dialog starts its scan by itself a second after it is made; disposing it stops that.
+            Using search As New DilConnection
+                Dim frames As New ROC
+                ROCCommon.LastDiscard = False
+                ' A wrong password gets the error reply (opcode 255); the right one the login reply.
+                ROCCommon.IsLogin = True
+                search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd + 1))
+                Assert.Equal(255, ROCCommon.ROCOpCode)
+                Assert.True(ROCCommon.NoResponse)
+                ROCCommon.IsLogin = True
+                search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd))
+                Assert.Equal(17, ROCCommon.ROCOpCode)
+                ' System variables 0-24 (opcode 167), each sized by tROCParameters, update the node's rows.
+                common.NodeId = 999999
+                ROCCommon.RocType = 10
+                search.DeleteNodePara(common.NodeId)
+                search.InsertSystemVariable()
+                search.R_ReqResp(frames.ROCSystemVariable(25))
+                Dim rows As DataRowCollection = DAL.MakeSelectQuery(RMISConstant.Constants.TBLROCNODEPOINTPARA, "fk_node_id=999999 and pointtype=15 and srno in (2, 24)", "srno").Tables(0).Rows
+                Assert.Equal("FB107 Station 1", Trim(rows(0).Item("last_val")))
+                Assert.Equal("107", rows(1).Item("last_val"))
+            End Using
         End Using
     End Sub
 
@@ -38,16 +40,17 @@ Public Class DeviceTests
             RMISMain.objComm.CommPort = 1
             RMISMain.objComm.PortOpen = True
             BSAPCommon.MICROFLOW = False
-            Dim search As New DilConnection
-            Assert.True(search.BSAPOnline())
-            Assert.Equal({1, 4}, {BSAPCommon.version_hi, BSAPCommon.version_lo})
-            Assert.False(BSAPCommon.IsUs)
-            Assert.Equal(2, BSAPCommon.no_of_stream)
-            Assert.Equal("MRK_2STR_V1", BSAPCommon.ProgName)
-            Assert.Equal(5, BSAPCommon.BristolType)
-            ' Closing the session asks whether to save the found node: no.
-            TestSupport.Answer = DialogResult.No
-            Forms.frmBSAPMain.Close()
+            Using search As New DilConnection
+                Assert.True(search.BSAPOnline())
+                Assert.Equal({1, 4}, {BSAPCommon.version_hi, BSAPCommon.version_lo})
+                Assert.False(BSAPCommon.IsUs)
+                Assert.Equal(2, BSAPCommon.no_of_stream)
+                Assert.Equal("MRK_2STR_V1", BSAPCommon.ProgName)
+                Assert.Equal(5, BSAPCommon.BristolType)
+                ' Closing the session asks whether to save the found node: no.
+                TestSupport.Answer = DialogResult.No
+                Forms.frmBSAPMain.Close()
+            End Using
         End Using
     End Sub
 
