@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmUCommSettings
-    Inherits System.Windows.Forms.Form
+    Inherits BsapListPage
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -14,13 +14,6 @@ Partial Class frmUCommSettings
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Panel8 As CommonControls.Panel
-    Friend WithEvents lblParameter As CommonControls.Label
-    Friend WithEvents cmbValue As CommonControls.ComboBox
-    Friend WithEvents btnOk As CommonControls.Button
-    Friend WithEvents btnCancel As CommonControls.Button
-    Friend WithEvents Panel1 As CommonControls.Panel
-    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As CommonControls.Label
     Friend WithEvents T1 As CommonControls.Textbox
     Friend WithEvents Label2 As CommonControls.Label
@@ -33,14 +26,9 @@ Partial Class frmUCommSettings
     Friend WithEvents T5 As CommonControls.Textbox
     Friend WithEvents Label6 As CommonControls.Label
     Friend WithEvents T6 As CommonControls.Textbox
-    Friend WithEvents GroupBox1 As CommonControls.GroupBox
     Friend WithEvents Label7 As CommonControls.Label
     Friend WithEvents B1 As CommonControls.Button
     Friend WithEvents GroupBox6 As CommonControls.GroupBox
-    Friend WithEvents btnAuto As CommonControls.Button
-    Friend WithEvents btnApply As CommonControls.Button
-    Friend WithEvents btnClose As CommonControls.Button
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
