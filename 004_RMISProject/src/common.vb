@@ -120,6 +120,48 @@ Public Class common
         End Try
     End Sub
     ''' <summary>
+    ''' What a session window (frmBSAPMain, frmusBSAPMain, frmmain) does when it is disposed: hangs
+    ''' up or closes the port and puts the main window back off-line.
+    ''' </summary>
+    Public Shared Sub EndSession()
+        ' On a direct link there is no call to hang up, so the port is just closed.
+        If common.modem Then
+            If RMISMain.objComm.PortOpen Then
+                RMISMain.objComm.Output = "+++"
+                ' "+++" switches a Hayes modem from data mode back to command mode, but only
+                ' after a silent guard time. The loop holds off the next output so "ath" is
+                ' read as a hang-up command and not sent down the line as data.
+                Do Until Timer.wait_for_milli_seconds(1500)
+                Loop
+                RMISMain.objComm.Output = "ath" & vbCr
+                ' The port is closed only after the hang-up has been sent. Closing it first
+                ' would leave the modem connected with no way to send the command.
+                RMISMain.objComm.PortOpen = False
+            End If
+        Else
+            If RMISMain.objComm.PortOpen Then
+                RMISMain.objComm.PortOpen = False
+            End If
+        End If
+        ' The main window goes back to its off-line state here, after the port is handled. The
+        ' connect and open items are enabled again and disconnect is disabled, which reverses
+        ' what Load did.
+        RMISMain.Text = "Remote Management Information System"
+        RMISMain.ToolStripStatusLabel2.Text = ""
+        RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
+        RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
+        RMISMain.ToolStripStatusLabel1.Text = ""
+        RMISMain.NewToolStripButton.Enabled = True
+        RMISMain.NewToolStripMenuItem.Enabled = True
+        RMISMain.OpenToolStripButton.Enabled = True
+        RMISMain.OpenToolStripMenuItem.Enabled = True
+        RMISMain.DirectConnectToolStripMenuItem.Enabled = True
+        RMISMain.ToolStripButton1.Enabled = True
+        RMISMain.DiscToolStrip.Enabled = False
+        common.connected = False
+        RMISMain.set_right()
+    End Sub
+    ''' <summary>
     ''' Runs only when NodeId is 999999. Declining, or entering an empty name, saves nothing.
     ''' </summary>
     Public Shared Sub save_node()

@@ -18,36 +18,7 @@ Partial Public Class frmBSAPMain
             ' session would otherwise call this disposed form too.
             RemoveHandler Mon, AddressOf MonitorData
             RemoveHandler showDis, AddressOf showForms
-            ' On a modem link "+++" and the guard time put the modem in command mode before
-            ' "ath" hangs up; a direct link only closes the port.
-            If modem Then
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.Output = "+++"
-                    Do Until wait_for_milli_seconds(1500)
-                    Loop
-                    RMISMain.objComm.Output = "ath" & vbCr
-                    RMISMain.objComm.PortOpen = False
-                End If
-            Else
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.PortOpen = False
-                End If
-            End If
-            ' The main window goes back off-line, reversing what Load did.
-            RMISMain.Text = "Remote Management Information System"
-            RMISMain.ToolStripStatusLabel2.Text = ""
-            RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
-            RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
-            RMISMain.ToolStripStatusLabel1.Text = ""
-            RMISMain.NewToolStripButton.Enabled = True
-            RMISMain.NewToolStripMenuItem.Enabled = True
-            RMISMain.OpenToolStripButton.Enabled = True
-            RMISMain.OpenToolStripMenuItem.Enabled = True
-            RMISMain.DirectConnectToolStripMenuItem.Enabled = True
-            RMISMain.ToolStripButton1.Enabled = True
-            RMISMain.DiscToolStrip.Enabled = False
-            connected = False
-            RMISMain.set_right()
+            common.EndSession()
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "frmBSAPMain_Disposed", Now)
         End Try
@@ -248,8 +219,8 @@ Partial Public Class frmBSAPMain
             Dim nodUti As TreeNode = nodTopNode.Nodes.Add("Utilities")
             ' trvNode_AfterSelect compares level 1 tags against CheckNode.Util to keep the monitor
             ' panel hidden for this branch, and reads the tag of a page's grandparent as a stream
-            ' number, so the tag is the number -1 (as in LoadTreeView_Tele), not the enum's name.
-            nodUti.Tag = CInt(CheckNode.Util)
+            ' number; CheckNode.Util is the Integer -1 (as in LoadTreeView_Tele).
+            nodUti.Tag = CheckNode.Util
             Dim nodCol As TreeNode = nodUti.Nodes.Add("Collection")
             nodCol.Tag = CheckNode.Util
             If G_IsAdmin = False And Check_Right(G_AuditStatus, "1") = False Then

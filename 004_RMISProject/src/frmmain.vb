@@ -22,33 +22,7 @@ Public Class frmmain
 
     Private Sub frmmain_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
-            If common.modem Then
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.Output = "+++"
-                    Do Until Timer.wait_for_milli_seconds(1500)
-                    Loop
-                    RMISMain.objComm.Output = "ath" & vbCr
-                    RMISMain.objComm.PortOpen = False
-                End If
-            Else
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.PortOpen = False
-                End If
-            End If
-            RMISMain.Text = "Remote Management Information System"
-            RMISMain.ToolStripStatusLabel2.Text = ""
-            RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
-            RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
-            RMISMain.ToolStripStatusLabel1.Text = ""
-            RMISMain.NewToolStripButton.Enabled = True
-            RMISMain.NewToolStripMenuItem.Enabled = True
-            RMISMain.OpenToolStripButton.Enabled = True
-            RMISMain.OpenToolStripMenuItem.Enabled = True
-            RMISMain.DirectConnectToolStripMenuItem.Enabled = True
-            RMISMain.ToolStripButton1.Enabled = True
-            RMISMain.DiscToolStrip.Enabled = False
-            common.connected = False
-            RMISMain.set_right()
+            common.EndSession()
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "frmmain_Disposed", Now)
         End Try
@@ -313,7 +287,8 @@ Public Class frmmain
     End Function
 
     ''' <summary>
-    ''' Reads every parameter of one point with 167, 50 at a time (as frmCalibReport.openMenu does).
+    ''' Reads every parameter of one point with 167, in blocks of 50; the last block (1 to 50
+    ''' parameters) goes out with All_Recd set, so the whole read is decoded once.
     ''' </summary>
     Private Sub ReadPoint(ByVal pointtype As Integer, ByVal logicnum As Integer)
         Dim tot_para, p, start As Integer
@@ -514,7 +489,7 @@ Public Class frmmain
     Private Sub Route(ByVal Res As String)
         Dim vals() As String
         Dim k As Integer
-        Dim dsFormat As DataSet
+        Dim dsFormat, dsPara As DataSet
         ROCCommon.NoResponse = False
         Select Case ROCCommon.ROCOpCode
             Case 6, 17
@@ -529,8 +504,9 @@ Public Class frmmain
                 End If
                 If All_Recd Then
                     k = Asc(Mid(full_response, 1, 1))
-                    vals = obj.MagnifyResponseOpcode167(Mid(full_response, 5), GetParameter(k), paranum, Asc(Mid(full_response, 4, 1)))
-                    Put167(k, Asc(Mid(full_response, 2, 1)), vals)
+                    dsPara = GetParameter(k)
+                    vals = obj.MagnifyResponseOpcode167(Mid(full_response, 5), dsPara, paranum, Asc(Mid(full_response, 4, 1)))
+                    Put167(k, Asc(Mid(full_response, 2, 1)), vals, dsPara)
                 End If
             Case 180
                 Put180(Res)
@@ -585,12 +561,12 @@ Public Class frmmain
     ''' <summary>
     ''' A whole 167 read goes to the alarm, event or archive page while one of them collects, else
     ''' to the open page's array for that point type; with no page open, to tROCNodePointPara.
+    ''' ds holds the point type's parameters, as the reply was read with.
     ''' </summary>
-    Private Sub Put167(ByVal pointtype As Integer, ByVal logicnum As Integer, ByVal vals() As String)
+    Private Sub Put167(ByVal pointtype As Integer, ByVal logicnum As Integer, ByVal vals() As String, ByVal ds As DataSet)
         Dim dt As DataTable
         Dim dr As DataRow
         Dim i As Integer
-        Dim ds As DataSet
         Dim rowcolNodePointpara As tROCNodePointPara
         If ROCCommon.IsAlarm Then
             frmROCAlarms.para_val = vals
@@ -614,7 +590,6 @@ Public Class frmmain
             End If
         ElseIf pointtype = RMISConstant.Constants.PtHistory Or pointtype = RMISConstant.Constants.PtExtendedHistory Then
             ' History point parameters are kept as rows for frmROCArchiveType.
-            ds = GetParameter(pointtype)
             dt = New DataTable
             dt.Columns.Add("fk_node_id")
             dt.Columns.Add("pointtype")

@@ -10,43 +10,7 @@ Partial Public Class frmusBSAPMain
             ' not call this disposed form.
             RemoveHandler Mon, AddressOf MonitorData
             RemoveHandler showDis, AddressOf showForms
-            ' On a direct link there is no call to hang up, so the port is just closed.
-            If common.modem Then
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.Output = "+++"
-                    ' "+++" switches a Hayes modem from data mode back to command mode, but only
-                    ' after a silent guard time. The loop holds off the next output so "ath" is
-                    ' read as a hang-up command and not sent down the line as data.
-                    Do Until Timer.wait_for_milli_seconds(1500)
-                    Loop
-                    RMISMain.objComm.Output = "ath" & vbCr
-                    ' The port is closed only after the hang-up has been sent. Closing it first
-                    ' would leave the modem connected with no way to send the command.
-                    RMISMain.objComm.PortOpen = False
-                End If
-            Else
-                If RMISMain.objComm.PortOpen Then
-                    RMISMain.objComm.PortOpen = False
-                End If
-            End If
-            ' The main window goes back to its off-line state here, after the port is handled. The
-            ' connect and open items are enabled again and disconnect is disabled, which reverses
-            ' what Load did.
-            RMISMain.Text = "Remote Management Information System"
-            RMISMain.ToolStripStatusLabel2.Text = ""
-            RMISMain.ToolStripStatusLabel3.Text = "OFF-LINE"
-            RMISMain.ToolStripStatusLabel3.BackColor = Color.Red
-            RMISMain.ToolStripStatusLabel1.Text = ""
-            RMISMain.NewToolStripButton.Enabled = True
-            RMISMain.NewToolStripMenuItem.Enabled = True
-            RMISMain.OpenToolStripButton.Enabled = True
-            RMISMain.OpenToolStripMenuItem.Enabled = True
-            RMISMain.DirectConnectToolStripMenuItem.Enabled = True
-            RMISMain.ToolStripButton1.Enabled = True
-            RMISMain.DiscToolStrip.Enabled = False
-            common.connected = False
-            'set bottn
-            RMISMain.set_right()
+            common.EndSession()
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "frmBSAPMain_Disposed", Now)
         End Try
