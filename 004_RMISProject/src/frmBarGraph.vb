@@ -377,7 +377,6 @@ Public Class frmBarGraph
         arr.Add("StartDate") : arr.Add(Format(SDt, "yyyy-MM-dd HH:mm:ss"))
         arr.Add("EndDate") : arr.Add(Format(EDt, "yyyy-MM-dd HH:mm:ss"))
         GraphDs = DAL.MakeQuery(Constants.QGRAPHDATA, arr)
-        GraphMax = DAL.MakeQuery(Constants.QGRAPHMAXDATA, arr)
         For i = 0 To GraphDs.Tables(0).Rows.Count - 1
             If HistoryType = 2 Then
                 idx = CDate(GraphDs.Tables(0).Rows(i)("time1")).Day - 1
@@ -386,9 +385,7 @@ Public Class frmBarGraph
             End If
             GraphData(idx, 1) = GraphDs.Tables(0).Rows(i)("value1").ToString
         Next
-        If GraphMax.Tables(0).Rows.Count > 0 AndAlso GraphMax.Tables(0).Rows(0)("MaxData") IsNot DBNull.Value Then
-            HScrollBar1.Maximum = Math.Max(CInt(GraphMax.Tables(0).Rows(0)("MaxData")) - 1, 0)
-        End If
+        HScrollBar1.Maximum = Math.Max(GraphDs.Tables(0).Rows.Count - 1, 0)
         If HistoryType = 2 Then
             AxMSChart1.Plot.Axis(0).AxisTitle.Text = "Date"
         Else

@@ -141,7 +141,6 @@ Public Class frmGraph
     ''' </summary>
     Public Sub fillGraph()
         Dim arr As New ArrayList
-        Dim dsMax As DataSet
         Dim StreamNo As Integer = 1
         If common.Protocol = "BSAP" AndAlso cmbStream.Text <> "" Then StreamNo = CInt(cmbStream.Text)
         arr.Add("nodeId") : arr.Add(common.NodeId)
@@ -151,15 +150,10 @@ Public Class frmGraph
         arr.Add("StartDate") : arr.Add(Format(frmViewHistory.SDt, "yyyy-MM-dd HH:mm:ss"))
         arr.Add("EndDate") : arr.Add(Format(frmViewHistory.EDt, "yyyy-MM-dd HH:mm:ss"))
         ds = DAL.MakeQuery(RMISConstant.Constants.QGRAPHDATA, arr)
-        dsMax = DAL.MakeQuery(RMISConstant.Constants.QGRAPHMAXDATA, arr)
         prevSize = 0
         Size = Math.Min(ds.Tables(0).Rows.Count - 1, DivisonGap)
         HScrollBar1.Minimum = 0
-        If dsMax.Tables(0).Rows.Count > 0 AndAlso dsMax.Tables(0).Rows(0)("MaxData") IsNot DBNull.Value Then
-            HScrollBar1.Maximum = Math.Max(CInt(dsMax.Tables(0).Rows(0)("MaxData")) - 1, 0)
-        Else
-            HScrollBar1.Maximum = 0
-        End If
+        HScrollBar1.Maximum = Math.Max(ds.Tables(0).Rows.Count - 1, 0)
         If Size < 0 Then
             ReDim GraphDATA(0, 1)
             GraphDATA(0, 0) = ""

@@ -398,9 +398,6 @@ INSERT INTO tSavedQuery (name, sql) VALUES
 -- to) -> time1, value1 of that column in time order
 ('qGraphData',
  'SELECT t.Time1 AS time1, d.Value1 AS value1 FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ? ORDER BY t.Time1'),
--- the same parameters -> MaxData, the number of those values (the graphs' scroll range)
-('qGraphMaxData',
- 'SELECT COUNT(*) AS MaxData FROM tROCTimeStamp t JOIN tROCData d ON d.TimeStampID = t.TimeStampID JOIN tROCColumnHeader c ON c.ColumnID = d.ColumnID WHERE t.NodeID = ? AND t.StreamNo = ? AND t.HistoryTypeID = ? AND c.ColumnName = ? AND t.Time1 BETWEEN ? AND ?'),
 -- frmBsapArchive, frmusbsapArchive: (nodeId, StreamNo, HistoryTypeId) -> MaxTime (a date; no row
 -- when nothing is saved)
 ('qMaxTime',
