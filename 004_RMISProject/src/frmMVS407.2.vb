@@ -663,54 +663,35 @@ Partial Public Class frmMVS407
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The alarm text of a status word. The order sets priority: Point Fail (position 2) hides High
+    ''' Alarm (6), which hides Low Alarm (8), so "01000101" shows only Point Fail.
+    ''' </summary>
+    Private Function AlarmText(ByVal word As String) As String
+        If Mid(word, 2, 1) = 1 Then Return "Point Fail"
+        If Mid(word, 6, 1) = 1 Then Return "High Alarm"
+        If Mid(word, 8, 1) = 1 Then Return "Low Alarm"
+        Return ""
+    End Function
+
     Sub LoadPara()
         Try
             Dim ct As Control
             Dim index As Integer
-            For Each ct In GroupBox1.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    ' The text after the leading letter is converted to Integer, so "T41" gives
-                    ' index 41. A textbox in these boxes without a numeric suffix throws, and one
-                    ' numbered above 101 is out of range.
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
-            Next
-            For Each ct In GroupBox2.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
-            Next
-            For Each ct In GroupBox5.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
+            For Each box As Control In New Control() {GroupBox1, GroupBox2, GroupBox5, GroupBox9, GroupBox10, GroupBox11}
+                For Each ct In box.Controls
+                    If TypeOf ct Is CommonControls.Textbox Then
+                        ' The text after the leading letter is converted to Integer, so "T41" gives
+                        ' index 41. A textbox in these boxes without a numeric suffix throws, and one
+                        ' numbered above 101 is out of range.
+                        index = Mid(ct.Name, 2)
+                        ct.Text = para_val(index)
+                    End If
+                Next
             Next
             ' T0 and T4 sit outside the scanned group boxes, so they are filled by hand.
             T0.Text = para_val(0)
-
             T4.Text = para_val(4)
-
-            For Each ct In GroupBox9.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
-            Next
-            For Each ct In GroupBox10.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
-            Next
-            For Each ct In GroupBox11.Controls
-                If TypeOf ct Is CommonControls.Textbox Then
-                    index = Mid(ct.Name, 2)
-                    ct.Text = para_val(index)
-                End If
-            Next
             Dim word As String
             ' Status words are strings of "0"/"1" characters, and Mid counts from 1. Position 8 is
             ' the last character of an eight-character word. A word that is Nothing or too short
@@ -775,39 +756,9 @@ Partial Public Class frmMVS407
                 R46_4_0.Checked = 1
             End If
 
-            word = para_val(35)
-            ' The order sets priority. Point Fail (position 2) hides High Alarm (6), which hides
-            ' Low Alarm (8), so "01000101" shows only Point Fail.
-            If Mid(word, 2, 1) = 1 Then
-                T35.Text = "Point Fail"
-            ElseIf Mid(word, 6, 1) = 1 Then
-                T35.Text = "High Alarm"
-            ElseIf Mid(word, 8, 1) = 1 Then
-                T35.Text = "Low Alarm"
-            Else
-                T35.Text = ""
-            End If
-            word = para_val(41)
-            If Mid(word, 2, 1) = 1 Then
-                T41.Text = "Point Fail"
-            ElseIf Mid(word, 6, 1) = 1 Then
-                T41.Text = "High Alarm"
-            ElseIf Mid(word, 8, 1) = 1 Then
-                T41.Text = "Low Alarm"
-            Else
-                T41.Text = ""
-            End If
-
-            word = para_val(47)
-            If Mid(word, 2, 1) = 1 Then
-                T47.Text = "Point Fail"
-            ElseIf Mid(word, 6, 1) = 1 Then
-                T47.Text = "High Alarm"
-            ElseIf Mid(word, 8, 1) = 1 Then
-                T47.Text = "Low Alarm"
-            Else
-                T47.Text = ""
-            End If
+            T35.Text = AlarmText(para_val(35))
+            T41.Text = AlarmText(para_val(41))
+            T47.Text = AlarmText(para_val(47))
 
             ' Only 1 and 0 are mapped. Any other numeric value changes neither the buttons nor T3.
             If para_val(3) = 1 Then

@@ -786,29 +786,29 @@ myass:
     End Function
     ''' <summary>
     ''' Turns the 126 replies into 60 grid rows, newest minute first: archive_val(point, 1) is the
-    ''' current minute and archive_val(point, 2 + m) the value of minute m, timed by the clock read.
+    ''' current minute and archive_val(point, 2 + minute) the value of that minute, timed by the clock read.
     ''' </summary>
     Private Function fillMinutelyGrid()
         Try
-            Dim curMin, m, k, tmp As Integer
+            Dim curMin, minute, k, tmp As Integer
             Dim baseTime, time As DateTime
             If totHistoryPoint = 0 Then Exit Function
             curMin = CInt(archive_val(HistoryPoint(0), 1))
-            baseTime = New DateTime(CInt(y), CInt(Me.m), CInt(d), CInt(hh), 0, 0)
+            baseTime = New DateTime(CInt(y), CInt(m), CInt(d), CInt(hh), 0, 0)
             no = 1
             For k = 0 To 59
-                m = curMin - k
+                minute = curMin - k
                 time = baseTime
-                If m < 0 Then
-                    m = m + 60
+                If minute < 0 Then
+                    minute = minute + 60
                     time = time.AddHours(-1)
                 End If
-                time = time.AddMinutes(m)
+                time = time.AddMinutes(minute)
                 LsvItem = New CommonControls.ListViewItem()
                 LsvItem.SubItems.Add(no)
                 LsvItem.SubItems.Add(time)
                 For tmp = 0 To totHistoryPoint - 1
-                    LsvItem.SubItems.Add(archive_val(HistoryPoint(tmp), 2 + m))
+                    LsvItem.SubItems.Add(archive_val(HistoryPoint(tmp), 2 + minute))
                 Next
                 LsvItem.Font = New System.Drawing.Font("Verdana", 9, System.Drawing.FontStyle.Regular)
                 lsvArchive.Items.Add(LsvItem)
