@@ -1,5 +1,5 @@
 ''' <summary>
-''' Communication settings of a node's serial link. OK writes baud rate, parity, data bits and
+''' Communication settings of a node's serial link, shown from the node form that opened it. OK writes baud rate, parity, data bits and
 ''' stop bits back to the node form that opened it, and the MSComm settings text
 ''' "baud,parity letter,databits,stopbits" (for example "9600,N,8,1") to its settings box.
 ''' </summary>
@@ -7,10 +7,12 @@ Public Class frmCommSetting
 
     Private Sub frmCommSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            cmbBaudRate.Text = IIf(frmNodeConfiguration.baudrate = "", "9600", frmNodeConfiguration.baudrate)
-            cmbParity.Text = IIf(frmNodeConfiguration.parity = "", "None", frmNodeConfiguration.parity)
-            cmbDataBits.Text = IIf(frmNodeConfiguration.databits = "", "8", frmNodeConfiguration.databits)
-            cmbStopBits.Text = IIf(frmNodeConfiguration.stopbits = "", "1", frmNodeConfiguration.stopbits)
+            ' The settings come from the node form that opened the dialog, as OK writes them back.
+            Dim node As Object = If(Application.OpenForms("FrmNode") IsNot Nothing, CType(FrmNode, Object), frmNodeConfiguration)
+            cmbBaudRate.Text = IIf(node.baudrate = "", "9600", node.baudrate)
+            cmbParity.Text = IIf(node.parity = "", "None", node.parity)
+            cmbDataBits.Text = IIf(node.databits = "", "8", node.databits)
+            cmbStopBits.Text = IIf(node.stopbits = "", "1", node.stopbits)
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "frmCommSetting_Load", Now)
         End Try
