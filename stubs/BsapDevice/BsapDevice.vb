@@ -176,19 +176,17 @@ Public Class Device
     Private ReadOnly st As Store
     Private lastReply() As Byte
     Private Shared ReadOnly Latin1 As Encoding = Encoding.GetEncoding(28591)
-    ' Reply kinds whose first byte the code drops on non-MICROFLOW units (poll, version, lists,
-    ' archive counts and definitions, audit); single reads, writes and archive data it reads in place.
-    Private Const LeadIfNotMicroflow As Boolean = True
 
     Public Sub New(ByVal s As Store)
         st = s
     End Sub
 
     ' ---- framing ----
-    Public Shared Function Crc(ByVal data As List(Of Byte)) As Integer
+    ' CRC of a frame body (unstuffed, from the address on) and the ETX (03) that ends the frame.
+    Public Shared Function Crc(ByVal body As List(Of Byte)) As Integer
         Dim c As Integer = &HFFFF
-        For Each b As Byte In data
-            Dim ch As Integer = b
+        For k As Integer = 0 To body.Count
+            Dim ch As Integer = If(k < body.Count, body(k), 3)
             For i As Integer = 1 To 8
                 If ((c Xor ch) And 1) = 1 Then
                     c = (c >> 1) Xor &H8408
@@ -202,15 +200,15 @@ Public Class Device
     End Function
 
     ' Frame: [lead] DLE STX dst ser dfun body... DLE ETX crcL crcH; body starts at position 6.
+    ' lead: one 00 byte first on non-MICROFLOW units, for the replies whose first byte the code drops
+    ' there (poll, version, lists, archive counts and definitions, audit).
     Private Function Frame(ByVal ser As Integer, ByVal dfun As Integer, ByVal body As List(Of Byte), ByVal lead As Boolean, ByVal minBody As Integer) As Byte()
         Dim payload As New List(Of Byte)
         payload.Add(0)
         payload.Add(CByte(ser And 255))
         payload.Add(CByte(dfun))
         payload.AddRange(body)
-        Do While payload.Count - 3 < minBody
-            payload.Add(0)
-        Loop
+        PadTo(payload, minBody + 3)
         Dim o As New List(Of Byte)
         If lead AndAlso Not st.Microflow Then o.Add(0)
         o.Add(&H10) : o.Add(&H2)
@@ -219,11 +217,41 @@ Public Class Device
             If b = &H10 Then o.Add(&H10)
         Next
         o.Add(&H10) : o.Add(&H3)
-        payload.Add(&H3)
-        Dim c As Integer = Crc(payload)
-        o.Add(CByte(c And 255)) : o.Add(CByte(c >> 8))
+        AddWord(o, Crc(payload))
         Return o.ToArray()
     End Function
+
+    ' A 16-bit value, low byte first.
+    Private Shared Sub AddWord(ByVal b As List(Of Byte), ByVal v As Integer)
+        b.Add(CByte(v And 255)) : b.Add(CByte((v >> 8) And 255))
+    End Sub
+
+    ' The 16-bit value (low byte first) at position i of a request.
+    Private Shared Function Word(ByVal req As List(Of Byte), ByVal i As Integer) As Integer
+        Return req(i) + req(i + 1) * 256
+    End Function
+
+    ' Zero bytes up to n bytes in all.
+    Private Shared Sub PadTo(ByVal b As List(Of Byte), ByVal n As Integer)
+        Do While b.Count < n : b.Add(0) : Loop
+    End Sub
+
+    ' The 00-ended text at position i of a request; i moves past its 00.
+    Private Shared Function TextAt(ByVal req As List(Of Byte), ByRef i As Integer) As String
+        Dim t As New StringBuilder
+        Do While i < req.Count AndAlso req(i) <> 0
+            t.Append(Chr(req(i)))
+            i += 1
+        Loop
+        i += 1
+        Return t.ToString()
+    End Function
+
+    ' A time stamp: day since Store.Base (2), then the time of day in 4 s steps (2).
+    Private Shared Sub AddDayTime(ByVal b As List(Of Byte), ByVal stamp As Date)
+        AddWord(b, (stamp.Date - Store.Base).Days)
+        AddWord(b, CInt(Math.Floor(stamp.TimeOfDay.TotalSeconds)) \ 4)
+    End Sub
 
     ' Data replies keep 26 bytes or more, so no form takes them for a need-poll reply.
     Private Const DataMin As Integer = 17
@@ -268,16 +296,10 @@ Public Class Device
                     b.Add(0) : b.Add(CByte(st.VersionHi)) : b.Add(CByte(st.VersionLo))
                     reply = Frame(ser, &HA0, b, True, DataMin)
                 Else
-                    Dim i As Integer = 13
-                    Dim name As New StringBuilder
-                    Do While i < req.Count AndAlso req(i) <> 0
-                        name.Append(Chr(req(i)))
-                        i += 1
-                    Loop
-                    reply = SingleReply(req, ser, st.ByName(name.ToString()))
+                    reply = SingleReply(req, ser, st.ByName(TextAt(req, 13)))
                 End If
             Case &H0
-                reply = SingleReply(req, ser, st.ByMsd(req(15) + req(16) * 256))
+                reply = SingleReply(req, ser, st.ByMsd(Word(req, 15)))
             Case &HD
                 reply = ListReply(req, ser)
             Case &H80
@@ -324,7 +346,7 @@ Public Class Device
             b.AddRange(BitConverter.GetBytes(Num(g.Value)))
             b.AddRange(Fixed(g.Units, 6, &H20))
         End If
-        b.Add(CByte(g.Msd And 255)) : b.Add(CByte((g.Msd >> 8) And 255))
+        AddWord(b, g.Msd)
         Return b
     End Function
 
@@ -361,10 +383,11 @@ Public Class Device
         Dim logic As Boolean = (req(9) = &HF9 Or req(9) = &HF1)
         Dim p As Integer = If(names, 14, 13)
         Dim listNo As Integer = req(p)
-        Dim start As Integer = req(p + 1) + req(p + 2) * 256
+        Dim start As Integer = Word(req, p + 1)
         If start < 1 Then start = 1
         Dim items As List(Of Integer) = Nothing
         If Not st.Lists.TryGetValue(listNo, items) Then items = New List(Of Integer)
+        Dim texts As Boolean = logic Or Not st.TextsAsked
         Dim recs As New List(Of Byte)
         Dim n As Integer = 0
         Dim idx As Integer = start
@@ -376,12 +399,12 @@ Public Class Device
                 Else
                     recs.Add(0)
                     recs.AddRange(Record(g))
-                    recs.AddRange(NameTail(g, logic Or Not st.TextsAsked))
+                    recs.AddRange(NameTail(g, texts))
                 End If
                 n += 1
             ElseIf g IsNot Nothing Then
                 recs.AddRange(Record(g))
-                If (g.Type And 3) = 0 Then recs.AddRange(NameTail(g, logic Or Not st.TextsAsked))
+                If (g.Type And 3) = 0 Then recs.AddRange(NameTail(g, texts))
                 n += 1
             End If
             idx += 1
@@ -389,7 +412,7 @@ Public Class Device
         Dim nextAddr As Integer = If(idx <= items.Count, idx, 0)
         Dim b As List(Of Byte) = Header(req, If(names, If(logic, &H81, &H80), 0), n)
         b.Add(CByte(listNo))
-        b.Add(CByte(nextAddr And 255)) : b.Add(CByte(nextAddr >> 8))
+        AddWord(b, nextAddr)
         b.AddRange(recs)
         Return Frame(ser, &HA0, b, True, DataMin)
     End Function
@@ -402,7 +425,7 @@ Public Class Device
         Dim status As New List(Of Byte)
         For k As Integer = 1 To n
             If i + 2 >= req.Count Then Exit For
-            Dim msd As Integer = req(i) + req(i + 1) * 256
+            Dim msd As Integer = Word(req, i)
             Dim code As Integer = req(i + 2)
             i += 3
             Dim value As String = Nothing
@@ -413,13 +436,7 @@ Public Class Device
                     value = BitConverter.ToSingle(req.ToArray(), i).ToString("R", CultureInfo.InvariantCulture)
                     i += 4
                 Case &HD
-                    Dim t As New StringBuilder
-                    Do While i < req.Count AndAlso req(i) <> 0
-                        t.Append(Chr(req(i)))
-                        i += 1
-                    Loop
-                    i += 1
-                    value = t.ToString()
+                    value = TextAt(req, i)
             End Select
             Dim g As Signal = st.ByMsd(msd)
             If g Is Nothing Or value Is Nothing Then
@@ -447,11 +464,11 @@ Public Class Device
         Select Case op
             Case 4
                 ' ASEQ, OSEQ, RSEQ at 21, 23, 25: records are numbered OSEQ (0) to ASEQ - 1.
-                Do While b.Count < 15 : b.Add(0) : Loop
+                PadTo(b, 15)
                 Dim n As Integer = a.Records.Count
-                b.Add(CByte(n And 255)) : b.Add(CByte(n >> 8))
-                b.Add(0) : b.Add(0)
-                b.Add(CByte(n And 255)) : b.Add(CByte(n >> 8))
+                AddWord(b, n)
+                AddWord(b, 0)
+                AddWord(b, n)
                 Return Frame(ser, &HA0, b, True, DataMin)
             Case 2
                 ' Total fields at 19-20, fields in this reply at 21, file name at 22, names from 43
@@ -460,11 +477,11 @@ Public Class Device
                 Dim most As Integer = If(req.Count > 14, req(14), 3)
                 If most < 1 Then most = 3
                 Dim n As Integer = Math.Max(0, Math.Min(most, a.Fields.Count - first))
-                Do While b.Count < 13 : b.Add(0) : Loop
-                b.Add(CByte(a.Fields.Count And 255)) : b.Add(CByte(a.Fields.Count >> 8))
+                PadTo(b, 13)
+                AddWord(b, a.Fields.Count)
                 b.Add(CByte(n))
                 b.AddRange(Fixed(a.FileName, 9, &H20))
-                Do While b.Count < 37 : b.Add(0) : Loop
+                PadTo(b, 37)
                 For k As Integer = first To first + n - 1
                     b.AddRange(Fixed(a.Fields(k), 17, &H20))
                     b.AddRange(Fixed("", 10, 0))
@@ -474,10 +491,10 @@ Public Class Device
                 Dim first As Integer
                 Dim most As Integer
                 If op = 7 Then
-                    first = req(12) + req(13) * 256
+                    first = Word(req, 12)
                     most = If(req.Count > 14, req(14), 4)
                 Else
-                    Dim day As Integer = req(12) + req(13) * 256
+                    Dim day As Integer = Word(req, 12)
                     first = a.Records.Count
                     For k As Integer = 0 To a.Records.Count - 1
                         If (a.Records(k).Stamp.Date - Store.Base).Days >= day Then first = k : Exit For
@@ -487,17 +504,14 @@ Public Class Device
                 Dim n As Integer = Math.Max(0, Math.Min(most, a.Records.Count - first))
                 ' Count at 18, records from 21 (read in place on every unit): day (2), time in 4 s
                 ' steps (2), local id (2), global id (2), then one float per field.
-                Do While b.Count < 12 : b.Add(0) : Loop
+                PadTo(b, 12)
                 b.Add(CByte(n))
-                b.Add(CByte(first And 255)) : b.Add(CByte((first >> 8) And 255))
+                AddWord(b, first)
                 For k As Integer = first To first + n - 1
                     Dim r As ArchiveRecord = a.Records(k)
-                    Dim day As Integer = (r.Stamp.Date - Store.Base).Days
-                    Dim t4 As Integer = CInt(r.Stamp.TimeOfDay.TotalSeconds) \ 4
-                    b.Add(CByte(day And 255)) : b.Add(CByte(day >> 8))
-                    b.Add(CByte(t4 And 255)) : b.Add(CByte(t4 >> 8))
-                    b.Add(CByte(r.LocalId And 255)) : b.Add(CByte(r.LocalId >> 8))
-                    b.Add(CByte(r.GlobalId And 255)) : b.Add(CByte(r.GlobalId >> 8))
+                    AddDayTime(b, r.Stamp)
+                    AddWord(b, r.LocalId)
+                    AddWord(b, r.GlobalId)
                     For f As Integer = 0 To a.Fields.Count - 1
                         Dim v As Single = If(f < r.Values.Count, r.Values(f), 0)
                         b.AddRange(BitConverter.GetBytes(v))
@@ -514,31 +528,28 @@ Public Class Device
     ' 12 unit chars, local id (2), global id (2), 2 spare.
     Private Function AuditReply(ByVal req As List(Of Byte), ByVal ser As Integer) As Byte()
         Dim most As Integer = req(13)
-        Dim first As Integer = req(14) + req(15) * 256
+        Dim first As Integer = Word(req, 14)
         If first < 1 Then first = 1
         Dim total As Integer = st.Audit.Count
         Dim n As Integer = Math.Max(0, Math.Min(most, total - first + 1))
         Dim after As Integer = Math.Max(0, total - (first - 1) - n)
         Dim b As List(Of Byte) = Header(req, 0, 0)
-        Do While b.Count < 11 : b.Add(0) : Loop
-        b.Add(CByte(after And 255)) : b.Add(CByte(after >> 8))
+        PadTo(b, 11)
+        AddWord(b, after)
         b.Add(req(10)) : b.Add(req(11))
         b.Add(CByte(n))
         For k As Integer = first To first + n - 1
             Dim r As AuditRecord = st.Audit(k - 1)
-            Dim day As Integer = (r.Stamp.Date - Store.Base).Days
-            Dim t4 As Integer = CInt(Math.Floor(r.Stamp.TimeOfDay.TotalSeconds)) \ 4
             b.Add(CByte(r.Flags))
             b.AddRange(Latin1.GetBytes(r.Name))
             b.Add(0)
-            b.Add(CByte(day And 255)) : b.Add(CByte(day >> 8))
-            b.Add(CByte(t4 And 255)) : b.Add(CByte(t4 >> 8))
+            AddDayTime(b, r.Stamp)
             b.Add(CByte(((CInt(r.Stamp.TimeOfDay.TotalSeconds) Mod 4) * 1000 + r.Stamp.Millisecond) \ 20 And 255))
             b.AddRange(BitConverter.GetBytes(r.NewValue))
             b.AddRange(BitConverter.GetBytes(r.OldValue))
             b.AddRange(Fixed(r.Units, 12, &H20))
-            b.Add(CByte(r.LocalId And 255)) : b.Add(CByte(r.LocalId >> 8))
-            b.Add(CByte(r.GlobalId And 255)) : b.Add(CByte(r.GlobalId >> 8))
+            AddWord(b, r.LocalId)
+            AddWord(b, r.GlobalId)
             b.Add(0) : b.Add(0)
         Next
         Return Frame(ser, &HA0, b, True, DataMin)
@@ -570,9 +581,7 @@ Public Module Program
                         body.Add(&H10) : j += 2
                     ElseIf buf(j + 1) = &H3 Then
                         If j + 3 >= buf.Count Then Return Nothing
-                        Dim check As New List(Of Byte)(body)
-                        check.Add(3)
-                        Dim crc As Integer = Device.Crc(check)
+                        Dim crc As Integer = Device.Crc(body)
                         Dim ok As Boolean = (buf(j + 2) = (crc And 255) And buf(j + 3) = (crc >> 8))
                         buf.RemoveRange(0, j + 4)
                         If Not ok Or body.Count < 3 Then broken = True : Exit Do
