@@ -129,7 +129,8 @@ Public Class Store
     ' A value as held: the clock point (12) reads the running clock for its date and time fields.
     Public Function Value(ByVal pt As Integer, ByVal ln As Integer, ByVal p As Integer) As String
         Dim v As String = Nothing
-        If pt = 12 And p <= 9 And Not Params.ContainsKey(Key(pt, ln, p)) Then
+        If Params.TryGetValue(Key(pt, ln, p), v) Then Return v
+        If pt = 12 And p <= 9 Then
             Dim c As Date = Clock
             Select Case p
                 Case 0 : Return CStr(c.Second)
@@ -143,7 +144,6 @@ Public Class Store
                 Case 8, 9 : Return CStr(c.Year \ 100)
             End Select
         End If
-        If Params.TryGetValue(Key(pt, ln, p), v) Then Return v
         Return Nothing
     End Function
 
@@ -274,25 +274,31 @@ Public Class Device
         Return ""
     End Function
 
-    Private Shared Sub AddStamp(ByVal o As List(Of Byte), ByVal t As Date)
-        o.Add(CByte(t.Minute)) : o.Add(CByte(t.Hour)) : o.Add(CByte(t.Day)) : o.Add(CByte(t.Month))
+    ' Second, minute, hour, day, month.
+    Private Shared Sub AddTime5(ByVal o As List(Of Byte), ByVal t As Date)
+        o.Add(CByte(t.Second)) : o.Add(CByte(t.Minute)) : o.Add(CByte(t.Hour))
+        o.Add(CByte(t.Day)) : o.Add(CByte(t.Month))
     End Sub
 
     Private Shared Sub AddSeconds(ByVal o As List(Of Byte), ByVal t As Date)
         o.AddRange(BitConverter.GetBytes(CUInt((t - New Date(1970, 1, 1)).TotalSeconds)))
     End Sub
 
+    ' Second, minute, hour, day, month, year (2 digits).
     Private Shared Sub AddTime6(ByVal o As List(Of Byte), ByVal t As Date)
-        o.Add(CByte(t.Second)) : o.Add(CByte(t.Minute)) : o.Add(CByte(t.Hour))
-        o.Add(CByte(t.Day)) : o.Add(CByte(t.Month)) : o.Add(CByte(t.Year Mod 100))
+        AddTime5(o, t) : o.Add(CByte(t.Year Mod 100))
     End Sub
+
+    ' A text in n bytes, blank-filled (as an AC value).
+    Private Shared Function TextField(ByVal s As String, ByVal n As Integer) As Byte()
+        Return Encode(New Definition With {.Length = n, .DataType = "AC"}, s)
+    End Function
 
     Private Function OpData(ByVal opcode As Integer) As List(Of Byte)
         Dim o As New List(Of Byte)
         For Each d As Definition In defs.OpFields(opcode)
             Dim v As String = Nothing
             st.Ops.TryGetValue(opcode & "." & d.Parameter, v)
-            If d.DataType = "INT8" Then d.DataType = "UINT8"
             o.AddRange(Encode(d, v))
         Next
         Return o
@@ -312,10 +318,8 @@ Public Class Device
                 Dim want As Integer
                 If st.Logins.TryGetValue(user, want) AndAlso want = pwd Then Return Reply(req, 17, o)
                 Return Fail(req, 21)
-            Case 6
-                o = OpData(6)
-            Case 120
-                o = OpData(120)
+            Case 6, 120
+                o = OpData(op)
             Case 165
                 o.Add(0) : o.Add(If(n > 1, data(1), CByte(0))) : o.Add(0)
                 o.AddRange(OpData(165))
@@ -367,26 +371,25 @@ Public Class Device
                 o.Add(CByte(cnt)) : o.Add(CByte(first And 255)) : o.Add(CByte(first >> 8))
                 o.Add(CByte(total And 255)) : o.Add(CByte(total >> 8))
                 For k As Integer = first + cnt - 1 To first Step -1
+                    If k >= total Then o.AddRange(New Byte(21) {}) : Continue For
                     If op = 121 Then
                         ' alarm type (high nibble type, low nibble 1 set / 0 clear), alarm code,
                         ' time (6), tag (10), value
-                        If k >= total Then o.AddRange(New Byte(21) {}) : Continue For
                         Dim a As AlarmRec = st.Alarms(k)
                         o.Add(CByte(a.Type)) : o.Add(CByte(a.Code))
                         AddTime6(o, a.Stamp)
-                        o.AddRange(Encode(New Definition With {.Length = 10, .DataType = "AC"}, a.Tag))
+                        o.AddRange(TextField(a.Tag, 10))
                         o.AddRange(BitConverter.GetBytes(a.Value))
                     Else
                         ' point type, parameter, time (6), logic number, operator ID (3), old and
                         ' new value (4 each, as the parameter is defined), 2 spare
-                        If k >= total Then o.AddRange(New Byte(21) {}) : Continue For
                         Dim e As EventRec = st.Events(k)
                         Dim d As Definition = defs.Parameter(e.PointType, e.Parameter)
                         If d Is Nothing OrElse d.Length > 4 Then d = New Definition With {.Length = 4, .DataType = "FL"}
                         o.Add(CByte(e.PointType)) : o.Add(CByte(e.Parameter))
                         AddTime6(o, e.Stamp)
                         o.Add(0)
-                        o.AddRange(Encode(New Definition With {.Length = 3, .DataType = "AC"}, st.Logins.Keys.First()))
+                        o.AddRange(TextField(st.Logins.Keys.First(), 3))
                         For Each v As Single In {e.OldValue, e.NewValue}
                             Dim b(3) As Byte
                             Array.Copy(Encode(d, v.ToString("R", Inv)), b, d.Length)
@@ -445,7 +448,7 @@ Public Class Device
                     o.AddRange(BitConverter.GetBytes(If(mn Is Nothing, 0.0F, mn.Values(pnt))))
                     o.AddRange(BitConverter.GetBytes(If(mx Is Nothing, 0.0F, mx.Values(pnt))))
                     For Each e As Entry In {mn, mx}
-                        If e Is Nothing Then o.AddRange(New Byte(4) {}) Else o.Add(CByte(e.Stamp.Second)) : AddStamp(o, e.Stamp)
+                        If e Is Nothing Then o.AddRange(New Byte(4) {}) Else AddTime5(o, e.Stamp)
                     Next
                 Next
                 o.AddRange(BitConverter.GetBytes(cur))
@@ -457,7 +460,7 @@ Public Class Device
                 For k As Integer = 0 To cnt - 1
                     Dim t As KeyValuePair(Of String, Integer) = Nothing
                     st.Tags.TryGetValue(data(2 + k), t)
-                    o.AddRange(Encode(New Definition With {.Length = 10, .DataType = "AC"}, t.Key))
+                    o.AddRange(TextField(t.Key, 10))
                     o.Add(CByte(t.Value And 255)) : o.Add(CByte((t.Value >> 8) And 255))
                 Next
             Case Else
