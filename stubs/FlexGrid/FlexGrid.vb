@@ -98,14 +98,11 @@ Namespace AxMSFlexGridLib
             End Set
         End Property
 
-        Public Property Col As Integer
+        Public ReadOnly Property Col As Integer
             Get
                 If View.CurrentCell Is Nothing Then Return 0
                 Return View.CurrentCell.ColumnIndex
             End Get
-            Set(ByVal value As Integer)
-                View.CurrentCell = View.Rows(Row).Cells(value)
-            End Set
         End Property
 
         ''' <summary>
@@ -113,12 +110,8 @@ Namespace AxMSFlexGridLib
         ''' begin with &lt; ^ or &gt; to align its column left, centre or right; its text sets the
         ''' column's width. The headers go to row 0 (and the row headers to column 0).
         ''' </summary>
-        Public Property FormatString As String
-            Get
-                Return format
-            End Get
+        Public WriteOnly Property FormatString As String
             Set(ByVal value As String)
-                format = value
                 Dim parts() As String = value.Split(";"c)
                 Dim heads() As String = parts(0).Split("|"c)
                 SetSize(Math.Max(Rows, 1), heads.Length)
@@ -141,7 +134,6 @@ Namespace AxMSFlexGridLib
                 End If
             End Set
         End Property
-        Private format As String = ""
 
         ''' <summary>Adds a row at the end; the item's tab-separated parts fill its cells from column 0.</summary>
         Public Sub AddItem(ByVal item As String)
