@@ -179,9 +179,6 @@ Namespace MSChart20Lib
                 Return list(index)
             End Get
         End Property
-        Friend Function Exists(ByVal index As Integer) As Boolean
-            Return list.ContainsKey(index)
-        End Function
     End Class
 
     Public Class Series
