@@ -1,123 +1,13 @@
-Imports System.IO
-Imports System.Reflection
-
 ' Pages of a BSAP session (jobs 13-16), picked in the session tree against the BSAP stand-in. The
 ' stand-in's lists ("bsappages data" of stubs/BsapDevice/bristol.txt, bristol-us.txt) give field n
 ' of SubTag s the value s.n (14.003) and switch on/off points on at odd fields.
 Public Class BsapPageTests
 
-    ''' <summary>A stand-in data file as a MicroFlow unit answers it (no leading byte).</summary>
-    Private Shared Function AsMicroflow(ByVal name As String) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "bsappages-" & name)
-        IO.File.WriteAllText(file, IO.File.ReadAllText(StubFile("BsapDevice", name)).Replace("microflow|no", "microflow|yes"))
-        Return file
-    End Function
-
-    ''' <summary>
-    ''' Opens the session window as the node directory leaves it once the RTU answered
-    ''' (collectNodeInfo, GetRTUVar): port open, product, streams and their AGA STRn rows.
-    ''' </summary>
-    Private Shared Function OpenSession(ByVal microflow As Boolean, ByVal us As Boolean, ByVal product As Integer, ByVal ParamArray agas() As String) As Form
-        RMISMain.objComm.CommPort = 1
-        RMISMain.objComm.Settings = "9600,N,8,1"
-        RMISMain.objComm.PortOpen = True
-        common.connected = True
-        common.NodeId = 1
-        common.NodeName = "RTU-1"
-        common.G_IsAdmin = True
-        common.wait_time = 100
-        common.Precision = 4
-        BSAPCommon.slaveaddress = "1"
-        BSAPCommon.MICROFLOW = microflow
-        BSAPCommon.IsUs = us
-        BSAPCommon.BristolType = product
-        BSAPCommon.no_of_stream = agas.Length
-        common.DTSpecial = New DataTable
-        For Each col As String In {"Address", "SignalName", "Value", "MSD", "Unit", "DataType", "OnText", "OffText", "DefSignal", "Desc"}
-            common.DTSpecial.Columns.Add(col)
-        Next
-        For i As Integer = 0 To agas.Length - 1
-            BSAPCommon.Aga_stream(i) = agas(i)
-            common.DTSpecial.Rows.Add(i + 1, "", agas(i), 0, "", "", "", "", "", If(us, "US ", "") & "AGA STR" & (i + 1))
-        Next
-        Forms.RMISMain.Show()
-        Dim session As Form = If(us, CType(Forms.frmusBSAPMain, Form), Forms.frmBSAPMain)
-        session.MdiParent = Forms.RMISMain
-        session.Show()
-        Return session
-    End Function
-
-    ''' <summary>Selects the tree node at a path ("Stream-1(AGA-3)>Meter>Setup") as a click does; returns the page shown.</summary>
-    Private Shared Function Pick(ByVal session As Form, ByVal path As String) As Form
-        Dim tree As TreeView = CType(Field(session, "trvNode"), TreeView)
-        Dim nodes As TreeNodeCollection = tree.Nodes(0).Nodes
-        Dim node As TreeNode = Nothing
-        For Each text As String In path.Split(">"c)
-            node = nodes.Cast(Of TreeNode).First(Function(n) n.Text = text)
-            nodes = node.Nodes
-        Next
-        tree.SelectedNode = node
-        Pump(200)
-        Return Field(session, "PnlLoad").Controls.OfType(Of Form).Single()
-    End Function
-
-    Private Shared Function Field(ByVal page As Form, ByVal name As String) As Control
-        Return page.Controls.Find(name, True).First()
-    End Function
-
-    ''' <summary>An RTU signal's value, read by address as the pages read a point back.</summary>
-    Private Shared Function Rtu(ByVal signal As String) As String
-        Dim msd As Integer = (From f In {"bristol.txt", "bristol-us.txt"} From l In IO.File.ReadAllLines(StubFile("BsapDevice", f))
-                              Where l.StartsWith("signal|" & signal & "|") Select CInt(l.Split("|"c)(2))).First()
-        Dim reply As String = RMISMain.objComm.Input
-        RMISMain.objComm.Output = New BSAP().get_by_address(1, msd)
-        reply = ""
-        PumpUntil(Function()
-                      reply &= RMISMain.objComm.Input
-                      Return Len(reply) > 18
-                  End Function, 5000)
-        Pump(100)
-        Return Forms.frmBSAPMain.MagnifyAddressResponse(Replace(reply & RMISMain.objComm.Input, Chr(16) & Chr(16), Chr(16)))
-    End Function
-
-    ''' <summary>The page shows the RTU's value in a field; a new value applied reaches the RTU and the page reads it back.</summary>
-    Private Shared Sub ShowsAndApplies(ByVal page As Form, ByVal name As String, ByVal signal As String, Optional ByVal value As String = Nothing)
-        Dim box As Control = Field(page, name)
-        Assert.Equal(Rtu(signal), box.Text)
-        If value Is Nothing Then Return
-        box.Text = value
-        TestSupport.Messages.Clear()
-        CType(Field(page, "btnApply"), Button).PerformClick()
-        Assert.Equal({"Do you want to apply change?", "Changed"}, TestSupport.Messages)
-        Assert.Equal(value, Rtu(signal))
-        Assert.Equal(value, box.Text)
-    End Sub
-
-    ''' <summary>An on/off button offers the other state; OK writes it to the point and shows the state read back.</summary>
-    Private Shared Sub Toggles(ByVal page As Form, ByVal name As String, ByVal signal As String)
-        Dim button As Button = CType(Field(page, name), Button)
-        Dim was As String = Rtu(signal)
-        button.PerformClick()
-        Dim choice As ComboBox = CType(Field(page, "cmbValue"), ComboBox)
-        choice.SelectedIndex = If(was = "1", 1, 0)
-        Dim expected As String = CStr(choice.SelectedItem)
-        CType(Field(page, "btnOk"), Button).PerformClick()
-        Assert.Equal(If(was = "1", "0", "1"), Rtu(signal))
-        Assert.Equal(expected, button.Text)
-    End Sub
-
-    ''' <summary>What the field's own key handler leaves of a typed key (Chr(0): refused).</summary>
-    Private Shared Function Typed(ByVal box As Control, ByVal key As Char) As Char
-        Dim e As New KeyPressEventArgs(key)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
-        Return e.KeyChar
-    End Function
-
     ''' <summary>The clock page sets the RTU's clock (year ... second) from its calendar and time picker.</summary>
     Private Shared Sub SetsClock(ByVal page As Form)
         CType(Field(page, "MC1"), MonthCalendar).SetDate(New Date(2025, 3, 4))
         CType(Field(page, "Time1"), DateTimePicker).Value = New Date(2025, 3, 4, 11, 22, 33)
-        CType(Field(page, "btnApply"), Button).PerformClick()
+        Click(page, "btnApply")
         Assert.Equal({"2025", "3", "4", "11", "22", "33"}, Enumerable.Range(1, 6).Select(Function(i) Rtu("@GV.S1_CLOCK_" & i)))
     End Sub
 
@@ -125,7 +15,7 @@ Public Class BsapPageTests
     Public Sub MicroflowPagesShowTheRtuAndWriteToIt()
         TestSupport.Reset()
         Using dev = StartBsap(AsMicroflow("bristol.txt"))
-            Dim s As Form = OpenSession(True, False, 8, "3", "7", "9")
+            Dim s As Form = OpenSession(True, False, 8, 1, "3", "7", "9")
             Dim meter As Form = Pick(s, "Stream-1(AGA-3)>Meter>Setup")
             ShowsAndApplies(meter, "T13", "@GV.M1_14_13", "1.5")
             Toggles(meter, "B6", "@GV.M1_14_B6")
@@ -136,7 +26,7 @@ Public Class BsapPageTests
             For i As Integer = 1 To 12
                 Field(keypad, "T" & i).Text = i & ".5"
             Next
-            CType(Field(keypad, "btnApply"), Button).PerformClick()
+            Click(keypad, "btnApply")
             Assert.Equal(Enumerable.Range(1, 12).Select(Function(i) i & ".5"), Enumerable.Range(1, 12).Select(Function(i) Rtu("@GV.M1_19_" & i)))
             ShowsAndApplies(Pick(s, "Stream-1(AGA-3)>Meter>Totalizer"), "T90", "@GV.M1_18_90")
             Dim pid As Form = Pick(s, "Stream-1(AGA-3)>Control>PID")
@@ -158,10 +48,10 @@ Public Class BsapPageTests
             Dim streams As Form = Pick(s, "Utilities>Collection>Stream Selection")
             Assert.Equal("AGA9", Field(streams, "C3").Text)
             CType(Field(streams, "C4"), ComboBox).SelectedValue = "11"
-            CType(Field(streams, "btnApply"), Button).PerformClick()
+            Click(streams, "btnApply")
             Assert.False(s.Visible)
             ' A one-stream unit has the I/O slots.
-            s = OpenSession(True, False, 8, "3")
+            s = OpenSession(True, False, 8, 1, "3")
             Assert.Equal("11", Rtu("@GV.M1_41_4"))
             ShowsAndApplies(Pick(s, "Stream-1(AGA-3)>I/O>AI/AO Slot-2"), "T17", "@GV.M1_27_17", "6.5")
             Toggles(Pick(s, "Stream-1(AGA-3)>I/O>DI/DO Slot-2"), "B28", "@GV.M1_29_B28")
@@ -174,12 +64,11 @@ Public Class BsapPageTests
     Public Sub TelePagesShowTheRtuAndWriteToIt()
         TestSupport.Reset()
         Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
-            Dim s As Form = OpenSession(False, False, 5, "3", "7")
+            Dim s As Form = OpenSession(False, False, 5, 1, "3", "7")
             Dim meter As Form = Pick(s, "Stream-1(AGA-3)>Meter>Setup")
             ShowsAndApplies(meter, "T13", "@GV.T1_14_13", "1.5")
             Toggles(meter, "B1", "@GV.T1_14_B1")
             ShowsAndApplies(Pick(s, "Stream-1(AGA-3)>Meter>Constants"), "T13", "@GV.T1_17_13")
-            Assert.IsType(Of frmTeleTotalizer)(Pick(s, "Stream-1(AGA-3)>Meter>Totalizer"))
             Dim io As Form = Pick(s, "Stream-1(AGA-3)>I/O>AI/AO")
             Assert.Equal(ChrW(0), Typed(Field(io, "T1"), "x"c))
             Assert.Equal("5"c, Typed(Field(io, "T1"), "5"c))
@@ -198,7 +87,7 @@ Public Class BsapPageTests
             SetsClock(Pick(s, "Stream-1(AGA-3)>Clock>View"))
             ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>Error Curve"), "T20", "@GV.T2_32_20", "5.5")
             ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>Keypad"), "T9", "@GV.T2_19_9", "6.5")
-            ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>Totalizer"), "T104", "@GV.T2_18_104")
+            ShowsAndApplies(Assert.IsType(Of frmTeleTotalizer)(Pick(s, "Stream-2(AGA-7)>Meter>Totalizer")), "T104", "@GV.T2_18_104")
             s.Close()
         End Using
         Forms.RMISMain.Hide()
@@ -208,7 +97,7 @@ Public Class BsapPageTests
     Public Sub UsPagesShowTheRtuAndWriteToIt()
         TestSupport.Reset()
         Using dev = StartBsap(AsMicroflow("bristol-us.txt"))
-            Dim s As Form = OpenSession(True, True, 6, "3", "7")
+            Dim s As Form = OpenSession(True, True, 6, 1, "3", "7")
             Dim meter As Form = Pick(s, "Stream-1(AGA-3)>Meter>Flow Calculation")
             ShowsAndApplies(meter, "T3", "@GV.U1_14_3", "1.5")
             Assert.Equal("psi", Field(meter, "l8").Text)
@@ -226,11 +115,11 @@ Public Class BsapPageTests
     Public Sub ApplyAnsweredNoWritesNothingAndShowsTheRtuAgain()
         TestSupport.Reset()
         Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
-            Dim s As Form = OpenSession(False, False, 5, "3", "7")
+            Dim s As Form = OpenSession(False, False, 5, 1, "3", "7")
             Dim pid As Form = Pick(s, "Stream-1(AGA-3)>Control>PID")
             Field(pid, "T1").Text = "9.5"
             TestSupport.Answer = DialogResult.No
-            CType(Field(pid, "btnApply"), Button).PerformClick()
+            Click(pid, "btnApply")
             Assert.Equal({"Do you want to apply change?"}, TestSupport.Messages)
             Assert.Equal("6.001", Rtu("@GV.T1_6_1"))
             Assert.Equal("6.001", Field(pid, "T1").Text)

@@ -8,12 +8,7 @@ Public Class BsapSessionTests
     ' menu; returns the session window once the scan has opened it.
     Private Shared Function SearchNode(Of T As Form)() As T
         TestSupport.Reset()
-        Using login As New frmLogin
-            login.Show()
-            login.txtUname.Text = "Admin"
-            login.txtPassword.Text = "Admin"
-            login.btnLogin.PerformClick()
-        End Using
+        LogInAsAdmin()
         Forms.RMISMain.DirectConnectToolStripMenuItem.PerformClick()
         Assert.True(PumpUntil(Function() Forms.RMISMain.MdiChildren.OfType(Of T).Any(), 60000), String.Join("|", Messages))
         Return Forms.RMISMain.MdiChildren.OfType(Of T).First()
@@ -48,6 +43,8 @@ Public Class BsapSessionTests
             Dim session As Form = If(us, CType(SearchNode(Of frmusBSAPMain)(), Form), SearchNode(Of frmBSAPMain)())
             Assert.Same(Forms.RMISMain, session.MdiParent)
             Assert.Equal(us, BSAPCommon.IsUs)
+            ' The poll's sign-on reply carries the unit's version (the data file's version line).
+            Assert.Equal(If(us, {2, 1}, {1, 4}), {BSAPCommon.version_hi, BSAPCommon.version_lo})
             Assert.Equal("BSAP", common.Protocol)
             Assert.Equal(If(us, "RBI_RAS_US_V2", "MRK_2STR_V1"), common.NodeName)
             ' Product code and stream count pick the Bristol type: MRK with two streams, or RAS.

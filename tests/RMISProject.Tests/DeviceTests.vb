@@ -3,7 +3,7 @@
 Public Class DeviceTests
 
     <Fact>
-    Public Sub RocLoginAndParameterReadAreParsedByDilConnection()
+    Public Sub RocLoginWithAWrongPasswordGetsTheErrorReply()
         TestSupport.Reset()
         Using unit As TestSupport.StandIn = TestSupport.StartRoc(TestSupport.StubFile("RocDevice", "fb107.txt"))
             RMISMain.objComm.CommPort = 2
@@ -12,44 +12,12 @@ Public Class DeviceTests
             Using search As New DilConnection
                 Dim frames As New ROC
                 ROCCommon.LastDiscard = False
-                ' A wrong password gets the error reply (opcode 255); the right one the login reply.
+                ' A wrong password gets the error reply (opcode 255); the right one is Search Node's
+                ' login (RocSessionTests).
                 ROCCommon.IsLogin = True
                 search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd + 1))
                 Assert.Equal(255, ROCCommon.ROCOpCode)
                 Assert.True(ROCCommon.NoResponse)
-                ROCCommon.IsLogin = True
-                search.R_ReqResp(frames.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd))
-                Assert.Equal(17, ROCCommon.ROCOpCode)
-                ' System variables 0-24 (opcode 167), each sized by tROCParameters, update the node's rows.
-                common.NodeId = 999999
-                ROCCommon.RocType = 10
-                search.DeleteNodePara(common.NodeId)
-                search.InsertSystemVariable()
-                search.R_ReqResp(frames.ROCSystemVariable(25))
-                Dim rows As DataRowCollection = DAL.MakeSelectQuery(RMISConstant.Constants.TBLROCNODEPOINTPARA, "fk_node_id=999999 and pointtype=15 and srno in (2, 24)", "srno").Tables(0).Rows
-                Assert.Equal("FB107 Station 1", Trim(rows(0).Item("last_val")))
-                Assert.Equal("107", rows(1).Item("last_val"))
-            End Using
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub BsapPollSignOnAndReadsByNameFindTheUnit()
-        TestSupport.Reset()
-        Using unit As TestSupport.StandIn = TestSupport.StartBsap(TestSupport.StubFile("BsapDevice", "bristol.txt"))
-            RMISMain.objComm.CommPort = 1
-            RMISMain.objComm.PortOpen = True
-            BSAPCommon.MICROFLOW = False
-            Using search As New DilConnection
-                Assert.True(search.BSAPOnline())
-                Assert.Equal({1, 4}, {BSAPCommon.version_hi, BSAPCommon.version_lo})
-                Assert.False(BSAPCommon.IsUs)
-                Assert.Equal(2, BSAPCommon.no_of_stream)
-                Assert.Equal("MRK_2STR_V1", BSAPCommon.ProgName)
-                Assert.Equal(5, BSAPCommon.BristolType)
-                ' Closing the session asks whether to save the found node: no.
-                TestSupport.Answer = DialogResult.No
-                Forms.frmBSAPMain.Close()
             End Using
         End Using
     End Sub
@@ -84,13 +52,12 @@ Public Class DeviceTests
                 ' A double click on a row opens its edit panel; Ok writes the value (MSD 15) and reads
                 ' it back by address into the grid.
                 fetch.lsvGrid.Row = 5
-                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fetch.lsvGrid.Controls(0), {EventArgs.Empty})
+                TestSupport.DoubleClick(fetch.lsvGrid.Controls(0))
                 Assert.Equal("2.5", fetch.txtValue.Text)
                 fetch.txtValue.Text = "2.75"
                 fetch.btnOk.PerformClick()
                 Assert.Equal("2.75", fetch.lsvGrid.get_TextMatrix(5, 3))
             End Using
-            BSAPCommon.MICROFLOW = False
         End Using
     End Sub
 End Class

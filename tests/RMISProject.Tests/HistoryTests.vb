@@ -80,14 +80,9 @@ Public Class HistoryTests
     ''' are the point pages' definitions; they are added here where the database lacks them.
     ''' </summary>
     Private Shared Sub DefineLoggedPoints()
-        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
-            con.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name) " &
-                    "SELECT p.pt, p.par, 10, 4, 'FL', 'Value' FROM (SELECT 3 AS pt, 14 AS par UNION SELECT 5, 17) p " &
-                    "WHERE NOT EXISTS (SELECT 1 FROM tROCParameters WHERE pointtype = p.pt AND parameter = p.par AND roctypeid = 10)", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        TestSupport.Scalar("INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name) " &
+                "SELECT p.pt, p.par, 10, 4, 'FL', 'Value' FROM (SELECT 3 AS pt, 14 AS par UNION SELECT 5, 17) p " &
+                "WHERE NOT EXISTS (SELECT 1 FROM tROCParameters WHERE pointtype = p.pt AND parameter = p.par AND roctypeid = 10)")
     End Sub
 
     <Fact>

@@ -34,15 +34,6 @@ Public Class MainWindowTests
         Forms.RMISMain.Hide()
     End Sub
 
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
-            cn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     <Fact>
     Public Sub LicenceStaysUnlicensedCreateWritesTheRequestSendMailsItAndSelectRefusesAWrongKey()
         TestSupport.Reset()
@@ -249,6 +240,7 @@ Public Class MainWindowTests
     Public Sub HelpOpensTheDocumentsBesideTheProgramAndAboutShowsTheVersion()
         TestSupport.Reset()
         LogIn("Admin", "Admin")
+        ' The build puts the documents beside the program; a test host starts elsewhere.
         For Each name As String In {"RMISFBHelp.doc", "RMISHelp.doc"}
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), IO.Path.Combine(Application.StartupPath, name), True)
         Next

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports Mono.Data.Sqlite
 
 ' Jobs 9 and 10: node configuration (with its communication settings) and the node directory.
 Public Class NodeTests
@@ -16,15 +15,6 @@ Public Class NodeTests
                            End Sub
         t.Start()
     End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Long
-        Using c As New SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
-            c.Open()
-            Using cmd As New SqliteCommand(sql, c)
-                Return CLng(cmd.ExecuteScalar())
-            End Using
-        End Using
-    End Function
 
     ' A node row as frmNodeConfiguration saves it (Direct Comport, 9600,N,8,1, one retry).
     Private Shared Sub AddNode(ByVal id As Integer, ByVal name As String, ByVal make As Integer, ByVal product As Integer, ByVal port As String, ByVal slave As Integer)

@@ -22,12 +22,7 @@ Public Class RocPageTests
     End Sub
 
     Private Shared Sub Connect()
-        Using login As New frmLogin
-            login.Show()
-            login.txtUname.Text = "Admin"
-            login.txtPassword.Text = "Admin"
-            login.btnLogin.PerformClick()
-        End Using
+        LogInAsAdmin()
         Dim dil As DilConnection = Forms.DilConnection
         dil.MdiParent = Forms.RMISMain
         dil.Show()
@@ -40,11 +35,7 @@ Public Class RocPageTests
     Private Shared Function Open(Of T As Form)(ByVal group As String, ByVal text As String) As T
         Dim tree As TreeView = Forms.frmmain.trvNode
         tree.SelectedNode = tree.Nodes(0)
-        For Each grp As TreeNode In tree.Nodes(0).Nodes
-            For Each n As TreeNode In grp.Nodes
-                If grp.Text = group And n.Text = text Then tree.SelectedNode = n
-            Next
-        Next
+        tree.SelectedNode = RocSessionTests.TreeNode(group, text)
         Return CType(Forms.frmmain.PnlLoad.Controls(0), T)
     End Function
 
@@ -52,36 +43,29 @@ Public Class RocPageTests
     ''' Opens a page, checks a field shows the unit's value, types a new one, applies it (Yes to the
     ''' question) and checks the page opened again reads the new value from the unit.
     ''' </summary>
-    Private Shared Sub ApplyReadsBack(Of T As Form)(ByVal group As String, ByVal text As String, ByVal field As Func(Of T, Control),
-                                                   ByVal shown As String, ByVal typed As String, ByVal apply As Func(Of T, Button))
+    Private Shared Sub ApplyReadsBack(Of T As Form)(ByVal group As String, ByVal text As String, ByVal box As Func(Of T, Control),
+                                                   ByVal shown As String, ByVal typed As String)
         Dim page As T = Open(Of T)(group, text)
-        Assert.Equal(shown, field(page).Text)
-        field(page).Text = typed
+        Assert.Equal(shown, box(page).Text)
+        box(page).Text = typed
         Messages.Clear()
-        apply(page).PerformClick()
+        Click(page, "btnApply")
         Assert.Equal({"Do you want to apply change?", "Changed"}, Messages)
-        Assert.Equal(typed, field(Open(Of T)(group, text)).Text)
+        Assert.Equal(typed, box(Open(Of T)(group, text)).Text)
     End Sub
-
-    ''' <summary>A key typed into a text box, as its KeyPress handlers see it; returns the key that stays.</summary>
-    Private Shared Function Key(ByVal box As Control, ByVal c As Char) As Char
-        Dim e As New KeyPressEventArgs(c)
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
-        Return e.KeyChar
-    End Function
 
     <Fact>
     Public Sub FB107PagesShowTheUnitsValuesAndWriteChangesToIt()
         Session("fb107.txt",
             Sub()
-                ApplyReadsBack(Of frmAIValue_107)("AI", "AI 0-1", Function(p) p.T7, "250", "300", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmPIValue)("PI", "PI 0-1", Function(p) p.T6, "1.5", "2.5", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmMeterSetUp)("MR", "Meter #1", Function(p) p.T8, "2.067", "3.068", Function(p) p.btnApply)
+                ApplyReadsBack(Of frmAIValue_107)("AI", "AI 0-1", Function(p) p.T7, "250", "300")
+                ApplyReadsBack(Of frmPIValue)("PI", "PI 0-1", Function(p) p.T6, "1.5", "2.5")
+                ApplyReadsBack(Of frmMeterSetUp)("MR", "Meter #1", Function(p) p.T8, "2.067", "3.068")
                 ' The meter page also writes the unit's meter ID (system variable 2).
-                ApplyReadsBack(Of frmMeterSetUp)("MR", "Meter #1", Function(p) p.T2_15, "FB107 Station 1", "Station East", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmMVS)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmPID)("PID", "PID #1", Function(p) p.T6, "50", "60", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmsoftpoint)("SOFT", "Soft Point 1", Function(p) p.T2, "10.5", "11.5", Function(p) p.btnApply)
+                ApplyReadsBack(Of frmMeterSetUp)("MR", "Meter #1", Function(p) p.T2_15, "FB107 Station 1", "Station East")
+                ApplyReadsBack(Of frmMVS)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5")
+                ApplyReadsBack(Of frmPID)("PID", "PID #1", Function(p) p.T6, "50", "60")
+                ApplyReadsBack(Of frmsoftpoint)("SOFT", "Soft Point 1", Function(p) p.T2, "10.5", "11.5")
 
                 ' No to the question puts the unit's value back; nothing changed sends nothing.
                 Dim pi As frmPIValue = Open(Of frmPIValue)("PI", "PI 0-1")
@@ -115,7 +99,7 @@ Public Class RocPageTests
                 ' The AI page refuses letters, a second point and a second minus.
                 Dim ai As frmAIValue_107 = Open(Of frmAIValue_107)("AI", "AI 0-1")
                 ai.T8.Text = "-1.5"
-                Assert.Equal({ChrW(0), ChrW(0), ChrW(0), "7"c}, {Key(ai.T8, "x"c), Key(ai.T8, "."c), Key(ai.T8, "-"c), Key(ai.T8, "7"c)})
+                Assert.Equal({ChrW(0), ChrW(0), ChrW(0), "7"c}, {Typed(ai.T8, "x"c), Typed(ai.T8, "."c), Typed(ai.T8, "-"c), Typed(ai.T8, "7"c)})
             End Sub)
     End Sub
 
@@ -123,17 +107,17 @@ Public Class RocPageTests
     Public Sub FB407AndFB103PagesShowTheUnitsValuesAndWriteChangesToIt()
         Session("fb407.txt",
             Sub()
-                ApplyReadsBack(Of frmMeter407)("MR", "Meter #1", Function(p) p.T9, "2.067", "3.068", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmMVS407)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5", Function(p) p.btnApply)
+                ApplyReadsBack(Of frmMeter407)("MR", "Meter #1", Function(p) p.T9, "2.067", "3.068")
+                ApplyReadsBack(Of frmMVS407)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5")
                 ' The set point is shown /20 and written *20.
-                ApplyReadsBack(Of frmPID407)("PID", "PID #1", Function(p) p.T3, "5", "6", Function(p) p.btnApply)
-                ApplyReadsBack(Of frmsoftpoint407)("SOFT", "Soft Point 1", Function(p) p.T2, "7.5", "8.5", Function(p) p.btnApply)
+                ApplyReadsBack(Of frmPID407)("PID", "PID #1", Function(p) p.T3, "5", "6")
+                ApplyReadsBack(Of frmsoftpoint407)("SOFT", "Soft Point 1", Function(p) p.T2, "7.5", "8.5")
                 Dim values As frmMeterVal407 = Open(Of frmMeterVal407)("Meter Values", "Meter #1")
                 Assert.Equal({"FLW 1", "Station 407 run", "45.2"}, {values.TT0.Text, values.TT13.Text, values.TT51.Text})
             End Sub)
         Session("fb103.txt",
             Sub()
-                ApplyReadsBack(Of frmMeterValue103)("MR", "Meter #1", Function(p) p.T6, "1.25", "1.5", Function(p) p.btnApply)
+                ApplyReadsBack(Of frmMeterValue103)("MR", "Meter #1", Function(p) p.T6, "1.25", "1.5")
             End Sub)
     End Sub
 

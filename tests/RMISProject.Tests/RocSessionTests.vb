@@ -41,6 +41,7 @@ Public Class RocSessionTests
             Assert.True(Forms.frmmain.Visible)
             Assert.Equal("FB107", common.Product)
             Assert.Equal(1, Rows("tROCNodePointPara", "fk_node_id=999999 and pointtype=15 and srno=24 and last_val='107'"))
+            Assert.Equal("FB107 Station 1", Trim(DAL.MakeSelectQuery("tROCNodePointPara", "fk_node_id=999999 and pointtype=15 and srno=2", "").Tables(0).Rows(0).Item("last_val")))
             Assert.Equal(1, Rows("tRocNodeOpPara", "fk_node_id=999999 and opcode=6 and srno=4 and last_val='2'"))
             Assert.Equal(2, Rows("tROCExistIOLogicNum", "fk_node_id=999999 and type='MR'"))
             Assert.NotNull(TreeNode("MR", "Meter #2"))

@@ -1,5 +1,6 @@
 ' The replacements under stubs/, as the program's own code calls them: the serial port, the log
-' file, the machine id, the form resources and the help documents.
+' file, the machine id and the form resources (the help documents and the About picture are
+' checked in MainWindowTests).
 Public Class StubTests
 
     <Fact>
@@ -80,27 +81,5 @@ Public Class StubTests
             End If
         Next
         Assert.True(built >= 30, built & " forms")
-        Using about As New AboutRMIS
-            Assert.NotNull(about.PictureBox1.Image)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub HelpMenuOpensTheDocumentsBesideTheProgramAndFailsOnAMissingOne()
-        TestSupport.Reset()
-        ' The build puts the documents beside the program; a test host starts elsewhere.
-        For Each doc As String In {"RMISHelp.doc", "RMISFBHelp.doc"}
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, doc), IO.Path.Combine(Application.StartupPath, doc), True)
-        Next
-        Dim main As RMISMain = Forms.RMISMain
-        main.BristolHelpToolStripMenuItem.PerformClick()
-        main.FlobossHelpToolStripMenuItem.PerformClick()
-        Dim help As String = IO.Path.Combine(Application.StartupPath, "RMISHelp.doc")
-        IO.File.Move(help, help & ".away")
-        Try
-            Assert.Throws(Of Runtime.InteropServices.COMException)(Sub() main.BristolHelpToolStripMenuItem.PerformClick())
-        Finally
-            IO.File.Move(help & ".away", help)
-        End Try
     End Sub
 End Class

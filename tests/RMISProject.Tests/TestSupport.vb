@@ -36,9 +36,24 @@ Public Module TestSupport
         Return dir
     End Function
 
+    ''' <summary>The program's database: Database/RMIS.db beside the program (the AppDomain base folder, where BaseDataLayer looks).</summary>
+    Public Function DbFile() As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db")
+    End Function
+
+    ''' <summary>Runs SQL on the program's database; returns the first value of its first row (Nothing when none).</summary>
+    Public Function Scalar(ByVal sql As String) As Object
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & DbFile())
+            c.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     ''' <summary>
-    ''' A new Database/RMIS.db beside the program (the AppDomain base folder, where BaseDataLayer looks) made from RMIS.sql,
-    ''' the settings read from it, cleared messages, no window left in the main window, and the
+    ''' A new database (DbFile) made from RMIS.sql, the settings read from it, the BSAP unit kind
+    ''' of a program start, cleared messages, no window left in the main window, and the
     ''' message box watcher running on this thread.
     ''' </summary>
     Public Sub Reset()
@@ -55,9 +70,8 @@ Public Module TestSupport
             Catch ex As Exception
             End Try
         Next
-        Dim dbDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database")
-        Directory.CreateDirectory(dbDir)
-        Dim target As String = Path.Combine(dbDir, "RMIS.db")
+        Dim target As String = DbFile()
+        Directory.CreateDirectory(Path.GetDirectoryName(target))
         Mono.Data.Sqlite.SqliteConnection.ClearAllPools()
         If File.Exists(target) Then File.Delete(target)
         Dim psi As New ProcessStartInfo("sqlite3", "-bail """ & target & """") With {
@@ -69,6 +83,9 @@ Public Module TestSupport
             If p.ExitCode <> 0 Then Throw New InvalidOperationException("RMIS.sql did not load")
         End Using
         RMISProject.common.getConfig()
+        ' The BSAP unit kind is the program's start state again (a test's MicroFlow or SMS unit does not carry over).
+        BSAPCommon.MICROFLOW = False
+        BSAPCommon.IsSMS = False
         Messages.Clear()
         Answer = DialogResult.Yes
     End Sub
@@ -136,7 +153,7 @@ Public Module TestSupport
 
     ''' <summary>Starts the ROC stand-in on a free port with the given data file and points COM2 at it.</summary>
     Public Function StartRoc(ByVal dataFile As String) As StandIn
-        Return New StandIn("RocDevice.exe", 2, dataFile, """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db") & """")
+        Return New StandIn("RocDevice.exe", 2, dataFile, """" & DbFile() & """")
     End Function
 
     ''' <summary>A data file under the stand-ins' folder (stubs/BsapDevice or stubs/RocDevice).</summary>
@@ -177,6 +194,38 @@ Public Module TestSupport
             If RMISProject.RMISMain.objComm.PortOpen Then RMISProject.RMISMain.objComm.PortOpen = False
         End Sub
     End Class
+
+    ''' <summary>Logs in as Admin through the program's login form (every right, every page in the trees); RMISMain shows.</summary>
+    Public Sub LogInAsAdmin()
+        Using login As New frmLogin
+            login.Show()
+            login.txtUname.Text = "Admin"
+            login.txtPassword.Text = "Admin"
+            login.btnLogin.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>The control named so on a form, at any depth.</summary>
+    Public Function Field(ByVal page As Form, ByVal name As String) As Control
+        Return page.Controls.Find(name, True).First()
+    End Function
+
+    ''' <summary>Clicks the button named so on a form.</summary>
+    Public Sub Click(ByVal page As Form, ByVal name As String)
+        CType(Field(page, name), Button).PerformClick()
+    End Sub
+
+    ''' <summary>A key typed into a control, as its own KeyPress handlers see it; returns the key that stays (Chr(0): refused).</summary>
+    Public Function Typed(ByVal box As Control, ByVal key As Char) As Char
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {e})
+        Return e.KeyChar
+    End Function
+
+    ''' <summary>A double click on a control, as its own DoubleClick handlers see it.</summary>
+    Public Sub DoubleClick(ByVal target As Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>Answers the next showing of a form's file dialog: enters the file name and presses Open/Save.</summary>
     Public Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String)

@@ -1,133 +1,10 @@
 Imports System.IO
-Imports System.Reflection
-Imports Mono.Data.Sqlite
 
 ' Jobs 17-19 of a BSAP session against the BSAP stand-in: the US pages and the SMS configuration,
 ' the archives (with their save to history) and the audit, the fetch list, the special list fetch
 ' and the system variables. The values are the "uspages data" of stubs/BsapDevice/bristol-us.txt
 ' and the example data of bristol.txt.
 Public Class UsPagesTests
-
-    ''' <summary>A stand-in data file as a MicroFlow unit answers it (replies start at DLE).</summary>
-    Private Shared Function AsMicroflow(ByVal name As String) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "uspages-" & name)
-        IO.File.WriteAllText(file, IO.File.ReadAllText(StubFile("BsapDevice", name)).Replace("microflow|no", "microflow|yes"))
-        Return file
-    End Function
-
-    ''' <summary>
-    ''' The session window as Search Node (node 999999) or the node directory leaves it once the RTU
-    ''' answered: port open, product, streams and their AGA STRn rows.
-    ''' </summary>
-    Private Shared Function OpenSession(ByVal microflow As Boolean, ByVal us As Boolean, ByVal product As Integer, ByVal node As Integer, ByVal ParamArray agas() As String) As Form
-        RMISMain.objComm.CommPort = 1
-        RMISMain.objComm.Settings = "9600,N,8,1"
-        If Not RMISMain.objComm.PortOpen Then RMISMain.objComm.PortOpen = True
-        common.connected = True
-        common.NodeId = node
-        common.NodeName = "RTU-1"
-        common.G_IsAdmin = True
-        common.wait_time = 100
-        common.Precision = 4
-        BSAPCommon.slaveaddress = "1"
-        BSAPCommon.MICROFLOW = microflow
-        BSAPCommon.IsUs = us
-        BSAPCommon.IsSMS = Not us
-        BSAPCommon.BristolType = product
-        BSAPCommon.no_of_stream = agas.Length
-        common.DTSpecial = New DataTable
-        For Each col As String In {"Address", "SignalName", "Value", "MSD", "Unit", "DataType", "OnText", "OffText", "DefSignal", "Desc"}
-            common.DTSpecial.Columns.Add(col)
-        Next
-        common.DTSpecial.Rows.Add(0)
-        For i As Integer = 0 To agas.Length - 1
-            BSAPCommon.Aga_stream(i) = agas(i)
-            common.DTSpecial.Rows.Add(i + 1, "", agas(i), 0, "", "", "", "", "", If(us, "US ", "") & "AGA STR" & (i + 1))
-        Next
-        Forms.RMISMain.Show()
-        Dim session As Form = If(us, CType(Forms.frmusBSAPMain, Form), Forms.frmBSAPMain)
-        session.MdiParent = Forms.RMISMain
-        session.Show()
-        Return session
-    End Function
-
-    ''' <summary>Selects the tree node at a path ("Stream-1(AGA-3)>Meter>Gas Components"); returns the page shown.</summary>
-    Private Shared Function Pick(ByVal session As Form, ByVal path As String) As Form
-        Dim tree As TreeView = CType(Field(session, "trvNode"), TreeView)
-        Dim nodes As TreeNodeCollection = tree.Nodes(0).Nodes
-        Dim node As TreeNode = Nothing
-        For Each text As String In path.Split(">"c)
-            node = nodes.Cast(Of TreeNode).First(Function(n) n.Text = text)
-            nodes = node.Nodes
-        Next
-        tree.SelectedNode = node
-        Pump(200)
-        Return Field(session, "PnlLoad").Controls.OfType(Of Form).Last()
-    End Function
-
-    ''' <summary>Closes the session; a Search Node session then asks whether to save the node: no.</summary>
-    Private Shared Sub CloseSession(ByVal session As Form)
-        TestSupport.Answer = DialogResult.No
-        session.Close()
-        TestSupport.Answer = DialogResult.Yes
-    End Sub
-
-    Private Shared Function Field(ByVal page As Form, ByVal name As String) As Control
-        Return page.Controls.Find(name, True).First()
-    End Function
-
-    Private Shared Sub Click(ByVal page As Form, ByVal name As String)
-        CType(Field(page, name), Button).PerformClick()
-    End Sub
-
-    ''' <summary>An RTU signal's value, read by address as the pages read a point back.</summary>
-    Private Shared Function Rtu(ByVal signal As String) As String
-        Dim msd As Integer = (From f In {"bristol.txt", "bristol-us.txt"} From l In IO.File.ReadAllLines(StubFile("BsapDevice", f))
-                              Where l.StartsWith("signal|" & signal & "|") Select CInt(l.Split("|"c)(2))).First()
-        Dim reply As String = RMISMain.objComm.Input
-        RMISMain.objComm.Output = New BSAP().get_by_address(1, msd)
-        reply = ""
-        PumpUntil(Function()
-                      reply &= RMISMain.objComm.Input
-                      Return Len(reply) > 18
-                  End Function, 5000)
-        Pump(100)
-        Return Forms.frmBSAPMain.MagnifyAddressResponse(Replace(reply & RMISMain.objComm.Input, Chr(16) & Chr(16), Chr(16)))
-    End Function
-
-    ''' <summary>The page shows the RTU's value in a field; a new value applied reaches the RTU and the page reads it back.</summary>
-    Private Shared Sub Applies(ByVal page As Form, ByVal name As String, ByVal signal As String, ByVal value As String)
-        Dim box As Control = Field(page, name)
-        Assert.Equal(Rtu(signal), box.Text)
-        box.Text = value
-        TestSupport.Messages.Clear()
-        Click(page, "btnApply")
-        Assert.Equal({"Do you want to apply change?", "Changed"}, TestSupport.Messages)
-        Assert.Equal(value, Rtu(signal))
-        Assert.Equal(value, box.Text)
-    End Sub
-
-    ''' <summary>An on/off button offers the other state; Ok writes it to the point and shows the state read back.</summary>
-    Private Shared Sub Toggles(ByVal page As Form, ByVal name As String, ByVal signal As String)
-        Dim button As Button = CType(Field(page, name), Button)
-        Dim was As String = Rtu(signal)
-        button.PerformClick()
-        Dim choice As ComboBox = CType(Field(page, "cmbValue"), ComboBox)
-        choice.SelectedIndex = If(was = "1", 1, 0)
-        Dim expected As String = CStr(choice.SelectedItem)
-        Click(page, "btnOk")
-        Assert.Equal(If(was = "1", "0", "1"), Rtu(signal))
-        Assert.Equal(expected, button.Text)
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Long
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "RMIS.db"))
-            c.Open()
-            Using cmd As New SqliteCommand(sql, c)
-                Return CLng(cmd.ExecuteScalar())
-            End Using
-        End Using
-    End Function
 
     <Fact>
     Public Sub UsPagesShowTheUnitAndWriteToIt()
@@ -138,23 +15,23 @@ Public Class UsPagesTests
             Dim alarm As Form = Pick(s, "Stream-1(AGA-3)>Meter>Alarm Configuration")
             Assert.Equal(Rtu("@GV.U1_ALM_DP_RD"), Field(alarm, "T1").Text)
             Assert.Equal("INH2O", Trim(Field(alarm, "l1").Text))
-            Applies(alarm, "T35", "@GV.U1_ALM_FREQ_LOLO", "7")
+            ShowsAndApplies(alarm, "T35", "@GV.U1_ALM_FREQ_LOLO", "7")
             Toggles(alarm, "B1", "@GV.U1_ALM_DP_EN")
             Click(alarm, "btnClose")
             Dim gc As Form = Pick(s, "Stream-1(AGA-3)>Meter>Compressibility Setup")
             Assert.Equal("AGA8 Detail", Field(gc, "C1").Text)
-            Applies(gc, "T3", "@GV.U1_GC_BASE_P", "14.65")
+            ShowsAndApplies(gc, "T3", "@GV.U1_GC_BASE_P", "14.65")
             Toggles(gc, "B1", "@GV.U1_GC_GROSS_MODE")
             Click(gc, "btnClose")
+            ' The gas components page runs the communication page's Apply and on/off code (BsapListPage): only its read is checked here.
             Dim gas As Form = Pick(s, "Stream-1(AGA-3)>Meter>Gas Components")
-            Applies(gas, "T12", "@GV.U1_GAS_SG", "0.61")
-            Toggles(gas, "B1", "@GV.U1_GAS_LIVE_GC")
+            ShowsAndApplies(gas, "T12", "@GV.U1_GAS_SG")
             Click(gas, "btnClose")
             Dim comm As Form = Pick(s, "Stream-1(AGA-3)>Meter>Communication Settings")
-            Applies(comm, "T6", "@GV.U1_COM_DELAY", "60")
+            ShowsAndApplies(comm, "T6", "@GV.U1_COM_DELAY", "60")
             Toggles(comm, "B1", "@GV.U1_COM_P2_EN")
             Click(comm, "btnClose")
-            Applies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
+            ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
@@ -168,7 +45,7 @@ Public Class UsPagesTests
             Dim sms As Form = Pick(s, "Utilities>SMS>Configuration")
             Assert.IsType(Of frmBSAPSMS)(sms)
             Assert.Equal("30", Field(sms, "T1").Text)
-            Applies(sms, "T4", "@GV.SMS_REPORT_HR", "9")
+            ShowsAndApplies(sms, "T4", "@GV.SMS_REPORT_HR", "9")
             Toggles(sms, "B2", "@GV.SMS_REPORT")
             CloseSession(s)
         End Using
@@ -359,7 +236,7 @@ Public Class UsPagesTests
             Dim row As ListViewItem = sysvar.lsvSysVar.Items(2)
             Assert.Equal({"TIME", "43200", "Real"}, {3, 4, 5}.Select(Function(c) row.SubItems(c).Text))
             row.Selected = True
-            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(sysvar.lsvSysVar, {EventArgs.Empty})
+            DoubleClick(sysvar.lsvSysVar)
             Assert.True(sysvar.Panel2.Visible)
             sysvar.txtValue.Text = "40000"
             sysvar.btnOk.PerformClick()
