@@ -14,7 +14,6 @@
 -- the order the callers add them (as Jet bound them), whatever names the callers give.
 -- No licence row and no user: frmLicence registers the licence, frmLogin creates Admin.
 
-PRAGMA foreign_keys = OFF;
 BEGIN TRANSACTION;
 
 -- ---------------------------------------------------------------- main window, users, settings
@@ -618,12 +617,6 @@ INSERT INTO tROCNibble (abbrev, alarmtype, alarmcode, description) VALUES
 ('H', 0, 0, 'Low Alarm'), ('H', 0, 1, 'Lo Lo Alarm'), ('H', 0, 2, 'High Alarm'),
 ('H', 0, 3, 'Hi Hi Alarm'), ('H', 0, 4, 'Rate Alarm'), ('H', 0, 5, 'Status Change'),
 ('H', 0, 6, 'Point Fail'), ('H', 0, 7, 'Manual Mode');
-
--- == mainwindow seeds ==
-
-
--- == node seeds ==
-
 
 -- == bsapmain seeds ==
 -- Stream monitor parameters of a US unit (frmusBSAPMain.MonitorData: SummaryVal's SubTag 37,
