@@ -9,7 +9,7 @@ Imports System.Management
 Partial Public Class frmBSAPMain
     Inherits System.Windows.Forms.Form
 
-    Public Shared para_val() As String
+    Public Shared para_val(200) As String
     Public Shared Event Mon As MonEventHandler
 
     Private Sub frmBSAPMain_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed

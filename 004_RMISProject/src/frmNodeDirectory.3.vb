@@ -381,7 +381,7 @@ bristol_rtu_offline:
                     ' For units other than MICROFLOW, the stream values already in Aga_stream are
                     ' copied into the table instead of being read from the RTU.
                     For x = 1 To no_of_stream
-                        dTStream4 = DTSpecial.Select("desc = 'AGA STR" & x & "' ")
+                        dTStream4 = DTSpecial.Select("desc = '" & If(IsUs, "US ", "") & "AGA STR" & x & "' ")
                         If dTStream4.Length > 0 Then
                             dTStream4(0).Item("value") = Aga_stream(x - 1)
                         End If

@@ -98,6 +98,19 @@ Public Class BsapSessionTests
     End Sub
 
     <Fact>
+    Public Sub MicroflowMonitorShowsTheUnitsValues()
+        ' A MicroFlow unit as the node directory connects it: the first stream picked shows its meter.
+        TestSupport.Reset()
+        Using dev As StandIn = StartBsap(AsMicroflow("bristol.txt"))
+            Dim session As frmBSAPMain = CType(OpenSession(True, False, 8, 1, "3", "7"), frmBSAPMain)
+            session.trvNode.SelectedNode = session.trvNode.Nodes(0).Nodes(0)
+            Assert.Equal("14.017", session.T17.Text)
+            CloseSession(session)
+        End Using
+        Forms.RMISMain.Hide()
+    End Sub
+
+    <Fact>
     Public Sub UsMonitorReadsTheListsOfAUnitWithoutMicroflow()
         ' Search Node leaves MICROFLOW unset, so replies carry a leading byte the session drops.
         Using dev As StandIn = StartBsap(StubFile("BsapDevice", "bristol-us.txt"))
@@ -110,8 +123,32 @@ Public Class BsapSessionTests
             ' The flow unit's name is split at "/" for the volume boxes.
             Assert.Equal("ft3/h", session.L8.Text)
             Assert.Equal("ft3", session.L9.Text)
-            Disconnect(session)
+            ' Saved at Disc (the InputBox answered) and connected from the directory, the unit shows
+            ' the same streams and monitor.
+            Dim answer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Text = "Node Name" OrElse o.Text = "Node Directory")
+                                        If f Is Nothing OrElse Not f.Visible Then Return
+                                        If TypeOf f Is frmNodeDirectory Then
+                                            answer.Stop()
+                                            CType(f, frmNodeDirectory).NodeGrid.Items(0).Selected = True
+                                            CType(f, frmNodeDirectory).btnConnect.PerformClick()
+                                        Else
+                                            f.Controls.OfType(Of TextBox).First().Text = "US Unit"
+                                            f.AcceptButton.PerformClick()
+                                        End If
+                                    End Sub
+            answer.Start()
+            Forms.RMISMain.DiscToolStrip.PerformClick()
+            Assert.True(PumpUntil(Function() session.IsDisposed, 10000))
+            Forms.RMISMain.OpenToolStripButton.PerformClick()
+            session = Forms.frmusBSAPMain
+            Assert.Equal({"Stream-1(AGA-3)", "Stream-2(AGA-7)", "Utilities"}, session.trvNode.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+            session.trvNode.SelectedNode = session.trvNode.Nodes(0).Nodes(0)
+            Assert.Equal("52.4", session.T3.Text)
+            CloseSession(session)
         End Using
+        Forms.RMISMain.Hide()
     End Sub
 
     <Fact>
