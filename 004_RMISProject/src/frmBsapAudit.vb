@@ -181,6 +181,12 @@ utilisation:
                         ' Little-endian total: byte 18 = 44 and byte 19 = 1 give 300 records.
                         total_recno = Asc(Mid(d_next, 18, 1)) + (256 * Asc(Mid(d_next, 19, 1)))
                         total_day = Asc(Mid(d_next, 22, 1))
+                        audit_recno = If(total_day < NME, total_day, Asc(Mid(d_next, 18, 1)) + NME)
+                        Do Until Asc(Mid(d_next, 18, 1)) = 0 And Asc(Mid(d_next, 19, 1)) = 0
+                            RMISMain.objComm.Output = obj.Get_audit(slaveaddress, start_f, rela_recno, audit_recno \ 256, audit_recno Mod 256)
+                            d_next = Replace(wait_function(), s_sr, Chr(16))
+                            audit_recno = Asc(Mid(d_next, 18, 1)) + NME + audit_recno
+                        Loop
                     End If
                     Exit Do
                 End If
@@ -417,8 +423,8 @@ utilisation:
                 Hbyte = audit_recno \ 256
                 Lbyte = audit_recno - (256 * Hbyte)
 
-                ' NME is set to 1 below when a MICROFLOW reply has bytes 17 and 18 both zero. The
-                ' next pass then sends one more request and ends the loop.
+                ' NME is set to 1 below when a reply has bytes 17 and 18 (18 and 19 on other units) both
+                ' zero. The next pass then sends one more request and ends the loop.
                 If NME = 1 Then
                     loops = True
                 End If
@@ -465,6 +471,7 @@ utilisation:
                         rela_recno = Asc(Mid(d_next, 20, 1))
                         start_f = Asc(Mid(d_next, 21, 1))
                         oth_quer = Asc(Mid(d_next, 22, 1))
+                        If Asc(Mid(d_next, 18, 1)) + (256 * Asc(Mid(d_next, 19, 1))) = 0 Then NME = 1
                     Else
                         If new_day Then
                             day = Asc(Mid(d_next, 17, 1)) + (256 * Asc(Mid(d_next, 18, 1)))

@@ -190,6 +190,21 @@ Public Class frmUSBsapAudit
                     Else
                         To_be_Collect = (Asc(Mid(Over_all_Response, 18, 1)) + 256 * Asc(Mid(Over_all_Response, 19, 1)))
                         H_no = Asc(Mid(Over_all_Response, 22, 1))
+                        TR_ANS = If(H_no < NME, H_no, Asc(Mid(Over_all_Response, 18, 1)) + NME)
+                        Do Until Asc(Mid(Over_all_Response, 18, 1)) = 0 And Asc(Mid(Over_all_Response, 19, 1)) = 0
+                            RMISMain.objComm.Output = obj.Get_audit(slaveaddress, Index_F1, Index_F2, TR_ANS \ 256, TR_ANS Mod 256)
+                            Over_all_Response = ""
+                            TimeOut = False
+                            Timer2.Start()
+                            While Len(Over_all_Response) <= 0 And TimeOut = False
+                                Application.DoEvents()
+                                Over_all_Response = RMISMain.objComm.Input
+                            End While
+                            Do While (Not wait_for_milli_seconds(50 * 5)) : Loop
+                            Timer2.Stop()
+                            Over_all_Response = Replace(Over_all_Response & RMISMain.objComm.Input, rr, Chr(16))
+                            TR_ANS = Asc(Mid(Over_all_Response, 18, 1)) + NME + TR_ANS
+                        Loop
                     End If
                     Exit Do
                 End If
@@ -465,6 +480,7 @@ Public Class frmUSBsapAudit
                         Index_F2 = Asc(Mid(Over_all_Response, 20, 1))
                         Index_F1 = Asc(Mid(Over_all_Response, 21, 1))
                         H_no = Asc(Mid(Over_all_Response, 22, 1))
+                        If (Asc(Mid(Over_all_Response, 18, 1)) + 256 * Asc(Mid(Over_all_Response, 19, 1))) = 0 Then NME = 1
 
                     Else
                         If firstcollect Then

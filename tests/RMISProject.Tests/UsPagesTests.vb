@@ -155,6 +155,18 @@ Public Class UsPagesTests
             Dim audit As frmUSBsapAudit = CType(Pick(s, "Utilities>Collection>Audit"), frmUSBsapAudit)
             audit.btnCollect.PerformClick()
             Assert.Contains(audit.lsvAudit.Items.Cast(Of ListViewItem), Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(t) t.Text.Contains("@GV.M1_DP")))
+            Assert.Equal({"2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+            ' Oldest first ends by itself after the last record; a timer stops a walk that does not.
+            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10000, .Enabled = True}
+            AddHandler stopper.Tick, Sub()
+                                         stopper.Stop()
+                                         audit.btnStop.PerformClick()
+                                     End Sub
+            audit.chkNew.Checked = False
+            audit.btnCollect.PerformClick()
+            Assert.True(stopper.Enabled)
+            stopper.Stop()
+            Assert.Equal({"1", "2"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
@@ -163,12 +175,12 @@ Public Class UsPagesTests
     <Fact>
     Public Sub AuditIsListedAndExported()
         TestSupport.Reset()
-        Using dev = StartBsap(AsMicroflow("bristol.txt"))
-            Dim s As Form = OpenSession(True, False, 8, 999999, "3", "7")
+        Using dev = StartBsap(StubFile("BsapDevice", "bristol.txt"))
+            Dim s As Form = OpenSession(False, False, 5, 999999, "3", "7")
             Dim audit As frmBsapAudit = CType(Pick(s, "Utilities>Collection>Audit"), frmBsapAudit)
             audit.btnCollect.PerformClick()
             Assert.Equal("Collected", TestSupport.Messages.Last)
-            Assert.Equal(6, audit.lsvAudit.Items.Count)
+            Assert.Equal({"6", "5", "4", "3", "2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             Dim file As String = Path.GetTempFileName()
             IO.File.Delete(file)
             TestSupport.AnswerFileDialog(audit.SaveFileDialog1, file)
@@ -176,6 +188,17 @@ Public Class UsPagesTests
             Dim lines() As String = IO.File.ReadAllLines(file)
             Assert.Equal(7, lines.Length)
             Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
+            ' Oldest first ends by itself after the last record; a timer stops a walk that does not.
+            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10000, .Enabled = True}
+            AddHandler stopper.Tick, Sub()
+                                         stopper.Stop()
+                                         audit.btnStop.PerformClick()
+                                     End Sub
+            audit.chkNew.Checked = False
+            audit.btnCollect.PerformClick()
+            Assert.True(stopper.Enabled)
+            stopper.Stop()
+            Assert.Equal({"1", "2", "3", "4", "5", "6"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
