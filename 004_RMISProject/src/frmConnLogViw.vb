@@ -26,6 +26,7 @@ Partial Public Class frmConnLogViw
     Private Sub fillListVw()
         Datagr.CaptionVisible = False
         Datagr.PreferredColumnWidth = 500
+        common.DTconnlog.DefaultView.AllowNew = False
         Datagr.DataSource = common.DTconnlog
     End Sub
 End Class

@@ -273,7 +273,7 @@ Public Class frmLicence
             For i = 0 To DrData.Tables(0).Rows.Count - 1
                 tmp = CStr(DrData.Tables(0).Rows(i)("lickey"))
                 tmp = Replace(tmp, "''", "'")
-                If tmp.Length > 0 Then
+                If Len(tmp) > 0 Then
                     ReDim GByteVar(tmp.Length - 1)
                     j = 0
                     For k = 0 To tmp.Length - 1
@@ -291,7 +291,7 @@ Public Class frmLicence
                     Next
                     fls = TripleDES_LIC_A.Decrypt(GByteVar1)
                 End If
-                If fls = GLicKey Then
+                If Len(tmp) > 0 And fls = GLicKey Then
                     flg = True
                 End If
             Next

@@ -231,7 +231,7 @@ Public Class frmUser
     End Sub
     Private Sub fillUser()
         Try
-            lsvSearch.Items.Clear()
+            lsvSearch.ColumnNames = Nothing
 
             Dim dsUsers As DataSet = DAL.MakeSelectQuery(RMISConstant.Constants.TBLUSER, "UserName <> 'Admin'", "")
             Dim i As Integer

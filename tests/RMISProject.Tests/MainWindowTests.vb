@@ -71,6 +71,7 @@ Public Class MainWindowTests
             lic.Show()
             Assert.True(PumpUntil(Function() lic.Enabled, 8000))
             Assert.True(lic.Visible)
+            Assert.DoesNotContain("Remote database server is not found", TestSupport.Messages)
         End Using
     End Sub
 
@@ -131,6 +132,7 @@ Public Class MainWindowTests
         Assert.Equal({"User Inserted", "User Updated", "User Inserted", "Are you sure you want to delete user?"}, TestSupport.Messages)
         Assert.Equal("Counter", Scalar("SELECT LastName FROM tUser WHERE UserName = 'clerk'"))
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tUserRight WHERE UserId NOT IN (SELECT UserId FROM tUser)"))
+        Assert.Equal(4, users.lsvSearch.Columns.Count)
         users.Close()
 
         ' A clerk with New and Add adds a user without rights: the clerk's own rights stay.
@@ -166,12 +168,17 @@ Public Class MainWindowTests
     Public Sub LogFileMenuShowsTheConnectionLogInTheMainWindow()
         TestSupport.Reset()
         LogIn("Admin", "Admin")
-        common.DTconnlog.Rows.Add("COM1 9600: no reply")
         Forms.RMISMain.Show()
         Forms.RMISMain.HistoryToolStripMenuItem1.PerformClick()
         Dim log = Forms.frmConnLogViw
         Assert.True(log.Visible AndAlso log.IsMdiChild)
         Assert.Same(common.DTconnlog, log.Datagr.DataSource)
+        ' Opened on the empty log, the view shows the lines a Search Node writes after.
+        SetPort(1, "127.0.0.1:" & FreePort())
+        SetPort(2, "127.0.0.1:" & FreePort())
+        Forms.RMISMain.DirectConnectToolStripMenuItem.PerformClick()
+        Assert.True(PumpUntil(Function() Not Application.OpenForms.OfType(Of DilConnection).Any(), 30000))
+        Assert.Contains("Fail to open COM:1", CStr(log.Datagr(1, 0)))
         log.Close()
         Forms.RMISMain.Hide()
     End Sub
