@@ -42,6 +42,9 @@ Public Class frmBarGraph
             fillcombo(tcmbParameter, Me.ds)
             TabControlEX1.SelectTab(0)
 
+            For i = 2021 To Now.Year
+                If Not tcmbYear.Items.Contains(CStr(i)) Then tcmbYear.Items.Add(CStr(i))
+            Next
             tcmbYear.Text = Now.Year.ToString()
 
             If tCmbGraphType.Items.Count > 0 Then

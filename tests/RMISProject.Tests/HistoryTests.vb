@@ -177,6 +177,12 @@ Public Class HistoryTests
         Forms.frmGraph.ToolStripButton2.PerformClick()
         Assert.Equal(50.0, Forms.frmGraph.AxMSChart1.Plot.Axis(MSChart20Lib.VtChAxisId.VtChAxisIdY).ValueScale.Maximum)
         Forms.frmGraph.Close()
+        ' The bar graph opens on this year: the daily rows, moved to this year, show in its May tab.
+        TestSupport.Scalar("UPDATE tROCTimeStamp SET Time1 = strftime('%Y', 'now') || substr(Time1, 5)")
+        Forms.frmBarGraph.Show()
+        Forms.frmBarGraph.TabControlEX1.SelectedIndex = 4
+        Assert.Equal("45.4", CType(Forms.frmBarGraph.AxMSChart1.ChartData, String(,))?(0, 1))
+        Forms.frmBarGraph.Close()
         view.Close()
         Forms.RMISMain.Hide()
     End Sub
