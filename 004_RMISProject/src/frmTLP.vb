@@ -56,10 +56,10 @@ Public Class frmTLP
             val = Mid(tmpTxt, 1, k - 1)
             tmpTxt = Mid(tmpTxt, k + 1)
 
-            lstLogicNumber.SelectedValue = val
+            lstLogicNumber.SelectedValue = CLng(val)
 
             val = tmpTxt
-            lstParameter.SelectedValue = val
+            lstParameter.SelectedValue = CLng(val)
 
 
         Catch ex As Exception

@@ -87,6 +87,10 @@ Public Class RocPageTests
                 tlp.lstParameter.SelectedIndex = 7
                 tlp.btnOk.PerformClick()
                 Assert.Equal("3,0,7", meter.T49.Text)
+                ' Opened again, frmTLP selects the box's point, so Ok keeps it.
+                meter.btnTLP1.PerformClick()
+                Forms.frmTLP.btnOk.PerformClick()
+                Assert.Equal("3,0,7", meter.T49.Text)
                 meter.btnApply.PerformClick()
                 Assert.Equal("3,0,7", Open(Of frmMeterSetUp)("MR", "Meter #1").T49.Text)
 
