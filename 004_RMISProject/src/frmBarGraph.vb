@@ -42,8 +42,8 @@ Public Class frmBarGraph
             fillcombo(tcmbParameter, Me.ds)
             TabControlEX1.SelectTab(0)
 
-            For i = 2021 To Now.Year
-                If Not tcmbYear.Items.Contains(CStr(i)) Then tcmbYear.Items.Add(CStr(i))
+            For i = CInt(tcmbYear.Items(tcmbYear.Items.Count - 1)) + 1 To Now.Year
+                tcmbYear.Items.Add(CStr(i))
             Next
             tcmbYear.Text = Now.Year.ToString()
 
