@@ -330,15 +330,16 @@ Public Class Device
         Return 0
     End Function
 
-    ' One record as the code decodes it: logical = type, state, 6 unit chars, MSD (low first);
-    ' analog = type, float (low byte first), 6 unit chars, MSD; string = type, text, 00, MSD.
+    ' One record as the code decodes it: logical = type, state, the state's 6-char ON or OFF text
+    ' (the value's text), MSD (low first); analog = type, float (low byte first), 6 unit chars, MSD;
+    ' string = type, text, 00, MSD.
     Private Shared Function Record(ByVal g As Signal) As List(Of Byte)
         Dim b As New List(Of Byte)
         Dim kind As Integer = g.Type And 3
         b.Add(CByte(g.Type))
         If kind = 0 Then
             b.Add(CByte(If(Num(g.Value) <> 0, 1, 0)))
-            b.AddRange(Fixed(g.Units, 6, &H20))
+            b.AddRange(Fixed(If(Num(g.Value) <> 0, g.OnText, g.OffText), 6, &H20))
         ElseIf kind = 3 Then
             b.AddRange(Latin1.GetBytes(g.Value))
             b.Add(0)

@@ -90,6 +90,10 @@ Public Class BsapSessionTests
             search.btnSearch.PerformClick()
             Assert.Equal("340.1", search.txtValue.Text)
             Assert.Equal("PSIG", search.txtUnit.Text.Trim())
+            ' An on/off signal shows the text of its state.
+            search.txtSignal.Text = "@GV.S2_ENABLE"
+            search.btnSearch.PerformClick()
+            Assert.Equal("ON", search.txtValue.Text.Trim())
             search.txtSignal.Text = "@GV.NO_SUCH"
             search.btnSearch.PerformClick()
             Assert.Equal("???", search.txtValue.Text)
