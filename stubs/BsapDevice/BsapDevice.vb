@@ -14,6 +14,8 @@
 '                                 string, or the type code; units at most 6 characters, on/off text at
 '                                 most 6 (logical only). A US unit holds "US AGA STRn" signals and no
 '                                 value for the non-US AGA stream signals: that is what makes it US.
+'   timesync|name|value           writing this value to this signal sets the RTU's clock: each
+'                                 ..._CLOCK_7..12 signal takes the value of its ..._CLOCK_1..6
 '   list|number|msd,msd,...       list contents in list order (addresses 1, 2, ...)
 '   listat|number|address|msd,... entries from that address on, added to the list (0, no signal, fills
 '                                 any gap), so that one list can gather the entries of several pages
@@ -30,6 +32,7 @@ Public Class Signal
     Public Units As String = ""
     Public OnText As String = ""
     Public OffText As String = ""
+    Public SyncValue As String
 End Class
 
 Public Class ArchiveFile
@@ -97,6 +100,8 @@ Public Class Store
                     If f.Length > 6 Then g.OnText = f(6)
                     If f.Length > 7 Then g.OffText = f(7)
                     s.Signals.Add(g)
+                Case "timesync"
+                    s.ByName(f(1)).SyncValue = f(2)
                 Case "list"
                     Dim l As New List(Of Integer)
                     For Each m As String In f(2).Split(","c)
@@ -170,6 +175,17 @@ Public Class Store
         Next
         Return Nothing
     End Function
+
+    ' The time-sync write: each clock's RTU fields (_CLOCK_7 to 12) take its set fields (_CLOCK_1 to 6).
+    Public Sub SetClocks()
+        For Each g As Signal In Signals
+            Dim p As Integer = g.Name.LastIndexOf("_CLOCK_")
+            If p < 0 Then Continue For
+            Dim n As Integer = CInt(Val(g.Name.Substring(p + 7)))
+            Dim rtu As Signal = ByName(g.Name.Substring(0, p + 7) & (n + 6))
+            If n <= 6 AndAlso rtu IsNot Nothing Then rtu.Value = g.Value
+        Next
+    End Sub
 End Class
 
 Public Class Device
@@ -444,6 +460,7 @@ Public Class Device
                 status.Add(1)
             Else
                 g.Value = value
+                If String.Equals(value, g.SyncValue) Then st.SetClocks()
                 status.Add(0)
                 Console.WriteLine("write MSD " & msd & " (" & g.Name & ") = " & value)
             End If

@@ -5,10 +5,14 @@ Public Class BsapPageTests
 
     ''' <summary>The clock page sets the RTU's clock (year ... second) from its calendar and time picker.</summary>
     Private Shared Sub SetsClock(ByVal page As Form)
+        ' The time-sync flag's row as the connect reads it: TIME (frmTime) or TeleTime (frmTeleclock) of bristol.txt.
+        common.DTSpecial.Rows.Add(9, "", "", If(TypeOf page Is frmTime, 111, 113), "", "", "", "", "", If(TypeOf page Is frmTime, "TIME", "TeleTime"))
         CType(Field(page, "MC1"), MonthCalendar).SetDate(New Date(2025, 3, 4))
         CType(Field(page, "Time1"), DateTimePicker).Value = New Date(2025, 3, 4, 11, 22, 33)
         Click(page, "btnApply")
         Assert.Equal({"2025", "3", "4", "11", "22", "33"}, Enumerable.Range(1, 6).Select(Function(i) Rtu("@GV.S1_CLOCK_" & i)))
+        ' The unit takes the set time on the sync write: the page shows it as the RTU's.
+        Assert.Equal("4/3/2025 11:22:33", Field(page, "lblDate").Text & " " & Field(page, "lblTime").Text)
     End Sub
 
     <Fact>
