@@ -41,9 +41,26 @@ Public Class BsapListPage
         Me.tree = tree
         RMISMain.Text = "Remote Management Information System " & Node.Text
         ischild = True
+        For Each Tbox As Control In TableLayoutPanel1.Controls
+            If TypeOf (Tbox) Is CommonControls.Textbox Then AddHandler Tbox.KeyPress, AddressOf textbox_validation
+        Next
         loadPara()
         loadBoolean()
         Timer1.Interval = wait_time
+    End Sub
+
+    ''' <summary>
+    ''' The key filter of the sibling US pages: digits, backspace (code 8), one "." and one "-".
+    ''' Any other key is dropped by setting KeyChar to Chr(0).
+    ''' </summary>
+    Private Sub textbox_validation(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        Try
+            If (e.KeyChar >= "0" And e.KeyChar <= "9") Or Asc(e.KeyChar) = 8 Then Exit Sub
+            If (e.KeyChar = "." Or e.KeyChar = "-") And InStr(sender.Text, e.KeyChar) = 0 Then Exit Sub
+            e.KeyChar = Chr(0)
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "textbox_validation", Now)
+        End Try
     End Sub
 
     Private Sub BsapListPage_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

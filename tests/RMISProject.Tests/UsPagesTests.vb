@@ -29,6 +29,7 @@ Public Class UsPagesTests
             Click(gas, "btnClose")
             Dim comm As Form = Pick(s, "Stream-1(AGA-3)>Meter>Communication Settings")
             ShowsAndApplies(comm, "T6", "@GV.U1_COM_DELAY", "60")
+            Assert.Equal(ChrW(0), Typed(Field(comm, "T6"), "a"c))
             Toggles(comm, "B1", "@GV.U1_COM_P2_EN")
             Click(comm, "btnClose")
             ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
