@@ -143,6 +143,20 @@ Public Class UsPagesTests
         Forms.RMISMain.Hide()
     End Sub
 
+    ''' <summary>Collects an audit oldest first and gives the local ids listed; the walk must end by itself (a timer stops one that does not).</summary>
+    Private Shared Function OldestFirst(ByVal audit As Form) As IEnumerable(Of String)
+        Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10000, .Enabled = True}
+        AddHandler stopper.Tick, Sub()
+                                     stopper.Stop()
+                                     Click(audit, "btnStop")
+                                 End Sub
+        CType(Field(audit, "chkNew"), CheckBox).Checked = False
+        Click(audit, "btnCollect")
+        Assert.True(stopper.Enabled)
+        stopper.Stop()
+        Return CType(Field(audit, "lsvAudit"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text)
+    End Function
+
     <Fact>
     Public Sub UsArchiveAndAuditAreRead()
         TestSupport.Reset()
@@ -157,17 +171,7 @@ Public Class UsPagesTests
             audit.btnCollect.PerformClick()
             Assert.Contains(audit.lsvAudit.Items.Cast(Of ListViewItem), Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(t) t.Text.Contains("@GV.M1_DP")))
             Assert.Equal({"2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
-            ' Oldest first ends by itself after the last record; a timer stops a walk that does not.
-            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10000, .Enabled = True}
-            AddHandler stopper.Tick, Sub()
-                                         stopper.Stop()
-                                         audit.btnStop.PerformClick()
-                                     End Sub
-            audit.chkNew.Checked = False
-            audit.btnCollect.PerformClick()
-            Assert.True(stopper.Enabled)
-            stopper.Stop()
-            Assert.Equal({"1", "2"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+            Assert.Equal({"1", "2"}, OldestFirst(audit))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
@@ -189,17 +193,7 @@ Public Class UsPagesTests
             Dim lines() As String = IO.File.ReadAllLines(file)
             Assert.Equal(7, lines.Length)
             Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
-            ' Oldest first ends by itself after the last record; a timer stops a walk that does not.
-            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10000, .Enabled = True}
-            AddHandler stopper.Tick, Sub()
-                                         stopper.Stop()
-                                         audit.btnStop.PerformClick()
-                                     End Sub
-            audit.chkNew.Checked = False
-            audit.btnCollect.PerformClick()
-            Assert.True(stopper.Enabled)
-            stopper.Stop()
-            Assert.Equal({"1", "2", "3", "4", "5", "6"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+            Assert.Equal({"1", "2", "3", "4", "5", "6"}, OldestFirst(audit))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
