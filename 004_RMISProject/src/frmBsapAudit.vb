@@ -140,54 +140,44 @@ Public Class frmBsapAudit
 
 
                     ' MICROFLOW replies put every header field one byte earlier than other
-                    ' devices: count at 17, not 18.
-                    If MICROFLOW Then 'this instruction is valid for micro flow
-                        ' This part walks forward page by page. Each page adds its byte 17 count
-                        ' plus NME to audit_recno, and the walk stops when bytes 17 and 18 are
-                        ' both zero. The GoTo to utilisation makes that test before the first
-                        ' extra request.
-                        total_recno = Asc(Mid(d_next, 17, 1)) + (256 * Asc(Mid(d_next, 18, 1)))
-                        total_day = Asc(Mid(d_next, 21, 1))
-                        If Asc(Mid(d_next, 21, 1)) < NME Then
-                            audit_recno = Asc(Mid(d_next, 21, 1))
-                            GoTo utilisation
-                        End If
-                        audit_recno = Asc(Mid(d_next, 17, 1)) + NME
+                    ' devices: count at 17, not 18, which lead counts.
+                    Dim lead As Integer = If(MICROFLOW, 0, 1)
+                    ' This part walks forward page by page. Each page adds its byte 17 (plus
+                    ' lead) count plus NME to audit_recno, and the walk stops when bytes 17 and
+                    ' 18 (plus lead) are both zero. The GoTo to utilisation makes that test before the first
+                    ' extra request.
+                    ' Little-endian total: byte 18 = 44 and byte 19 = 1 give 300 records.
+                    total_recno = Asc(Mid(d_next, 17 + lead, 1)) + (256 * Asc(Mid(d_next, 18 + lead, 1)))
+                    total_day = Asc(Mid(d_next, 21 + lead, 1))
+                    If Asc(Mid(d_next, 21 + lead, 1)) < NME Then
+                        audit_recno = Asc(Mid(d_next, 21 + lead, 1))
                         GoTo utilisation
+                    End If
+                    audit_recno = Asc(Mid(d_next, 17 + lead, 1)) + NME
+                    GoTo utilisation
 
 Continue0:
-                        Hbyte = audit_recno \ 256
-                        Lbyte = audit_recno - (256 * Hbyte)
+                    Hbyte = audit_recno \ 256
+                    Lbyte = audit_recno - (256 * Hbyte)
 
-                        os_poll = obj.Get_audit(slaveaddress, start_f, rela_recno, Hbyte, Lbyte)
-                        If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
-                        Prg1.Value = Prg1.Value + 5
-                        ' MSComm Input empties the receive buffer, so leftover bytes are dropped
-                        ' before the request and do not mix into this reply.
-                        d_next = RMISMain.objComm.Input
-                        RMISMain.objComm.Output = os_poll
-                        d_next = ""
+                    os_poll = obj.Get_audit(slaveaddress, start_f, rela_recno, Hbyte, Lbyte)
+                    If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
+                    Prg1.Value = Prg1.Value + 5
+                    ' MSComm Input empties the receive buffer, so leftover bytes are dropped
+                    ' before the request and do not mix into this reply.
+                    d_next = RMISMain.objComm.Input
+                    RMISMain.objComm.Output = os_poll
+                    d_next = ""
 
-                        d_next = wait_function()
-                        If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
-                        Prg1.Value = Prg1.Value + 5
-                        s_sr = Chr(16) + Chr(16)
-                        d_next = Replace(d_next, s_sr, Chr(16))
-                        Application.DoEvents()
-                        audit_recno = Asc(Mid(d_next, 17, 1)) + NME + audit_recno
+                    d_next = wait_function()
+                    If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
+                    Prg1.Value = Prg1.Value + 5
+                    s_sr = Chr(16) + Chr(16)
+                    d_next = Replace(d_next, s_sr, Chr(16))
+                    Application.DoEvents()
+                    audit_recno = Asc(Mid(d_next, 17 + lead, 1)) + NME + audit_recno
 utilisation:
-                        If Not (Asc(Mid(d_next, 17, 1)) = 0 And Asc(Mid(d_next, 18, 1)) = 0) Then GoTo Continue0
-                    Else
-                        ' Little-endian total: byte 18 = 44 and byte 19 = 1 give 300 records.
-                        total_recno = Asc(Mid(d_next, 18, 1)) + (256 * Asc(Mid(d_next, 19, 1)))
-                        total_day = Asc(Mid(d_next, 22, 1))
-                        audit_recno = If(total_day < NME, total_day, Asc(Mid(d_next, 18, 1)) + NME)
-                        Do Until Asc(Mid(d_next, 18, 1)) = 0 And Asc(Mid(d_next, 19, 1)) = 0
-                            RMISMain.objComm.Output = obj.Get_audit(slaveaddress, start_f, rela_recno, audit_recno \ 256, audit_recno Mod 256)
-                            d_next = Replace(wait_function(), s_sr, Chr(16))
-                            audit_recno = Asc(Mid(d_next, 18, 1)) + NME + audit_recno
-                        Loop
-                    End If
+                    If Not (Asc(Mid(d_next, 17 + lead, 1)) = 0 And Asc(Mid(d_next, 18 + lead, 1)) = 0) Then GoTo Continue0
                     Exit Do
                 End If
                 int_c = int_c + 1

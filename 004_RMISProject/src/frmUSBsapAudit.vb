@@ -142,70 +142,51 @@ Public Class frmUSBsapAudit
                     Application.DoEvents()
                     t1 = Over_all_Response
                     Application.DoEvents()
-                    If MICROFLOW = True Then
-                        ' Remaining-record count, two bytes low first, e.g. 44 and 1 give 44 + 256
-                        ' = 300. The MICROFLOW layout has every header field one character earlier
-                        ' than the other layout.
-                        To_be_Collect = (Asc(Mid(Over_all_Response, 17, 1)) + 256 * Asc(Mid(Over_all_Response, 18, 1)))
-                        H_no = Asc(Mid(Over_all_Response, 21, 1))
-                        If Asc(Mid(Over_all_Response, 21, 1)) < NME Then
-                            TR_ANS = Asc(Mid(Over_all_Response, 21, 1))
-                        Else
-                            TR_ANS = Asc(Mid(Over_all_Response, 17, 1)) + NME
-                        End If
-                        ' Keeps requesting until the remaining count in characters 17 and 18 is
-                        ' zero, moving TR_ANS forward by that count's low byte plus NME each pass.
-                        Do Until Asc(Mid(Over_all_Response, 17, 1)) = 0 And Asc(Mid(Over_all_Response, 18, 1)) = 0
-                            Index_F3 = TR_ANS \ 256
-                            Index_F4 = TR_ANS - 256 * Index_F3
-                            str_write = obj.Get_audit(slaveaddress, Index_F1, Index_F2, Index_F3, Index_F4)
-                            If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
-                            Prg1.Value = Prg1.Value + 5
-
-                            ' Reading Input before sending clears bytes left from an earlier
-                            ' exchange so they are not joined to this reply; the value read is
-                            ' thrown away.
-                            Over_all_Response = RMISMain.objComm.Input
-                            RMISMain.objComm.Output = str_write
-                            Over_all_Response = ""
-                            TimeOut = False
-                            Timer2.Start()
-                            While Len(Over_all_Response) <= 0 And TimeOut = False
-                                Application.DoEvents()
-                                Over_all_Response = RMISMain.objComm.Input
-                            End While
-                            Do While (Not wait_for_milli_seconds(50 * 5)) : Loop
-                            Over_all_Response = Over_all_Response & RMISMain.objComm.Input
-                            TimeOut = False
-                            Timer2.Stop()
-                            If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
-                            Prg1.Value = Prg1.Value + 5
-
-                            rr = Chr(16) & Chr(16)
-                            Over_all_Response = Replace(Over_all_Response, rr, Chr(16))
-                            Application.DoEvents()
-
-                            TR_ANS = (Asc(Mid(Over_all_Response, 17, 1)) + NME + TR_ANS)
-                        Loop
+                    ' Remaining-record count, two bytes low first, e.g. 44 and 1 give 44 + 256
+                    ' = 300. The MICROFLOW layout has every header field one character earlier
+                    ' than the other layout, which lead counts.
+                    Dim lead As Integer = If(MICROFLOW, 0, 1)
+                    To_be_Collect = (Asc(Mid(Over_all_Response, 17 + lead, 1)) + 256 * Asc(Mid(Over_all_Response, 18 + lead, 1)))
+                    H_no = Asc(Mid(Over_all_Response, 21 + lead, 1))
+                    If Asc(Mid(Over_all_Response, 21 + lead, 1)) < NME Then
+                        TR_ANS = Asc(Mid(Over_all_Response, 21 + lead, 1))
                     Else
-                        To_be_Collect = (Asc(Mid(Over_all_Response, 18, 1)) + 256 * Asc(Mid(Over_all_Response, 19, 1)))
-                        H_no = Asc(Mid(Over_all_Response, 22, 1))
-                        TR_ANS = If(H_no < NME, H_no, Asc(Mid(Over_all_Response, 18, 1)) + NME)
-                        Do Until Asc(Mid(Over_all_Response, 18, 1)) = 0 And Asc(Mid(Over_all_Response, 19, 1)) = 0
-                            RMISMain.objComm.Output = obj.Get_audit(slaveaddress, Index_F1, Index_F2, TR_ANS \ 256, TR_ANS Mod 256)
-                            Over_all_Response = ""
-                            TimeOut = False
-                            Timer2.Start()
-                            While Len(Over_all_Response) <= 0 And TimeOut = False
-                                Application.DoEvents()
-                                Over_all_Response = RMISMain.objComm.Input
-                            End While
-                            Do While (Not wait_for_milli_seconds(50 * 5)) : Loop
-                            Timer2.Stop()
-                            Over_all_Response = Replace(Over_all_Response & RMISMain.objComm.Input, rr, Chr(16))
-                            TR_ANS = Asc(Mid(Over_all_Response, 18, 1)) + NME + TR_ANS
-                        Loop
+                        TR_ANS = Asc(Mid(Over_all_Response, 17 + lead, 1)) + NME
                     End If
+                    ' Keeps requesting until the remaining count in characters 17 and 18 (plus
+                    ' lead) is zero, moving TR_ANS forward by that count's low byte plus NME each pass.
+                    Do Until Asc(Mid(Over_all_Response, 17 + lead, 1)) = 0 And Asc(Mid(Over_all_Response, 18 + lead, 1)) = 0
+                        Index_F3 = TR_ANS \ 256
+                        Index_F4 = TR_ANS - 256 * Index_F3
+                        str_write = obj.Get_audit(slaveaddress, Index_F1, Index_F2, Index_F3, Index_F4)
+                        If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
+                        Prg1.Value = Prg1.Value + 5
+
+                        ' Reading Input before sending clears bytes left from an earlier
+                        ' exchange so they are not joined to this reply; the value read is
+                        ' thrown away.
+                        Over_all_Response = RMISMain.objComm.Input
+                        RMISMain.objComm.Output = str_write
+                        Over_all_Response = ""
+                        TimeOut = False
+                        Timer2.Start()
+                        While Len(Over_all_Response) <= 0 And TimeOut = False
+                            Application.DoEvents()
+                            Over_all_Response = RMISMain.objComm.Input
+                        End While
+                        Do While (Not wait_for_milli_seconds(50 * 5)) : Loop
+                        Over_all_Response = Over_all_Response & RMISMain.objComm.Input
+                        TimeOut = False
+                        Timer2.Stop()
+                        If Prg1.Value = Prg1.Maximum Then Prg1.Value = 0
+                        Prg1.Value = Prg1.Value + 5
+
+                        rr = Chr(16) & Chr(16)
+                        Over_all_Response = Replace(Over_all_Response, rr, Chr(16))
+                        Application.DoEvents()
+
+                        TR_ANS = (Asc(Mid(Over_all_Response, 17 + lead, 1)) + NME + TR_ANS)
+                    Loop
                     Exit Do
                 End If
                 attempt = attempt + 1
