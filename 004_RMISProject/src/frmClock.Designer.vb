@@ -92,7 +92,7 @@ Partial Class frmClock
         Me.lblTime.ForeColor = System.Drawing.Color.Black
         Me.lblTime.Location = New System.Drawing.Point(217, 21)
         Me.lblTime.Name = "lblTime"
-        Me.lblTime.Size = New System.Drawing.Size(127, 14)
+        Me.lblTime.Size = New System.Drawing.Size(127, 16)
         Me.lblTime.StatBar = Nothing
         Me.lblTime.StatText = Nothing
         Me.lblTime.TabIndex = 1
@@ -105,7 +105,7 @@ Partial Class frmClock
         Me.lblDate.ForeColor = System.Drawing.Color.Black
         Me.lblDate.Location = New System.Drawing.Point(14, 21)
         Me.lblDate.Name = "lblDate"
-        Me.lblDate.Size = New System.Drawing.Size(166, 14)
+        Me.lblDate.Size = New System.Drawing.Size(166, 16)
         Me.lblDate.StatBar = Nothing
         Me.lblDate.StatText = Nothing
         Me.lblDate.TabIndex = 0

@@ -103,7 +103,7 @@ Partial Class frmTime
         Me.lblTime.ForeColor = System.Drawing.Color.Black
         Me.lblTime.Location = New System.Drawing.Point(217, 21)
         Me.lblTime.Name = "lblTime"
-        Me.lblTime.Size = New System.Drawing.Size(127, 14)
+        Me.lblTime.Size = New System.Drawing.Size(127, 16)
         Me.lblTime.StatBar = Nothing
         Me.lblTime.StatText = Nothing
         Me.lblTime.TabIndex = 1
@@ -160,7 +160,7 @@ Partial Class frmTime
         Me.lblRTime.ForeColor = System.Drawing.Color.Black
         Me.lblRTime.Location = New System.Drawing.Point(217, 21)
         Me.lblRTime.Name = "lblRTime"
-        Me.lblRTime.Size = New System.Drawing.Size(127, 14)
+        Me.lblRTime.Size = New System.Drawing.Size(127, 16)
         Me.lblRTime.StatBar = Nothing
         Me.lblRTime.StatText = Nothing
         Me.lblRTime.TabIndex = 1
@@ -174,7 +174,7 @@ Partial Class frmTime
         Me.lblRDate.ForeColor = System.Drawing.Color.Black
         Me.lblRDate.Location = New System.Drawing.Point(14, 21)
         Me.lblRDate.Name = "lblRDate"
-        Me.lblRDate.Size = New System.Drawing.Size(166, 14)
+        Me.lblRDate.Size = New System.Drawing.Size(166, 16)
         Me.lblRDate.StatBar = Nothing
         Me.lblRDate.StatText = Nothing
         Me.lblRDate.TabIndex = 0
@@ -204,7 +204,7 @@ Partial Class frmTime
         Me.lblDate.ForeColor = System.Drawing.Color.Black
         Me.lblDate.Location = New System.Drawing.Point(14, 21)
         Me.lblDate.Name = "lblDate"
-        Me.lblDate.Size = New System.Drawing.Size(166, 14)
+        Me.lblDate.Size = New System.Drawing.Size(166, 16)
         Me.lblDate.StatBar = Nothing
         Me.lblDate.StatText = Nothing
         Me.lblDate.TabIndex = 0
