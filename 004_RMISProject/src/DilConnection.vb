@@ -552,11 +552,16 @@ Public Class DilConnection
 
                     End If
 
-' The TIME and SMS Alert reads run only for the non-US layout. IsSMS is True only when the SMS
-' Alert signal gave a value.
+' The TIME, TeleTime and SMS Alert reads run only for the non-US layout. IsSMS is True only when
+' the SMS Alert signal gave a value.
 a:
 
                     dr1 = common.DTSpecial.Select("Desc='TIME'")
+                    If dr1.Length > 0 Then
+                        i = dr1(0).Item("Address")
+                        SignalSearch(common.DTSpecial.Rows(i).Item("DefSignal"), common.DTSpecial.Rows(i).Item("Address"))
+                    End If
+                    dr1 = common.DTSpecial.Select("Desc='TeleTime'")
                     If dr1.Length > 0 Then
                         i = dr1(0).Item("Address")
                         SignalSearch(common.DTSpecial.Rows(i).Item("DefSignal"), common.DTSpecial.Rows(i).Item("Address"))

@@ -4,7 +4,7 @@
 Public Class BsapPageTests
 
     ''' <summary>The clock page sets the RTU's clock (year ... second) from its calendar and time picker.</summary>
-    Private Shared Sub SetsClock(ByVal page As Form)
+    Friend Shared Sub SetsClock(ByVal page As Form)
         ' The time-sync flag's row as the connect reads it: TIME (frmTime) or TeleTime (frmTeleclock) of bristol.txt.
         common.DTSpecial.Rows.Add(9, "", "", If(TypeOf page Is frmTime, 111, 113), "", "", "", "", "", If(TypeOf page Is frmTime, "TIME", "TeleTime"))
         CType(Field(page, "MC1"), MonthCalendar).SetDate(New Date(2025, 3, 4))

@@ -97,6 +97,8 @@ Public Class BsapSessionTests
             search.txtSignal.Text = "@GV.NO_SUCH"
             search.btnSearch.PerformClick()
             Assert.Equal("???", search.txtValue.Text)
+            ' The Tele clock's sync write goes to the TeleTime signal that the connect read.
+            BsapPageTests.SetsClock(Pick(session, "Stream-1(AGA-3)>Clock>View"))
             Disconnect(session)
         End Using
     End Sub
