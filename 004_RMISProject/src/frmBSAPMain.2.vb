@@ -403,12 +403,14 @@ Partial Public Class frmBSAPMain
                     Panel2.Visible = False
                     Panel2.SendToBack()
                     IsMonitor = False
+                    Timer1.Stop()
                 End If
 
             Else
                 Panel2.Visible = False
                 Panel2.SendToBack()
                 IsMonitor = False
+                Timer1.Stop()
             End If
             ' Each buffer is reallocated with indices 0 to 200, so values from the previous page
             ' are dropped before the reload.

@@ -72,7 +72,14 @@ Public Class BsapPageTests
             Dim meter As Form = Pick(s, "Stream-1(AGA-3)>Meter>Setup")
             ShowsAndApplies(meter, "T13", "@GV.T1_14_13", "1.5")
             Toggles(meter, "B1", "@GV.T1_14_B1")
+            ' A page picked right after the stream's monitor showed its values opens; with Search
+            ' Node's wait between polls its read outlasts the monitor's 1 s timer.
+            Dim tree As TreeView = CType(Field(s, "trvNode"), TreeView)
+            tree.SelectedNode = tree.Nodes(0).Nodes(0)
+            Assert.True(PumpUntil(Function() Field(s, "T1").Text <> ""))
+            common.wait_time = 500
             ShowsAndApplies(Pick(s, "Stream-1(AGA-3)>Meter>Constants"), "T13", "@GV.T1_17_13")
+            common.wait_time = 100
             Dim io As Form = Pick(s, "Stream-1(AGA-3)>I/O>AI/AO")
             Assert.Equal(ChrW(0), Typed(Field(io, "T1"), "x"c))
             Assert.Equal("5"c, Typed(Field(io, "T1"), "5"c))
