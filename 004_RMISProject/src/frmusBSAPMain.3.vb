@@ -273,11 +273,13 @@ Partial Public Class frmusBSAPMain
                     Panel2.Visible = False
                     Panel2.SendToBack()
                     IsMonitor = False
+                    Timer1.Stop()
                 End If
             Else
                 Panel2.Visible = False
                 Panel2.SendToBack()
                 IsMonitor = False
+                Timer1.Stop()
             End If
 
             ' The buffers are recreated with 201 slots (0 to 200) on every selection, so no values

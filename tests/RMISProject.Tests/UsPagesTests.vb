@@ -32,6 +32,9 @@ Public Class UsPagesTests
             Assert.Equal(ChrW(0), Typed(Field(comm, "T6"), "a"c))
             Toggles(comm, "B1", "@GV.U1_COM_P2_EN")
             Click(comm, "btnClose")
+            ' A page picked right after the stream's monitor has shown its values opens.
+            CType(s, frmusBSAPMain).trvNode.SelectedNode = CType(s, frmusBSAPMain).trvNode.Nodes(0).Nodes(1)
+            Assert.Equal("180.2", Field(s, "T3").Text)
             ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>GC Range Setup"), "T33", "@GV.U2_RNG_TOTAL_MIN", "98")
             CloseSession(s)
         End Using
