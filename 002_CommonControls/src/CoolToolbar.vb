@@ -16,9 +16,9 @@ Public Class CoolToolBar
 
     Private Sub coolToolbar_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
         Dim intIndex As Integer
-        ' Assumes at least one button and equal-width buttons laid out from the parent's left
-        ' edge. Example: mouse X 130, parent left 50 and width 24 give Int(80/24) = 3.
-        intIndex = Int((MousePosition.X - Me.Parent.Left) / Buttons(0).Rectangle.Width)
+        ' Assumes at least one button and equal-width buttons laid out from the toolbar's left
+        ' edge. Example: mouse X 80 within the toolbar and width 24 give Int(80/24) = 3.
+        intIndex = Int(Me.PointToClient(MousePosition).X / Buttons(0).Rectangle.Width)
         m_LastButton = intIndex
         Try
             If intIndex >= 0 And intIndex < Buttons.Count Then
@@ -32,7 +32,7 @@ Public Class CoolToolBar
 
     Private Sub CoolToolBar_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
         Dim intIndex As Integer
-        intIndex = Int((MousePosition.X - Me.Parent.Left) / Buttons(0).Rectangle.Width)
+        intIndex = m_LastButton
         Try
             If intIndex >= 0 And intIndex < Buttons.Count Then
                 Buttons(intIndex).ImageIndex = Buttons(intIndex).ImageIndex - 1
@@ -46,7 +46,7 @@ Public Class CoolToolBar
 
     Private Sub CoolToolBar_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         Dim intIndex As Integer
-        intIndex = Int((MousePosition.X - Me.Parent.Left) / Buttons(0).Rectangle.Width)
+        intIndex = Int(Me.PointToClient(MousePosition).X / Buttons(0).Rectangle.Width)
 
         Try
             ' Comparing with m_LastButton stops the highlight from stacking while the mouse stays
