@@ -17,6 +17,8 @@ Public Class DataGridColoredTextBoxColumn
 		   ByVal foreBrush As Brush, _
 		   ByVal alignToRight As Boolean)
 
+		Dim createdBack As Brush = Nothing
+		Dim createdFore As Brush = Nothing
 		Try
 			Dim o As Object = GetColumnValueAtRow(source, rowNum)
 			If o Is Nothing Then
@@ -25,15 +27,22 @@ Public Class DataGridColoredTextBoxColumn
 
 				' Back and fore use the same colour, so the text blends in and only the colour
 				' shows.
-				backBrush = New Drawing2D.LinearGradientBrush(bounds, Color.FromArgb(CInt(o)), Color.FromArgb(CInt(o)), 3)
-				foreBrush = New SolidBrush(Color.FromArgb(CInt(o)))
+				createdBack = New Drawing2D.LinearGradientBrush(bounds, Color.FromArgb(CInt(o)), Color.FromArgb(CInt(o)), 3)
+				backBrush = createdBack
+				createdFore = New SolidBrush(Color.FromArgb(CInt(o)))
+				foreBrush = createdFore
 
 			End If
 		Catch ex As Exception
 
 		Finally
 			' Base painting always runs. Values that don't convert keep the grid's own brushes.
-			MyBase.Paint(g, bounds, source, rowNum, backBrush, foreBrush, alignToRight)
+			Try
+				MyBase.Paint(g, bounds, source, rowNum, backBrush, foreBrush, alignToRight)
+			Finally
+				If Not createdBack Is Nothing Then createdBack.Dispose()
+				If Not createdFore Is Nothing Then createdFore.Dispose()
+			End Try
 
 		End Try
 
