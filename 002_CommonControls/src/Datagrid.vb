@@ -147,8 +147,8 @@ Public Class Datagrid
                 Dim sh_temp As Short = 0
 
                 rowHeaderWidth = grd.TableStyles(0).RowHeaderWidth
-                'Get total of the widths of all cells but the last in a column header.
-                For x = 0 To y - 2
+                'Get total of the widths of all cells in a column header.
+                For x = 0 To y - 1
                     rowHeaderWidth = rowHeaderWidth + _
                         grd.TableStyles(0).GridColumnStyles(x).Width
                 Next
@@ -162,6 +162,11 @@ Public Class Datagrid
                 Next
                 'Use Width of last column header that has a non zero width
                 '(ignore columns that shouldn't be displayed).
+                'Leave the stretched column's own width out of the total.
+                If y > 0 Then
+                    rowHeaderWidth = rowHeaderWidth - _
+                        grd.TableStyles(0).GridColumnStyles(sh_temp).Width
+                End If
 
                 If rowHeaderWidth < z Then
                     grd.TableStyles(0).GridColumnStyles(sh_temp).Width = _
@@ -194,10 +199,10 @@ Public Class Datagrid
 			End If
 			clientwidth = grd.Size.Width - rowHeaderWidth - 4
 			For i = 0 To columncount - 2
-				grd.TableStyles(0).GridColumnStyles(i).Width = clientwidth / columncount
+				grd.TableStyles(0).GridColumnStyles(i).Width = clientwidth \ columncount
 
 			Next
-			grd.TableStyles(0).GridColumnStyles(columncount - 1).Width = clientwidth - ((columncount - 1) * clientwidth) / columncount
+			grd.TableStyles(0).GridColumnStyles(columncount - 1).Width = clientwidth - (columncount - 1) * (clientwidth \ columncount)
 		Catch ex As Exception
 			Throw
 		End Try
@@ -224,7 +229,7 @@ Public Class Datagrid
 				dt = dv.Table.Clone
 
 
-				Dim dr() As DataRow = dv.Table.Select(dv.RowFilter)
+				Dim dr() As DataRow = dv.Table.Select(dv.RowFilter, dv.Sort)
 				For i = 0 To dr.Length - 1
 					dt.Rows.Add(dr(i).ItemArray)
 				Next
@@ -310,7 +315,7 @@ Public Class Datagrid
 		Dim columnindex As Integer
 		For rowindex = 0 To table.Rows.Count - 1
 			For columnindex = 0 To table.Columns.Count - 1
-				If CStr(table.Rows(rowindex)(columnindex)) = from_value Then
+				If Not IsDBNull(table.Rows(rowindex)(columnindex)) AndAlso CStr(table.Rows(rowindex)(columnindex)) = from_value Then
 					table.Rows(rowindex)(columnindex) = to_value
 				End If
 			Next
