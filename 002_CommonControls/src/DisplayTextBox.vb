@@ -108,7 +108,7 @@ Partial Public Class DisplayTextBox
             If Not IsValid Then
                 Me.ForeColor = mErrorColor
             Else
-                Me.ForeColor = Color.White
+                Me.ForeColor = Color.Black
             End If
             err.BlinkRate = 0
             err.BlinkStyle = ErrorBlinkStyle.NeverBlink
