@@ -83,23 +83,31 @@ Public Class GradiantProgressBar
         Dim FillArea As Rectangle
         Dim BarWidth, BarHeight As Integer
         PaintSurface = Me.CreateGraphics                                         ' // Create graphics on the object
-        PaintSurface.Clear(Me.BackColor)                                         ' // Clear the surface of the object
-        ' A Value of 0 or below leaves only the cleared background.
-        If Me.Value > 0 Then                                                     ' // If bar value > 0 fill graphics
-            ' "/" is floating-point division and Convert.ToInt32 rounds half to even. For example,
-            ' width 280 with value 50 and range 0-100 gives 140 pixels.
-            BarWidth = Convert.ToInt32((Me.Size.Width * (Me.Value / _
-                    (Me.Maximum - Me.Minimum))))                                ' // Calculate width of bar as % of total width
-            BarHeight = Me.Size.Height                                          ' // Determine height of bar
-            ' // Create a rectangle to use for the bar
-            FillArea = New Rectangle(0, 0, BarWidth, BarHeight)
-            ' // Create gradient brush that will fill the rectangle area
-            PaintBrush = New LinearGradientBrush(FillArea, _
-                Me.StartColor, Me.EndColor, 0.0F)
-            PaintSurface.FillRectangle(PaintBrush, FillArea)                    ' // Paint a gradient filled rectangle on graphics surface
-            PaintBrush.Dispose()                                                ' // Remove brush from memory
-        End If
-        PaintSurface.Dispose()                                                 ' // Remove graphics from memory
+        Try
+            PaintSurface.Clear(Me.BackColor)                                         ' // Clear the surface of the object
+            ' A Value at or below Minimum, or an empty range, leaves only the cleared background.
+            If Me.Value > Me.Minimum AndAlso Me.Maximum <> Me.Minimum Then          ' // If bar value > minimum fill graphics
+                ' "/" is floating-point division and Convert.ToInt32 rounds half to even. For example,
+                ' width 280 with value 50 and range 0-100 gives 140 pixels.
+                BarWidth = Convert.ToInt32((Me.Size.Width * ((Me.Value - Me.Minimum) / _
+                        (Me.Maximum - Me.Minimum))))                                ' // Calculate width of bar as % of total width
+                BarHeight = Me.Size.Height                                          ' // Determine height of bar
+                ' // Create a rectangle to use for the bar
+                FillArea = New Rectangle(0, 0, BarWidth, BarHeight)
+                If BarWidth > 0 Then
+                    ' // Create gradient brush that will fill the rectangle area
+                    PaintBrush = New LinearGradientBrush(FillArea, _
+                        Me.StartColor, Me.EndColor, 0.0F)
+                    Try
+                        PaintSurface.FillRectangle(PaintBrush, FillArea)                    ' // Paint a gradient filled rectangle on graphics surface
+                    Finally
+                        PaintBrush.Dispose()                                                ' // Remove brush from memory
+                    End Try
+                End If
+            End If
+        Finally
+            PaintSurface.Dispose()                                                 ' // Remove graphics from memory
+        End Try
     End Sub
 
     Private Sub UserControl1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
@@ -116,6 +124,7 @@ Public Class GradiantProgressBar
         Me.Value = 0
         Me.EndColor = Color.Red
         Me.StartColor = Color.Blue
+        MyBase.OnCreateControl()
     End Sub
 
     ''' <summary>
