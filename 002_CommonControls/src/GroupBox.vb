@@ -34,7 +34,7 @@ Public Class GroupBox
     ''' <summary>
     ''' With no StatBar assigned, focus changes do nothing.
     ''' </summary>
-    Private Sub GroupBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
+    Private Sub GroupBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
         Try
             If Not IsNothing(StatBar) Then
                 StatBar.Text = str_statustext
@@ -47,7 +47,7 @@ Public Class GroupBox
     ''' <summary>
     ''' Clears whatever text the panel holds, not only text written by this control.
     ''' </summary>
-    Private Sub GroupBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+    Private Sub GroupBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
         Try
             If Not IsNothing(StatBar) Then
                 StatBar.Text = ""
