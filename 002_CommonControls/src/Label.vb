@@ -15,6 +15,8 @@ Public Class Label
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
+        Me.SetStyle(ControlStyles.Selectable, True)
+
     End Sub
 
     Property StatText() As String
@@ -45,6 +47,10 @@ Public Class Label
         Catch ex As Exception
             Throw
         End Try
+    End Sub
+
+    Private Sub Label_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+        Me.Select()
     End Sub
 
     ''' <summary>
