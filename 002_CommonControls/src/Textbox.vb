@@ -199,7 +199,7 @@ Public Class Textbox
         Set(ByVal Value As String)
             ' Turns LF back into CRLF so line breaks show in the control. Leading and trailing
             ' whitespace is dropped.
-            MyBase.Text = Replace(Trim(Value), Chr(10), Chr(13) & Chr(10))
+            MyBase.Text = Replace(Replace(Trim(Value), Chr(13) & Chr(10), Chr(10)), Chr(10), Chr(13) & Chr(10))
         End Set
     End Property
 
