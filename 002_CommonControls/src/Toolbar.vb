@@ -37,12 +37,13 @@ Public Class Toolbar
     End Property
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim bshbackcolour As Brush = New SolidBrush(m_clr_BackColor)
-        Dim rctbackcolour As Rectangle = New Rectangle(e.ClipRectangle.X, e.ClipRectangle.Y, e.ClipRectangle.Width, e.ClipRectangle.Height)
+        Using bshbackcolour As Brush = New SolidBrush(m_clr_BackColor)
+            Dim rctbackcolour As Rectangle = New Rectangle(e.ClipRectangle.X, e.ClipRectangle.Y, e.ClipRectangle.Width, e.ClipRectangle.Height)
 
-        ' Only the clip rectangle is filled. MyBase.OnPaint is not called, so Paint handlers are
-        ' not raised.
-        e.Graphics.FillRectangle(bshbackcolour, rctbackcolour)
+            ' Only the clip rectangle is filled. MyBase.OnPaint is not called, so Paint handlers are
+            ' not raised.
+            e.Graphics.FillRectangle(bshbackcolour, rctbackcolour)
+        End Using
     End Sub
 
 End Class
