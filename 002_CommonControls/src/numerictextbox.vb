@@ -79,7 +79,8 @@ Public Class NumericTextBox
             Else
                 If InStr(Me.Text, ".") > 0 Then
                     If Not Asc(e.KeyChar) = 8 Then
-                        If Mid(Me.Text, InStr(1, Me.Text, ".") + 1).Length = Me.i_int_PrecisionLength Then
+                        If Mid(Me.Text, InStr(1, Me.Text, ".") + 1).Length = Me.i_int_PrecisionLength _
+                           AndAlso Me.SelectionLength = 0 AndAlso Me.SelectionStart >= InStr(1, Me.Text, ".") Then
                             e.Handled = True
                         Else
                             e.Handled = False
