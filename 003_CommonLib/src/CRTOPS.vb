@@ -151,7 +151,7 @@ Public Class CRTOPS
             ' for each table in the report
             For Each tbl In cr.Database.Tables
                 ' set the logon information
-                If UCase(Mid(tbl.Location, 1, InStr(tbl.Location, ".") - 1)) = UCase(cim.DatabaseName) Then
+                If InStr(tbl.Location, ".") > 0 AndAlso UCase(Mid(tbl.Location, 1, InStr(tbl.Location, ".") - 1)) = UCase(cim.DatabaseName) Then
                     tblInfo.ConnectionInfo = cim
                 Else
                     tblInfo.ConnectionInfo = cit
