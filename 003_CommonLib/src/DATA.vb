@@ -50,7 +50,7 @@ Public Class DATA
                 'Added check to avoid error when no rows exist in dtdistinctRowsTable.
                 If IsNothing(dtdistinctRowsTable) = False Then
                     For iDistinctRow = 0 To dtdistinctRowsTable.Rows.Count - 1
-                        If CStr(dtdistinctRowsTable.Rows(iDistinctRow).Item(colname)) = CStr(dr(iRow).Item(colname)) Then
+                        If Convert.ToString(dtdistinctRowsTable.Rows(iDistinctRow).Item(colname)) = Convert.ToString(dr(iRow).Item(colname)) Then
                             isDistinct = False
                             Exit For
                         End If
