@@ -36,7 +36,7 @@ Public Class GENRL
     End Function
 
     Public Shared Function TableToArray(ByVal pDtTable As DataTable) As String()
-        Dim lArrColumns(pDtTable.Rows.Count) As String
+        Dim lArrColumns(pDtTable.Rows.Count - 1) As String
         Dim lIntCounter As Integer
 
         For lIntCounter = 0 To pDtTable.Rows.Count - 1
@@ -49,8 +49,10 @@ Public Class GENRL
         Return lArrColumns
     End Function
 
+    Private Shared ReadOnly mRandomGenerator As New System.Random()
+
     Public Shared Function RandomNumber(ByVal MaxNumber As Integer, Optional ByVal MinNumber As Integer = 0) As Integer
-        Dim Generator As New System.Random(Now.Millisecond)
+        Dim Generator As System.Random = mRandomGenerator
 
         Dim lIntTemp As Integer
         If MinNumber > MaxNumber Then
@@ -58,7 +60,9 @@ Public Class GENRL
             MinNumber = MaxNumber
             MaxNumber = lIntTemp
         End If
-        RandomNumber = Generator.Next(MinNumber, MaxNumber)
+        SyncLock Generator
+            RandomNumber = Generator.Next(MinNumber, MaxNumber)
+        End SyncLock
 
     End Function
 End Class
@@ -159,7 +163,7 @@ Public Class STR
     End Function
 
     Public Shared Function TruncateChar(ByVal str_out As String, ByVal str_char As Char) As String
-        Dim lStrInputStr As String = ""
+        Dim lStrInputStr As String = If(str_out, "")
 
         Try
             If Not IsNothing(str_out) AndAlso Not IsNothing(str_char) AndAlso str_out.Length > 1 Then
@@ -216,6 +220,7 @@ Public Class STR
             Next
         Catch exc As Exception
             MsgBox(exc.Message)
+            Throw
         End Try
 
         Return lStrBuilder.ToString
@@ -258,6 +263,7 @@ Public Class STR
             Next
         Catch exc As Exception
             MsgBox(exc.Message)
+            Throw
         End Try
 
         Return lStrBuilder.ToString
@@ -276,6 +282,7 @@ Public Class STR
 
         Catch exc As Exception
             MsgBox(exc.Message)
+            Throw
         End Try
 
         Return lStrBuilder.ToString
@@ -360,7 +367,9 @@ Public Class RUNNINGINSTANCELIB
                 Proc = System.Diagnostics.Process.GetProcessesByName(StrEXEName)
 
                 If Proc.Length > 1 Then
-                    WndHandle = Proc(0).MainWindowHandle.ToInt32
+                    For Each OtherProc As Process In Proc
+                        If OtherProc.Id <> Process.GetCurrentProcess().Id Then WndHandle = OtherProc.MainWindowHandle.ToInt32
+                    Next
                     OpenIcon(WndHandle)
                     SetForegroundWindow(WndHandle)
                     CheckRunningInstance = True
