@@ -44,9 +44,9 @@ Public Class IO
             If File.Exists(filepath) Then
                 ' The whole file is read as one string. A missing file or a read error gives an
                 ' empty string.
-                Dim sr As New StreamReader(filepath)
-                sret = sr.ReadToEnd
-                sr.Close()
+                Using sr As New StreamReader(filepath)
+                    sret = sr.ReadToEnd
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -55,11 +55,11 @@ Public Class IO
     End Function
 
     Public Shared Sub WriteToFile(ByVal p_str_path As String, ByVal p_str_data As String, ByVal p_bln_append As Boolean)
-        Dim sr As New StreamWriter(p_str_path, p_bln_append)
-        ' CRLF is always appended after the data. When append is False, the file is overwritten,
-        ' and errors reach the caller.
-        sr.Write(p_str_data & vbCrLf)
-        sr.Close()
+        Using sr As New StreamWriter(p_str_path, p_bln_append)
+            ' CRLF is always appended after the data. When append is False, the file is overwritten,
+            ' and errors reach the caller.
+            sr.Write(p_str_data & vbCrLf)
+        End Using
     End Sub
 
 
