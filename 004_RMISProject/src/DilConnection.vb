@@ -700,7 +700,7 @@ b:
     ''' <summary>
     ''' Runs three exchanges: poll, sign-on, and version request. The unit counts as live only when
     ''' the poll reply is over seven characters with NSB at most 1, and the version reply is at
-    ''' least 14 characters with a nonzero version byte.
+    ''' least 14 characters (15 without MICROFLOW) with a nonzero version byte.
     ''' </summary>
     Private Function check_BSAP_LIVE(ByVal slave_address As Integer) As Boolean
         'to try for live data from BSAP module
@@ -833,7 +833,7 @@ b:
                 trash = Chr(BSAPCommon.esc) & Chr(BSAPCommon.esc)
                 resp = Replace(resp, trash, Chr(BSAPCommon.esc))
 
-                If Len(resp) < 14 Then
+                If Len(resp) < 14 Or (Len(resp) < 15 And Not BSAPCommon.MICROFLOW) Then
                     Return False
                 End If
 
@@ -879,6 +879,7 @@ b:
         Dim sReq As String, ds1 As DataSet, ds2 As DataSet, ds3 As DataSet
         Dim Arr_op As ArrayList
         Try
+            LoginSucceed = False
             sReq = ROC.ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd)
             ROCCommon.IsLogin = True
             RaiseEvent EvnCurrentStatus("Scanning...")
@@ -903,8 +904,8 @@ b:
 
             Application.DoEvents()
             ' LoginSucceed is set only when MagnifyResponse handles an opcode 17 reply. It is a
-            ' form field and is not cleared at the start of this method, so a True from an earlier
-            ' attempt carries over.
+            ' form field and is cleared at the start of this method, so a True from an earlier
+            ' attempt does not carry over.
             If LoginSucceed And Not to_be_stop Then
                 ' The order matters: old rows are deleted, then the system-variable rows are
                 ' inserted with value "0" so that the reply to the request below can update them.
@@ -1162,10 +1163,9 @@ b:
             Dim rescnt As Integer = 0
 
             ' Sends Msg again on each pass until the data length in the reply matches the length
-            ' byte. Only an empty reply, or &HFF in byte 5, advances rescnt. After four such
-            ' replies the function returns early, clears common.connected, and skips the response
-            ' handling and buffer reset below. A non-empty reply with a mismatched length is sent
-            ' again without counting.
+            ' byte. An empty or short reply, &HFF in byte 5, or a mismatched length advances
+            ' rescnt. After four such replies the function returns early, clears common.connected,
+            ' and skips the response handling and buffer reset below.
             Do
                 If rescnt > 3 Then
                     Application.DoEvents()
@@ -1184,7 +1184,7 @@ b:
 
                 ROCResponse = wait_function()
                 common.LogGen(ROCResponse, "Response")
-                If Len(ROCResponse) = 0 Then
+                If Len(ROCResponse) < 6 Then
                     rescnt = rescnt + 1
                 Else
                     ' An &HFF reply counts as a failed try but is still parsed below. If its
@@ -1235,6 +1235,9 @@ b:
                         Exit Do
                     End If
                     trashakansize = ReplyPro - Len(msgres)
+                    If Asc(Mid(ROCResponse, 5, 1)) <> &HFF Then
+                        rescnt = rescnt + 1
+                    End If
                 End If
             Loop
             ' A reply identical to the login request counts as a failed login. Every other reply
@@ -1257,8 +1260,7 @@ b:
     ''' <summary>
     ''' When byte 5, after collapsing doubled esc characters, equals 134, this sends a new poll,
     ''' stores its reply in BSAPCommon.G_Response and returns True. Otherwise it returns False and
-    ''' leaves G_Response unchanged. A reply shorter than five characters makes Asc fail, and the
-    ''' exception propagates to the caller.
+    ''' leaves G_Response unchanged, as it does for a reply shorter than five characters.
     ''' </summary>
     Public Function Check_NeedPoll(ByVal Response As String) As Boolean
         Dim slRes As String
@@ -1269,7 +1271,7 @@ b:
             trash = Chr(BSAPCommon.esc) & Chr(BSAPCommon.esc)
             Response = Replace(Response, trash, Chr(BSAPCommon.esc))
             Msg = Mid(Response, 5, 1)
-            If Asc(Msg) = 134 Then
+            If Msg <> "" AndAlso Asc(Msg) = 134 Then
                 ChkSltRes = objBSAP.POLL_RTU_New(BSAPCommon.slaveaddress)
                 common.LogGen(ChkSltRes, "Check need Pol Req")
                 RMISMain.objComm.Output = ChkSltRes
@@ -1312,6 +1314,7 @@ b:
     ''' is already open.
     ''' </summary>
     Private Sub SubConnect()
+        Timer1.Stop()
         BtnConnect.Enabled = False
         BtnClose.Enabled = False
         Me.UseWaitCursor = True
@@ -1559,8 +1562,8 @@ b:
         Dim rescnt As Integer = 0
 
         Try
-            ' Unlike R_ReqResp, every pass counts here, so the configuration request goes out at
-            ' most four times, and an &HFF reply is not parsed. On giving up, common.connected is
+            ' Every pass counts here, so the configuration request goes out at most four times,
+            ' and unlike R_ReqResp an &HFF reply is not parsed. On giving up, common.connected is
             ' cleared and no opcode 6 rows are written.
             Do
                 If rescnt > 3 Then
@@ -1585,7 +1588,7 @@ b:
                 ROCResponse = ""
                 common.LogGen(junk, "Response ")
                 msgres = junk
-                If Len(junk) <> 0 Then
+                If Len(junk) >= 6 Then
                     If Asc(Mid(junk, 5, 1)) <> &HFF Then
                         If Not IsdigitalExtra Then
                             If trashakansize < 16 And trashakansize > 0 Then
@@ -1783,8 +1786,8 @@ b:
                     arrSlotIO = findSlotWiseIO1(bit_val)
                 End If
 
-                For k = 0 To Len(bit_val) - 1
-
+                For k = 0 To Math.Min(Len(bit_val), arrSlotIO.Length) - 1
+                    If String.IsNullOrEmpty(arrSlotIO(k)) Then Continue For
                     ' An entry such as "AI2" splits into the type "AI" and index 2. Together with
                     ' slot and ROC type, these select the logic-number row, which must exist.
                     ioname = Mid(arrSlotIO(k), 1, 2)
