@@ -11,10 +11,11 @@ Public Class Form2
         objComm.Settings = "19200,N,8,1"
         objComm.PortOpen = True
 
-
-        R_getAI()
-
-        objComm.PortOpen = False
+        Try
+            R_getAI()
+        Finally
+            objComm.PortOpen = False
+        End Try
     End Sub
 
     Public Sub R_getFBConfig()
@@ -60,7 +61,7 @@ Public Class Form2
             If Len(RecString) = 0 Then
 
 
-            ElseIf Asc(Mid(RecString, 5, 1)) = &HFF Then
+            ElseIf Len(RecString) < 6 OrElse Asc(Mid(RecString, 5, 1)) = &HFF Then
 
 
             Else
@@ -140,7 +141,7 @@ Public Class Form2
             If Len(RecString) = 0 Then
 
 
-            ElseIf Asc(Mid(RecString, 5, 1)) = &HFF Then
+            ElseIf Len(RecString) < 6 OrElse Asc(Mid(RecString, 5, 1)) = &HFF Then
 
 
             Else
@@ -226,7 +227,7 @@ Public Class Form2
             If Len(RecString) = 0 Then
 
 
-            ElseIf Asc(Mid(RecString, 5, 1)) = &HFF Then
+            ElseIf Len(RecString) < 6 OrElse Asc(Mid(RecString, 5, 1)) = &HFF Then
 
 
             Else
@@ -348,7 +349,7 @@ Public Class Form2
                 ROCTotPara = DSet.Tables(0).Rows.Count
                 strArray = Myroc.MagnifyOpCode6(ResStr, DSet)
             End If
-            For i = 0 To ROCTotPara - 1
+            For i = 0 To Math.Min(ROCTotPara, DSet.Tables(0).Rows.Count) - 1
                 ROCNodeOpPara = New tROCNodeOpPara
 
                 ROCNodeOpPara.pk_nodeOpPara_id = 0
@@ -397,6 +398,9 @@ Public Class Form2
                 ROCNodePointPara.fk_Para_id = dr(0).Item("fk_para_id")
                 ROCNodePointPara.last_val = ROCString(i)
                 ROCNodePointPara.lastupdate = Now()
+                Ret = MakeUpdateQuery(RMISConstant.Constants.TBLROCNODEPOINTPARA, ROCNodePointPara.FieldName, ROCNodePointPara.ToArray, "fk_node_id=" & common.NodeId & _
+                                     " and pointtype=" & ROCNodePointPara.PointType & " and logicnumber=" & ROCNodePointPara.logicNumber & " and srno=" & ROCNodePointPara.srno & _
+                                    "")
 
             Next
 
@@ -424,7 +428,7 @@ Public Class Form2
                 fieldnames.Add("@srno")
                 fieldnames.Add(Pointarray(i))
                 DSet = MakeQuery(RMISConstant.Constants.QPOINTPARALENGTH, fieldnames)
-                If DSet.Tables(0).Rows.Count >= 0 Then
+                If DSet.Tables(0).Rows.Count > 0 Then
                     ParameterArray(i) = DSet.Tables(0).Rows(0)("fk_para_id")
 
                     ParameterLength = DSet.Tables(0).Rows(0)("length")
@@ -546,7 +550,7 @@ Public Class Form2
             If Len(RecString) = 0 Then
 
 
-            ElseIf Asc(Mid(RecString, 5, 1)) = &HFF Then
+            ElseIf Len(RecString) < 6 OrElse Asc(Mid(RecString, 5, 1)) = &HFF Then
 
 
             Else
@@ -636,7 +640,8 @@ Public Class Form2
 
 
             slotNo = CInt(m1.Tables(0).Rows(i).Item("logicnumber")) - 4
-            For j = 0 To Len(io_val) - 1
+            For j = 0 To Math.Min(Len(io_val), 6) - 1
+                If String.IsNullOrEmpty(findSlot(j)) Then Continue For
 
                 temproc = Mid(findSlot(j), 1, 2)
                 ai_ctr = Mid(findSlot(j), 3, 1)
