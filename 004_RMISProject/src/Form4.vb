@@ -87,7 +87,7 @@ Public Class Form4
             Next
 
 
-            k = True
+            k = False
             While k = False
                 While (Timer.wait_for_milli_seconds(500) = False)
 
@@ -202,7 +202,7 @@ Public Class Form4
                                     s_cnt = InStr(ch, response, Chr(0))
                                     Float_Data = Mid(response, ch + 1, s_cnt - (ch + 1))
                                     unit_desc = ""
-                                    MSD = Asc(Mid(response, s_cnt + 1, 2))
+                                    MSD = Asc(Mid(response, s_cnt + 1, 1)) + Asc(Mid(response, s_cnt + 2, 1)) * 256
                                     desc_cnt = InStr(s_cnt + 3, response, Chr(0))
                                     signal_desc = Mid(response, s_cnt + 3, desc_cnt - (s_cnt + 3))
                                     Alarm_ = False
@@ -369,12 +369,12 @@ Public Class Form4
 
         End If
 
-        If Len(input) > 1 Then
+        If Len(input) >= 6 Then
             BSAPCommon.pws = ""
             ' Byte 6 of the poll reply is read as NSB.
             BSAPCommon.NSB = (Asc(Mid(input, 6, 1)))
         Else
-            ' -1000 is stored for a reply of one character or less, so the NSB check below fails.
+            ' -1000 is stored for a reply of fewer than six characters, so the NSB check below fails.
             BSAPCommon.NSB = -1000
         End If
 
@@ -450,10 +450,14 @@ Public Class Form4
 
             End If
 
-            ' The version reply must be at least 14 characters; Asc of an empty Mid raises an
-            ' error.
-            BSAPCommon.version_hi = Asc(Mid(input, 13, 1))
-            BSAPCommon.version_lo = Asc(Mid(input, 14, 1))
+            ' A version reply shorter than 14 characters gives version 0, so the check below fails.
+            If Len(input) >= 14 Then
+                BSAPCommon.version_hi = Asc(Mid(input, 13, 1))
+                BSAPCommon.version_lo = Asc(Mid(input, 14, 1))
+            Else
+                BSAPCommon.version_hi = 0
+                BSAPCommon.version_lo = 0
+            End If
 
             If BSAPCommon.version_hi > 0 Or BSAPCommon.version_lo > 0 Then
                 If BSAPCommon.NSB <= 1 Then
