@@ -262,7 +262,7 @@ Public Class frmNode
                     ElseIf sTable = "tRocTypes" Then
                         ds2 = DAL.MakeSelectQuery(sTable, "ROCTypeID = " & ds.Tables(0).Rows(0).Item("fk_product_id") & "", "")
                     End If
-                    If ds2.Tables(0).Rows.Count > 0 Then
+                    If ds2 IsNot Nothing AndAlso ds2.Tables(0).Rows.Count > 0 Then
                         cmbProduct.Text = ds2.Tables(0).Rows(0).Item(1)
                     End If
                     txtCommsettings.Text = ds.Tables(0).Rows(0).Item("commsettings")
