@@ -245,7 +245,7 @@ Public Class ROC
                 tstring = tstring + bin_8_bit(CInt(Asc(Mid(temp_data, len - 3, 1))))
                 tstring = Math.Round(IEEE_32(tstring), Precision)
             ElseIf tdatatype = "UINT32" Then
-                tstring = Asc(Mid(temp_data, len, 1)) * 256 * 256 * 256 + Asc(Mid(temp_data, len - 1, 1)) * 256 * 256 + Asc(Mid(temp_data, len - 2, 1)) * 256 + Asc(Mid(temp_data, len - 3, 1))
+                tstring = CLng(Asc(Mid(temp_data, len, 1))) * 256 * 256 * 256 + CLng(Asc(Mid(temp_data, len - 1, 1))) * 256 * 256 + Asc(Mid(temp_data, len - 2, 1)) * 256 + Asc(Mid(temp_data, len - 3, 1))
             ElseIf tdatatype = "AC" Then
                 For k = 1 To len
                     tstring = tstring + Mid(temp_data, k, 1)
@@ -302,7 +302,7 @@ Public Class ROC
                     tstring = tstring + bin_8_bit(CInt(Asc(Mid(temp_data, len - 3, 1))))
                     tstring = Math.Round(IEEE_32(tstring), Precision)
                 ElseIf tdatatype = "UINT32" Then
-                    tstring = Asc(Mid(temp_data, len, 1)) * 256 * 256 * 256 + Asc(Mid(temp_data, len - 1, 1)) * 256 * 256 + Asc(Mid(temp_data, len - 2, 1)) * 256 + Asc(Mid(temp_data, len - 3, 1))
+                    tstring = CLng(Asc(Mid(temp_data, len, 1))) * 256 * 256 * 256 + CLng(Asc(Mid(temp_data, len - 1, 1))) * 256 * 256 + Asc(Mid(temp_data, len - 2, 1)) * 256 + Asc(Mid(temp_data, len - 3, 1))
                 ElseIf tdatatype = "AC" Then
                     For k = 1 To len
                         tstring = tstring + Mid(temp_data, k, 1)
@@ -576,7 +576,10 @@ Public Class ROC
                                 ElseIf tdatatype = "INT16" Or tdatatype = "UINT16" Then
                                     result(i + j) = Asc(Mid(temp_data, tlen, 1)) * 256 + Asc(Mid(temp_data, 1, 1))
                                 ElseIf tdatatype = "UINT32" Or tdatatype = "INT32" Then
-                                    result(i + j) = Asc(Mid(temp_data, tlen, 1)) * 256 * 256 * 256 + Asc(Mid(temp_data, tlen - 1, 1)) * 256 * 256 + Asc(Mid(temp_data, tlen - 2, 1)) * 256 + Asc(Mid(temp_data, tlen - 3, 1))
+                                    result(i + j) = CLng(Asc(Mid(temp_data, tlen, 1))) * 256 * 256 * 256 + CLng(Asc(Mid(temp_data, tlen - 1, 1))) * 256 * 256 + Asc(Mid(temp_data, tlen - 2, 1)) * 256 + Asc(Mid(temp_data, tlen - 3, 1))
+                                    If tdatatype = "INT32" And CDbl(result(i + j)) > 2147483647 Then
+                                        result(i + j) = CDbl(result(i + j)) - 4294967296
+                                    End If
                                 ElseIf tdatatype = "AC" Then
                                     If tempcol = False Then
                                         tempcol = False
@@ -880,10 +883,10 @@ Public Class ROC
                         tempchar = tlen
                     ElseIf datatype = "UINT16" Then
                         ' The value goes low byte first, so 1000 is sent as 232, 3.
-                        ' Convert.ToInt16 throws for values outside -32768 to 32767, which makes
+                        ' Convert.ToInt32 throws for text that is not a whole number, which makes
                         ' the whole frame Nothing.
-                        tempvar3 = Int(Convert.ToInt16(change_para_val(CInt(para_no(j)))) / 256)
-                        outbyte_l = Convert.ToInt16(change_para_val(CInt(para_no(j)))) - (tempvar3 * 256)
+                        tempvar3 = Int(Convert.ToInt32(change_para_val(CInt(para_no(j)))) / 256)
+                        outbyte_l = Convert.ToInt32(change_para_val(CInt(para_no(j)))) - (tempvar3 * 256)
                         tempstring2 = tempstring2 + Chr(outbyte_l) + Chr(tempvar3)
                         tempchar = tlen
                     ElseIf datatype = "INT16" Then
@@ -924,7 +927,7 @@ Public Class ROC
                                 tempstring2 = tempstring2 + Chr(0)
                             Next i
                         ElseIf Len(change_para_val(CInt(para_no(j)))) >= tlen Then
-                            For i = 1 To Len(change_para_val(CInt(para_no(j))))
+                            For i = 1 To tlen
                                 tempstring2 = tempstring2 + Mid(change_para_val(CInt(para_no(j))), i, 1)
                             Next i
                         End If
