@@ -175,12 +175,12 @@ Partial Public Class frmAIValue_107
             temp_val(15) = alarm_status
 
 
-            ' Val turns an empty or non-numeric T19 into 0, so an empty box sends "0".
-            temp_val(19) = Val(T19.Text)
+            ' Val turns a non-numeric T19 into 0; an empty box keeps the stored value below.
+            If T19.Text <> "" Then temp_val(19) = Val(T19.Text)
             ' T2 and T18 are shown divided by 20 in LoadPara, so the device value is 20 times the
             ' typed value; typing 1.5 sends 30.
-            temp_val(2) = Val(T2.Text) * 20
-            temp_val(18) = Val(T18.Text) * 20
+            If T2.Text <> "" Then temp_val(2) = Val(T2.Text) * 20
+            If T18.Text <> "" Then temp_val(18) = Val(T18.Text) * 20
             ' In VB an empty string equals Nothing, so an emptied textbox and an index with no
             ' control both take the stored value and do not count as changes.
             For i = 0 To para_val.Length - 1
@@ -412,18 +412,22 @@ Partial Public Class frmAIValue_107
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         If connected Then
-            Me.UseWaitCursor = True
-            frmmain.trvNode.Enabled = False
-            System.Windows.Forms.Application.DoEvents()
-            Prg1.Visible = True
-            Prg1.Value = 0
-            Prg1.Value = Prg1.Value + 20
-            frmmain.openMenu()
-            If Prg1.Value + 20 >= Prg1.Maximum Then
+            Try
+                Me.UseWaitCursor = True
+                frmmain.trvNode.Enabled = False
+                System.Windows.Forms.Application.DoEvents()
+                Prg1.Visible = True
                 Prg1.Value = 0
-            End If
-            Prg1.Value = Prg1.Value + 20
-            LoadPara()
+                Prg1.Value = Prg1.Value + 20
+                frmmain.openMenu()
+                If Prg1.Value + 20 >= Prg1.Maximum Then
+                    Prg1.Value = 0
+                End If
+                Prg1.Value = Prg1.Value + 20
+                LoadPara()
+            Catch ex As Exception
+                SystemErrorLog(ex, Me.Name, "btnUpdate_Click", Now)
+            End Try
             Prg1.Value = Prg1.Maximum
             Prg1.Visible = False
             Me.UseWaitCursor = False
