@@ -344,7 +344,7 @@ Partial Public Class frmBSAPMain
         ' When the query returns no table, no rows are added.
         If dsStrm1R.Tables.Count > 0 Then
             For i = 0 To dsStrm1R.Tables(0).Rows.Count - 1
-                dr = DTSpecial.NewRow
+                dr = DTLstStrm1R.NewRow
                 dr.Item("Address") = dsStrm1R.Tables(0).Rows(i).Item("address")
                 dr.Item("Signalname") = ""
                 dr.Item("Value") = ""
@@ -356,7 +356,7 @@ Partial Public Class frmBSAPMain
                 ' Index is copied from the query's viewIndex column. Every other field starts as
                 ' an empty string.
                 dr.Item("Index") = dsStrm1R.Tables(0).Rows(i).Item("viewIndex")
-                DTSpecial.Rows.Add(dr)
+                DTLstStrm1R.Rows.Add(dr)
             Next
         End If
     End Sub
