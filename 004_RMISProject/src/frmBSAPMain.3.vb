@@ -278,13 +278,13 @@ Partial Public Class frmBSAPMain
         Catch ex As Exception
             ' Rethrows with the original stack trace, leaving the error to the caller.
             Throw
+        Finally
+            ' These restore steps run whether or not the Try block raises an exception.
+            Prg1.Value = Prg1.Maximum
+            pWait.Visible = False
+            trvNode.Enabled = True
+            Application.DoEvents()
         End Try
-
-        ' These restore steps run only when the Try block completes without an exception.
-        Prg1.Value = Prg1.Maximum
-        pWait.Visible = False
-        trvNode.Enabled = True
-        Application.DoEvents()
     End Sub
     Public Function ConstantVal() As DataTable
         Dim MSD_dtTbl As DataTable
