@@ -429,7 +429,7 @@ Next_Para_List:
 
                 ' A reply of 18 bytes or fewer counts as a failure. A longer one is used only if
                 ' byte 12 echoes the requested list number.
-                If Len(Receive_String) > 18 Then
+                If Len(Receive_String) > 18 AndAlso LstNo = Asc(Mid(Receive_String, 11 + 1, 1)) AndAlso (old_add_hi <> Asc(Mid(Receive_String, 11 + 2, 1)) Or old_add_lo <> Asc(Mid(Receive_String, 11 + 3, 1))) Then
                     If LstNo = Asc(Mid(Receive_String, 11 + 1, 1)) Then
                         Next_Add_Hi = Asc(Mid(Receive_String, 11 + 2, 1))
                         Next_Add_Lo = Asc(Mid(Receive_String, 11 + 3, 1))
@@ -458,7 +458,7 @@ Next_Para_List:
                         End If
                     End If
                 Else
-                    ' j counts consecutive short replies from 0, so the fifth one in a row takes
+                    ' j counts consecutive short or unusable replies from 0, so the fifth one in a row takes
                     ' the link off-line. After a processed reply j restarts at 1, so only four
                     ' more short replies are needed.
                     If j > 3 Then
