@@ -151,7 +151,7 @@ Partial Public Class frmBSAPMain
                             End If
                         End If
                     ElseIf common.Node.Tag.ToString = "Curve" And all_aga = True And common.ischild = False Then 'error curve form with all data
-                        If frmErrorCurve.Visible = False Then
+                        If (MICROFLOW AndAlso frmErrorCurve.Visible = False) OrElse (Not MICROFLOW AndAlso frmTeleErrorCurve.Visible = False) Then
                             If MICROFLOW Then
                                 objFrm = New frmErrorCurve
                             Else
@@ -177,7 +177,7 @@ Partial Public Class frmBSAPMain
                             FormShow(objFrm)
                         End If
                     ElseIf common.Node.Tag.ToString = "I/O Summary" And all_aga = True And common.ischild = False Then
-                        If frmIOSlotValue.Visible = False Then
+                        If frmIOSummary.Visible = False Then
                             objFrm = New frmIOSummary
                             FormShow(objFrm)
                         End If
@@ -271,7 +271,7 @@ Partial Public Class frmBSAPMain
                 If r_cnt < Asc(Mid(reciv_values, 11, 1)) Then 'this condtion for  the MSD(Multiple Send data) response that documetn from p03
                     ' Hex returns text, so "81" and "80" match byte 10 values 0x81 and 0x80; only
                     ' these replies take the layout with a leading byte before each type byte.
-                    If Hex(Asc(Mid(Response, 10, 1))) = 81 Or Hex(Asc(Mid(Response, 10, 1))) = 80 Then 'Evaluates the condition of multiple data if 0x50+0x50 bytes are sent from device side 
+                    If Hex(Asc(Mid(Response, 10, 1))) = "81" Or Hex(Asc(Mid(Response, 10, 1))) = "80" Then 'Evaluates the condition of multiple data if 0x50+0x50 bytes are sent from device side 
                         start_rpc = str2
                         ' A byte of 4 at the cursor is read in place and later reported as "Signal
                         ' not found"; any other byte is skipped and the type byte is read from the
@@ -285,7 +285,7 @@ Partial Public Class frmBSAPMain
                         ' other value matches no branch, so Float_Data, logical and the cursor
                         ' keep what the previous record left.
                         k = obj.bin_to_int(Mid(reciv_md_data, 1, 2))
-                        If Hex(Asc(Mid(reciv_values, str2, 1))) = 4 Then
+                        If Hex(Asc(Mid(reciv_values, str2, 1))) = "4" Then
                         ElseIf k = 0 Then
                             strdi_do = Mid(reciv_values, str2, 10)
                             Float_Data = Logical_Data(strdi_do)
@@ -317,10 +317,9 @@ Partial Public Class frmBSAPMain
                             s_cnt = InStr(str2, reciv_values, Chr(0))
                             Float_Data = Mid(reciv_values, str2 + 1, s_cnt - (str2 + 1))
                             unit_desc = ""
-                            ' Asc reads only the first of the two characters taken, so this MSD
-                            ' holds a single byte, unlike the two-byte value in the single-reply
-                            ' layout.
-                            MSD = Asc(Mid(reciv_values, s_cnt + 1, 2))
+                            ' The two bytes after the terminator form MSD low byte first, as in
+                            ' the single-reply layout.
+                            MSD = Asc(Mid(reciv_values, s_cnt + 1, 1)) + Asc(Mid(reciv_values, s_cnt + 2, 1)) * 256
                             desc_cnt = InStr(s_cnt + 3, reciv_values, Chr(0))
                             signal_desc = Mid(reciv_values, s_cnt + 3, desc_cnt - (s_cnt + 3))
                             logical = False
@@ -331,7 +330,7 @@ Partial Public Class frmBSAPMain
                         ' Searching from str2 + 3 finds the Chr(0) that ends the signal name; zero
                         ' means no terminator, and the name runs to the end of the data.
                         sig_name_len = InStr(str2 + 3, reciv_values, Chr(0))
-                        If Hex(Asc(Mid(reciv_values, start_rpc, 1))) = 4 Then
+                        If Hex(Asc(Mid(reciv_values, start_rpc, 1))) = "4" Then
                             signal_desc = "Signal not found"
                             Float_Data = ""
                             unit_desc = ""
@@ -353,7 +352,7 @@ Partial Public Class frmBSAPMain
                                 para_val(index_data) = Float_Data
                                 msd_val(index_data) = MSD
                                 unit_str(index_data) = unit_desc
-                                signal_name(index_data) = ParaDr(Rec_Para_count - start_no).Item("parameter")
+                                signal_name(index_data) = If(MICROFLOW OrElse dr.Length = 0, ParaDr(Rec_Para_count - start_no), dr(0)).Item("parameter")
                             End If
                         Else
                             If Rec_Para_count <= end_no Then
@@ -361,14 +360,14 @@ Partial Public Class frmBSAPMain
                                     para_val_55(varName) = Float_Data
                                     msd_val_55(varName) = MSD
                                     unit_str_55(varName) = unit_desc
-                                    signal_name_55(varName) = ParaDt55.Rows(Rec_Para_count - start_no).Item("parameter")
+                                    signal_name_55(varName) = If(MICROFLOW OrElse dr.Length = 0, ParaDt55.Rows(Rec_Para_count - start_no), dr(0)).Item("parameter")
                                 End If
                             End If
 
                         End If
                         ' A signal-not-found record leaves the cursor in place; Next then moves it
                         ' on by one.
-                        If Hex(Asc(Mid(reciv_values, start_rpc, 1))) = 4 Then
+                        If Hex(Asc(Mid(reciv_values, start_rpc, 1))) = "4" Then
                             str2 = str2
                         ElseIf k <> 3 Then
                             If Not logical Then
@@ -480,7 +479,7 @@ Partial Public Class frmBSAPMain
                                 para_val(index_data) = Float_Data
                                 msd_val(index_data) = MSD
                                 unit_str(index_data) = unit_desc
-                                signal_name(index_data) = ParaDr(Rec_Para_count - start_no).Item("parameter")
+                                signal_name(index_data) = If(MICROFLOW OrElse dr.Length = 0, ParaDr(Rec_Para_count - start_no), dr(0)).Item("parameter")
                             End If
                         Else
                             If Rec_Para_count <= end_no Then
@@ -489,7 +488,7 @@ Partial Public Class frmBSAPMain
                                     para_val_55(varName) = Float_Data
                                     msd_val_55(varName) = MSD
                                     unit_str_55(varName) = unit_desc
-                                    signal_name_55(varName) = ParaDt55.Rows(Rec_Para_count - start_no).Item("parameter")
+                                    signal_name_55(varName) = If(MICROFLOW OrElse dr.Length = 0, ParaDt55.Rows(Rec_Para_count - start_no), dr(0)).Item("parameter")
                                 End If
                             End If
                         End If
