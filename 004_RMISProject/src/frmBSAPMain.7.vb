@@ -318,10 +318,10 @@ Partial Public Class frmBSAPMain
                         temp = SortArray(i)
                         SortArray(i) = SortArray(j)
                         SortArray(j) = temp
-                        'sorting nodeno
-                        temp_node = NodeArray(i)
-                        NodeArray(i) = NodeArray(j)
-                        NodeArray(j) = temp_node
+                        'sorting view index
+                        temp_node = IndexArray(i)
+                        IndexArray(i) = IndexArray(j)
+                        IndexArray(j) = temp_node
                     End If
                 Next
             Next
