@@ -465,13 +465,14 @@ Partial Public Class frmBSAPMain
 
         Catch ex As Exception
             Throw
+        Finally
+            ' Runs whether or not anything is thrown. It resets the wait panel, progress bar and tree
+            ' lock set on entry, and it also runs when nothing was selected.
+            Prg1.Value = Prg1.Maximum
+            pWait.Visible = False
+            trvNode.Enabled = True
+            Application.DoEvents()
         End Try
-        ' Reached only when nothing is thrown. It resets the wait panel, progress bar and tree
-        ' lock set on entry, and it also runs when nothing was selected.
-        Prg1.Value = Prg1.Maximum
-        pWait.Visible = False
-        trvNode.Enabled = True
-        Application.DoEvents()
 
     End Sub
 
@@ -586,8 +587,10 @@ Partial Public Class frmBSAPMain
                     ParaDt55.Columns.Add("MSD")
                     ParaDt55 = ParaDs.Tables(0)
                     ParaDr = ParaDt55.Select()
-                    start_no = CInt(ParaDt55.Rows(0)("address"))
-                    end_no = CInt(ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address"))
+                    If ParaDt55.Rows.Count > 0 Then
+                        start_no = CInt(ParaDt55.Rows(0)("address"))
+                        end_no = CInt(ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address"))
+                    End If
 
                     LstDs = DAL.MakeSelectQuery(constants.TBLSTREAM, "fk_bristolTypeId = " & BSAPCommon.BristolType & " and stream_no = " & streamNo & " and aga = " & BSAPCommon.Aga_stream(streamNo - 1) & "", "")
                     If LstDs.Tables(0).Rows.Count > 0 And ParaDt55.Rows.Count > 0 Then
