@@ -137,7 +137,7 @@ Partial Public Class frmBSAPMeter
             ' string. This loop and the next assume para_val has no more than 201 entries.
             For i = 0 To para_val.Length - 1
                 If change_para(i) = "" Then
-                    change_para(i) = para_val(i)
+                    change_para(i) = Trim(para_val(i))
                 End If
             Next
 
@@ -198,7 +198,7 @@ Partial Public Class frmBSAPMeter
                         st_cnt = k
                         end_cnt = st_cnt + write_cnt
                         write_cnt1 = write_cnt
-                        If end_cnt + st_cnt > change_count Then
+                        If end_cnt > change_count Then
                             write_cnt1 = change_count - st_cnt
                         End If
                         ' This busy-waits for common.wait_time before each request.
@@ -320,13 +320,14 @@ Partial Public Class frmBSAPMeter
             End If
         Catch ex As Exception
             Throw
+        Finally
+            ' These resets run whether or not an exception was rethrown above.
+            Prg1.Value = Prg1.Maximum
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
+            frmBSAPMain.trvNode.Enabled = True
+            Application.DoEvents()
         End Try
-        ' These resets run only when no exception was rethrown above.
-        Prg1.Value = Prg1.Maximum
-        Prg1.Visible = False
-        Me.UseWaitCursor = False
-        frmBSAPMain.trvNode.Enabled = True
-        Application.DoEvents()
     End Sub
 
     ''' <summary>
