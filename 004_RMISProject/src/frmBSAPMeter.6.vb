@@ -469,7 +469,7 @@ Partial Public Class frmBSAPMeter
             ' written.
             For num = 0 To para_val.Length - 1
                 If change_para(num) = Nothing Then
-                    change_para(num) = para_val(num)
+                    change_para(num) = Trim(para_val(num))
                 End If
             Next
             ' Slot 0 is never compared, so it is never written. Stored values are trimmed before
