@@ -324,7 +324,7 @@ Partial Public Class frmBSAPMeter
                 End If
             ElseIf BSAPCommon.AgaType = "7" Then
                 If InStr(B14.Text, "Dis") > 0 Then
-                    A3.BackColor = Color.White
+                    T4.BackColor = Color.White
                 ElseIf Val(Trim(T4.Text)) >= Val(Trim(T34.Text)) Then
                     T4.BackColor = Color.HotPink
 
