@@ -429,8 +429,12 @@ Public Class frmBarGraph
 
     Private Sub tcmbYear_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcmbYear.SelectedIndexChanged
         Try
-            getDate()
-            fillGraph()
+            If TabControlEX1.SelectedIndex = 1 Then
+                TabControlEX1_SelectedIndexChanged(sender, e)
+            Else
+                getDate()
+                fillGraph()
+            End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "tcmbYear_SelectedIndexChanged", Now)
         End Try
