@@ -38,18 +38,33 @@ Public Class frmBarGraphScaling
 
     ''' <summary>
     ''' CDbl and CShort throw on empty or non-numeric text, and CShort also throws above 32767. The
-    ''' dialog then stays open with the earlier lines already applied.
+    ''' dialog then stays open with no axis setting applied.
     ''' </summary>
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Dim xMajor, yMinorDiv, yMajorDiv As Short
+        Dim yMin, yMax As Double
+        Try
+            ' CShort rounds halves to even, so "2.5" gives 2 and "3.5" gives 4.
+            xMajor = CShort(txtDivison.Text)
+            yMin = CDbl(txtmin.Text)
+            yMax = CDbl(txtmax.Text)
+            yMinorDiv = CShort(txtmid.Text)
+            yMajorDiv = CShort(txtmad.Text)
+        Catch ex As InvalidCastException
+            MsgBox("Enter valid numbers for the scale values.")
+            Exit Sub
+        Catch ex As OverflowException
+            MsgBox("Enter valid numbers for the scale values.")
+            Exit Sub
+        End Try
         With frmBarGraph.AxMSChart1.Plot
             .Axis(VtChAxisId.VtChAxisIdX).ValueScale.Auto = chkXAuto.Checked
             .Axis(VtChAxisId.VtChAxisIdY).ValueScale.Auto = chkYAuto.Checked
-            ' CShort rounds halves to even, so "2.5" gives 2 and "3.5" gives 4.
-            .Axis(VtChAxisId.VtChAxisIdX).ValueScale.MajorDivision = CShort(txtDivison.Text)
-            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.Minimum = CDbl(txtmin.Text)
-            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.Maximum = CDbl(txtmax.Text)
-            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.MinorDivision = CShort(txtmid.Text)
-            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.MajorDivision = CShort(txtmad.Text)
+            .Axis(VtChAxisId.VtChAxisIdX).ValueScale.MajorDivision = xMajor
+            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.Minimum = yMin
+            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.Maximum = yMax
+            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.MinorDivision = yMinorDiv
+            .Axis(VtChAxisId.VtChAxisIdY).ValueScale.MajorDivision = yMajorDiv
         End With
         Me.Close()
     End Sub
