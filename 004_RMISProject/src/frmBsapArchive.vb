@@ -62,6 +62,15 @@ Public Class frmBsapArchive
 
         Catch ex
             common.SystemErrorLog(ex, Me.Name, "btnCollect_Click", Now)
+            Prg1.Visible = False
+            btnCollect.Enabled = True
+            btnStop.Enabled = False
+            btnSave.Enabled = True
+            btnClose.Enabled = True
+            chkNew.Enabled = True
+            lblMsg.Visible = False
+            lblrecno.Visible = False
+            lblWait.Visible = False
             MsgBox("System Error, Generated")
         End Try
     End Sub
@@ -971,9 +980,8 @@ Public Class frmBsapArchive
         Try
             filenum = FreeFile()
 
-            ' The file is opened for Append, so choosing an existing file adds to it instead of
-            ' replacing it.
-            FileOpen(filenum, file_name, OpenMode.Append)
+            ' The file is opened for Output, so choosing an existing file replaces its contents.
+            FileOpen(filenum, file_name, OpenMode.Output)
             ' Column 0 is the hidden zero-width column and is left out. Every cell, including the
             ' last, is followed by a tab.
             For i = 1 To lsvArchive.Columns.Count - 1
