@@ -19,6 +19,7 @@ Public Class frmBsapPID
     Dim G_Response As String
     Dim button_num As Integer
     Dim TimeOut As Boolean = False
+    Dim exchanging As Boolean = False
     Private Sub frmBsapPID_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RMISMain.Text = "Remote Management Information System "
         ischild = False
@@ -156,6 +157,8 @@ Public Class frmBsapPID
         Dim new_value(200) As String
         Dim original_msd(200) As String
         Dim total_rec As Integer
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             change = 0
             Dim message As String = ""
@@ -221,7 +224,7 @@ Public Class frmBsapPID
                             c = start + multi
                             Dim count As Integer
                             count = multi
-                            If c + a > change Then
+                            If c > change Then
                                 count = change - start
                             End If
                             Do
@@ -297,6 +300,7 @@ Public Class frmBsapPID
         Prg1.Visible = False
         Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
+        exchanging = False
         Application.DoEvents()
     End Sub
 
@@ -327,8 +331,8 @@ Public Class frmBsapPID
             Panel8.Visible = True
             lblParameter.Text = button_container
             cmbValue.Items.Clear()
-            cmbValue.Items.Add(logical_on(button_num))
-            cmbValue.Items.Add(logical_off(button_num))
+            cmbValue.Items.Add(Trim(logical_on(button_num)))
+            cmbValue.Items.Add(Trim(logical_off(button_num)))
             ' The list starts on the item whose text matches the button's current caption.
             cmbValue.Text = button.Text
 
@@ -356,6 +360,8 @@ Public Class frmBsapPID
         End Try
     End Sub
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Me.UseWaitCursor = True
             CoilLst = False
@@ -461,7 +467,7 @@ Public Class frmBsapPID
                     ' Only replies longer than 18 characters are parsed as data. A parsed value of
                     ' 1 shows the on text and anything else shows the off text.
                     If Len(Response) > 18 Then
-                        Response = Replace(Response, poll_str, Chr(16))
+                        If count > 0 Then Response = Replace(Response, poll_str, Chr(16))
                         Dim res As String
                         res = frmBSAPMain.MagnifyAddressResponse(Response)
                         If CDbl(res) = 1 Then
@@ -479,6 +485,8 @@ Public Class frmBsapPID
             Me.UseWaitCursor = False
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnOk_Click", Now())
+        Finally
+            exchanging = False
         End Try
     End Sub
 
@@ -492,6 +500,8 @@ Public Class frmBsapPID
 
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
 
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             If connected Then
                 Me.UseWaitCursor = True
@@ -524,6 +534,10 @@ Public Class frmBsapPID
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now())
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
+        Finally
+            exchanging = False
         End Try
     End Sub
     Private Sub textbox_validation(ByVal sender As System.Object, _
