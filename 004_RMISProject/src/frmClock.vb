@@ -225,7 +225,7 @@ Public Class frmClock
                 para_val2(6) = para_val2(5) Mod 4
 
                 ' DayOfWeek counts Sunday as 0.
-                para_val2(7) = MC1.SelectionRange.Start.DayOfWeek
+                para_val2(7) = MC1.SelectionRange.Start.DayOfWeek + 1
                 ' The century digits, so 2024 gives "20".
                 para_val2(8) = Mid(MC1.SelectionRange.Start.Year.ToString(), 1, 2)
             End If
@@ -299,21 +299,25 @@ Public Class frmClock
 
         If common.connected = True Then
             Me.UseWaitCursor = True
+            Try
 
-            frmmain.trvNode.Enabled = False
+                frmmain.trvNode.Enabled = False
 
-            Application.DoEvents()
+                Application.DoEvents()
 
-            Prg1.Visible = True
-            Prg1.Value = 0
-            Prg1.Value = Prg1.Value + 20
-            frmmain.openMenu()
-            If Prg1.Value = Prg1.Maximum Then
+                Prg1.Visible = True
                 Prg1.Value = 0
-            End If
-            Prg1.Value = Prg1.Value + 20
-            Call LoadPara()
+                Prg1.Value = Prg1.Value + 20
+                frmmain.openMenu()
+                If Prg1.Value = Prg1.Maximum Then
+                    Prg1.Value = 0
+                End If
+                Prg1.Value = Prg1.Value + 20
+                Call LoadPara()
 
+            Catch ex As Exception
+                Call common.SystemErrorLog(ex, Me.Name, "btnUpdate_Click", Now)
+            End Try
             Prg1.Value = Prg1.Maximum
             Prg1.Visible = False
 
