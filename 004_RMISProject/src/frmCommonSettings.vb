@@ -8,11 +8,11 @@ Public Class frmCommonSettings
         Try
             ' Clears every row before inserting, so the settings table holds one row; if the
             ' insert then fails, the table stays empty.
-            Delrslt = DAL.MakeDeleteQuery(Constants.TBLLOGGEN, "")
             log.Pk = 0
             log.log_gen = chkLog.Checked
             log.precision = CInt(cmbPrecision.Text)
             log.specLst = chkSpecLst.Checked
+            Delrslt = DAL.MakeDeleteQuery(Constants.TBLLOGGEN, "")
             InstRes = DAL.MakeInsertQuery(Constants.TBLLOGGEN, log.ToArray, log.FieldName)
             ' Shared settings change only when exactly one row was inserted.
             If InstRes = 1 Then
@@ -42,7 +42,8 @@ Public Class frmCommonSettings
 
 
         Catch ex As Exception
-
+            common.SystemErrorLog(ex, Me.Name, "getData", Now)
+            btnOk.Enabled = False
         End Try
     End Sub
 End Class
