@@ -4,6 +4,7 @@ Public Class frmConstants
     Dim total_para As Integer
     Dim obj As New BSAP
     Dim TimeOut As Boolean
+    Dim applying As Boolean
 
     Private Sub frmConstants_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RMISProject.RMISMain.Text = "Remote Management Information System "
@@ -87,6 +88,8 @@ Public Class frmConstants
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If applying Then Exit Sub
+        applying = True
         Try
 
             Dim ctrl As Control
@@ -143,7 +146,7 @@ Public Class frmConstants
                             index = i
                             Dim max_count As Integer = i + sndcount
                             msdstr = sndcount
-                            If max_count + index > cnt Then msdstr = cnt - index
+                            If max_count > cnt Then msdstr = cnt - index
 
                             ' The loop exits only when wait_for_milli_seconds returns True, so
                             ' each batch is preceded by that wait.
@@ -165,7 +168,7 @@ Public Class frmConstants
                             Timer1.Start()
                             ' DoEvents lets Timer1 tick while waiting. The loop ends on the first
                             ' received data or after wait_time with no reply. A timeout is not
-                            ' retried, and the empty reply is still logged.
+                            ' retried; the empty reply is logged and reported.
                             Do While Len(ReplyMsg) <= 0 And Not TimeOut
                                 System.Windows.Forms.Application.DoEvents()
                                 ReplyMsg = RMISMain.objComm.Input
@@ -179,7 +182,10 @@ Public Class frmConstants
                             Timer1.Stop()
 
                             LogGen(ReplyMsg, "Reply")
-
+                            If Len(ReplyMsg) <= 0 Then
+                                MsgBox("No reply from device")
+                                Exit Try
+                            End If
                         Next
                         If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0
                         Prg1.Value = Prg1.Value + 20
@@ -209,6 +215,7 @@ Public Class frmConstants
         Prg1.Value = Prg1.Maximum
         Prg1.Visible = False
         Me.UseWaitCursor = False
+        applying = False
     End Sub
 
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
@@ -231,6 +238,8 @@ Public Class frmConstants
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
 
     End Sub
