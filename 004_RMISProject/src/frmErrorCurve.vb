@@ -14,6 +14,7 @@ Public Class frmErrorCurve
     Private total_para As Integer
     Dim obj As New BSAP
     Private TimeOut As Boolean
+    Private applying As Boolean
 
     Private Sub frmErrorCurve_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RMISMain.Text = "Remote Management Information System "
@@ -74,6 +75,8 @@ Public Class frmErrorCurve
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If applying Then Exit Sub
+        applying = True
         Try
             Dim count As Integer
             Dim vIndex As Integer
@@ -147,7 +150,7 @@ Public Class frmErrorCurve
                             kk = vStart1
                             AddressB = vStart1 + Pcount
                             AddressA = Pcount
-                            If AddressB + kk > count Then
+                            If AddressB > count Then
                                 AddressA = count - kk
                             End If
                             ' This blocks until wait_for_milli_seconds reports True, which spaces
@@ -179,9 +182,12 @@ Public Class frmErrorCurve
                             Timer1.Stop()
 
                             LogGen(err_str, "Reply")
+                            If Len(err_str) <= 0 Then
+                                MsgBox("No reply from device")
+                                Exit Try
+                            End If
                             If (Prg1.Value + 20 >= Prg1.Maximum) Then Prg1.Value = 0
                             Prg1.Value = Prg1.Value + 20
-                            LogGen(err_str, "Reply")
                         Next
                         If (Prg1.Value + 20 >= Prg1.Maximum) Then Prg1.Value = 0
                         Prg1.Value = Prg1.Value + 20
@@ -213,6 +219,7 @@ Public Class frmErrorCurve
         ' This runs after the Catch, so the tree is enabled again even when the transfer fails.
         frmBSAPMain.trvNode.Enabled = True
         System.Windows.Forms.Application.DoEvents()
+        applying = False
     End Sub
 
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
@@ -235,6 +242,8 @@ Public Class frmErrorCurve
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
