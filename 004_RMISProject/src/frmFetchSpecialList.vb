@@ -165,6 +165,8 @@ Public Class frmFetchSpecialList
             MsgBox("New file is created")
         Catch ex As Exception
             Throw
+        Finally
+            ora_file.Close()
         End Try
     End Sub
     Private Sub btnCollect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCollect.Click
@@ -211,6 +213,7 @@ Public Class frmFetchSpecialList
             pbUpdate.Visible = True
             All_Data = False
             to_be_stop = False
+            First_msg = True
             count = 1
             btnCollect.Enabled = False
             btnStop.Enabled = True
@@ -340,7 +343,7 @@ Public Class frmFetchSpecialList
                                     Float_Data = Mid(Response_temp, i + 1, s_cnt - (i + 1))
 
                                     unit_desc = ""
-                                    MSD = Asc(Mid(Response_temp, s_cnt + 1, 2))
+                                    MSD = Asc(Mid(Response_temp, s_cnt + 1, 1)) + (Asc(Mid(Response_temp, s_cnt + 2, 1)) * 256)
                                     If want_signal_name Then
                                         desc_cnt = InStr(s_cnt + 3, Response_temp, Chr(0))
                                         signal_desc = Mid(Response_temp, s_cnt + 3, desc_cnt - (s_cnt + 3))
@@ -522,6 +525,7 @@ Public Class frmFetchSpecialList
                         Next_Add_Hi = 1
                         Next_Add_Lo = 0
                         grid_no = 0
+                        LogicalCnt = 0
                     End If
                     ' Stop only takes effect after a whole reply has been parsed.
                     If to_be_stop Then
@@ -539,11 +543,11 @@ Public Class frmFetchSpecialList
                         Exit Sub
                     End If
                 Else
-                    ' loopCnt is 0 until the first good reply and 1 after each one. A short reply
-                    ' right after a good one at the start address means the list does not exist.
+                    ' loopCnt is 0 until the first good reply and 1 after each one. A second short
+                    ' reply at the start address before any good reply means the list does not exist.
                     ' Otherwise loopCnt climbs, and once it passes 3 the link is declared
                     ' off-line.
-                    If loopCnt = 1 And Next_Add_Hi = 1 And Next_Add_Lo = 0 Then
+                    If First_msg And loopCnt = 1 And Next_Add_Hi = 1 And Next_Add_Lo = 0 Then
                         MsgBox("List Not Found")
                         Application.DoEvents()
                         btnCollect.Enabled = True
@@ -862,7 +866,12 @@ Public Class frmFetchSpecialList
                 lsvGrid.Rows = 1
                 lsvGrid.Cols = 1
                 lsvGrid.FormatString = "|Sr. No.     | Signal Name                                 | Value                           | Units              "
-                fillGrid()
+                If lDsLstPara.Tables(0).Rows.Count > 0 Then
+                    lblListNum.Text = lDsLstPara.Tables(0).Rows(0).Item("ListNum")
+                    For i As Integer = 0 To LstParaCnt
+                        lsvGrid.AddItem("0" & vbTab & i + 1 & vbTab & lDsLstPara.Tables(0).Rows(i).Item("para_name") & vbTab & "" & vbTab & "")
+                    Next
+                End If
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "cmbList_SelectedIndexChanged", Now)
@@ -939,7 +948,7 @@ Public Class frmFetchSpecialList
             Panel1.Enabled = True
             pending = True
             lblWrite.Visible = True
-            If All_Data Or (to_be_stop And connected) Then
+            If All_Data Or (to_be_stop And connected) Or btnCollect.Enabled Then
                 pending_request_mc()
             End If
         Catch ex As Exception
