@@ -71,9 +71,10 @@ Public Class frmGraph
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         prevSize = Size
-        Size = Math.Abs(Size - ds.Tables(0).Rows.Count - 1)
-        If Size > 30 Then
-            Size = 30 + prevSize
+        Size = Math.Min(prevSize + 30, ds.Tables(0).Rows.Count - 1)
+        If Size <= prevSize Then
+            Size = prevSize
+            Exit Sub
         End If
 
         ReDim GraphDATA(Size - prevSize, 1)
@@ -195,7 +196,7 @@ Public Class frmGraph
             ' The image goes through the clipboard, replacing whatever the user had copied there.
             AxMSChart1.EditCopy()
             obj = Clipboard.GetDataObject().GetData(DataFormats.Bitmap, True)
-            obj.Save(Filename)
+            obj.Save(Filename, System.Drawing.Imaging.ImageFormat.Bmp)
             MsgBox("New file is created")
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "SaveToolStripButton_Click", Now)
@@ -224,12 +225,22 @@ Public Class frmGraph
             dlg = PrintDialog1.ShowDialog()
             If dlg = System.Windows.Forms.DialogResult.OK Then
                 AxMSChart1.EditCopy()
+                Using doc As New System.Drawing.Printing.PrintDocument()
+                    doc.PrinterSettings = PrintDialog1.PrinterSettings
+                    AddHandler doc.PrintPage, AddressOf PrintChartPage
+                    doc.Print()
+                End Using
                 PrintDialog1.PrintToFile = True
                 MsgBox("File is printed")
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "PrintToolStripButton_Click", Now)
         End Try
+    End Sub
+
+    Private Sub PrintChartPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim chartImage As Bitmap = Clipboard.GetDataObject().GetData(DataFormats.Bitmap, True)
+        e.Graphics.DrawImage(chartImage, e.MarginBounds.Location)
     End Sub
 
   Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
