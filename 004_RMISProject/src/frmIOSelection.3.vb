@@ -410,6 +410,8 @@ Partial Public Class frmIOSelection
             ' Errors from SelectData, LoadIO and LoadBoolean all end here and are logged, not
             ' shown.
             SystemErrorLog(ex, Me.Name, "btnUpdate_Click", Now)
+            Prg1.Visible = False
+            UseWaitCursor = False
         End Try
     End Sub
 
@@ -453,8 +455,8 @@ Partial Public Class frmIOSelection
             ' Cleared first so the list holds only the two labels for this point, on first and off
             ' second.
             cmbValue.Items.Clear()
-            cmbValue.Items.Add(logical_on(button_num))
-            cmbValue.Items.Add(logical_off(button_num))
+            cmbValue.Items.Add(Trim(logical_on(button_num)))
+            cmbValue.Items.Add(Trim(logical_off(button_num)))
             ' Preselects the state the button currently shows, so an unchanged choice matches the
             ' current state.
             cmbValue.Text = button.Text
