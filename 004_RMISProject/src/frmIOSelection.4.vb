@@ -147,9 +147,9 @@ Partial Public Class frmIOSelection
             ' the collapsed reply.
             Response = Replace(Response, Chr(16) & Chr(16), Chr(16))
             ' Mid is 1-based. For a reply shorter than five characters it returns an empty string,
-            ' Asc then raises an error, and that error is rethrown to the caller.
+            ' and no poll is asked for.
             CheckCNTL = Mid(Response, 5, 1)
-            If Asc(CheckCNTL) = 134 Then
+            If CheckCNTL <> "" AndAlso Asc(CheckCNTL) = 134 Then
                 ' The poll is sent and its reply awaited inside this check, so a True result means
                 ' the poll exchange has already happened.
                 Resp_Control = obj.POLL_RTU_New(slaveaddress)
