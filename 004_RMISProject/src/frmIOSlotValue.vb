@@ -135,6 +135,12 @@ Public Class frmIOSlotValue
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer2_Tick", Now)
+            prg1.Visible = False
+            frmBSAPMain.trvNode.Enabled = True
+            Me.UseWaitCursor = False
+            If to_stop = False Then
+                Timer2.Start()
+            End If
         End Try
     End Sub
 End Class
