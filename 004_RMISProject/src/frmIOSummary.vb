@@ -286,9 +286,9 @@ Public Class frmIOSummary
     ''' in a tab, and each row starts with a line break.
     ''' </summary>
     Public Sub Save_Excel_File(ByVal file_name As String)
+        Dim DFile As Long
         Try
             Dim StrC As Object
-            Dim DFile As Long
             Dim i As Integer
             Dim k As Integer
             DFile = FreeFile()
@@ -310,6 +310,7 @@ Public Class frmIOSummary
             FileClose(DFile)
             MsgBox("New File is Created..")
         Catch ex As Exception
+            If DFile <> 0 Then FileClose(CInt(DFile))
             Throw
         End Try
     End Sub
@@ -485,6 +486,10 @@ Public Class frmIOSummary
                                         If Not (isLogical) Then
                                             k = sig_name_len
                                         Else
+                                            logicalON = Mid(old_message, sig_name_len + 1, 6)
+                                            If InStr(1, logicalON, Chr(0)) <> 0 Then logicalON = Mid(logicalON, 1, InStr(1, logicalON, Chr(0)) - 1)
+                                            logicalOFF = Mid(old_message, sig_name_len + 1 + 6, 6)
+                                            If InStr(1, logicalOFF, Chr(0)) <> 0 Then logicalOFF = Mid(logicalOFF, 1, InStr(1, logicalOFF, Chr(0)) - 1)
                                             k = sig_name_len + 12
                                         End If
                                     Else
@@ -656,6 +661,12 @@ Public Class frmIOSummary
             Loop
         Catch ex As Exception
             Throw
+        Finally
+            btnCollect.Enabled = True
+            btnStop.Enabled = False
+            btnExcel.Enabled = True
+            pbUpdate.Visible = False
+            pbUpdate.Value = 0
         End Try
         Exit Sub
 exit_loop:
