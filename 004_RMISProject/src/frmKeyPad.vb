@@ -223,6 +223,8 @@ Public Class frmKeyPad
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
