@@ -156,8 +156,8 @@ Public Class frmKeypadAga7
                         num = n
                         ' Batches hold n = 5 changes. With cnt = 7, the first pass has l = 0, m =
                         ' 5, and since 5 is not above 7, num stays 5. The second pass has l = 5, m
-                        ' = 10, and 15 > 7 gives num = 2.
-                        If m + l > cnt Then
+                        ' = 10, and 10 > 7 gives num = 2.
+                        If m > cnt Then
                             num = cnt - l
                         End If
 
@@ -233,6 +233,8 @@ Public Class frmKeypadAga7
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Me.Prg1.Visible = False
+            UseWaitCursor = False
         End Try
     End Sub
     Private Sub textbox_validation(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles T1.KeyPress, T2.KeyPress, T3.KeyPress, _
