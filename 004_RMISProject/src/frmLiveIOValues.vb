@@ -208,10 +208,15 @@ Public Class frmLiveIOValues
                 Me.UseWaitCursor = False
             End If
 
-            ' Restarted only while the form is open. If the refresh throws, this line is skipped.
+            ' Restarted only while the form is open. If the refresh throws, the Catch below
+            ' restarts it.
             If Not to_stop Then Timer2.Start()
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer2_Tick", Now)
+            prg1.Visible = False
+            frmBSAPMain.trvNode.Enabled = True
+            Me.UseWaitCursor = False
+            If Not to_stop Then Timer2.Start()
         End Try
 
     End Sub
