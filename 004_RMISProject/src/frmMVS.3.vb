@@ -160,7 +160,7 @@ Partial Public Class frmMVS
             ' Slots not filled from the form take the stored value, so they compare equal and are
             ' not sent.
             For j = 0 To (para_val.Length - 1)
-                If arrTextBoxValue(j) = Nothing Then arrTextBoxValue(j) = para_val(j)
+                If arrTextBoxValue(j) = Nothing Then arrTextBoxValue(j) = Trim(para_val(j))
             Next
             For j = 0 To (para_val.Length - 1)
                 ' Only the stored side is trimmed, so padding on the device value alone does not
