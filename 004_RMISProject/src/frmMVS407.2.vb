@@ -481,7 +481,7 @@ Partial Public Class frmMVS407
             If IsTemp Then
                 L31_1.Text = Format((Val((L31.Text)) - Val((T31.Text))) / TempMax * 100, "#0.0000")
             Else
-                L31_1.Text = Format(Val((T31.Text)) - Val((L31.Text)), "#0.000")
+                L31_1.Text = Format(Val((T31.Text)) - Val((L31.Text)), "#0.0000")
             End If
             System.Windows.Forms.Application.DoEvents()
 
