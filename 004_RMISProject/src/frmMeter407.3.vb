@@ -683,7 +683,7 @@ Partial Public Class frmMeter407
             frmTLP.para(0) = "AIN"
             frmTLP.para(1) = "MVS"
             frmTLP.frm = Me
-            frmTLP.txt = T48
+            frmTLP.txt = T45
             Me.Enabled = False
             frmTLP.Show()
         Catch Ex As Exception

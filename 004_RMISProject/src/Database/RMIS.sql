@@ -1016,17 +1016,17 @@ SELECT 6, n.i, r.ROCTypeId,
        'PID (FB407)'
 FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
 -- FB407 meter run (7), frmMeter407 para_val and frmMeterVal407: 3, 4, 14 bits, 8 shown /20,
--- 12, 43, 44 choices, 13 the description frmMeterVal407 shows, 46-48 input points
+-- 12, 43, 44 choices, 13 the description frmMeterVal407 shows, 45-48 input points
 WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 53)
 INSERT INTO tROCParameters (pointtype, parameter, roctypeid, length, datatype, name, description)
 SELECT 7, n.i, r.ROCTypeId,
        CASE WHEN n.i = 0 THEN 10 WHEN n.i = 13 THEN 20 WHEN n.i IN (3, 4, 12, 14, 43, 44) THEN 1 WHEN n.i = 8 THEN 2
-            WHEN n.i IN (46, 47, 48) THEN 3 ELSE 4 END,
+            WHEN n.i IN (45, 46, 47, 48) THEN 3 ELSE 4 END,
        CASE WHEN n.i IN (0, 13) THEN 'AC' WHEN n.i IN (3, 4, 14) THEN 'BIN' WHEN n.i IN (12, 43, 44) THEN 'UINT8'
-            WHEN n.i = 8 THEN 'UINT16' WHEN n.i IN (46, 47, 48) THEN 'TLP' ELSE 'FL' END,
+            WHEN n.i = 8 THEN 'UINT16' WHEN n.i IN (45, 46, 47, 48) THEN 'TLP' ELSE 'FL' END,
        CASE n.i WHEN 0 THEN 'Point Tag' WHEN 3 THEN 'Calculation Options' WHEN 4 THEN 'Options'
                 WHEN 13 THEN 'Description' WHEN 14 THEN 'Alarm Status' WHEN 21 THEN 'Low Flow Cutoff'
-                WHEN 46 THEN 'Input Point' WHEN 47 THEN 'Input Point' WHEN 48 THEN 'Input Point'
+                WHEN 45 THEN 'Input Point' WHEN 46 THEN 'Input Point' WHEN 47 THEN 'Input Point' WHEN 48 THEN 'Input Point'
                 ELSE 'Parameter ' || n.i END,
        'Meter Run Values (FB407)'
 FROM tRocTypes r, n WHERE r.ROCDescription = 'FB407' ORDER BY r.ROCTypeId, n.i;
