@@ -273,7 +273,7 @@ Partial Public Class frmMeterSetUp
                         frmmain.R_ReqResp(opcode)
                         ' Every block after the first is sent with Second_Req True.
                         frmmain.Second_Req = True
-                        req_len = req_len - ret : p = ret
+                        req_len = req_len - ret : p = p + ret
                         counter += 1
                     End While
                     ' All_Recd is set True before the remainder block. When the count is an exact
