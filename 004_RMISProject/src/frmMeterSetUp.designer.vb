@@ -2894,7 +2894,7 @@ Partial Class frmMeterSetUp
         TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 68.0!))
         TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 81.0!))
         TableLayoutPanel3.Controls.Add(Me.T77, 0, 11)
-        TableLayoutPanel3.Controls.Add(Me.T84, 0, 11)
+        TableLayoutPanel3.Controls.Add(Me.T84, 1, 11)
         TableLayoutPanel3.Controls.Add(Me.T61, 0, 0)
         TableLayoutPanel3.Controls.Add(Me.T66, 1, 0)
         TableLayoutPanel3.Controls.Add(Me.T62, 0, 1)
