@@ -53,9 +53,9 @@ Partial Public Class frmMeterVal407
                     Me.lblFlowD.Text = "10kM3/Day"
                 End If
                 If para_val_7(43) = 0 Then
-                    Me.Label11.Text = "MJ/Day"
-                ElseIf para_val_7(43) = 1 Then
                     Me.Label11.Text = "GJ/Day"
+                ElseIf para_val_7(43) = 1 Then
+                    Me.Label11.Text = "MJ/Day"
                 ElseIf para_val_7(43) = 2 Then
                     Me.Label11.Text = "TJ/Day"
                 End If
@@ -135,9 +135,9 @@ Partial Public Class frmMeterVal407
                     Me.lblFlowD.Text = "10kM3/Day"
                 End If
                 If para_val_7(43) = 0 Then
-                    Me.Label11.Text = "MJ/Day"
-                ElseIf para_val_7(43) = 1 Then
                     Me.Label11.Text = "GJ/Day"
+                ElseIf para_val_7(43) = 1 Then
+                    Me.Label11.Text = "MJ/Day"
                 ElseIf para_val_7(43) = 2 Then
                     Me.Label11.Text = "TJ/Day"
                 End If
@@ -319,13 +319,19 @@ Partial Public Class frmMeterVal407
             Me.prg1.Value = Me.prg1.Maximum
             Me.prg1.Visible = False
             Application.DoEvents()
-            ' Polling restarts only while the form is visible. Hiding the form ends it, and so
-            ' does any exception, because the Catch does not restart the timer.
+            ' Polling restarts only while the form is visible, also after an exception. Hiding
+            ' the form ends it.
             If Me.Visible = True Then
                 Me.Timer1.Start()
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)
+            frmmain.trvNode.Enabled = True
+            Me.UseWaitCursor = False
+            Me.prg1.Visible = False
+            If Me.Visible = True Then
+                Me.Timer1.Start()
+            End If
         End Try
     End Sub
     Private Sub textbox_valdation(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TTT4.KeyPress, TTT3.KeyPress, TTT2.KeyPress, TTT1.KeyPress, TTT5.KeyPress, TTT19.KeyPress, TTT18.KeyPress, TTT17.KeyPress, TTT20.KeyPress, TTT14.KeyPress, TTT13.KeyPress, TTT12.KeyPress, TTT11.KeyPress, TTT15.KeyPress, TTT9.KeyPress, TTT8.KeyPress, TTT7.KeyPress, TTT6.KeyPress, TTT10.KeyPress, TTT16.KeyPress, TTT22.KeyPress, TTT23.KeyPress, T17.KeyPress, T19.KeyPress, T18.KeyPress, T15.KeyPress, T3.KeyPress, TT13.KeyPress, TT21.KeyPress, TTT21.KeyPress, T4.KeyPress, TTT24.KeyPress, T12.KeyPress, TT0.KeyPress, TT51.KeyPress, TT52.KeyPress, TT53.KeyPress, T15_1.KeyPress, T10_1.KeyPress, T10.KeyPress, T9.KeyPress, TTT27.KeyPress
