@@ -498,7 +498,7 @@ Partial Public Class frmMeterValue103
                             frmmain.Second_Req = True
 
                             temp = temp - para
-                            itr = para
+                            itr = itr + para
                             no_of_Para = no_of_Para + 1
                         End While
                         If temp <= 50 And Not temp = 0 Then
