@@ -88,6 +88,10 @@ Partial Public Class frmMeterValues
             If Me.Visible Then Timer1.Start()
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)
+            Me.UseWaitCursor = False
+            frmmain.trvNode.Enabled = True
+            prg1.Visible = False
+            If Me.Visible Then Timer1.Start()
         End Try
     End Sub
 
