@@ -303,16 +303,16 @@ Public Class frmNodeConfiguration
 
             If iOpMode = RMISConstant.OPMODE.OP_EDIT Then
                 ' make_name holds the make read at load. Changing it deletes the node's history,
-                ' timestamps and column headers before the row is saved. Answering No leaves
+                ' timestamps and column headers once the row is saved. Answering No leaves
                 ' everything unchanged and keeps the form open.
                 If make_name <> cmbMake.Text Then
                     If MsgBox("Make is changed!!! This change will delete whole history of this node " & ControlChars.CrLf & ControlChars.CrLf & "Are you sure you want to save this node?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        alIDs.Add("nodeid")
-                        alIDs.Add(nodeid)
-                        SpDeleteQuery(RMISConstant.Constants.QDELETEHISTORYDATA, alIDs)
-                        MakeDeleteQuery(RMISConstant.Constants.TBLROCTIMESTAMP, "Nodeid = " & nodeid & "")
-                        MakeDeleteQuery(RMISConstant.Constants.TBLROCCOLUMNHEADER, "Nodeid = " & nodeid & "")
                         If save_data() > 0 Then
+                            alIDs.Add("nodeid")
+                            alIDs.Add(nodeid)
+                            SpDeleteQuery(RMISConstant.Constants.QDELETEHISTORYDATA, alIDs)
+                            MakeDeleteQuery(RMISConstant.Constants.TBLROCTIMESTAMP, "Nodeid = " & nodeid & "")
+                            MakeDeleteQuery(RMISConstant.Constants.TBLROCCOLUMNHEADER, "Nodeid = " & nodeid & "")
                             MsgBox("Node updated")
                             Me.Close()
                             frmNodeDirectory.LoadNode()
@@ -375,7 +375,7 @@ Public Class frmNodeConfiguration
                     Else
                         ds_bristol = MakeSelectQuery(RMISConstant.Constants.TBLBRISTOLPRODUCT, "name=" & CInt(cmbProduct.SelectedValue) & " And codeversion = 2 ", "")
                     End If
-                ElseIf cmbVersion.SelectedIndex = 1 Then
+                Else
                     ds_bristol = MakeSelectQuery(RMISConstant.Constants.TBLBRISTOLPRODUCT, "name=" & CInt(cmbProduct.SelectedValue) & " And codeversion = 3 ", "")
                 End If
 
@@ -458,11 +458,17 @@ Public Class frmNodeConfiguration
                     ' selected below.
                     cmbMake.Text = ds_b.Tables(0).Rows(0).Item("make")
                     make_name = ds_b.Tables(0).Rows(0).Item("make")
-                    ds_c = MakeSelectQuery(RMISConstant.Constants.TBLBRISTOLPRODUCT, "pk_bristoltypeid = " & CInt(ds_a.Tables(0).Rows(0).Item("fk_product_id")) & "", "")
-                    If ds_c.Tables(0).Rows.Count > 0 Then
-                        ' For products the combo value is the "name" column, not the key. This
-                        ' matches the "name=" lookup in save_data.
-                        cmbProduct.SelectedValue = CInt(ds_c.Tables(0).Rows(0).Item("name"))
+                    If make_name = "FCD" Then
+                        ' The stored key is the combo value (ROCTypeId), kept in the type the
+                        ' database gives it so that SelectedValue finds it.
+                        cmbProduct.SelectedValue = ds_a.Tables(0).Rows(0).Item("fk_product_id")
+                    Else
+                        ds_c = MakeSelectQuery(RMISConstant.Constants.TBLBRISTOLPRODUCT, "pk_bristoltypeid = " & CInt(ds_a.Tables(0).Rows(0).Item("fk_product_id")) & "", "")
+                        If ds_c.Tables(0).Rows.Count > 0 Then
+                            ' For products the combo value is the "name" column, not the key. This
+                            ' matches the "name=" lookup in save_data.
+                            cmbProduct.SelectedValue = CInt(ds_c.Tables(0).Rows(0).Item("name"))
+                        End If
                     End If
                     cmbComm.Text = ds_a.Tables(0).Rows(0).Item("comm_no")
                     txtCommSett.Text = ds_a.Tables(0).Rows(0).Item("commsettings")
