@@ -160,14 +160,14 @@ Partial Public Class frmNodeDirectory
             node_id = NodeGrid.Items(NodeGrid.SelectedIndices(0)).SubItems(1).Text
 
             collectNodeInfo()
-            ' Only the fourth character of CommNo is taken, so "COM3" yields "3".
-            ComportNo = Mid(CommNo, 4, 1)
+            ' Everything from the fourth character of CommNo is taken, so "COM3" yields "3".
+            ComportNo = Mid(CommNo, 4)
             connect((ComportNo))
 
         Catch ex As Exception
-            ' Only this exact message text gets the prompt. Every failure still resets the
+            ' Only this exact HRESULT gets the prompt. Every failure still resets the
             ' buttons, closes the port and is logged below.
-            If ex.Message = "Exception from HRESULT: 0x800A1F45" Then
+            If TypeOf ex Is System.Runtime.InteropServices.COMException AndAlso DirectCast(ex, System.Runtime.InteropServices.COMException).ErrorCode = &H800A1F45 Then
                 MsgBox("Port already Open", vbOKOnly)
             End If
             connected = False
