@@ -283,8 +283,8 @@ DisConnect:
             Dim i As Integer
             Dim ROCRes As String
             While True
-                ' j only grows on an empty reply or an opcode 255 reply, so at most four such
-                ' replies are tolerated.
+                ' j grows on a short reply, an opcode 255 reply or a length mismatch, so at most
+                ' four such replies are tolerated.
                 If j > 3 Then
                     System.Windows.Forms.Application.DoEvents()
                     If connected = True Then
@@ -298,11 +298,11 @@ DisConnect:
                 ROCRes = wait_function()
 
                 Call LogGen(ROCRes, "Response")
-                If Len(ROCRes) = 0 Then
+                If Len(ROCRes) < 5 Then
                     j = j + 1
                 Else
-                    ' Replies shorter than 5 characters make Asc throw, and the exception goes to
-                    ' the caller. Opcode 255 counts as a failed pass but the reply is still
+                    ' Replies shorter than 5 characters count as a failed pass. Opcode 255 counts
+                    ' as a failed pass but the reply is still
                     ' parsed.
                     If Asc(Mid(ROCRes, 5, 1)) = 255 Then
                         j = j + 1
@@ -337,8 +337,10 @@ DisConnect:
                         Else
                             count = Len(Msg_resp) - 2 'DISCARD only checksum
                         End If
-                        Msg_resp = Mid(Msg_resp, 7, count - i + 1)
+                        Msg_resp = Mid(Msg_resp, 7, Math.Max(count - i + 1, 0))
                         checksum = Len(Msg_resp)
+                    Else
+                        checksum = -1
                     End If
 
                     If checksum = tmp_sk Then
@@ -348,6 +350,7 @@ DisConnect:
                         ' has its first count characters stripped before parsing, or 16 if count
                         ' is outside 1..15.
                         count = tmp_sk - Len(Msg_resp)
+                        If Asc(Mid(ROCRes, 5, 1)) <> 255 Then j = j + 1
                     End If
                 End If
             End While
