@@ -38,6 +38,7 @@ Partial Public Class frmNodeDirectory
         Try
             DSRocIOPointPara = DAL.MakeSelectQuery(TBLROCNODEPOINTPARA, "fk_node_id= " & NodeId & " and pointtype=20 and srno=0 and (last_val = '23' or last_val = '25'  or last_val = '29' )", "logicnumber")
             DSRocIO = DAL.MakeSelectQuery(TBLROCNODEPOINTPARA, "fk_node_id= " & NodeId & " and pointtype=20 and srno=11", "logicnumber")
+            nodeid_ = NodeId
 
             ' Rows below are filled by column index, so this column order must match those
             ' positions.
@@ -76,6 +77,7 @@ Partial Public Class frmNodeDirectory
                 For iLopCnt = 0 To Len(pt_value) - 1
                     ' Entries are a two-letter type plus a channel digit. For example, "DI3" gives
                     ' ioname "DI" and srno 3.
+                    If ioslot(iLopCnt) = "NOTHING" Then Continue For
                     ioname = Mid(ioslot(iLopCnt), 1, 2)
                     index_ = Mid(ioslot(iLopCnt), 3, 1)
                     DSRocIOLogicNum = DAL.MakeSelectQuery(TBLROCLOGICNUMBER, "description='" & ioname & "' and srno=" & index_ & " and slotno=" & m & " and ROCtypeid=" & RocType & "", "")
