@@ -252,7 +252,7 @@ Partial Public Class frmNodeDirectory
                 dtNpp.Columns.Add("fk_opPara_id")
                 dtNpp.Columns.Add("last_val")
                 dtNpp.Columns.Add("lastupdate")
-                For i = 0 To ROCCommon.ROCTotPara - 1
+                For i = 0 To dsSeqNum.Tables(0).Rows.Count - 1
                     rowNodeOpPara = dtNpp.NewRow
                     rowNodeOpPara.Item(0) = common.NodeId
                     rowNodeOpPara.Item(1) = 6
@@ -264,20 +264,22 @@ Partial Public Class frmNodeDirectory
                     rowNodeOpPara.Item(5) = Now
                     dtNpp.Rows.Add(rowNodeOpPara)
                 Next i
-                ' After the loop, i equals ROCTotPara, so i - 1 is the last row. This object
+                ' After the loop, i equals the row count, so i - 1 is the last row. This object
                 ' supplies only the field names and value layout for InsertQuery.
-                Dim tNodeOpPara As Object = New tROCNodeOpPara
-                With tNodeOpPara
-                    .pk_nodeOpPara_id = 0
-                    .fk_node_id = common.NodeId
-                    .opcode = 6
-                    .srno = CInt(dsSeqNum.Tables(0).Rows(i - 1)("parameter_no").ToString)
-                    .fk_opPara_id = CInt(dsSeqNum.Tables(0).Rows(i - 1)("pk_opPara_id").ToString)
-                    .last_val = point6(i - 1)
-                    .lastupdate = Now
-                End With
-                Dim updateId2 As Integer
-                updateId2 = DAL.InsertQuery(dtNpp, tNodeOpPara.FieldName, tNodeOpPara.ToArray, RMISConstant.Constants.TBLROCNODEOPPARA)
+                If dsSeqNum.Tables(0).Rows.Count > 0 Then
+                    Dim tNodeOpPara As Object = New tROCNodeOpPara
+                    With tNodeOpPara
+                        .pk_nodeOpPara_id = 0
+                        .fk_node_id = common.NodeId
+                        .opcode = 6
+                        .srno = CInt(dsSeqNum.Tables(0).Rows(i - 1)("parameter_no").ToString)
+                        .fk_opPara_id = CInt(dsSeqNum.Tables(0).Rows(i - 1)("pk_opPara_id").ToString)
+                        .last_val = point6(i - 1)
+                        .lastupdate = Now
+                    End With
+                    Dim updateId2 As Integer
+                    updateId2 = DAL.InsertQuery(dtNpp, tNodeOpPara.FieldName, tNodeOpPara.ToArray, RMISConstant.Constants.TBLROCNODEOPPARA)
+                End If
             ElseIf ROCCommon.ROCOpCode = 167 Then
                 ' A 167 reply starts with four header characters, each read as a byte value: point
                 ' type, logic number, length, and start parameter. If the reply has fewer than
@@ -342,13 +344,16 @@ Partial Public Class frmNodeDirectory
                     pointvalarray.Add("@srno")
                     pointvalarray.Add(srno(i))
                     dsparameter = DAL.MakeQuery(RMISConstant.Constants.QPOINTPARALENGTH, pointvalarray)
-                    If dsparameter.Tables(0).Rows.Count >= 0 Then
+                    If dsparameter.Tables(0).Rows.Count > 0 Then
                         pointtype(i) = CInt(dsparameter.Tables(0).Rows(0)("parameterid"))
                         parameterLength = CInt(dsparameter.Tables(0).Rows(0)("length"))
                         ' Skips the three header characters so that MagnifyResponseOpcode180 sees
                         ' the value first.
                         response = Mid(response, 4)
                         magresponse(i) = obj.MagnifyResponseOpcode180(response, dsparameter)
+                    Else
+                        totpoint = i
+                        Exit For
                     End If
                     ' Skips the value's length to reach the next point. For a 4-byte value, the
                     ' next point starts at character 5 of the string left after the header.
