@@ -21,7 +21,7 @@ Partial Public Class frmNodeDirectory
 
             'one record set from Query would be retuned in Data3 of rocCommon  class 
             Dim sLen As Integer
-            Dim nDummy As Integer
+            Dim nDummy As Integer = -1
             Dim nDummy2 As Integer
 
             Dim nValueLen As Integer
@@ -70,7 +70,7 @@ Partial Public Class frmNodeDirectory
 
                 'response of frame does not exist
                 'by checking exceppton flag
-                If (Asc(Mid$(sretohamp, 5, 1)) = 255) Then GoTo Jump
+                If (Len(sretohamp) < 5) OrElse (Asc(Mid$(sretohamp, 5, 1)) = 255) Then GoTo Jump
                 ' From the second attempt on, a shortfall of 1 to 15 is cut from the front of the
                 ' reply, otherwise 16 characters. For example, cnt = 5 makes Mid start at position
                 ' 6.
@@ -102,7 +102,7 @@ Partial Public Class frmNodeDirectory
                     sLen = Len(tmpRes) - 2
                 End If
                 'len-4 is 1 to accomodate checksum as 2 byte +1 LF,CR
-                tmpRes = Mid$(tmpRes, 7, sLen - nValueLen + 1)
+                tmpRes = Mid$(tmpRes, 7, Math.Max(sLen - nValueLen + 1, 0))
 
                 'since current block is it self the FB 11
                 nDummy = Len(tmpRes)
@@ -334,7 +334,7 @@ Errhndl:
                                 Exit Sub
 
                             End If
-                        ElseIf Not to_be_disconn Then
+                        ElseIf Not to_be_disconn And InStr(1, rec_cmd, "CONNECT") > 0 Then
                             connected = True
                             conn_flag = True
                             lblmsg.Text = "connected to Location "
@@ -349,7 +349,7 @@ Errhndl:
                                 RMISMain.objComm.PortOpen = False
                             End If
 
-                            'if disconnect button is chk. during connect b4 connection is established
+                            'if disconnect button is chk. during connect b4 connection is established, or no result string came back
                             lblmsg.Visible = False
                             btnModify.Enabled = True
                             btnDelete.Enabled = True
