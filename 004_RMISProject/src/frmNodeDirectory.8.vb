@@ -59,8 +59,8 @@ Partial Public Class frmNodeDirectory
                     ' Probes logic numbers from j1 up to 5 and takes the first one that answers.
                     ' j1 moves past every number tried, so the next point never reuses one. For
                     ' example, if 2 is silent and 3 answers, tmpj = 3 and the next probe starts at
-                    ' 4. When none answer, tmpj keeps the previous point's value, or 0 for the
-                    ' first point.
+                    ' 4. When none answer, the point gets no row.
+                    tmpj = -1
                     For j = j1 To 5
                         codetext = obj.ROCOpCode167(RMISConstant.Constants.PtAI, j, 2, 0)
                         ' NoResponse is checked straight after this call, so the call is expected
@@ -74,6 +74,7 @@ Partial Public Class frmNodeDirectory
                             j1 = j1 + 1
                         End If
                     Next
+                    If tmpj < 0 Then Continue For
 
                     dtrow(3) = tmpj
                     dtrow(4) = -1
@@ -94,6 +95,7 @@ Partial Public Class frmNodeDirectory
                     dtrow(0) = common.NodeId
                     dtrow(1) = RMISConstant.Constants.PtAO
                     dtrow(2) = "AO"
+                    tmpj = -1
                     For j = j1 To 5
                         codetext = obj.ROCOpCode167(RMISConstant.Constants.PtAO, j, 2, 0)
                         R_ReqResp(codetext)
@@ -105,6 +107,7 @@ Partial Public Class frmNodeDirectory
                             j1 = j1 + 1
                         End If
                     Next
+                    If tmpj < 0 Then Continue For
                     dtrow(3) = tmpj
                     dtrow(4) = -1
                     dtrow(5) = ROCCommon.RocType
@@ -129,6 +132,7 @@ Partial Public Class frmNodeDirectory
                     path = Application.StartupPath & "\" & "PI.txt"
                     reader = New System.IO.StreamReader(path)
                     tmpj = Val(reader.ReadToEnd.ToString)
+                    reader.Close()
                     dtrow(3) = tmpj
                     dtrow(4) = -1
                     dtrow(5) = ROCCommon.RocType
