@@ -65,6 +65,7 @@ Partial Public Class frmNodeDirectory
                     ' Each AI point probes logic numbers from aa up to 5 with an opcode 167
                     ' request. The first number that answers is kept, and aa moves past it so the
                     ' next point starts searching further on.
+                    returnValue = -1
                     For i = aa To 5
                         ' The query is rebuilt for every candidate number, and R_ReqResp sets
                         ' NoResponse, which the check below reads.
@@ -77,6 +78,7 @@ Partial Public Class frmNodeDirectory
                         End If
                         aa += 1
                     Next
+                    If returnValue < 0 Then Continue For
                     r2.Item(3) = returnValue
                     r2.Item(4) = -1
                     r2.Item(5) = ROCCommon.RocType
@@ -95,6 +97,7 @@ Partial Public Class frmNodeDirectory
                     r2.Item(0) = NodeId
                     r2.Item(1) = Constants.PtAO
                     r2.Item(2) = "AO"
+                    returnValue = -1
                     For i = aa To 5
                         query = obj.ROCOpCode167(Constants.PtAO, i, 2, 0)
                         R_ReqResp(query)
@@ -105,6 +108,7 @@ Partial Public Class frmNodeDirectory
                         End If
                         aa += 1
                     Next
+                    If returnValue < 0 Then Continue For
                     r2.Item(3) = returnValue
                     r2.Item(4) = -1
                     r2.Item(5) = ROCCommon.RocType
@@ -130,6 +134,7 @@ Partial Public Class frmNodeDirectory
                     ' Val turns file text that is not numeric into 0, so that becomes the logic
                     ' number.
                     share = Val(Reader.ReadToEnd.ToString())
+                    Reader.Close()
                     r2.Item(3) = share
                     r2.Item(4) = -1
                     r2.Item(5) = ROCCommon.RocType
