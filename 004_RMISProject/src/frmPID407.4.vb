@@ -41,7 +41,7 @@ Partial Public Class frmPID407
             Next
             ' Assigned after the TableLayoutPanel1 loop, so if T16 sits in that panel the scaled
             ' value replaces its raw text. For example, 2.5 becomes 50.
-            para(16) = Val(T16.Text) * 20 'Proportion band
+            If T16.Text <> "" Then para(16) = Val(T16.Text) * 20 'Proportion band
             For Each ctl In Me.GroupBox7.Controls
                 If TypeOf ctl Is CommonControls.Textbox Then
                     ctl_index = Mid(ctl.Name, 2)
@@ -154,7 +154,7 @@ Partial Public Class frmPID407
             Next
             ' Same ordering as the proportional band: set after the Panel5 loop so the value
             ' scaled by 20 is the one kept.
-            para(28) = Val(T28.Text) * 20 ' 3 - 15 PV Filter
+            If T28.Text <> "" Then para(28) = Val(T28.Text) * 20 ' 3 - 15 PV Filter
 
             ' Any slot no control filled keeps its stored value. Comparing with Nothing also
             ' matches an empty string, so a cleared textbox keeps its old value as well.
