@@ -589,8 +589,8 @@ Public Class frmROCEvents
             End If
             For itemcount = log_status To (total_logs - 1) Step 10
 
-                ' Stop, a lost connection or an empty slot leaves through aa. That path skips
-                ' UpdateLisView, so rows gathered so far stay in DtEvents and are not shown.
+                ' Stop, a lost connection or an empty slot leaves through aa. That path also
+                ' calls UpdateLisView, so rows gathered so far are shown.
                 If Not stop_collect And connected And Not All_Recd Then
                     ' FirstEvent is True only when the Do loop above ran. Otherwise it keeps its
                     ' default of False, and the first request starts at total_logs - 10. Example:
@@ -660,11 +660,18 @@ Public Class frmROCEvents
             btnClose.Enabled = True
             Prg1.Visible = False
         Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "LoadEvents", Now)
+            MsgBox(ex.Message)
+            btnStop.Enabled = False
+            btnCollect.Enabled = True
+            btnSave.Enabled = True
+            btnClose.Enabled = True
+            Prg1.Visible = False
         End Try
-        ' An exception in LoadEvents ends here without a message and skips the button reset.
-        ' Collect then stays disabled and Stop stays enabled.
+        ' An exception in LoadEvents is logged and shown, and the buttons are reset.
         Exit Function
 aa:
+        UpdateLisView()
         If stop_collect Then
             MsgBox("Stopped")
         Else
@@ -707,8 +714,8 @@ aa:
             Dim noVal As Integer
             noVal = no_of_log
             Application.DoEvents()
-            ' Eleven passes, idx 0 to 10, matching the 11 slots of tmpLsvItem.
-            For idx = 0 To 10
+            ' Ten passes, idx 0 to 9, one for each event of the group.
+            For idx = 0 To 9
 
                 LsvItem = New CommonControls.ListViewItem
                 drNew = DtEvents.NewRow
@@ -918,8 +925,8 @@ aa:
                 noVal = noVal - 1
             Next
             Application.DoEvents()
-            ' Together with the decrement in the loop, no changes by 2 * no_of_log - 11 per call,
-            ' so 10 events adds 9.
+            ' Together with the decrement in the loop, no changes by 2 * no_of_log - 10 per call,
+            ' so 10 events adds 10.
             no = no + no_of_log
 
         Catch ex As Exception
