@@ -6,6 +6,7 @@ Public Class frmStreamSelection
     Dim msd_val(200) As String
     Dim signal_name(200) As String
     Dim unit_str(200) As String
+    Dim exchanging As Boolean = False
 
     Dim para_val_55(200) As String
     Dim msd_val_55(200) As String
@@ -142,6 +143,8 @@ Public Class frmStreamSelection
     ''' so the unit is reconnected.
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Dim change As Integer = 0
             Dim j As Integer
@@ -197,8 +200,8 @@ Public Class frmStreamSelection
                             k = a
                             ' Worked example with 7 changes. The first pass has j=0 and final=5,
                             ' and 5 > 7 is false, so k=5. The second pass has j=5 and final=10,
-                            ' and 15 > 7 is true, so k=2.
-                            If final + j > change Then k = change - j
+                            ' and 10 > 7 is true, so k=2.
+                            If final > change Then k = change - j
                             While wait_for_milli_seconds(wait_time) = False
                             End While
                             ' The bar goes back to 0 before it would reach Maximum. A Value above
@@ -280,6 +283,7 @@ Public Class frmStreamSelection
         ' This runs even after an exception, so the tree view and cursor are always restored.
         frmBSAPMain.trvNode.Enabled = True
         System.Windows.Forms.Application.DoEvents()
+        exchanging = False
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
