@@ -8,6 +8,7 @@ Public Class frmTeleErrorCurve
     Dim total_para As Integer
     Dim obj As New BSAP
     Dim TimeOut As Boolean
+    Dim applying As Boolean
 
     Private Sub frmErrorCurve_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' This undoes the title and ischild changes made in Load.
@@ -98,6 +99,8 @@ Public Class frmTeleErrorCurve
         Dim msg_lenth As Integer
         Dim str_recv As String
 
+        If applying Then Exit Sub
+        applying = True
         Try
             chg_count = 0
             rcvd_str = ""
@@ -199,12 +202,15 @@ Public Class frmTeleErrorCurve
                             Timer1.Stop()
 
                             common.LogGen(str_recv, "Reply")
+                            If Len(str_recv) <= 0 Then
+                                MsgBox("No reply from device")
+                                Exit Try
+                            End If
                             If Prg1.Value + 20 >= Prg1.Maximum Then
                                 Prg1.Value = 0
                             End If
                             Prg1.Value = Prg1.Value + 20
 
-                            common.LogGen(str_recv, "Reply")
                         Next
                         If Prg1.Value + 20 >= Prg1.Maximum Then
                             Prg1.Value = 0
@@ -243,6 +249,7 @@ Public Class frmTeleErrorCurve
         UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        applying = False
     End Sub
 
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
@@ -269,6 +276,8 @@ Public Class frmTeleErrorCurve
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            UseWaitCursor = False
         End Try
     End Sub
 
