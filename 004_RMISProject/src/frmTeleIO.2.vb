@@ -1,6 +1,8 @@
 Partial Public Class frmTeleIO
     Inherits System.Windows.Forms.Form
 
+    Private request_in_progress As Boolean
+
 #Region "Form Closing Event"
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         frmBSAPMain.Enabled = True
@@ -140,6 +142,10 @@ Partial Public Class frmTeleIO
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' DoEvents in the wait loops can deliver another OK click, so a click made while a request
+        ' is still running is ignored.
+        If request_in_progress Then Exit Sub
+        request_in_progress = True
         Me.UseWaitCursor = True
         CoilLst = False
 
@@ -225,7 +231,7 @@ Partial Public Class frmTeleIO
             ' Replies of 18 chars or fewer count as no data, and the read is sent again.
             If Len(Out_buffer) > 18 Then 'here actual response of 4003 command is 18 chars so we can set 18 cond (search actual cmd reply first) 
 
-                Out_buffer = Replace(Out_buffer, idx, Chr(16))
+                If PollCntr > 0 Then Out_buffer = Replace(Out_buffer, idx, Chr(16))
                 value = frmBSAPMain.MagnifyAddressResponse(Out_buffer)
                 ' A value of 1 shows the on label; any other reply value shows the off label.
                 If value = 1 Then
@@ -260,12 +266,14 @@ Partial Public Class frmTeleIO
             ElseIf RMISMain.objComm.PortOpen Then
                 RMISMain.objComm.PortOpen = False
             End If
+            request_in_progress = False
             Exit Sub
         End If
 
         Panel1.Enabled = True
         Panel2.Visible = False
         Me.UseWaitCursor = False
+        request_in_progress = False
     End Sub
 #End Region
 
