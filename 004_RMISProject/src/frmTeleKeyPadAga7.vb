@@ -130,7 +130,7 @@ Public Class frmTeleKeyPadAga7
                         c = l + ln_cnt
                         ind = ln_cnt
 
-                        If (c + l) > count Then
+                        If c > count Then
                             ind = count - l
 
                         End If
@@ -232,6 +232,8 @@ Public Class frmTeleKeyPadAga7
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
