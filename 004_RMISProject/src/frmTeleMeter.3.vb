@@ -1,6 +1,8 @@
 Partial Public Class frmTeleMeter
     Inherits System.Windows.Forms.Form
 
+    Private request_in_progress As Boolean = False
+
     Private Sub B1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles B1.Click
         Try
             Dim btn_num As Integer
@@ -37,6 +39,7 @@ Partial Public Class frmTeleMeter
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
@@ -47,6 +50,10 @@ Partial Public Class frmTeleMeter
     End Sub
 
     Sub pending_request()
+        ' DoEvents in the wait loops can deliver another OK click, so a call made while a
+        ' request is still running is ignored.
+        If request_in_progress = True Then Exit Sub
+        request_in_progress = True
         Try
             Dim request_code As String
             Dim Response, tempstr As String
@@ -170,7 +177,9 @@ Partial Public Class frmTeleMeter
                 ' Only a reply longer than 18 characters counts as data; anything shorter is
                 ' retried.
                 If Len(Response) > 18 Then
-                    Response = Replace(Response, tempstr, Chr(16))
+                    ' Only a reply taken from a poll round is still stuffed; the direct reply was
+                    ' collapsed above.
+                    If i > 0 Then Response = Replace(Response, tempstr, Chr(16))
                     returnValue = frmBSAPMain.MagnifyAddressResponse(Response)
 
                     ' Only a decoded value of 1 shows the "on" label. Every other value shows the
@@ -194,6 +203,8 @@ Partial Public Class frmTeleMeter
             Me.UseWaitCursor = False
         Catch ex As Exception
             Throw
+        Finally
+            request_in_progress = False
         End Try
     End Sub
 
