@@ -13,6 +13,7 @@ Partial Public Class frmTeleMeter
         Try
             Dim p As Integer = 0
             Dim msent As Integer
+            Dim noReply As Boolean = False
             changes = ""
 
             UseWaitCursor = True
@@ -135,10 +136,10 @@ Partial Public Class frmTeleMeter
                 If change_para(i) = Nothing Then change_para(i) = para_val(i)
             Next
 
-            ' Index 0 is never compared or sent. The stored value is trimmed before comparing, but
-            ' the typed text is not.
+            ' Index 0 is never compared or sent. Both the stored value and the typed text are
+            ' trimmed before comparing.
             For i = 1 To para_val.Length - 1
-                If Not change_para(i) = Trim(para_val(i)) Then
+                If Not Trim(change_para(i)) = Trim(para_val(i)) Then
                     count = count + 1
                     para_no(p) = i
                     ' The write arrays are filled from 0 in change order. Only the first count
@@ -158,6 +159,7 @@ Partial Public Class frmTeleMeter
                         ' The node tree stays disabled while packets are exchanged. It is
                         ' re-enabled after the Try block, even when an exception was logged.
                         frmBSAPMain.trvNode.Enabled = False
+                        Enabled = False
                         Application.DoEvents()
 
                         ' Changes go out five per packet. With count = 12, packets start at 0, 5
@@ -206,6 +208,7 @@ Partial Public Class frmTeleMeter
                             TimeOut = False
                             Timer1.Stop()
                             LogGen(reply, "Reply")
+                            If Len(reply) <= 0 Then noReply = True
                         Next
                         If Prg1.Value + 20 >= Prg1.Maximum Then Prg1.Value = 0
                         Prg1.Value = Prg1.Value + 20
@@ -216,7 +219,7 @@ Partial Public Class frmTeleMeter
                                 Prg1.Value = Prg1.Value + 20
                                 LoadMeter()
                                 LoadBoolean()
-                                MsgBox("Changed")
+                                If noReply Then MsgBox("No reply from device") Else MsgBox("Changed")
                             End If
                         End If
                     Else
@@ -236,6 +239,7 @@ Partial Public Class frmTeleMeter
         Prg1.Visible = False
         UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
+        Enabled = True
         Application.DoEvents()
     End Sub
 
@@ -266,6 +270,9 @@ Partial Public Class frmTeleMeter
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Name, "btnAuto_Click", Now)
+        Finally
+            Prg1.Visible = False
+            UseWaitCursor = False
         End Try
     End Sub
     Private Sub B12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B12.Click
