@@ -3,7 +3,11 @@ Imports System.Threading.Thread
 Partial Public Class frmTeleNomination
     Inherits System.Windows.Forms.Form
 
+    Private applying, request_in_progress As Boolean
+
     Private Sub btnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If applying Then Exit Sub
+        applying = True
         Try
             Dim ind As Integer = 0
             Dim Response As String = ""
@@ -107,6 +111,10 @@ Partial Public Class frmTeleNomination
                         TimeOut = False
                         Timer1.Stop()
                         LogGen(Response1, "Reply")
+                        If Len(Response1) <= 0 Then
+                            MsgBox("No reply from device")
+                            Exit Try
+                        End If
                     Next
                     '''''''''''''''''''''''''''''''''''''''
                     If ((Prg1.Value + 20) >= Prg1.Maximum) Then Prg1.Value = 0
@@ -140,7 +148,7 @@ Partial Public Class frmTeleNomination
         Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
-
+        applying = False
     End Sub
 
     Private Sub B1_Click(sender As Object, e As EventArgs) Handles B1.Click
@@ -209,6 +217,8 @@ Partial Public Class frmTeleNomination
 
     End Sub
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If request_in_progress Then Exit Sub
+        request_in_progress = True
         Try
             Me.UseWaitCursor = True
             CoilLst = False
@@ -309,10 +319,12 @@ Partial Public Class frmTeleNomination
                 ' comes back only through G_Response, because the parameter is ByVal. Up to three
                 ' poll and UP_ACK rounds follow, each taking the newest G_Response.
                 bln = Check_NeedPoll(Response_val)
+                Dim polled As Boolean = False
                 For i = 1 To 3
 
                     If bln = True Then
                         Response_val = G_Response
+                        polled = True
 
                         UP_ACK_Routing()
                         bln = Check_NeedPoll(Response_val)
@@ -322,9 +334,9 @@ Partial Public Class frmTeleNomination
                 ' Only a reply longer than 18 characters counts as read-back data. A shorter one
                 ' costs an attempt, and count above 3 gives up, so at most four reads are tried.
                 If Len(Response_val) > 18 Then
-                    ' G_Response from the poll rounds has not been de-stuffed yet, so the collapse
-                    ' is repeated here.
-                    Response_val = Replace(Response_val, rep, Chr(16))
+                    ' G_Response from the poll rounds has not been de-stuffed yet, so it is
+                    ' collapsed here; the direct reply was collapsed above.
+                    If polled Then Response_val = Replace(Response_val, rep, Chr(16))
                     response_1 = frmBSAPMain.MagnifyAddressResponse(Response_val)
                     ' response_1 is a String compared with the number 1, so VB converts it to a
                     ' number. "1" shows the on text and any other number shows the off text. A
@@ -347,6 +359,9 @@ Partial Public Class frmTeleNomination
             Me.UseWaitCursor = False
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+            Me.UseWaitCursor = False
+        Finally
+            request_in_progress = False
         End Try
 
     End Sub
@@ -385,6 +400,8 @@ Partial Public Class frmTeleNomination
             Me.UseWaitCursor = False
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
 
     End Sub
