@@ -1,6 +1,8 @@
 Partial Public Class frmTelePID
     Inherits System.Windows.Forms.Form
 
+    Private applying As Boolean
+
     Private Sub frmBsapPID_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RMISMain.Text = "Remote Management Information System "
         ischild = False
@@ -164,6 +166,8 @@ Partial Public Class frmTelePID
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If applying Then Exit Sub
+        applying = True
         Try
             Dim i, ii As Integer
             Dim cntrl As Control
@@ -237,7 +241,7 @@ Partial Public Class frmTelePID
                             ' Each batch sends up to phasize values starting at fromloc. For
                             ' example, seven changes give batches at j = 0 and j = 5, with k of 5
                             ' and then 2.
-                            If j + ii > i Then
+                            If ii > i Then
                                 k = i - j
                             End If
 
@@ -278,6 +282,10 @@ Partial Public Class frmTelePID
                             TimeOut = False
                             Timer1.Stop()
                             LogGen(tmpstr, "Reply")
+                            If Len(tmpstr) <= 0 Then
+                                MsgBox("No reply from device")
+                                Exit Try
+                            End If
                         Next
                         If Prg1.Value + 20 >= Prg1.Maximum Then
                             Prg1.Value = 0
@@ -321,6 +329,7 @@ Partial Public Class frmTelePID
         Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        applying = False
     End Sub
 
     Private Sub B1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1.Click
