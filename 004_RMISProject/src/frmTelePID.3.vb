@@ -2,7 +2,13 @@ Imports CommonControls
 Partial Public Class frmTelePID
     Inherits System.Windows.Forms.Form
 
+    Private request_in_progress As Boolean
+
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' DoEvents in the wait loops can deliver another OK click, so a click made while a request
+        ' is still running is ignored.
+        If request_in_progress Then Exit Sub
+        request_in_progress = True
         Try
             Me.UseWaitCursor = True
             CoilLst = False
@@ -119,7 +125,9 @@ Partial Public Class frmTelePID
                 searchstring = Chr(16) & Chr(16)
                 ' Replies of 18 characters or fewer count as a failed read and retry the loop.
                 If Len(Response_value) > 18 Then
-                    Response_value = Replace(Response_value, searchstring, Chr(16))
+                    ' Only a reply taken from a poll round is still stuffed; the direct reply
+                    ' was collapsed above.
+                    If i > 0 Then Response_value = Replace(Response_value, searchstring, Chr(16))
                     new_value = frmBSAPMain.MagnifyAddressResponse(Response_value)
                     ' Only a decoded value equal to 1 shows the on label; any other value shows
                     ' the off label.
@@ -138,6 +146,9 @@ Partial Public Class frmTelePID
             Me.UseWaitCursor = False
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+            Me.UseWaitCursor = False
+        Finally
+            request_in_progress = False
         End Try
     End Sub
 
@@ -181,6 +192,8 @@ Partial Public Class frmTelePID
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
