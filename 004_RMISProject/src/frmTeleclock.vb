@@ -154,7 +154,7 @@ Public Class frmTeleclock
             For idx = 0 To para_val.Length - 1
                 ' The comparison is on text. If the unit returns "05" for a minute, CStr(5) gives
                 ' "5", so that field counts as changed and is written again.
-                If newVal(idx) <> Trim(para_val(idx)) Then
+                If Trim(newVal(idx)) <> Trim(para_val(idx)) Then
                     changeCount = changeCount + 1
                     ' Changed entries are packed from position 0 in index order. Position cnt in
                     ' changedVal and changedMsd pairs a new value with its msd, and changeCount
@@ -179,7 +179,7 @@ Public Class frmTeleclock
                         startIdx = idx
                         endIdx = startIdx + blockSize
                         blockLen = blockSize
-                        If endIdx + startIdx > changeCount Then
+                        If endIdx > changeCount Then
                             blockLen = changeCount - startIdx
                         End If
                         ' This blocks the UI thread until Timer.wait_for_milli_seconds returns
@@ -323,12 +323,12 @@ Public Class frmTeleclock
                 End If
                 Prg1.Value = Prg1.Value + 20
                 Prg1.Value = Prg1.Maximum
-                Prg1.Visible = False
-                Me.UseWaitCursor = False
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
         End Try
+        Prg1.Visible = False
+        Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
     End Sub
