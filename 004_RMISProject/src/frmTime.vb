@@ -160,9 +160,9 @@ Public Class frmTime
             Prg1.Value = Prg1.Value + 20
 
             For cnt = 21 To total_para + 21
-                ' Only the device value is trimmed, so a value with surrounding spaces counts as
-                ' changed even when the picked value matches it.
-                If data_val(cnt) <> Trim(para_val(cnt)) Then
+                ' Both sides are trimmed, so a device value with surrounding spaces that was
+                ' taken over unchanged does not count as changed.
+                If Trim(data_val(cnt)) <> Trim(para_val(cnt)) Then
                     total_data = total_data + 1
                     temp_start_add(slot) = CStr(cnt)
                     temp_data_val(slot) = data_val(cnt)
@@ -188,7 +188,7 @@ Public Class frmTime
                         start_add = loop_val
                         slot = start_add + diff
                         temp_output = diff
-                        If slot + start_add > total_data Then
+                        If slot > total_data Then
                             temp_output = total_data - start_add
                         End If
                         ' Blocks the UI thread until wait_for_milli_seconds returns True, spacing
@@ -346,6 +346,8 @@ Public Class frmTime
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
         ' Runs even when not connected or after an error, so the tree is never left disabled.
         frmBSAPMain.trvNode.Enabled = True
