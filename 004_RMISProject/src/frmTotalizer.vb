@@ -145,6 +145,14 @@ Public Class frmTotalizer
                     para_arr(k) = ctl.Text
                 End If
             Next
+            If BSAPCommon.AgaType = "7" Or BSAPCommon.AgaType = "9" Then
+                For Each ctl In Me.TableLayoutPanel3.Controls
+                    If TypeOf ctl Is CommonControls.Textbox Then
+                        k = Mid(ctl.Name, 2)
+                        para_arr(k) = ctl.Text
+                    End If
+                Next
+            End If
             total_para = frmBSAPMain.end_count - frmBSAPMain.start_count
             ' A ProgressBar throws if Value goes above Maximum. The bar wraps to zero before each
             ' step of 20 so it stays in range however many steps run.
@@ -182,7 +190,7 @@ Public Class frmTotalizer
                             ' and count 2.
                             no_of_reg_write = start_reg + total_reg_write
                             write_count = total_reg_write
-                            If no_of_reg_write + start_reg > number_change Then
+                            If no_of_reg_write > number_change Then
                                 write_count = number_change - start_reg
                             End If
                             Do While Timer.wait_for_milli_seconds(common.wait_time) = False
@@ -280,6 +288,7 @@ Public Class frmTotalizer
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
         End Try
         Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
