@@ -1,5 +1,6 @@
 Partial Public Class frmUAlarmConfig
     Inherits System.Windows.Forms.Form
+    Private exchanging As Boolean = False
 
     ''' <summary>
     ''' Fills every alarm-limit textbox and unit label on the five tabs from the main window's
@@ -216,6 +217,8 @@ Partial Public Class frmUAlarmConfig
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
@@ -224,6 +227,8 @@ Partial Public Class frmUAlarmConfig
     ''' changed ones to the device in batches.
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             ' Indices come from control names and must stay within 0 to 200.
             Dim para(200), msd(200), startAddr(200) As String
@@ -360,7 +365,7 @@ Partial Public Class frmUAlarmConfig
                             index = cntr
                             cnt = index + read_cnt
                             paraCount = read_cnt
-                            If cnt + index > flagpara Then
+                            If cnt > flagpara Then
                                 paraCount = flagpara - index
                             End If
 
@@ -439,6 +444,7 @@ Partial Public Class frmUAlarmConfig
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
     End Sub
     ''' <summary>
     ''' Unless the user is an admin, Check_Right must accept G_AlarmStatus with "01", or the click
@@ -489,10 +495,14 @@ Partial Public Class frmUAlarmConfig
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             pending_request()
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+        Finally
+            exchanging = False
         End Try
     End Sub
 End Class
