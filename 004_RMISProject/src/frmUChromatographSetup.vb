@@ -10,6 +10,7 @@ Public Class frmUChromatographSetup
     Dim total_para As Integer
     Dim obj As New BSAP
     Dim TimeOut As Boolean
+    Dim exchanging As Boolean = False
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
@@ -91,6 +92,8 @@ Public Class frmUChromatographSetup
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
@@ -99,6 +102,8 @@ Public Class frmUChromatographSetup
         Dim a As Integer = 0
         Dim s As String = ""
 
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Dim d As Integer
             Dim c As Integer
@@ -273,6 +278,7 @@ Public Class frmUChromatographSetup
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
 
     End Sub
 
