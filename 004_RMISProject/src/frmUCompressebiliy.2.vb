@@ -1,6 +1,8 @@
 Partial Public Class frmUCompressebiliy
     Inherits System.Windows.Forms.Form
 
+    Private exchanging As Boolean = False
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
@@ -214,7 +216,8 @@ Partial Public Class frmUCompressebiliy
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
-
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
 
     End Sub
@@ -328,7 +331,7 @@ Partial Public Class frmUCompressebiliy
                 rep = Chr(DLE) & Chr(DLE)
                 ' Replies of 18 characters or fewer are not parsed and count as a failed attempt.
                 If Len(Response) > 18 Then
-                    Response = Replace(Response, rep, Chr(DLE))
+                    If j > 0 Then Response = Replace(Response, rep, Chr(DLE))
                     Flg = frmusBSAPMain.MagnifyAddressResponse(Response)
                     If Flg = 1 Then
                         button.Text = Trim(logicalon(button_num))
@@ -376,6 +379,11 @@ Partial Public Class frmUCompressebiliy
             Exit Sub
 
         Catch ex As Exception
+            Timer1.Stop()
+            TimeOut = False
+            Panel1.Enabled = True
+            Panel8.Visible = False
+            Me.UseWaitCursor = False
             Throw
 
         End Try
@@ -447,8 +455,8 @@ Partial Public Class frmUCompressebiliy
             cmbValue.Items.Clear()
             ' The on text must stay first and the off text second, because pending_request maps
             ' the selected index to 1 and 0.
-            cmbValue.Items.Add(logicalon(button_num))
-            cmbValue.Items.Add(logicaloff(button_num))
+            cmbValue.Items.Add(Trim(logicalon(button_num)))
+            cmbValue.Items.Add(Trim(logicaloff(button_num)))
             cmbValue.Text = button.Text
         Catch ex As Exception
             Throw
@@ -466,11 +474,17 @@ Partial Public Class frmUCompressebiliy
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then
+            Exit Sub
+        End If
+        exchanging = True
         Try
             pending_request()
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
 
+        Finally
+            exchanging = False
         End Try
     End Sub
 
