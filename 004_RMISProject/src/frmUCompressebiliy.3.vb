@@ -22,6 +22,8 @@ Partial Public Class frmUCompressebiliy
     End Sub
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
 
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Dim changed_count As Integer = 0
             Dim Ans As String = ""
@@ -77,7 +79,7 @@ Partial Public Class frmUCompressebiliy
                 ' Slots with no control stay Nothing. They take the current value so they count as
                 ' unchanged.
                 If value(i) = Nothing Then
-                    value(i) = para_val(i)
+                    value(i) = Trim(para_val(i))
                 End If
             Next i
 
@@ -116,7 +118,7 @@ Partial Public Class frmUCompressebiliy
                             start_para = i
                             end_para = start_para + sizing
                             freq = sizing
-                            If end_para + start_para > changed_count Then
+                            If end_para > changed_count Then
                                 freq = changed_count - start_para
                             End If
 
@@ -183,6 +185,7 @@ Partial Public Class frmUCompressebiliy
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
     End Sub
     ''' <summary>
     ''' Allows digits, backspace (code 8), one "." and one "-". Any other key is dropped by setting
