@@ -338,7 +338,7 @@ Public Class frmUFetchList
                                     s_cnt = InStr(i, buf, Chr(0))
                                     Float_Data = Mid(buf, i + 1, s_cnt - (i + 1))
                                     unit_desc = ""
-                                    MSD = Asc(Mid(buf, s_cnt + 1, 2))
+                                    MSD = Asc(Mid(buf, s_cnt + 1, 1)) + Asc(Mid(buf, s_cnt + 2, 1)) * 256
                                     desc_cnt = InStr(s_cnt + 3, buf, Chr(0))
                                     signal_desc = Mid(buf, s_cnt + 3, desc_cnt - (s_cnt + 3))
                                     isLogical = False
@@ -373,6 +373,16 @@ Public Class frmUFetchList
                                 ElseIf isLogical = False Then
                                     i = sig_name_len
                                 Else
+                                    logicalON = Mid(buf, sig_name_len + 1, 6)
+                                    Dim logicalON_cnt As Integer = InStr(1, logicalON, Chr(0))
+                                    If logicalON_cnt <> 0 Then
+                                        logicalON = Mid(logicalON, 1, logicalON_cnt - 1)
+                                    End If
+                                    logicalOFF = Mid(buf, sig_name_len + 1 + 6, 6)
+                                    Dim logicalOFF_cnt As Integer = InStr(1, logicalOFF, Chr(0))
+                                    If logicalOFF_cnt <> 0 Then
+                                        logicalOFF = Mid(logicalOFF, 1, logicalOFF_cnt - 1)
+                                    End If
                                     i = sig_name_len + 12
                                 End If
 
@@ -517,6 +527,7 @@ modem1:
                 Application.DoEvents()
 Nextrecord:
             End While
+            GoTo [finally]
         Catch ex As Exception
             Throw
         End Try
@@ -621,11 +632,11 @@ Nextrecord:
         Try
             Panel8.Visible = False
             Panel1.Enabled = True
-            ' The write is only queued here. It is sent at once when collection has finished or
+            ' The write is only queued here. It is sent at once when collection has finished, ended or
             ' been stopped; otherwise the getData loop sends it at its next page.
             pending = True
             lblWrite.Visible = True
-            If All_Data = True Or to_be_stop = True And connected = True Then
+            If All_Data = True Or to_be_stop = True And connected = True Or btnCollect.Enabled Then
                 pending_request_mc()
             End If
         Catch ex As Exception
