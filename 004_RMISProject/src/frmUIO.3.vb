@@ -1,5 +1,6 @@
 Partial Public Class frmUIO
     Inherits System.Windows.Forms.Form
+    Private exchanging As Boolean = False
 
     Private Sub B4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B4.Click
         Try
@@ -32,8 +33,8 @@ Partial Public Class frmUIO
             Me.cmbValue.Items.Clear()
             ' Item order matters: pending_request writes "1" for the first item and "0" for the
             ' second.
-            Me.cmbValue.Items.Add(logicalon(button_num))
-            Me.cmbValue.Items.Add(logicaloff(button_num))
+            Me.cmbValue.Items.Add(Trim(logicalon(button_num)))
+            Me.cmbValue.Items.Add(Trim(logicaloff(button_num)))
             Me.cmbValue.Text = button.Text
         Catch ex As Exception
             Throw
@@ -46,11 +47,15 @@ Partial Public Class frmUIO
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             pending_request()
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+        Finally
+            exchanging = False
         End Try
     End Sub
     Public Sub pending_request()
@@ -164,6 +169,7 @@ Partial Public Class frmUIO
                 Response_temp = Replace(Response_temp, tmp, Chr(16), 1, -1, CompareMethod.Binary)
 
                 Dim NeedPOLL As Boolean = Check_NeedPoll(Response_temp)
+                Dim WasPolled As Boolean = NeedPOLL
 
                 Dim loopcount As Integer
 
@@ -185,9 +191,9 @@ Partial Public Class frmUIO
                 ' Only a reply longer than 18 characters is decoded. A shorter one goes round
                 ' again as another read attempt.
                 If Len(Response_temp) > 18 Then
-                    ' Unstuffed again because a reply taken from G_Response after polling has not
-                    ' been through the Replace above.
-                    Response_temp = Replace(Response_temp, tmp, Chr(16), 1, -1, CompareMethod.Binary)
+                    ' Unstuffed here only when the reply was taken from G_Response after polling,
+                    ' as it has not been through the Replace above.
+                    If WasPolled Then Response_temp = Replace(Response_temp, tmp, Chr(16), 1, -1, CompareMethod.Binary)
 
                     Dim Recdata As String = frmusBSAPMain.MagnifyAddressResponse(Response_temp)
                     ' Recdata is a string compared with 1, so VB converts it to a number for the
@@ -329,6 +335,8 @@ Partial Public Class frmUIO
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
 
             Dim changedNUM As Integer = 0
@@ -477,15 +485,15 @@ Partial Public Class frmUIO
                         Application.DoEvents()
 
                         ' Batches of five start at 0, 5, 10 and so on of the packed list. End_temp
-                        ' stays 5 unless end_index plus currentValueReq exceeds changedNUM, in
-                        ' which case it becomes changedNUM minus the batch start.
+                        ' stays 5 unless end_index exceeds changedNUM, in which case it becomes
+                        ' changedNUM minus the batch start.
                         For i = 0 To changedNUM - 1 Step No_of_Rec
                             Dim currentValueReq As Integer = i
                             start_index = currentValueReq
                             end_index = start_index + No_of_Rec
 
                             End_temp = No_of_Rec
-                            If end_index + currentValueReq > changedNUM Then
+                            If end_index > changedNUM Then
                                 End_temp = changedNUM - currentValueReq
                             End If
 
@@ -559,6 +567,7 @@ Partial Public Class frmUIO
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
     End Sub
 
     Private Sub MakeDt4()
@@ -673,6 +682,8 @@ Partial Public Class frmUIO
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Me.Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
