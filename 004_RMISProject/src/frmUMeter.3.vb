@@ -1,5 +1,6 @@
 Partial Public Class frmUMeter
     Inherits System.Windows.Forms.Form
+    Private exchanging As Boolean = False
 
 
 
@@ -161,6 +162,8 @@ Partial Public Class frmUMeter
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
@@ -184,6 +187,8 @@ Partial Public Class frmUMeter
         Dim new_write_address(0 To 200) As String
         Dim reply As String
 
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             no_of_data = 0
             reply = ""
@@ -296,7 +301,7 @@ Partial Public Class frmUMeter
                         loop_cnt = i
                         temp_end = loop_cnt + access_code
                         write_count = access_code
-                        If (temp_end + loop_cnt) > no_of_data Then
+                        If temp_end > no_of_data Then
                             write_count = no_of_data - loop_cnt
                         End If
                         Do
@@ -378,6 +383,7 @@ Partial Public Class frmUMeter
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
 
     End Sub
 
@@ -459,10 +465,14 @@ Partial Public Class frmUMeter
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             pending_request()
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+        Finally
+            exchanging = False
         End Try
     End Sub
 End Class
