@@ -141,7 +141,7 @@ Partial Public Class frmUMeter
                 ' Only a reply longer than 18 characters is decoded. Anything shorter counts as a
                 ' failed attempt and the read is resent.
                 If Len(actual_reply) > 18 Then
-                    actual_reply = Replace(actual_reply, TempActualResult, Chr(16))
+                    If j > 0 Then actual_reply = Replace(actual_reply, TempActualResult, Chr(16))
 
                     ReplyData = frmusBSAPMain.MagnifyAddressResponse(actual_reply)
 
@@ -251,8 +251,8 @@ Partial Public Class frmUMeter
             cmbValue.Items.Clear()
             ' The on label must be added first, because pending_request maps index 0 to 1 and
             ' index 1 to 0.
-            cmbValue.Items.Add(logicalon(button_num))
-            cmbValue.Items.Add(logicaloff(button_num))
+            cmbValue.Items.Add(Trim(logicalon(button_num)))
+            cmbValue.Items.Add(Trim(logicaloff(button_num)))
             cmbValue.Text = button.Text
         Catch ex As Exception
             Throw
