@@ -8,6 +8,7 @@ Public Class frmUMeterAga7
     Private obj As New BSAP
     Dim UnitDs As DataSet
     Dim TimeOut As Boolean
+    Dim exchanging As Boolean = False
     Private Sub frmUMeterAga7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Undoes the title and ischild flag set on load.
         RMISMain.Text = "Remote Management Information System "
@@ -131,10 +132,14 @@ Public Class frmUMeterAga7
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
 
             Dim i, j As Integer
@@ -221,7 +226,7 @@ Public Class frmUMeterAga7
                             j = i1
                             count_para = i1 + no_para
                             send_para = no_para
-                            If count_para + j > para_change_count Then send_para = para_change_count - j
+                            If count_para > para_change_count Then send_para = para_change_count - j
 ts45:
                             ' Loops back until the wait call returns True before each batch.
                             If Not Timer.wait_for_milli_seconds(wait_time) Then GoTo ts45
@@ -292,6 +297,7 @@ ts46:
         Me.UseWaitCursor = False
         frmusBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        exchanging = False
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
