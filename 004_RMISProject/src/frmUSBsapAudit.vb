@@ -50,6 +50,15 @@ Public Class frmUSBsapAudit
         Catch ex As Exception
             ' Exceptions rethrown by the collect routines are logged here.
             SystemErrorLog(ex, Me.Name, "btnCollect_Click", Now)
+            btnCollect.Enabled = True
+            btnStop.Enabled = False
+            btnSave.Enabled = True
+            btnClose.Enabled = True
+            chkNew.Enabled = True
+            lblMsg.Visible = False
+            lblrecno.Visible = False
+            lblWait.Visible = False
+            Prg1.Visible = False
         Finally
         End Try
     End Sub
@@ -308,9 +317,9 @@ Public Class frmUSBsapAudit
                     If (R_no < 4) Then
                         No = No - (4 - R_no)
                     End If
-                    ' Runs NME times, not R_no times. NME must stay at 10 or less because
-                    ' tempLsvItem only has indices up to 10.
-                    For ass = 1 To NME
+                    ' Runs once per record in the reply, at most NME times. NME must stay at 10 or
+                    ' less because tempLsvItem only has indices up to 10.
+                    For ass = 1 To Math.Min(NME, R_no)
                         LsvItem = New CommonControls.ListViewItem
                         If b_no < To_be_Collect Then b_no = b_no + 1
                         lblrecno.Text = "Record (" & b_no & "/" & To_be_Collect & ")"
@@ -732,8 +741,8 @@ Public Class frmUSBsapAudit
         Dim ff As Long
         Try
             ff = FreeFile()
-            ' Append mode adds to the end of an existing file instead of replacing it.
-            FileOpen(ff, file_name, OpenMode.Append)
+            ' Output mode replaces the contents of an existing file.
+            FileOpen(ff, file_name, OpenMode.Output)
             ' Both the header loop and the row loop start at index 1 and use the same column
             ' count, so header and rows have the same number of cells.
             For i = 1 To lsvAudit.Columns.Count - 1
