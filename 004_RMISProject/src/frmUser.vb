@@ -279,7 +279,11 @@ Public Class frmUser
 
             For i = 0 To Treeview1.Nodes.Count - 1
                 dr = dsUsers.Tables(0).Select("RightId = " & CInt(Treeview1.Nodes(i).Tag) & "")
-                sRight = dr(0).Item("Rights")
+                If dr.Length > 0 Then
+                    sRight = dr(0).Item("Rights")
+                Else
+                    sRight = ""
+                End If
                 For j = 0 To Treeview1.Nodes(i).Nodes.Count - 1
 
                     value = Mid(sRight, j + 1, 1)
