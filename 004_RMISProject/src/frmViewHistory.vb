@@ -273,6 +273,8 @@ Partial Public Class frmViewHistory
             MsgBox("New file is created")
         Catch ex As Exception
             Throw
+        Finally
+            objstreamWriter.Close()
         End Try
     End Sub
 
