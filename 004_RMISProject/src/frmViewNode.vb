@@ -72,9 +72,9 @@ Public Class frmViewNode
                 ' With no row selected, SelectedIndices(0) throws and the Catch logs it, so no
                 ' menu is shown.
                 If lsvNode.Items(lsvNode.SelectedIndices(0)).SubItems(1).Text <> "" Then
-                    ' Show(x, y) takes screen coordinates, while e.X and e.Y are relative to
-                    ' lsvNode. The fixed offsets of 30 and 90 are the only adjustment made.
-                    NodeMenu.Show(e.X + 30, e.Y + 90)
+                    ' Show(point) takes screen coordinates, so the lsvNode-relative mouse
+                    ' position is converted first.
+                    NodeMenu.Show(lsvNode.PointToScreen(e.Location))
                 End If
             End If
         Catch ex As Exception
@@ -172,9 +172,9 @@ Public Class frmViewNode
                 .RTSEnable = True
                 .DTREnable = True
                 .EOFEnable = False
-                ' Only the fourth character of CommNo is used. "COM3" gives 3, and a two-digit
-                ' name such as "COM12" gives 1.
-                .CommPort = CInt(Mid(common.CommNo, 4, 1))
+                ' Everything from the fourth character of CommNo is used. "COM3" gives 3, and a
+                ' two-digit name such as "COM12" gives 12.
+                .CommPort = CInt(Mid(common.CommNo, 4))
                 ' Settings takes the "baud,parity,data bits,stop bits" form, for example
                 ' "9600,N,8,1".
                 .Settings = common.CommSettings
@@ -304,10 +304,18 @@ Public Class frmViewNode
             Dim InBuff As String
             Dim i As Integer
             Dim Msg As String
+            Dim tries As Integer
 
             j = 0
             First = True
             Do
+                If tries > 3 Then
+                    common.connected = False
+                    RMISMain.objComm.PortOpen = False
+                    MsgBox("Error occured in communication")
+                    Exit Function
+                End If
+                tries += 1
                 ' Reading Input empties the MSComm receive buffer, so stale bytes from an earlier
                 ' exchange are discarded before the request goes out.
                 InBuff = RMISMain.objComm.Input
@@ -330,7 +338,7 @@ Public Class frmViewNode
                 Next k
                 str1 = Res
 
-                If Len(Res) <> 0 Then
+                If Len(Res) >= 6 Then
 
                     If Asc(Mid(Res, 5, 1)) <> 255 Then
 
@@ -364,8 +372,8 @@ Public Class frmViewNode
                         End If
 
                         ' The loop ends only when the stripped body length equals the length byte.
-                        ' An empty reply, or one with 255 in byte 5, sends the request again with
-                        ' no attempt limit.
+                        ' An empty reply, or one with 255 in byte 5, sends the request again, up
+                        ' to four attempts in all.
                         If msglengh = fn_req_fw Then Exit Do
 
                         ' j carries forward how many bytes the last reply was short. For example,
@@ -438,11 +446,11 @@ Public Class frmViewNode
                     str = str & Hex(Asc(Mid(Res, k, 1))) & " "
                 Next k
 
-                ' Only an empty reply or opcode 255 counts as a failed attempt. A partial reply
-                ' loops again without raising TRY_CNT.
+                ' An empty or short reply, opcode 255, or a partial reply counts as a failed
+                ' attempt.
                 If Len(Res) = 0 Then
                     TRY_CNT += 1
-                ElseIf Asc(Mid(Res, 5, 1)) = 255 Then
+                ElseIf Len(Res) < 6 OrElse Asc(Mid(Res, 5, 1)) = 255 Then
                     TRY_CNT += 1
                 Else
                     str1 = Res
@@ -470,6 +478,7 @@ Public Class frmViewNode
                     If msglengh = fn_req_fw Then Exit Do
 
                     j = fn_req_fw - Len(str1)
+                    TRY_CNT += 1
                 End If
             Loop
             MagnifyResponse(str1)
@@ -657,7 +666,7 @@ dialup_error:
                     al.Add("@srno")
                     al.Add(srno(j))
                     ds = DAL.MakeQuery(QPOINTPARALENGTH, al)
-                    If ds.Tables(0).Rows.Count >= 0 Then
+                    If ds.Tables(0).Rows.Count > 0 Then
                         fk_Para_id(j) = CInt(ds.Tables(0).Rows(0)("parameterid"))
                         length = CInt(ds.Tables(0).Rows(0)("length"))
                         strresponse = Mid(strresponse, 4)
@@ -866,7 +875,8 @@ dialup_error:
                 ' The slot number is the module's logic number minus 4, so logic number 5 is slot
                 ' 1.
                 slot = CInt(ds.Tables(0).Rows(i)("logicnumber")) - 4
-                For j = 0 To Len(state) - 1
+                For j = 0 To Math.Min(Len(state), slotIO.Length) - 1
+                    If String.IsNullOrEmpty(slotIO(j)) Then Continue For
                     str = Mid(slotIO(j), 1, 2)
                     index = Mid(slotIO(j), 3, 1)
                     ds_IO = DAL.MakeSelectQuery(TBLROCLOGICNUMBER, "description='" & str & "' and srno=" & index & " and slotno=" & slot & "", "")
@@ -1091,7 +1101,8 @@ dialup_error:
                 ' The slot number is the module's logic number minus 4, so logic number 5 is slot
                 ' 1.
                 slot = CInt(ds.Tables(0).Rows(i)("logicnumber")) - 4
-                For j = 0 To Len(state) - 1
+                For j = 0 To Math.Min(Len(state), slotIO.Length) - 1
+                    If String.IsNullOrEmpty(slotIO(j)) Then Continue For
                     str = Mid(slotIO(j), 1, 2)
                     index = Mid(slotIO(j), 3, 1)
                     ' Each name needs a logic-number row for this slot and ROC type; an empty
@@ -1577,7 +1588,7 @@ Loop_x:
             log_str = ""
         End If
 
-        If Len(res) > 1 Then
+        If Len(res) > 6 Then
             pws = ""
 
             ' MicroFlow replies carry these fields one byte earlier. NSB is at byte 6 instead of
@@ -1593,7 +1604,7 @@ Loop_x:
                 sa = Asc(Mid(res, 6, 1))
             End If
         Else
-            ' -1000 marks a poll reply shorter than two characters.
+            ' -1000 marks a poll reply shorter than seven characters.
             NSB = -1000
         End If
 
@@ -1691,12 +1702,18 @@ Loop_v:
                     log_str = ""
                 End If
 
+                version_hi = 0
+                version_lo = 0
                 If MICROFLOW = True Then
-                    version_hi = Asc(Mid(res, 13, 1))
-                    version_lo = Asc(Mid(res, 14, 1))
+                    If Len(res) >= 14 Then
+                        version_hi = Asc(Mid(res, 13, 1))
+                        version_lo = Asc(Mid(res, 14, 1))
+                    End If
                 Else
-                    version_hi = Asc(Mid(res, 14, 1))
-                    version_lo = Asc(Mid(res, 15, 1))
+                    If Len(res) >= 15 Then
+                        version_hi = Asc(Mid(res, 14, 1))
+                        version_lo = Asc(Mid(res, 15, 1))
+                    End If
                 End If
 
                 If version_hi > 0 Or version_lo > 0 Then
