@@ -33,6 +33,7 @@ Public Class frmsoftpoint
             ' Rights are applied before the values load. Apply stays enabled only for an admin or
             ' when right "01" is present in G_IOStatus.
             set_right()
+            setLabel()
 
             Call LoadPara()
 
