@@ -241,10 +241,10 @@ Partial Public Class frmusBSAPMain
                     val = Mid(val, 2)
                 End If
                 Response = val
-                ' Replies of 18 characters or fewer count as failures. After a good reply i is 1,
-                ' so the fourth short reply in a row drops the link. From the start it takes the
-                ' fifth.
-                If Len(val) > 18 Then
+                ' Replies of 18 characters or fewer, or that give back the requested address as the
+                ' next one, count as failures. After a good reply i is 1, so the fourth failure in a
+                ' row drops the link. From the start it takes the fifth.
+                If Len(val) > 18 AndAlso (Next_Add_Hi <> Asc(Mid(val, 13, 1)) Or Next_Add_Lo <> Asc(Mid(val, 14, 1))) Then
                     Next_Add_Hi = Asc(Mid(val, 13, 1))
                     Next_Add_Lo = Asc(Mid(val, 14, 1))
                     If refno = 1 Then
@@ -350,45 +350,45 @@ Partial Public Class frmusBSAPMain
                 If All_Data Then
                     If Node.Tag.ToString = "Flow Calculation" And all_aga = True And ischild = False Then
                         If AgaType = "3" Then
-                            ' Skips opening when the default instance of that screen is already
-                            ' visible, which avoids a second copy.
-                            If Not frmUMeter.Visible Then
+                            ' Skips opening when a copy of that screen is already visible, which
+                            ' avoids a second copy.
+                            If Not IsFormTypeOpen(GetType(frmUMeter)) Then
                                 objFrm = New frmUMeter()
                                 FormShow(objFrm)
                             End If
                         ElseIf AgaType = "7" Then
-                            If Not frmUMeterAga7.Visible Then
+                            If Not IsFormTypeOpen(GetType(frmUMeterAga7)) Then
                                 objFrm = New frmUMeterAga7()
                                 FormShow(objFrm)
                             End If
                         End If
                     ElseIf Node.Tag.ToString = "I/O Configuration" And all_aga = True And ischild = False Then
-                        If Not frmUIO.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUIO)) Then
                             objFrm = New frmUIO()
                             FormShow(objFrm)
                         End If
                     ElseIf Node.Tag.ToString = "Alarm Configuration" And all_aga = True And ischild = False Then
-                        If Not frmUAlarmConfig.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUAlarmConfig)) Then
                             objFrm = New frmUAlarmConfig()
                             FormShow(objFrm)
                         End If
                     ElseIf Node.Tag.ToString = "Compressibility Setup" And all_aga = True And ischild = False Then
-                        If Not frmUCompressebiliy.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUCompressebiliy)) Then
                             objFrm = New frmUCompressebiliy()
                             FormShow(objFrm)
                         End If
                     ElseIf Node.Tag.ToString = "Gas Components" And all_aga = True And ischild = False Then
-                        If Not frmUGasComponents.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUGasComponents)) Then
                             objFrm = New frmUGasComponents()
                             FormShow(objFrm)
                         End If
                     ElseIf Node.Tag.ToString = "CommunicationSettings" And all_aga = True And ischild = False Then
-                        If Not frmUCommSettings.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUCommSettings)) Then
                             objFrm = New frmUCommSettings()
                             FormShow(objFrm)
                         End If
                     ElseIf Node.Tag.ToString = "GC Range Setup" And all_aga = True And ischild = False Then
-                        If Not frmUChromatographSetup.Visible Then
+                        If Not IsFormTypeOpen(GetType(frmUChromatographSetup)) Then
                             objFrm = New frmUChromatographSetup()
                             FormShow(objFrm)
                         End If
@@ -404,4 +404,13 @@ Partial Public Class frmusBSAPMain
             Throw
         End Try
     End Sub
+
+    Private Function IsFormTypeOpen(ByVal t As Type) As Boolean
+        For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+            If f.GetType() Is t AndAlso f.Visible Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 End Class
