@@ -74,7 +74,7 @@ Partial Public Class frmusBSAPMain
                             ' Logical_Data returns a Boolean that lands in the string as "True" or
                             ' "False". This turns it into "1" or "0" for bool_val.
                             If Float_Data Then Float_Data = 1 Else Float_Data = 0
-                            If count <= end_no Then
+                            If count <= end_no And vi <> -1 Then
 
                                 bool_val(vi) = Float_Data
                             End If
@@ -103,7 +103,7 @@ Partial Public Class frmusBSAPMain
 
                             Float_Data = Mid(data_field, k + 1, s_cnt - (k + 1))
                             unit_desc = ""
-                            MSD = Asc(Mid(data_field, s_cnt + 1, 2))
+                            MSD = Asc(Mid(data_field, s_cnt + 1, 1)) + (Asc(Mid(data_field, s_cnt + 2, 1)) * 256)
                             desc_cnt = InStr(s_cnt + 3, data_field, Chr(0))
                             signal_desc = Mid(data_field, s_cnt + 3, desc_cnt - (s_cnt + 3))
                             chk = False
@@ -137,7 +137,7 @@ Partial Public Class frmusBSAPMain
                                 para_val(act_count) = Float_Data
                                 msd_val(act_count) = MSD
                                 unit_str(act_count) = unit_desc
-                                signal_name(act_count) = ParaDr(count - start_no).Item("parameter")
+                                signal_name(act_count) = Logicaldr(0).Item("parameter")
                             End If
 
                         ElseIf refno = 2 Then
@@ -145,9 +145,8 @@ Partial Public Class frmusBSAPMain
                                 para_val_55(vi) = Float_Data
                                 msd_val_55(vi) = MSD
                                 unit_str_55(vi) = unit_desc
-                                ' Indexing rows by count - start_no assumes the table holds one
-                                ' row per address, from start_no upward with no gaps.
-                                signal_name_55(vi) = ParaDt55.Rows(count - start_no).Item("parameter")
+                                ' The name comes from the row found for this address.
+                                signal_name_55(vi) = Logicaldr(0).Item("parameter")
 
                             End If
 
@@ -183,8 +182,8 @@ Partial Public Class frmusBSAPMain
                                     End If
 
                                     'Storing Logical values into two dimensional array
-                                    logicalArr(vi, 0) = CInt(chk)               'Storing bool/analog 
-                                    If chk = True Then
+                                    If vi <> -1 Then logicalArr(vi, 0) = CInt(chk)               'Storing bool/analog 
+                                    If chk = True And vi <> -1 Then
                                         logicalArr(vi, 1) = logicalOn(vi)   'Storing logical On
                                         logicalArr(vi, 2) = logicalOff(vi)   'Storing logical Off
                                     Else
@@ -281,7 +280,7 @@ Partial Public Class frmusBSAPMain
                                 para_val_55(vi) = Float_Data
                                 msd_val_55(vi) = MSD
                                 unit_str_55(vi) = unit_desc
-                                signal_name_55(vi) = ParaDt55.Rows(count - start_no).Item("parameter")
+                                signal_name_55(vi) = Logicaldr(0).Item("parameter")
                             End If
 
 
@@ -310,8 +309,8 @@ Partial Public Class frmusBSAPMain
 
                                     End If
                                     'Storing Logical values into two dimensional array
-                                    logicalArr(vi, 0) = CInt(chk)               'Storing bool/analog 
-                                    If chk = True Then
+                                    If vi <> -1 Then logicalArr(vi, 0) = CInt(chk)               'Storing bool/analog 
+                                    If chk = True And vi <> -1 Then
                                         logicalArr(vi, 1) = logicalOn(vi)   'Storing logical On
                                         logicalArr(vi, 2) = logicalOff(vi)   'Storing logical Off
                                     Else
