@@ -34,8 +34,8 @@ Public Class frmusbsapArchive
   End Sub
 
   ''' <summary>
-  ''' Does nothing when not connected. Controls stay locked until the collection method re-enables
-  ''' them on every exit path.
+  ''' Does nothing when not connected. Controls stay locked until the collection method, or the
+  ''' error handler here, re-enables them.
   ''' </summary>
   Private Sub btnCollect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCollect.Click
     Try
@@ -72,6 +72,15 @@ Public Class frmusbsapArchive
       End If
     Catch ex As Exception
       SystemErrorLog(ex, Me.Name, "btnCollect_Click", Now)
+      Prg1.Visible = False
+      btnCollect.Enabled = True
+      btnStop.Enabled = False
+      btnSave.Enabled = True
+      btnClose.Enabled = True
+      chkNew.Enabled = True
+      lblMsg.Visible = False
+      lblrecno.Visible = False
+      lblWait.Visible = False
     End Try
   End Sub
 
@@ -236,6 +245,7 @@ Public Class frmusbsapArchive
           Timer2.Start()
 
           Do Until Len(Response) > 0 Or TimeOut = True
+            System.Windows.Forms.Application.DoEvents()
             Response = RMISMain.objComm.Input
           Loop
           Do Until Timer.wait_for_milli_seconds(250) = True
@@ -718,6 +728,7 @@ Public Class frmusbsapArchive
             TimeOut = False
             Timer2.Start()
             Do Until Len(Response) > 0 Or TimeOut = True
+              System.Windows.Forms.Application.DoEvents()
               Response = RMISMain.objComm.Input
             Loop
             Do Until Timer.wait_for_milli_seconds(250) = True
@@ -750,11 +761,11 @@ Public Class frmusbsapArchive
               If chkStartDate.Checked = True Then
                 If isfirst = True Then
                   ' On the first by-date reply, byte 17 being zero ends the loop. k is then taken
-                  ' from byte 19, replacing the k + no_of_res step above.
+                  ' from bytes 19-20, replacing the k + no_of_res step above.
                   If Asc(Mid(Response, 17, 1)) = 0 Then
                     bl = True
                   End If
-                  k = Asc(Mid(Response, 19, 1))
+                  k = Asc(Mid(Response, 19, 1)) + (256 * Asc(Mid(Response, 20, 1)))
                   isfirst = False
                 End If
               End If
@@ -975,14 +986,14 @@ Public Class frmusbsapArchive
     End Try
   End Sub
   ''' <summary>
-  ''' Writes tab-separated text even with an .xls name. Append mode adds to an existing file instead
-  ''' of replacing it. Each row begins with CRLF, so the file ends without one.
+  ''' Writes tab-separated text even with an .xls name. Output mode replaces an existing file. Each
+  ''' row begins with CRLF, so the file ends without one.
   ''' </summary>
   Sub Save_Excel_File(ByVal file_name As String)
     Try
       Dim fn As Long
       fn = FreeFile()
-      FileOpen(fn, file_name, OpenMode.Append)
+      FileOpen(fn, file_name, OpenMode.Output)
       Dim strHeader, strData As String
       Dim i, j As Integer
       For i = 1 To lsvArchive.Columns.Count - 1
