@@ -23,6 +23,7 @@ Public Class qTest
 
 #Region "toarray"
     Private Function SetArrayList() As ArrayList
+        m_ArrayList = New ArrayList
         m_ArrayList.Add(C_abbrev_name)
         ' The second entry is the same literal that QueryName returns, so change both together.
         m_ArrayList.Add("test")
