@@ -25,7 +25,7 @@ Public Class tNode
     Private C_initstring As String
     Private C_hangupstring1 As String
     Private C_hangupstring2 As String
-    Private C_no_of_stream As String
+    Private C_no_of_stream As Integer
     Private C_stream1 As String
     Private C_stream2 As String
     Private C_stream3 As String
