@@ -117,6 +117,9 @@ Public Class BsapPageTests
             ShowsAndApplies(io, "T3", "@GV.U1_2_3", "2.5")
             Toggles(io, "B1", "@GV.U1_2_B1")
             ShowsAndApplies(Pick(s, "Stream-2(AGA-7)>Meter>Flow Calculation"), "T17", "@GV.U2_15_17", "3.5")
+            ' An on/off point of the unit's list with no row of its own (address 8) is passed over; the page opens.
+            Scalar("DELETE FROM tAGAParameter WHERE fk_bristolTypeId = 6 AND SubTag = 14 AND RefNo = 2 AND Address = 8; SELECT 0")
+            Toggles(Pick(s, "Stream-1(AGA-3)>Meter>Flow Calculation"), "B1", "@GV.U1_14_B1")
             s.Close()
         End Using
         Forms.RMISMain.Hide()
