@@ -213,6 +213,19 @@ Public Class UsPagesTests
             Assert.Equal("List Fetched", TestSupport.Messages.Last)
             Assert.Equal(6, fetch.lsvGrid.Rows)
             Assert.Equal({"@GV.S2_PRESS", "340.1", "PSIG"}, {2, 3, 4}.Select(Function(c) Trim(fetch.lsvGrid.get_TextMatrix(1, c))))
+            ' A row edited and Ok writes to its own signal: OFF of an on/off point, a text at MSD 1009.
+            fetch.lsvGrid.Row = 5
+            DoubleClick(fetch.lsvGrid.Controls(0))
+            fetch.cmbValue.SelectedIndex = 1
+            fetch.btnOk.PerformClick()
+            Assert.Equal("0", Rtu("@GV.S2_ENABLE"))
+            fetch.txtList.Text = "1"
+            fetch.btnCollect.PerformClick()
+            fetch.lsvGrid.Row = 9
+            DoubleClick(fetch.lsvGrid.Controls(0))
+            fetch.txtValue.Text = "METER-02"
+            fetch.btnOk.PerformClick()
+            Assert.Equal("METER-02", Rtu("@GV.S1_METER_ID"))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
