@@ -115,6 +115,8 @@ Public Class RocPageTests
                 ApplyReadsBack(Of frmMVS407)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5")
                 ' The set point is shown /20 and written *20.
                 ApplyReadsBack(Of frmPID407)("PID", "PID #1", Function(p) p.T3, "5", "6")
+                ' 2000 goes as 40000, above the signed 16-bit range.
+                ApplyReadsBack(Of frmPID407)("PID", "PID #1", Function(p) p.T3, "6", "2000")
                 ApplyReadsBack(Of frmsoftpoint407)("SOFT", "Soft Point 1", Function(p) p.T2, "7.5", "8.5")
                 Dim values As frmMeterVal407 = Open(Of frmMeterVal407)("Meter Values", "Meter #1")
                 Assert.Equal({"FLW 1", "Station 407 run", "45.2"}, {values.TT0.Text, values.TT13.Text, values.TT51.Text})
