@@ -64,5 +64,35 @@ Public Class RocSessionTests
             Assert.True(Forms.RMISMain.OpenToolStripButton.Enabled)
             Assert.Equal("OFF-LINE", Forms.RMISMain.ToolStripStatusLabel3.Text)
         End Using
+
+        ' Replies whose length byte never matches their data (noise at a wrong baud rate) count as
+        ' failed tries: Search Node sends the request four times, then takes the unit as off-line.
+        Dim noise As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        noise.Start()
+        Dim requests As Integer
+        Dim unit As New Threading.Thread(Sub()
+                                             Using link As Net.Sockets.TcpClient = noise.AcceptTcpClient()
+                                                 Dim reply(29) As Byte
+                                                 reply(0) = 1 : reply(1) = 1 : reply(2) = &HF0 : reply(3) = &HF0 : reply(4) = &H11 : reply(5) = 40
+                                                 Dim buffer(255) As Byte
+                                                 Do While requests < 8 AndAlso link.GetStream().Read(buffer, 0, buffer.Length) > 0
+                                                     requests += 1
+                                                     link.GetStream().Write(reply, 0, reply.Length)
+                                                 Loop
+                                             End Using
+                                         End Sub) With {.IsBackground = True}
+        unit.Start()
+        SetPort(2, "127.0.0.1:" & CType(noise.LocalEndpoint, Net.IPEndPoint).Port)
+        RMISMain.objComm.CommPort = 2
+        RMISMain.objComm.PortOpen = True
+        common.connected = True
+        Using dil As New DilConnection
+            dil.Timer1.Stop()
+            dil.R_ReqResp(New ROC().ROCLogin(ROCCommon.ROCUname, ROCCommon.ROCPwd))
+        End Using
+        RMISMain.objComm.PortOpen = False
+        noise.Stop()
+        Assert.Equal(4, requests)
+        Assert.False(common.connected)
     End Sub
 End Class
