@@ -133,6 +133,11 @@ Public Class MainWindowTests
         Assert.Equal("Counter", Scalar("SELECT LastName FROM tUser WHERE UserName = 'clerk'"))
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tUserRight WHERE UserId NOT IN (SELECT UserId FROM tUser)"))
         Assert.Equal(4, users.lsvSearch.Columns.Count)
+        ' A right group added after the user was saved (no row of the user's for it) still lets Modify open the user.
+        Scalar("DELETE FROM tUserRight WHERE RightId = 17 AND UserId = (SELECT UserId FROM tUser WHERE UserName = 'clerk'); SELECT 0")
+        SelectUser(users, "clerk")
+        users.btnModify.PerformClick()
+        Assert.True(users.Panel1.Visible)
         users.Close()
 
         ' A clerk with New and Add adds a user without rights: the clerk's own rights stay.
