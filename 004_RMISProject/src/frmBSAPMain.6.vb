@@ -44,7 +44,7 @@ Partial Public Class frmBSAPMain
             Str_char5 = Mid(Response, 5, 1) 'Ckeck Status Byte
             ' A status byte of &H86 at position 5 means the RTU asks to be polled. For any other
             ' status no poll is sent and the function returns False.
-            If Asc(Str_char5) = &H86 Then           ' Need Poll Bit
+            If Str_char5 <> "" AndAlso Asc(Str_char5) = &H86 Then           ' Need Poll Bit
 
                 Command = obj.POLL_RTU_New(CInt(slaveaddress))
                 LogGen(Command, "Check need Pol Req")            'Poll Command
