@@ -739,7 +739,7 @@ exit_loop:
             search = ChrW(16) & ChrW(16)
             Response = Replace(Response, search, ChrW(16))
             Dim ctrl As String = (Mid(Response, 5, 1))
-            If Asc(ctrl) = 134 Then
+            If ctrl <> "" AndAlso Asc(ctrl) = 134 Then
                 request = obj.POLL_RTU_New(CInt(slaveaddress))
                 LogGen(request, "Check need Pol Req")
                 RMISMain.objComm.Output = request
