@@ -635,9 +635,9 @@ Public Class frmROCAlarms
             Dim p, c As Integer
             Dim varVal As Object
             p = FreeFile()
-            ' Append mode adds to an existing file instead of replacing it. Print writes no line
-            ' break, so each row starts with vbCrLf and the file ends without one.
-            FileOpen(p, file_name, OpenMode.Append)
+            ' Output mode replaces an existing file. Print writes no line break, so each row
+            ' starts with vbCrLf and the file ends without one.
+            FileOpen(p, file_name, OpenMode.Output)
             varVal = lblTime.Text & vbCrLf
             Print(p, varVal)
             ' Starts at 1 to skip the hidden empty column 0.
