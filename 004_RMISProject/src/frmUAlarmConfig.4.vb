@@ -99,7 +99,7 @@ Partial Public Class frmUAlarmConfig
                 ' Only a reply longer than 18 characters counts as a data reply; anything shorter
                 ' uses up one of the read attempts.
                 If Len(Response) > 18 Then
-                    Response = Replace(Response, Error_Check, Chr(16))
+                    If cnt > 0 Then Response = Replace(Response, Error_Check, Chr(16))
                     val = frmusBSAPMain.MagnifyAddressResponse(Response)
                     If val = 1 Then
                         button.Text = Trim(logicalon(button_num))
