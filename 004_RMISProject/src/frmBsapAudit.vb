@@ -43,6 +43,15 @@ Public Class frmBsapAudit
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnCollect_Click", Now)
+            btnCollect.Enabled = True
+            btnStop.Enabled = False
+            btnSave.Enabled = True
+            btnClose.Enabled = True
+            chkNew.Enabled = True
+            lblMsg.Visible = False
+            lblrecno.Visible = False
+            lblWait.Visible = False
+            Prg1.Visible = False
         End Try
     End Sub
     Public Sub collectAudit()
@@ -305,7 +314,7 @@ utilisation:
                         No = No - (4 - day)
                     End If
 
-                    For i = 1 To NME
+                    For i = 1 To Math.Min(NME, Asc(Mid(d_next, If(MICROFLOW, 21, 22), 1)))
                         LsvItem = New CommonControls.ListViewItem
                         If seq_no < total_recno Then seq_no = seq_no + 1
                         Dim next_f1 As Integer
@@ -572,10 +581,9 @@ utilisation:
 
             ' If the fifth byte after collapsing is 134, a new poll is sent and its reply goes
             ' into G_Response. Callers must read G_Response, not their own copy. A reply shorter
-            ' than 5 characters makes Asc throw, which ends the whole collection in
-            ' btnCollect_Click's handler.
+            ' than 5 characters asks for no poll.
             index = Mid(Response, 5, 1)
-            If Asc(index) = 134 Then
+            If index <> "" AndAlso Asc(index) = 134 Then
                 Poll_req = obj.POLL_RTU_New(slaveaddress)
                 LogGen(Poll_req, "Check need Pol Req")
 
@@ -760,8 +768,8 @@ utilisation:
             Dim i, j As Integer
             Dim RowStr As Object
             fn1 = FreeFile()
-            ' Append mode adds to an existing file instead of replacing it.
-            FileOpen(fn1, file_name, OpenMode.Append, OpenAccess.Default, OpenShare.Default, -1)
+            ' Output mode replaces the contents of an existing file.
+            FileOpen(fn1, file_name, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
 
             ' Index 0 is skipped in both the header and the rows, so the columns stay aligned.
             ' Output is tab-separated text under an .xls name.
