@@ -748,7 +748,7 @@ myass:
                 ' Rebuilds one four-byte little-endian count of seconds, from para_val(TotRecords
                 ' - 3) as the low byte to para_val(TotRecords) as the high byte. Example: 16, 14,
                 ' 0, 0 gives 16 + 14 * 256 = 3600 seconds.
-                ts1 = CInt(para_val(TotRecords - 3)) + (CInt(para_val(TotRecords - 2)) * 256) + (CInt(para_val(TotRecords - 1)) * 65536) + (CInt(para_val(TotRecords)) * 16777216)
+                ts1 = CInt(para_val(TotRecords - 3)) + (CInt(para_val(TotRecords - 2)) * 256) + (CInt(para_val(TotRecords - 1)) * 65536) + (CLng(para_val(TotRecords)) * 16777216)
                 ' One second is 10,000,000 ticks, so 3600 seconds lands on 1970-01-01 01:00:00. No
                 ' time zone shift is applied.
                 ts1 = ts + (ts1 * 10000000)
@@ -1150,8 +1150,8 @@ myass:
             Dim strOutput As Object
             lngFileNum = FreeFile() ' Obtain next free file handle number.
 
-            ' In Append mode, choosing an existing file adds to its end instead of replacing it.
-            FileOpen(lngFileNum, file_name, OpenMode.Append)
+            ' In Output mode, choosing an existing file replaces it.
+            FileOpen(lngFileNum, file_name, OpenMode.Output)
 
             ' Hidden column 0 is left out, and each header ends with a tab.
             For i = 1 To lsvArchive.Columns.Count - 1
