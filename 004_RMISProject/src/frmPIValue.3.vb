@@ -133,8 +133,8 @@ Partial Public Class frmPIValue
             End If
 
 
-            ' The entry is sent times 20, so 2.5 becomes 50; Val reads an empty box as 0.
-            PI_Val(5) = Val(T5.Text) * 20
+            ' The entry is sent times 20, so 2.5 becomes 50; an empty box keeps the device value.
+            If T5.Text <> "" Then PI_Val(5) = Val(T5.Text) * 20
             PI_Val(12) = T121.Text
             PI_Val(6) = T6.Text
             ' Index 20 is set only for FB407; for other products it keeps the device value.
