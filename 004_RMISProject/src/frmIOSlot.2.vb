@@ -5,6 +5,7 @@ Imports MSMAPI
 Imports CommonLib.DBDecimal
 Partial Public Class frmIOSlot
     Inherits System.Windows.Forms.Form
+    Private exchanging As Boolean = False
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         frmBSAPMain.Enabled = True
@@ -219,6 +220,16 @@ Partial Public Class frmIOSlot
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
+        Try
+            write_point()
+        Finally
+            exchanging = False
+        End Try
+    End Sub
+
+    Private Sub write_point()
         Dim reqframe As String
         Dim cv_val As String
         Dim flag As Boolean
@@ -330,9 +341,9 @@ Partial Public Class frmIOSlot
 
                 replystring = Chr(16) & Chr(16)
                 ' A reply of 18 characters or fewer counts as failed and is retried. The DLE
-                ' collapse is repeated because combineval may have been replaced by G_Response.
+                ' collapse is repeated only when combineval was replaced by G_Response.
                 If Len(combineval) > 18 Then
-                    combineval = Replace(combineval, replystring, Chr(16))
+                    If i > 0 Then combineval = Replace(combineval, replystring, Chr(16))
                     cv_val = frmBSAPMain.MagnifyAddressResponse(combineval)
 
                     ' With Option Strict Off, cv_val is compared as a number. Only 1 shows the on
