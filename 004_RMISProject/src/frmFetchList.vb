@@ -329,7 +329,7 @@ Public Class frmFetchList
                                     s_cnt = InStr(i, NewResponse, Chr(&H0))
                                     Float_Data = Mid(NewResponse, i + 1, s_cnt - (i + 1))
                                     unit_desc = ""
-                                    MSD = (Asc(Mid(NewResponse, s_cnt + 1, 2)))
+                                    MSD = Asc(Mid(NewResponse, s_cnt + 1, 1)) + Asc(Mid(NewResponse, s_cnt + 2, 1)) * 256
                                     desc_cnt = InStr(s_cnt + 3, NewResponse, Chr(&H0))
                                     signal_desc = Mid(NewResponse, s_cnt + 3, desc_cnt - (s_cnt + 3))
                                     isLogical = False
@@ -375,7 +375,19 @@ Public Class frmFetchList
                                         i = sig_name_len
                                     Else
                                         ' A logical signal's name is followed by two 6-byte
-                                        ' fields, the ON and OFF labels, which are skipped here.
+                                        ' fields, the ON and OFF labels, cut at their first NUL.
+                                        logicalON = Mid(NewResponse, sig_name_len + 1, 6)
+                                        Dim indx1, indx2 As Integer
+                                        indx1 = InStr(1, logicalON, Chr(&H0))
+                                        If indx1 <> 0 Then
+                                            logicalON = Mid(logicalON, 1, indx1 - 1)
+                                        End If
+
+                                        logicalOFF = Mid(NewResponse, sig_name_len + 1 + 6, 6)
+                                        indx2 = InStr(1, logicalOFF, Chr(&H0))
+                                        If indx2 <> 0 Then
+                                            logicalOFF = Mid(logicalOFF, 1, indx2 - 1)
+                                        End If
                                         i = sig_name_len + 12
                                     End If
                                 ElseIf Asc(Mid(NewResponse, i, 1)) = &H43 Then
@@ -646,8 +658,9 @@ Public Class frmFetchList
             lblwrite.Visible = True
 
             ' And binds tighter than Or, so this reads All_Data Or (to_be_stop And connected).
-            ' Otherwise the write waits for getData's loop.
-            If All_Data = True Or to_be_stop = True And connected = True Then
+            ' A write confirmed after collection has ended (Collect enabled again) is sent too; otherwise
+            ' the write waits for getData's loop.
+            If All_Data = True Or to_be_stop = True And connected = True Or btnCollect.Enabled Then
                 pending_request_mc()
             End If
 
