@@ -56,6 +56,8 @@ Partial Public Class frmIOSlot
             Me.UseWaitCursor = False
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Me.Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
