@@ -82,6 +82,8 @@ Partial Public Class frmTeleIO
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
