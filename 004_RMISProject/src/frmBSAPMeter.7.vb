@@ -2,6 +2,17 @@ Partial Public Class frmBSAPMeter
     Inherits System.Windows.Forms.Form
 
     Private Sub btnAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAuto.Click
+        Try
+            read_all()
+        Catch ex As Exception
+            SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
+            Me.UseWaitCursor = False
+            frmBSAPMain.trvNode.Enabled = True
+        End Try
+    End Sub
+
+    Private Sub read_all()
         Me.UseWaitCursor = True
         Prg1.Visible = True
         Prg1.Value = 0
