@@ -35,6 +35,7 @@ Public Class BsapListPage
     Dim button_num As Integer
     Dim obj As New BSAP
     Dim TimeOut As Boolean = False
+    Dim exchanging As Boolean = False
 
     Protected Sub ShowPage(ByVal session As Object, ByVal tree As Control)
         Me.session = session
@@ -105,6 +106,7 @@ Public Class BsapListPage
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Me.UseWaitCursor = False
         End Try
     End Sub
 
@@ -113,6 +115,8 @@ Public Class BsapListPage
     ''' page again.
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Dim changed_val(200), changed_msd(200) As String
             Dim changed_count, i, freq As Integer
@@ -154,6 +158,7 @@ Public Class BsapListPage
         End Try
         Me.UseWaitCursor = False
         tree.Enabled = True
+        exchanging = False
     End Sub
 
     ''' <summary>
@@ -186,6 +191,8 @@ Public Class BsapListPage
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Dim count As Integer
         Dim data As String
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Me.UseWaitCursor = True
             data = obj.Write_value(slaveaddress, IIf(cmbValue.SelectedIndex = 0, "1", "0"), msd_val_55(button_num), 1)
@@ -232,6 +239,7 @@ Public Class BsapListPage
         Panel1.Enabled = True
         Panel8.Visible = False
         Me.UseWaitCursor = False
+        exchanging = False
     End Sub
 
     ''' <summary>
