@@ -8,6 +8,7 @@ Imports System.Threading
 
 Partial Public Class frmBSAPMeter
     Inherits System.Windows.Forms.Form
+    Private exchanging As Boolean = False
 
     ''' <summary>
     ''' Copies the edit fields of one settings group into change_para and collects every value that
@@ -349,6 +350,8 @@ Partial Public Class frmBSAPMeter
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If exchanging Then Exit Sub
+        exchanging = True
         Try
             Panel1.Enabled = True
             Panel8.Visible = False
@@ -361,6 +364,8 @@ Partial Public Class frmBSAPMeter
             End If
         Catch ex As Exception
             common.SystemErrorLog(ex, Me.Name, "btnOk_Click", Now)
+        Finally
+            exchanging = False
         End Try
     End Sub
 
