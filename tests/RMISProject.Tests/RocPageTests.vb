@@ -169,6 +169,14 @@ Public Class RocPageTests
                 Assert.Equal("Wednesday,March 5,2025", clock.lblDate.Text)
                 Assert.StartsWith("10:20:", clock.lblTime.Text)
             End Sub)
+        ' A unit holding 30 February: Update logs the bad date and gives the tree back.
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "fb107-feb30.txt")
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(StubFile("RocDevice", "fb107.txt")).Concat({"param|12|0|3|30", "param|12|0|4|2"}))
+        Session(file,
+            Sub()
+                Open(Of frmClock)("CLK", "Clock").btnUpdate.PerformClick()
+                Assert.True(Forms.frmmain.trvNode.Enabled)
+            End Sub)
     End Sub
 
     <Fact>
