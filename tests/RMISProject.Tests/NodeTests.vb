@@ -100,6 +100,14 @@ Public Class NodeTests
         Assert.Equal(6L, Scalar("SELECT (SELECT COUNT(*) FROM tNode) + (SELECT COUNT(*) FROM tRocNodeOpPara) + (SELECT COUNT(*) FROM tROCNodePointPara) + (SELECT COUNT(*) FROM tROCExistIOLogicNum) + (SELECT COUNT(*) FROM tROCTimeStamp) + (SELECT COUNT(*) FROM tROCColumnHeader)"))
         Assert.Equal(7L, Scalar("SELECT SUM(fk_node_id) FROM tRocNodeOpPara"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tROCData"))
+
+        ' An FCD node keeps its product (a tRocTypes id) when it is modified.
+        AddNode(8, "FloBoss 407", 2, 15, "COM2", 0)
+        dir.node_id = 8
+        Dim fcd As New frmNodeConfiguration With {.iOpMode = RMISConstant.OPMODE.MODIFY_ENTRY}
+        fcd.Show()
+        fcd.btnSave.PerformClick()
+        Assert.Equal(15L, Scalar("SELECT fk_product_id FROM tNode WHERE pk_node_id = 8"))
         dir.Close()
         Forms.RMISMain.Hide()
     End Sub
