@@ -210,5 +210,22 @@ Public Class NodeTests
             Forms.frmmain.Close()
             Forms.RMISMain.Hide()
         End Using
+        ' A CPU module whose I/O bitmap leaves slot 0's fourth position without a channel (bit 3),
+        ' and a unit with no I/O module at all, connect too, their I/O rows under the node's id.
+        For Each change As String() In {New String() {"param|20|4|11|0", "param|20|4|11|8"}, New String() {"param|20|4|0|23", "param|20|4|0|0"}}
+            Dim data As String = IO.Path.Combine(IO.Path.GetTempPath(), "nodetests-fb107.txt")
+            IO.File.WriteAllLines(data, IO.File.ReadAllLines(StubFile("RocDevice", "fb107.txt")).Select(Function(l) If(l = change(0), change(1), l)))
+            Using dev As StandIn = StartRoc(data)
+                InDirectory(Sub(dir)
+                                SelectNode(dir, "FloBoss")
+                                dir.btnConnect.PerformClick()
+                                dir.btnOk.PerformClick()
+                            End Sub)
+                Assert.True(Forms.frmmain.Visible)
+                Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tROCExistIOLogicNum WHERE fk_node_id <> 1"))
+                Forms.frmmain.Close()
+                Forms.RMISMain.Hide()
+            End Using
+        Next
     End Sub
 End Class
