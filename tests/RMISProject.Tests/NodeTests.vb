@@ -4,12 +4,14 @@ Imports System.Reflection
 Public Class NodeTests
 
     ' Runs act on the named form once it is shown: the program opens these dialogs with ShowDialog,
-    ' so the test acts from inside their message loop.
+    ' so the test acts from inside their message loop, once the form's Load has run (a Load that
+    ' pumps events, as frmNodeConfiguration's port list does, would otherwise meet the test half-filled).
     Private Shared Sub OnShown(ByVal name As String, ByVal act As Action(Of Form))
         Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim f As Form = Application.OpenForms(name)
                                If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                               If New StackTrace().GetFrames().Any(Function(fr) fr.GetMethod().Name.EndsWith("_Load")) Then Exit Sub
                                t.Stop()
                                act(f)
                            End Sub
