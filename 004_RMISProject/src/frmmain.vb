@@ -413,8 +413,8 @@ Public Class frmmain
     End Sub
 
     ''' <summary>
-    ''' Sends one request and reads the reply as DilConnection.R_ReqResp does (up to four empty or
-    ''' error replies, then off-line), then hands the data to Route.
+    ''' Sends one request and reads the reply as DilConnection.R_ReqResp does (up to four empty,
+    ''' error or mismatched-length replies, then off-line), then hands the data to Route.
     ''' </summary>
     Public Sub R_ReqResp(ByVal Msg As String)
         Dim Msg_resp As String = ""
@@ -455,13 +455,14 @@ Public Class frmmain
                     Else
                         cnt = Len(Msg_resp) - 2
                     End If
-                    Msg_resp = Mid(Msg_resp, 7, cnt - 6)
+                    Msg_resp = Mid(Msg_resp, 7, Math.Max(cnt - 6, 0))
                     checksum = Len(Msg_resp)
                 End If
                 If checksum = tmp_sk Then
                     Exit While
                 Else
                     cnt = tmp_sk - Len(Msg_resp)
+                    If Asc(Mid(ROCRes, 5, 1)) <> 255 Then j = j + 1
                 End If
             End If
         End While
