@@ -222,6 +222,8 @@ Public Class frmCalibReport
             MsgBox("New file is created")
         Catch ex As Exception
             Throw
+        Finally
+            sw.Close()
         End Try
 
     End Sub
