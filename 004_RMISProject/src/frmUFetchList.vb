@@ -584,6 +584,8 @@ Nextrecord:
             MsgBox("New file is created")
         Catch ex As Exception
             Throw
+        Finally
+            sw.Close()
         End Try
     End Sub
 
