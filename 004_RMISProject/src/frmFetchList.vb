@@ -153,7 +153,7 @@ Public Class frmFetchList
 
             ' A fifth byte of &H86 means this reply carries no list data. A poll is sent and its
             ' reply replaces G_Response, which the caller parses instead.
-            If Asc(str_mid) = &H86 Then
+            If str_mid <> "" AndAlso Asc(str_mid) = &H86 Then
                 pollreq = obj.POLL_RTU_New(slaveaddress)
                 LogGen(pollreq, "Check need Pol Req")
                 objComm.Output = pollreq
@@ -514,8 +514,11 @@ Public Class frmFetchList
                         Exit While
                     End If
                 Else
-                    Next_Add_Hi = Asc(Mid(Response, 13, 1))
-                    Next_Add_Lo = Asc(Mid(Response, 14, 1))
+                    ' A reply too short to hold them keeps the address, so the request is sent again.
+                    If Len(Response) >= 14 Then
+                        Next_Add_Hi = Asc(Mid(Response, 13, 1))
+                        Next_Add_Lo = Asc(Mid(Response, 14, 1))
+                    End If
                     ' "List Not Found" only shows when msg_cnt is 1. msg_cnt starts at 0, so a
                     ' first short reply alone does not trigger it.
                     If msg_cnt = 1 And (Next_Add_Hi = 0 And Next_Add_Lo = 0) Then
@@ -600,6 +603,8 @@ Public Class frmFetchList
             MsgBox("New file is created", MsgBoxStyle.OkOnly)
         Catch ex As Exception
             Throw
+        Finally
+            sw.Close()
         End Try
 
     End Sub
