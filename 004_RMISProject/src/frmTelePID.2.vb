@@ -366,8 +366,8 @@ Partial Public Class frmTelePID
             Panel8.Visible = True
             lblParameter.Text = button_container
             cmbValue.Items.Clear()
-            cmbValue.Items.Add(logical_on(button_num))
-            cmbValue.Items.Add(logical_off(button_num))
+            cmbValue.Items.Add(Trim(logical_on(button_num)))
+            cmbValue.Items.Add(Trim(logical_off(button_num)))
             cmbValue.Text = button.Text
         Catch ex As Exception
             Throw
