@@ -4,6 +4,8 @@ Imports CommonLib.DBConnection
 Partial Public Class frmTeleIO
     Inherits System.Windows.Forms.Form
 
+    Private applying As Boolean
+
     Sub UP_ACK_Routing()
         Try
             Dim return_packet As String
@@ -97,6 +99,8 @@ Partial Public Class frmTeleIO
         Dim No_Change As Integer
         Dim ctrl As Control
         Dim num As Integer
+        If applying Then Exit Sub
+        applying = True
         Try
             Me.UseWaitCursor = True
             Prg1.Visible = True
@@ -148,6 +152,10 @@ Partial Public Class frmTeleIO
                         TimeOut = False
                         Timer1.Stop()
                         LogGen(str_response, "Reply")
+                        If Len(str_response) <= 0 Then
+                            MsgBox("No reply from device")
+                            Exit Try
+                        End If
                         If Prg1.Value + 20 >= Prg1.Maximum Then
                             Prg1.Value = 0
                         End If
@@ -170,6 +178,7 @@ Partial Public Class frmTeleIO
         Me.UseWaitCursor = False
         frmBSAPMain.trvNode.Enabled = True
         Application.DoEvents()
+        applying = False
     End Sub
 
     ''' <summary>
