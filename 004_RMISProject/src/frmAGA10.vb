@@ -117,6 +117,7 @@ Public Class frmAGA10
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "btnAuto_Click", Now)
+            Prg1.Visible = False
         End Try
 
         ' These run after the Try as well, so the cursor and tree are restored even when the
