@@ -1228,7 +1228,7 @@ b:
                             LenPack = Len(msgres) - 2
                         End If
 
-                        msgres = Mid(msgres, 7, LenPack - i + 1)
+                        msgres = Mid(msgres, 7, Math.Max(LenPack - i + 1, 0))
                         ROCReqBitLen = Len(msgres)
                     End If
                     If ROCReqBitLen = ReplyPro Then
@@ -1414,7 +1414,7 @@ b:
 
                 ' One row per parameter from the opcode 6 parameter list, in query order.
                 ' ArrStr(F) must line up with row F.
-                For F = 0 To ROCCommon.ROCTotPara - 1
+                For F = 0 To DS.Tables(0).Rows.Count - 1
                     drNew = DT.NewRow
                     drNew(0) = common.NodeId
                     drNew(1) = 6
@@ -1428,15 +1428,17 @@ b:
 
                 ' This instance only supplies field names and the value array for DAL.InsertQuery.
                 ' Its values come from the last row, since F has run one past the final index.
-                rowcolNodeOpPara = New tROCNodeOpPara
-                rowcolNodeOpPara.pk_nodeOpPara_id = 0
-                rowcolNodeOpPara.fk_node_id = common.NodeId
-                rowcolNodeOpPara.opcode = 6
-                rowcolNodeOpPara.srno = CInt(DS.Tables(0).Rows(F - 1).Item("parameter_no").ToString)
-                rowcolNodeOpPara.fk_opPara_id = CInt(DS.Tables(0).Rows(F - 1).Item("pk_opPara_id").ToString)
-                rowcolNodeOpPara.last_val = ArrStr(F - 1)
-                rowcolNodeOpPara.lastupdate = Now
-                count = DAL.InsertQuery(DT, rowcolNodeOpPara.FieldName, rowcolNodeOpPara.ToArray, Constants.TBLROCNODEOPPARA)
+                If DS.Tables(0).Rows.Count > 0 Then
+                    rowcolNodeOpPara = New tROCNodeOpPara
+                    rowcolNodeOpPara.pk_nodeOpPara_id = 0
+                    rowcolNodeOpPara.fk_node_id = common.NodeId
+                    rowcolNodeOpPara.opcode = 6
+                    rowcolNodeOpPara.srno = CInt(DS.Tables(0).Rows(F - 1).Item("parameter_no").ToString)
+                    rowcolNodeOpPara.fk_opPara_id = CInt(DS.Tables(0).Rows(F - 1).Item("pk_opPara_id").ToString)
+                    rowcolNodeOpPara.last_val = ArrStr(F - 1)
+                    rowcolNodeOpPara.lastupdate = Now
+                    count = DAL.InsertQuery(DT, rowcolNodeOpPara.FieldName, rowcolNodeOpPara.ToArray, Constants.TBLROCNODEOPPARA)
+                End If
 
             ElseIf ROCCommon.ROCOpCode = 167 Then
                 ' Opcode 167 data starts with four header bytes: point type, logic number, then
@@ -1502,11 +1504,14 @@ b:
                     arrInsert.Add("@srno")
                     arrInsert.Add(arrFSrno(F))
                     DS = DAL.MakeQuery(Constants.QPOINTPARALENGTH, arrInsert)
-                    If DS.Tables(0).Rows.Count >= 0 Then
+                    If DS.Tables(0).Rows.Count > 0 Then
                         ArrFparaId(F) = DS.Tables(0).Rows(0).Item("parameterid")
                         arrFLeng(F) = DS.Tables(0).Rows(0).Item("length")
                         Res = Mid(Res, 4)
                         TempArray(F) = obj.MagnifyResponseOpcode180(Res, DS)
+                    Else
+                        Pointtype = F
+                        Exit For
                     End If
                     Res = Mid(Res, arrFLeng(F) + 1)
                 Next
@@ -1616,7 +1621,7 @@ b:
                             Else
                                 LenPack = Len(msgres) - 2
                             End If
-                            msgres = Mid(msgres, 7, LenPack - i + 1)
+                            msgres = Mid(msgres, 7, Math.Max(LenPack - i + 1, 0))
                             ROCReqBitLen = Len(msgres)
                         End If
                         If ROCReqBitLen = ReplyPro Then
@@ -1757,6 +1762,7 @@ b:
             DS = DAL.MakeSelectQuery(Constants.TBLROCNODEPOINTPARA, "fk_node_id= " & common.NodeId & " and pointtype=20 and srno=0 and (last_val = '23' or last_val = '25'  or last_val = '29' )", "logicnumber")
             ' with AI1 then slot 2 total no of Io in quary  given channel 
             DSMR = DAL.MakeSelectQuery(Constants.TBLROCNODEPOINTPARA, "fk_node_id= " & common.NodeId & " and pointtype=20 and srno=11", "logicnumber")
+            Nodeid = common.NodeId
 
             dtLogicNumber = New DataTable
             dtLogicNumber.Columns.Add("fk_node_id")
@@ -1767,9 +1773,6 @@ b:
             dtLogicNumber.Columns.Add("ROCTypeID")
             dtLogicNumber.Columns.Add("IOname")
             For i = 0 To DS.Tables(0).Rows.Count - 1
-                ' Nodeid is assigned only inside this loop. When no module matches, rows added
-                ' below that use Nodeid carry 0.
-                Nodeid = common.NodeId
                 p = DS.Tables(0).Rows(i).Item("logicNumber").ToString
                 dr = DSMR.Tables(0).Select("logicnumber=" & p & "")
                 bit_val = obj.MagnifyIO(dr(0).Item("last_val"))
@@ -2474,7 +2477,8 @@ b:
                     NewRowAi(2) = "AI"
                     ' Probes logic numbers from Io up to 5 with an opcode 167 request. The first
                     ' that does not get an error reply is used, and Io moves past it. If none
-                    ' answers, LogicNum keeps its previous value.
+                    ' answers, the point gets no row.
+                    LogicNum = -1
                     For p = Io To 5
 
                         Str = obj.ROCOpCode167(Constants.PtAI, p, 2, 0)
@@ -2488,6 +2492,7 @@ b:
                         End If
 
                     Next
+                    If LogicNum < 0 Then Continue For
                     NewRowAi(3) = LogicNum
                     NewRowAi(4) = -1
                     NewRowAi(5) = ROCCommon.RocType
@@ -2508,7 +2513,7 @@ b:
                     NewRowAo(0) = common.NodeId
                     NewRowAo(1) = Constants.PtAO
                     NewRowAo(2) = "AO"
-
+                    LogicNum = -1
                     For p = Io To 5
 
                         Str = obj.ROCOpCode167(Constants.PtAO, p, 2, 0)
@@ -2522,6 +2527,7 @@ b:
                         End If
 
                     Next
+                    If LogicNum < 0 Then Continue For
                     NewRowAo(3) = LogicNum
                     NewRowAo(4) = -1
                     NewRowAo(5) = ROCCommon.RocType
@@ -2546,6 +2552,7 @@ b:
                     reader = New IO.StreamReader(filename)
 
                     LogicNum = Val(reader.ReadToEnd.ToString)
+                    reader.Close()
 
                     NewRowPI(3) = LogicNum
                     NewRowPI(4) = -1
