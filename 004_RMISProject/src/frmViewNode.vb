@@ -566,7 +566,7 @@ dialup_error:
                 drstable.Columns.Add("fk_opPara_id")
                 drstable.Columns.Add("last_val")
                 drstable.Columns.Add("lastupdate")
-                For i = 0 To ROCTotPara - 1
+                For i = 0 To ds.Tables(0).Rows.Count - 1
                     drsrec = drstable.NewRow()
                     drsrec(0) = NodeId
                     drsrec(1) = 6
@@ -576,17 +576,19 @@ dialup_error:
                     drsrec(5) = Now
                     drstable.Rows.Add(drsrec)
                 Next
-                Dim tablebds As Object
-                tablebds = New tROCNodeOpPara
-                tablebds.pk_nodeOpPara_id = 0
-                tablebds.fk_node_id = common.NodeId
-                tablebds.opcode = 6
-                ' After the loop, i equals ROCTotPara, so i - 1 is the last row.
-                tablebds.srno = CInt(ds.Tables(0).Rows(i - 1)("parameter_no").ToString())
-                tablebds.fk_opPara_id = CInt(ds.Tables(0).Rows(i - 1)("pk_opPara_id").ToString())
-                tablebds.last_val = sysvars(i - 1)
-                tablebds.lastupdate = Now
-                nRecAffected = DAL.InsertQuery(drstable, tablebds.FieldName, tablebds.ToArray, TBLROCNODEOPPARA)
+                If ds.Tables(0).Rows.Count > 0 Then
+                    Dim tablebds As Object
+                    tablebds = New tROCNodeOpPara
+                    tablebds.pk_nodeOpPara_id = 0
+                    tablebds.fk_node_id = common.NodeId
+                    tablebds.opcode = 6
+                    ' After the loop, i equals the row count, so i - 1 is the last row.
+                    tablebds.srno = CInt(ds.Tables(0).Rows(i - 1)("parameter_no").ToString())
+                    tablebds.fk_opPara_id = CInt(ds.Tables(0).Rows(i - 1)("pk_opPara_id").ToString())
+                    tablebds.last_val = sysvars(i - 1)
+                    tablebds.lastupdate = Now
+                    nRecAffected = DAL.InsertQuery(drstable, tablebds.FieldName, tablebds.ToArray, TBLROCNODEOPPARA)
+                End If
             ElseIf ROCOpCode = 167 Then
                 Dim tblBds As Object
                 Dim nRecAfft As Integer
@@ -671,6 +673,9 @@ dialup_error:
                         length = CInt(ds.Tables(0).Rows(0)("length"))
                         strresponse = Mid(strresponse, 4)
                         last_val(j) = obj.MagnifyResponseOpcode180(strresponse, ds)
+                    Else
+                        msg_length = j
+                        Exit For
                     End If
                     ' Skips past the value to the next entry. Example: with a 4-byte value, the
                     ' whole entry takes 3 + 4 = 7 characters.
