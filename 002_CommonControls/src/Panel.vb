@@ -57,7 +57,7 @@ Public Class Panel
         End Set
     End Property
     Private Sub RadioButton_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles MyBase.GotFocus
+    Handles MyBase.Enter
 
         Try
             If Not IsNothing(StatBar) Then
@@ -69,7 +69,7 @@ Public Class Panel
 
     End Sub
     Private Sub RadioButton_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles MyBase.LostFocus
+    Handles MyBase.Leave
         Try
             If Not IsNothing(StatBar) Then
                 StatBar.Text = ""
