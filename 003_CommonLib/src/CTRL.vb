@@ -1269,7 +1269,7 @@ Public Class CTRL
                 For i = 0 To dr_Cryr.Length - 1
                     ' Rows whose display text trims to empty are skipped, so the blank from None
                     ' is the only empty item.
-                    If Trim(dr_Cryr(i)(displaymember)).Length <> 0 Then
+                    If Trim(Convert.ToString(dr_Cryr(i)(displaymember))).Length <> 0 Then
                         cmb.Items.Add(dr_Cryr(i)(displaymember))
                     End If
                 Next
