@@ -493,9 +493,9 @@ Public Class frmmain
         Dim dsFormat, dsPara As DataSet
         ROCCommon.NoResponse = False
         Select Case ROCCommon.ROCOpCode
-            Case 6, 17
+            Case OpConfiguration, OpLogin
                 DilConnection.MagnifyResponse(Res)
-            Case 167
+            Case OpSingleRead
                 If Not Second_Req Then
                     full_response = Res
                     paranum = Asc(Mid(Res, 3, 1))
@@ -509,41 +509,41 @@ Public Class frmmain
                     vals = obj.MagnifyResponseOpcode167(Mid(full_response, 5), dsPara, paranum, Asc(Mid(full_response, 4, 1)))
                     Put167(k, Asc(Mid(full_response, 2, 1)), vals, dsPara)
                 End If
-            Case 180
+            Case OpMultiRead
                 Put180(Res)
-            Case 120
-                vals = obj.MagnifyArchiveResponse(Res, GetOpParaLength(120))
-                SaveOpPara(120, vals)
-            Case 121
+            Case OpHistoryPointer
+                vals = obj.MagnifyArchiveResponse(Res, GetOpParaLength(OpHistoryPointer))
+                SaveOpPara(OpHistoryPointer, vals)
+            Case OpAlarms
                 If ROCCommon.IsRocEventsNumber Then
                     frmROCAlarms.para_val = obj.MagnifyOpcode122(Res, ROCCommon.DT121LogNumber)
                 Else
                     frmROCAlarms.para_val = obj.MagnifyOpcode121Data(Res, ROCCommon.DT121Data)
                 End If
-            Case 122
+            Case OpEvents
                 If ROCCommon.IsRocEventsNumber Then
                     frmROCEvents.para_val = obj.MagnifyOpcode122(Res, ROCCommon.DT122LogNumber)
                 Else
                     dsFormat = DAL.MakeQuery(RMISConstant.Constants.QEVENTFORMAT, New ArrayList)
                     frmROCEvents.para_val = obj.MagnifyOpcode122Data(Res, dsFormat)
                 End If
-            Case 107
+            Case OpHistoryTag
                 frmROCArchiveType.para_val = obj.MagnifyOpcode107(Res, ROCCommon.DT107Data)
-            Case 130
+            Case OpHourlyDailyHistory
                 If ROCCommon.IsDailyTime Then
                     frmROCArchive.para_val = obj.MagnifyArchiveResponse130Daily(Res, ROCCommon.DT130Time)
                 Else
                     vals = obj.MagnifyArchiveResponse130Daily(Res, ROCCommon.DT130Data)
                     PutArchive(vals, ROCCommon.DT130Data.Rows.Count)
                 End If
-            Case 126
-                dsFormat = GetOpParaLength(126)
+            Case OpMinutelyHistory
+                dsFormat = GetOpParaLength(OpMinutelyHistory)
                 PutArchive(obj.MagnifyArchiveResponse(Res, dsFormat), dsFormat.Tables(0).Rows.Count)
-            Case 105
-                dsFormat = GetOpParaLength(105)
+            Case OpMinMaxHistory
+                dsFormat = GetOpParaLength(OpMinMaxHistory)
                 PutArchive(obj.MagnifyOpcode105(Res, dsFormat), dsFormat.Tables(0).Rows.Count)
-            Case 165
-                vals = obj.MagnifyOpcode165(Res, GetOpParaLength(165))
+            Case OpSingleConfig
+                vals = obj.MagnifyOpcode165(Res, GetOpParaLength(OpSingleConfig))
                 Dim dt As New DataTable
                 dt.Columns.Add("last_val")
                 For k = 0 To ROCCommon.ROCTotPara - 2
