@@ -207,7 +207,7 @@ Public Class BsapListPage
                     data = If(TypeOf session Is frmusBSAPMain, frmusBSAPMain.G_Response, G_Response)
                     session.UP_ACK_Routing()
                 End If
-                data = Replace(data, Chr(16) & Chr(16), Chr(16))
+                data = Replace(data, Chr(DLE) & Chr(DLE), Chr(DLE))
                 If Len(data) > 18 Then
                     If session.MagnifyAddressResponse(data) = 1 Then
                         button.Text = Trim(logicalon(button_num))

@@ -55,7 +55,7 @@ Public Class frmSignalSearch
                     UP_ACK_Routing()
                 Next
             End If
-            Response = Replace(G_Response, Chr(16) & Chr(16), Chr(16))
+            Response = Replace(G_Response, Chr(DLE) & Chr(DLE), Chr(DLE))
             ' Replies of 12 characters or fewer carry no record.
             If Len(Response) > 12 Then
                 obj.MagnifyRes(Response, 0, DtSignal)
@@ -74,7 +74,7 @@ Public Class frmSignalSearch
     Function Check_NeedPoll(ByVal Response As String) As Boolean
         Try
             Dim poll_req As String
-            Response = Replace(Response, Chr(16) & Chr(16), Chr(16))
+            Response = Replace(Response, Chr(DLE) & Chr(DLE), Chr(DLE))
             If Len(Response) >= 5 AndAlso Asc(Mid(Response, 5, 1)) = &H86 Then
                 poll_req = obj.POLL_RTU_New(slaveaddress)
                 LogGen(poll_req, "Check need Pol Req")

@@ -83,7 +83,7 @@ Public Module BsapPages
                       Return Len(reply) > 18
                   End Function, 5000)
         Pump(100)
-        Return Forms.frmBSAPMain.MagnifyAddressResponse(Replace(reply & RMISMain.objComm.Input, Chr(16) & Chr(16), Chr(16)))
+        Return Forms.frmBSAPMain.MagnifyAddressResponse(Replace(reply & RMISMain.objComm.Input, Chr(BSAPCommon.DLE) & Chr(BSAPCommon.DLE), Chr(BSAPCommon.DLE)))
     End Function
 
     ''' <summary>The page shows the RTU's value in a field; a new value applied reaches the RTU and the page reads it back.</summary>
