@@ -8,7 +8,7 @@ Public Class frmCommSetting
     Private Sub frmCommSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The settings come from the node form that opened the dialog, as OK writes them back.
-            Dim node As Object = If(Application.OpenForms("FrmNode") IsNot Nothing, CType(FrmNode, Object), frmNodeConfiguration)
+            Dim node As Object = If(Application.OpenForms("FrmNode") IsNot Nothing, FrmNode, frmNodeConfiguration)
             cmbBaudRate.Text = IIf(node.baudrate = "", "9600", node.baudrate)
             cmbParity.Text = IIf(node.parity = "", "None", node.parity)
             cmbDataBits.Text = IIf(node.databits = "", "8", node.databits)

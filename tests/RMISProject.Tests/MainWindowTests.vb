@@ -100,7 +100,7 @@ Public Class MainWindowTests
         form.txtFName.Text = name : form.txtLname.Text = "Tester" : form.txtUname.Text = name
         form.txtPassword.Text = name & "1" : form.txtRPassword.Text = name & "1"
         For Each root As TreeNode In form.Treeview1.Nodes
-            If rights.Contains(CStr(root.Text)) Then
+            If rights.Contains(root.Text) Then
                 root.Checked = True
                 root.Nodes(0).Checked = True
             End If
