@@ -144,8 +144,8 @@ Public Class Connection
         RMISAdapter = New SqliteDataAdapter
         Dim i As Integer
         Dim fld, anticatchno As String
-        Dim oledbtyp As DbType
-        Dim oledbsize As Integer
+        Dim dbtyp As DbType
+        Dim dbsize As Integer
         Dim ds As New DataSet
         Try
             OpenConnection()
@@ -153,25 +153,25 @@ Public Class Connection
             RMISAdapter.InsertCommand = New SqliteCommand(query)
             For i = 1 To fldlst.Count - 1
                 If vallst.Item(i).GetType.Name = "Int32" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 4
+                    dbtyp = DbType.Int32
+                    dbsize = 4
                 ElseIf vallst.Item(i).GetType.Name = "Int16" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 2
+                    dbtyp = DbType.Int32
+                    dbsize = 2
                 ElseIf vallst.Item(i).GetType.Name = "Int8" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 1
+                    dbtyp = DbType.Int32
+                    dbsize = 1
                 ElseIf vallst.Item(i).GetType.Name = "String" Then
-                    oledbtyp = DbType.String
-                    oledbsize = 50
+                    dbtyp = DbType.String
+                    dbsize = 50
                 ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
-                    oledbtyp = DbType.DateTime
-                    oledbsize = 8
+                    dbtyp = DbType.DateTime
+                    dbsize = 8
                 ElseIf vallst.Item(i).GetType.Name = "Double" Then
-                    oledbtyp = DbType.Decimal
-                    oledbsize = 9
+                    dbtyp = DbType.Decimal
+                    dbsize = 9
                 End If
-                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
+                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, dbtyp, dbsize, fldlst.Item(i).ToString())
             Next
             RMISAdapter.InsertCommand.Connection = RMISConn
             ExecuteDataTableInsert = RMISAdapter.Update(Dt)
@@ -189,8 +189,8 @@ Public Class Connection
         RMISAdapter = New SqliteDataAdapter
         Dim i As Integer
         Dim fld, anticatchno As String
-        Dim oledbtyp As DbType
-        Dim oledbsize As Integer
+        Dim dbtyp As DbType
+        Dim dbsize As Integer
         Dim ds As New DataSet
         Try
             OpenConnection()
@@ -198,25 +198,25 @@ Public Class Connection
             RMISAdapter.InsertCommand = New SqliteCommand(query)
             For i = 1 To fldlst.Count - 1
                 If vallst.Item(i).GetType.Name = "Int32" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 4
+                    dbtyp = DbType.Int32
+                    dbsize = 4
                 ElseIf vallst.Item(i).GetType.Name = "Int16" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 2
+                    dbtyp = DbType.Int32
+                    dbsize = 2
                 ElseIf vallst.Item(i).GetType.Name = "Int8" Then
-                    oledbtyp = DbType.Int32
-                    oledbsize = 1
+                    dbtyp = DbType.Int32
+                    dbsize = 1
                 ElseIf vallst.Item(i).GetType.Name = "Double" Then
-                    oledbtyp = DbType.Decimal
-                    oledbsize = 9
+                    dbtyp = DbType.Decimal
+                    dbsize = 9
                 ElseIf vallst.Item(i).GetType.Name = "String" Then
-                    oledbtyp = DbType.String
-                    oledbsize = 50
+                    dbtyp = DbType.String
+                    dbsize = 50
                 ElseIf vallst.Item(i).GetType.Name = "DateTime" Then
-                    oledbtyp = DbType.DateTime
-                    oledbsize = 8
+                    dbtyp = DbType.DateTime
+                    dbsize = 8
                 End If
-                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, oledbtyp, oledbsize, fldlst.Item(i).ToString())
+                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, dbtyp, dbsize, fldlst.Item(i).ToString())
             Next
             RMISAdapter.InsertCommand.Connection = RMISConn
             ExecuteDataTableUpdate = RMISAdapter.Update(Dt)
