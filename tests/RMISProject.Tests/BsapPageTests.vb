@@ -1,4 +1,4 @@
-' Pages of a BSAP session (jobs 13-16), picked in the session tree against the BSAP stand-in. The
+' Pages of a BSAP session, picked in the session tree against the BSAP stand-in. The
 ' stand-in's lists ("bsappages data" of stubs/BsapDevice/bristol.txt, bristol-us.txt) give field n
 ' of SubTag s the value s.n (14.003) and switch on/off points on at odd fields.
 Public Class BsapPageTests

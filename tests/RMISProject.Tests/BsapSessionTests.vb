@@ -1,4 +1,4 @@
-' Jobs 11 and 12: Search Node (DilConnection) finds a BSAP unit and opens its session window
+' Search Node (DilConnection) finds a BSAP unit and opens its session window
 ' (frmBSAPMain, or frmusBSAPMain for a US unit); the tree, the stream monitor, signal search and
 ' Disc. The example units: bristol.txt (two streams, AGA-3 and AGA-7, project MRK_2STR_V1) and
 ' bristol-us.txt (US AGA streams, project RBI_RAS_US_V2).

@@ -1,4 +1,4 @@
-' Jobs 25 and 26: the ROC alarms, events and archive pages against the stand-in, the saved history
+' The ROC alarms, events and archive pages against the stand-in, the saved history
 ' in frmViewHistory and its graph.
 Public Class HistoryTests
 

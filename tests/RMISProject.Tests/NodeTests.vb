@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Jobs 9 and 10: node configuration (with its communication settings) and the node directory.
+' Node configuration (with its communication settings) and the node directory.
 Public Class NodeTests
 
     ' Runs act on the named form once it is shown: the program opens these dialogs with ShowDialog,

@@ -1,4 +1,4 @@
-' Jobs 21-24: the ROC session pages, opened from frmmain's tree against the ROC stand-in. Each page
+' The ROC session pages, opened from frmmain's tree against the ROC stand-in. Each page
 ' shows the unit's values (read with 167), writes a change with 181 (and 180 for calibration), and
 ' the change reads back from the unit when the page is opened again.
 Public Class RocPageTests

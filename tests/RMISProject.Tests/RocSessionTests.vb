@@ -1,4 +1,4 @@
-' Job 20 and the ROC half of jobs 10 and 11: Search Node against the ROC stand-in opens frmmain,
+' Search Node against the ROC stand-in opens frmmain,
 ' whose R_ReqResp routes the replies; Disc closes the session.
 Public Class RocSessionTests
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Jobs 17-19 of a BSAP session against the BSAP stand-in: the US pages and the SMS configuration,
+' A BSAP session against the BSAP stand-in: the US pages and the SMS configuration,
 ' the archives (with their save to history) and the audit, the fetch list, the special list fetch
 ' and the system variables. The values are the "uspages data" of stubs/BsapDevice/bristol-us.txt
 ' and the example data of bristol.txt.

@@ -541,8 +541,8 @@ INSERT INTO tROCEventPointTypes (pointtype, abbrev, description) VALUES
 
 -- Opcode 6 (configuration) reply fields, read in parameter order by ROC.MagnifyOpCode6, which
 -- knows INT8, AC and NA: parameters 0-39, one byte each (DilConnection/frmViewNode read 4 = meter
--- runs, 6 = PIDs, 16 = soft points, 18 = 4 for FB503, 39 = MVS); opcode 120 (history pointers,
--- shared/protocols.md: 0-3, 6, 11 (240 for FB407/103/104), 12) parameters 0-12, one byte each
+-- runs, 6 = PIDs, 16 = soft points, 18 = 4 for FB503, 39 = MVS); opcode 120 (history pointers
+-- 0-3, 6, 11 (240 for FB407/103/104), 12) parameters 0-12, one byte each
 WITH RECURSIVE n(i) AS (SELECT 0 UNION ALL SELECT i + 1 FROM n WHERE i < 39)
 INSERT INTO tROCOpcodePara (roctypeid, opcode, parameter_no, length, datatype, name)
 SELECT r.ROCTypeId, 6, n.i, 1, 'INT8',
