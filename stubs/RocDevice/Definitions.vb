@@ -1,6 +1,6 @@
 ' Part of the ROC RTU stand-in (a device, not rebuilt): reads the parameter definitions (length and
 ' datatype) from the program's own SQLite database, so the stand-in and the program size values alike.
-' Tables and columns as 004_RMISProject/src/Database/RMIS.sql makes them: tROCParameters (pointtype,
+' Tables and columns as RMISProject/src/Database/RMIS.sql makes them: tROCParameters (pointtype,
 ' parameter, length, datatype, roctypeid), tROCOpcodePara (opcode, parameter_no, length, datatype,
 ' roctypeid) and tRocTypes (ROCTypeId, ROCDescription).
 

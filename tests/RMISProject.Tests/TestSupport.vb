@@ -27,10 +27,10 @@ Public Module TestSupport
         End Get
     End Property
 
-    ''' <summary>The checkout's root folder (the one holding 004_RMISProject).</summary>
+    ''' <summary>The checkout's root folder (the one holding RMISProject).</summary>
     Public Function RepoRoot() As String
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(dir, "004_RMISProject"))
+        Do Until Directory.Exists(Path.Combine(dir, "RMISProject"))
             dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
         Loop
         Return dir
@@ -77,7 +77,7 @@ Public Module TestSupport
         Dim psi As New ProcessStartInfo("sqlite3", "-bail """ & target & """") With {
             .UseShellExecute = False, .RedirectStandardInput = True}
         Using p As Process = Process.Start(psi)
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(RepoRoot, "004_RMISProject", "src", "Database", "RMIS.sql")))
+            p.StandardInput.Write(File.ReadAllText(Path.Combine(RepoRoot, "RMISProject", "src", "Database", "RMIS.sql")))
             p.StandardInput.Close()
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New InvalidOperationException("RMIS.sql did not load")
