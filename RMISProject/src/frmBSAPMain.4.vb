@@ -427,40 +427,34 @@ Next_Para_List:
             End If
             rec_str = Receive_String
 
-                ' A reply of 18 bytes or fewer counts as a failure. A longer one is used only if
-                ' byte 12 echoes the requested list number.
+                ' A reply counts as a failure when it has 18 bytes or fewer, when byte 12 does not
+                ' echo the requested list number, or when its next address has not moved past the
+                ' one just requested (a repeat of the same block).
                 If Len(Receive_String) > 18 AndAlso LstNo = Asc(Mid(Receive_String, 11 + 1, 1)) AndAlso (old_add_hi <> Asc(Mid(Receive_String, 11 + 2, 1)) Or old_add_lo <> Asc(Mid(Receive_String, 11 + 3, 1))) Then
-                    If LstNo = Asc(Mid(Receive_String, 11 + 1, 1)) Then
-                        Next_Add_Hi = Asc(Mid(Receive_String, 11 + 2, 1))
-                        Next_Add_Lo = Asc(Mid(Receive_String, 11 + 3, 1))
+                    Next_Add_Hi = Asc(Mid(Receive_String, 11 + 2, 1))
+                    Next_Add_Lo = Asc(Mid(Receive_String, 11 + 3, 1))
 
-                        ' A reply is used only when the next address moved past the one just
-                        ' requested. A repeat of the same block is skipped and the same address is
-                        ' polled again.
-                        If old_add_hi <> Next_Add_Hi Or old_add_lo <> Next_Add_Lo Then
-                            If refno = 1 Or refno = 3 Or refno = 5 Then
-                                ' The next address is rebuilt as byte 13 plus byte 14 times 256.
-                                ' Zero means the device has no further entries, and for end_no 300
-                                ' the bytes 45 and 1 give 301, which ends polling.
-                                If (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) = 0) Or (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) > end_no) Then
-                                    All_Data = True
-                                End If
-                            ElseIf refno = 2 Or refno = 4 Or refno = 6 Then
-                                If (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) = 0) Or (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) > end_no) Then
-                                    All_Data = True
-                                End If
-                            End If
-                            If Prg1.Value + 5 >= Prg1.Maximum Then Prg1.Value = 0
-                            Prg1.Value += 5
-
-                            MagnifyResponse(rec_str)
-                            j = 1
+                    If refno = 1 Or refno = 3 Or refno = 5 Then
+                        ' The next address is rebuilt as byte 13 plus byte 14 times 256.
+                        ' Zero means the device has no further entries, and for end_no 300
+                        ' the bytes 45 and 1 give 301, which ends polling.
+                        If (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) = 0) Or (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) > end_no) Then
+                            All_Data = True
+                        End If
+                    ElseIf refno = 2 Or refno = 4 Or refno = 6 Then
+                        If (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) = 0) Or (Asc(Mid(Receive_String, 11 + 2, 1)) + (Asc(Mid(Receive_String, 11 + 3, 1)) * 256) > end_no) Then
+                            All_Data = True
                         End If
                     End If
+                    If Prg1.Value + 5 >= Prg1.Maximum Then Prg1.Value = 0
+                    Prg1.Value += 5
+
+                    MagnifyResponse(rec_str)
+                    j = 1
                 Else
-                    ' j counts consecutive short or unusable replies from 0, so the fifth one in a row takes
-                    ' the link off-line. After a processed reply j restarts at 1, so only four
-                    ' more short replies are needed.
+                    ' j counts consecutive short or unusable replies from 0, so the fifth one in a
+                    ' row takes the link off-line. After a processed reply j restarts at 1, so only
+                    ' four more short replies are needed.
                     If j > 3 Then
                         MsgBox("Error Occured in Communication")
                         connected = False
