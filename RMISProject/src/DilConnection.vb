@@ -833,7 +833,7 @@ b:
                 trash = Chr(BSAPCommon.esc) & Chr(BSAPCommon.esc)
                 resp = Replace(resp, trash, Chr(BSAPCommon.esc))
 
-                If Len(resp) < 14 Or (Len(resp) < 15 And Not BSAPCommon.MICROFLOW) Then
+                If Len(resp) < If(BSAPCommon.MICROFLOW, 14, 15) Then
                     Return False
                 End If
 
