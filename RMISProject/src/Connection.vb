@@ -195,7 +195,7 @@ Public Class Connection
         Try
             OpenConnection()
             RMISAdapter = New SqliteDataAdapter(RMISCmd)
-            RMISAdapter.InsertCommand = New SqliteCommand(query)
+            RMISAdapter.UpdateCommand = New SqliteCommand(query)
             For i = 1 To fldlst.Count - 1
                 If vallst.Item(i).GetType.Name = "Int32" Then
                     dbtyp = DbType.Int32
@@ -216,9 +216,9 @@ Public Class Connection
                     dbtyp = DbType.DateTime
                     dbsize = 8
                 End If
-                RMISAdapter.InsertCommand.Parameters.Add(fldlst.Item(i).ToString, dbtyp, dbsize, fldlst.Item(i).ToString())
+                RMISAdapter.UpdateCommand.Parameters.Add(fldlst.Item(i).ToString, dbtyp, dbsize, fldlst.Item(i).ToString())
             Next
-            RMISAdapter.InsertCommand.Connection = RMISConn
+            RMISAdapter.UpdateCommand.Connection = RMISConn
             ExecuteDataTableUpdate = RMISAdapter.Update(Dt)
             Dt.AcceptChanges()
             CloseConnection()

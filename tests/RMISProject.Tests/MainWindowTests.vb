@@ -246,6 +246,12 @@ Public Class MainWindowTests
         Assert.Equal({"Volume", "Flow"}, lp.lsvTo.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
         Assert.Equal({"Pressure"}, lp.lsvFrom.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
         lp.Close()
+        ' A saved row changed in its table is written back through the update query given.
+        Dim saved As DataTable = DAL.MakeSelectQuery("tSpecialListParameter", "ParaNum = 3", "").Tables(0)
+        saved.Rows(0)("ListNum") = 7
+        Dim row As New tSpecialListParameter
+        Assert.Equal(1, New Connection().ExecuteDataTableUpdate(saved, row.FieldName, row.ToArray, "Update tSpecialListParameter set ParaNum = @ParaNum, ListNum = @ListNum where ParaNum = 3"))
+        Assert.Equal(7L, Scalar("SELECT ListNum FROM tSpecialListParameter WHERE ParaNum = 3"))
     End Sub
 
     <Fact>
