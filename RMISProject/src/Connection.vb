@@ -31,6 +31,7 @@ Public Class Connection
             If (Not (RMISTran Is Nothing)) Then
                 RMISTran.Rollback()
             End If
+            ExecuteCommand = -1
             CloseConnection()
         Finally
             CloseConnection()

@@ -206,6 +206,8 @@ Public Class MainWindowTests
         Assert.Equal({"Parameter is inserted", "Parameter is inserted", "This name is already exist", "Parameter is updated"}, TestSupport.Messages)
         Assert.Equal("Flow,Line Pressure", Scalar("SELECT group_concat(Para_Name) FROM tSpecialParameter"))
         para.Close()
+        ' A statement the database refuses (a number already taken) reports -1, not 0 rows.
+        Assert.Equal(-1, New Connection().ExecuteCommand("insert into tSpecialParameter (Para_Num, Para_Name, is_deleted) values (1, 'Volume', 0)"))
     End Sub
 
     <Fact>
