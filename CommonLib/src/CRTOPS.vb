@@ -101,8 +101,8 @@ Public Class CRTOPS
     End Sub
 
     ''' <summary>
-    ''' Serves two databases on one server with one set of credentials. Subreports go through the
-    ''' single-connection ApplyLogon and only get DB_MNAME.
+    ''' Serves two databases on one server with one set of credentials. Subreports choose between
+    ''' DB_MNAME and DB_TNAME per table, as the main report does.
     ''' </summary>
     Public Shared Function Logon(ByVal cr As ReportClass, ByVal DB_SERVER_NAME As String, ByVal DB_MNAME As String, ByVal DB_TNAME As String, ByVal DB_USER As String, ByVal DB_PASSWORD As String) As Boolean
         Dim crConnectionInfom As New ConnectionInfo
@@ -133,7 +133,7 @@ Public Class CRTOPS
                     ' convert the report object to a subreport object
                     so = CType(ro, SubreportObject)
                     ' apply the database logon information to the subreport
-                    If Not ApplyLogon(cr.OpenSubreport(so.SubreportName), crConnectionInfom) Then Return False
+                    If Not ApplyLogon(cr.OpenSubreport(so.SubreportName), crConnectionInfom, crConnectionInfot) Then Return False
                 End If
             Next
             Return True
@@ -142,7 +142,7 @@ Public Class CRTOPS
         End Try
     End Function
 
-    Public Shared Function ApplyLogon(ByVal cr As ReportClass, ByVal cim As ConnectionInfo, ByVal cit As ConnectionInfo) As Boolean
+    Public Shared Function ApplyLogon(ByVal cr As ReportDocument, ByVal cim As ConnectionInfo, ByVal cit As ConnectionInfo) As Boolean
         Dim tbl As Table
         ' One TableLogOnInfo is reused for every table, carrying only the ConnectionInfo chosen
         ' for that table.

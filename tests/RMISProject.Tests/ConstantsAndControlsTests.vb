@@ -56,4 +56,16 @@ Public Class ConstantsAndControlsTests
             Assert.True(CommonLib.CTRL.checkall(frm, er, True))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TwoDatabaseReportLogsSubreportTablesOnToTheirOwnDatabase()
+        Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportClass
+        cr.ReportDefinition.ReportObjects.Add(New CrystalDecisions.CrystalReports.Engine.SubreportObject With {
+            .Kind = CrystalDecisions.CrystalReports.Engine.ReportObjectKind.SubreportObject, .SubreportName = "Rates"})
+        Dim rates As New CrystalDecisions.CrystalReports.Engine.Table With {.Location = "TDB.dbo.Rates"}
+        cr.OpenSubreport("Rates").Database.Tables.Add(rates)
+        Assert.True(CommonLib.CRTOPS.Logon(cr, "server", "MDB", "TDB", "user", "secret"))
+        Assert.Equal("TDB", rates.LogOnInfo.ConnectionInfo.DatabaseName)
+        Assert.Equal("Rates", rates.Location)
+    End Sub
 End Class
