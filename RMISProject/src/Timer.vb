@@ -19,14 +19,14 @@ Public Class Timer
         ' first.
         If milli_seconds < &HFFFFFFFFL - start_time Then
             Do
-            Loop Until get_exact_milli_second >= start_time + milli_seconds
+            Loop Until get_exact_milli_second >= start_time + milli_seconds OrElse get_exact_milli_second < start_time
         Else
             Dim doEventsMilliSeconds_SubTract As Object = &HFFFFFFFFL - start_time
             ' With 5 ms left before the wrap and a 20 ms wait, 15 ms remain after it.
             milli_seconds = CDbl(milli_seconds - doEventsMilliSeconds_SubTract)
-            ' Spin until the counter wraps back near zero.
+            ' Spin until the counter wraps back below the start time.
             Do
-            Loop Until get_exact_milli_second <= 10
+            Loop Until get_exact_milli_second < start_time
             Do
             Loop Until get_exact_milli_second >= milli_seconds
 
