@@ -980,13 +980,13 @@ Public Class CTRL
     ''' </summary>
     Private Shared Function CheckDate(ByVal dtarr As String()) As String
         Try
-            If dtarr(0) = "" Then
+            If Trim(dtarr(0)) = "" Then
                 Return "Please Enter Valid Month"
             End If
-            If dtarr(1) = "" Then
+            If Trim(dtarr(1)) = "" Then
                 Return "Please Enter Valid Date"
             End If
-            If dtarr(2) = "" Then
+            If Trim(dtarr(2)) = "" Then
                 Return "Please Enter Valid Year"
             End If
             ' CDbl throws on a non-numeric part such as "a1". The Throw below passes that
@@ -999,18 +999,19 @@ Public Class CTRL
             End If
 
             ' These are string comparisons. They order years correctly only when the part has four
-            ' characters; a shorter year falls to the CDate range test below.
+            ' characters; a shorter year falls to the date test below.
             If dtarr(2) < "1753" Or dtarr(2) > "9998" Then
                 Return "Please Enter Valid Year"
             End If
 
 
-            ' IsDate and CDate parse with the current culture. The month/day/year string is read
-            ' as intended only where month-first order is in effect.
-            If IsDate(dtarr(0) & "/" & dtarr(1) & "/" & dtarr(2)) = True Then
+            ' The month/day/year string is parsed in the invariant (month-first) culture, whatever
+            ' the machine's culture.
+            Dim dtval As Date
+            If Date.TryParse(dtarr(0) & "/" & dtarr(1) & "/" & dtarr(2), Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, dtval) = True Then
                 ' Both end dates fail this test because of <= and >=, so only dates strictly
                 ' inside the range pass.
-                If CDate(dtarr(0) & "/" & dtarr(1) & "/" & dtarr(2)) <= CDate("1/1/1753") Or CDate(dtarr(0) & "/" & dtarr(1) & "/" & dtarr(2)) >= CDate("12/31/9998") Then
+                If dtval <= #1/1/1753# Or dtval >= #12/31/9998# Then
                     Return "Date Value Should Be Between 1/1/1753 And 12/31/9998"
                 End If
             Else

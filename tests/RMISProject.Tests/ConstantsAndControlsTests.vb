@@ -54,6 +54,25 @@ Public Class ConstantsAndControlsTests
             Assert.Equal("Phone Field Is Invalid", er.GetError(phone))
             phone.Text = "1234567890"
             Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+            ' A date box: a valid date passes on a day-first machine too; a blank day is reported.
+            Dim day As New CommonLib.FlexMaskEditBox With {.Mask = "##/##/####", .MaxLength = 8, .ErrorMessage = "Date"}
+            frm.Controls.Remove(phone)
+            frm.Controls.Add(day)
+            frm.Show()
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                day.Text = "01022020"
+                Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+                day.Text = "01152020"
+                Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+                day.Text = "03  2020"
+                Assert.False(CommonLib.CTRL.checkall(frm, er, True))
+                Assert.Equal("Please Enter Valid Date", er.GetError(day))
+                Assert.Equal("03/  /2020", day.Text)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
