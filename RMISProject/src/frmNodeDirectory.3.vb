@@ -439,7 +439,9 @@ bristol_rtu_offline:
                         'Us
                         Dim gf As Integer = 6
                         Dim dTStream() As DataRow
-                        For x = 1 To no_of_stream
+                        ' Counted afresh like the branch above, over US AGA STR1 to STR4.
+                        BSAPCommon.no_of_stream = 0
+                        For x = 1 To 4
                             dTStream = DTSpecial.Select("desc = 'US AGA STR" & x & "' ")
                             If dTStream.Length > 0 Then
                                 gf = dTStream(0).Item("Address")

@@ -191,6 +191,20 @@ Public Class NodeTests
             Forms.frmBSAPMain.Close()
             Forms.RMISMain.Hide()
         End Using
+        ' A US MicroFlow unit's streams are counted afresh (US AGA STR1 and STR2 set, STR3 0), not
+        ' added to the count its node row holds.
+        Using dev As StandIn = StartBsap(AsMicroflow("bristol-us.txt"))
+            AddNode(3, "US MicroFlow", 1, 9, "COM1", 1)
+            Scalar("UPDATE tNode SET IsUs = 1 WHERE pk_node_id = 3; SELECT 0")
+            InDirectory(Sub(dir)
+                            SelectNode(dir, "US MicroFlow")
+                            dir.btnConnect.PerformClick()
+                        End Sub)
+            Assert.Equal(2, BSAPCommon.no_of_stream)
+            Assert.True(Forms.frmusBSAPMain.Visible)
+            Forms.frmusBSAPMain.Close()
+            Forms.RMISMain.Hide()
+        End Using
     End Sub
 
     <Fact>
