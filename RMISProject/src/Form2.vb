@@ -30,13 +30,16 @@ Public Class Form2
         Dim Myroc As Object = New ROC
         Dim MyHeaderErrors As Integer
         Dim retval As String
-        Dim HCount As Integer
+        Dim HCount As Integer, tries As Integer
         Dim i As Integer
         HCount = 0
         Dim first As Boolean
         first = True
 
         While (1)
+            ' Four requests at most, whatever comes back (nothing, an error reply, a short reply).
+            If tries > 3 Then Exit Sub
+            tries += 1
 
             strsendString = Myroc.ROCConfiguration()
             ResString = ""
@@ -109,13 +112,16 @@ Public Class Form2
         Dim MyHeaderErrors As Integer
         Dim retval As String
         Dim Obj As Object
-        Dim HCount As Integer
+        Dim HCount As Integer, tries As Integer
         Dim i As Integer
         HCount = 0
         Dim first As Boolean
         first = True
 
         While (1)
+            ' Four requests at most, whatever comes back (nothing, an error reply, a short reply).
+            If tries > 3 Then Exit Function
+            tries += 1
 
 
             strsendString = Myroc.ROCOpCode167(RMISConstant.Constants.PtAI, 8, 36, 0)
@@ -196,13 +202,16 @@ Public Class Form2
         Dim MyHeaderErrors As Integer
         Dim retval As String
         Dim Obj As Object
-        Dim HCount As Integer
+        Dim HCount As Integer, tries As Integer
         Dim i As Integer
         HCount = 0
         Dim first As Boolean
         first = True
 
         While (1)
+            ' Four requests at most, whatever comes back (nothing, an error reply, a short reply).
+            If tries > 3 Then Exit Function
+            tries += 1
 
 
             strsendString = Myroc.ROCModuleInformation(11, 12)
@@ -517,7 +526,7 @@ Public Class Form2
         Dim MyHeaderErrors As Integer
         Dim retval As String
         Dim Obj As Object
-        Dim HCount As Integer
+        Dim HCount As Integer, tries As Integer
         Dim i As Integer
         HCount = 0
         Dim first As Boolean
@@ -525,6 +534,9 @@ Public Class Form2
         Myroc = New ROC
 
         While (1)
+            ' Four requests at most, whatever comes back (nothing, an error reply, a short reply).
+            If tries > 3 Then Exit Function
+            tries += 1
 
 
             strsendString = Myroc.ROCModuleInformation(11, 12)

@@ -205,6 +205,24 @@ Public Class NodeTests
             Forms.frmusBSAPMain.Close()
             Forms.RMISMain.Hide()
         End Using
+        ' Form2's AI read gives up on a unit that never answers (a port that takes the frames and
+        ' sends nothing back). It runs on its own thread so that a read that never ends fails here.
+        Dim dead As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        dead.Start()
+        SetPort(1, "127.0.0.1:" & CType(dead.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim page As New Form2
+        Dim failure As Exception = Nothing
+        Dim read As New Threading.Thread(Sub()
+                                             Try
+                                                 GetType(Form2).GetMethod("Button1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(page, {page.Button1, EventArgs.Empty})
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             End Try
+                                         End Sub) With {.IsBackground = True}
+        read.Start()
+        Assert.True(read.Join(20000))
+        Assert.Null(failure)
+        dead.Stop()
     End Sub
 
     <Fact>
