@@ -447,6 +447,9 @@ bristol_rtu_offline:
                                 gf = dTStream(0).Item("Address")
                                 SignalSearch(dTStream(0).Item("DefSignal"), dTStream(0).Item("Address"))
                                 Aga_stream(x - 1) = DTSpecial.Rows(gf).Item("value")
+                                ' A US unit gives its AGA type as 1 (AGA-3) or 2 (AGA-7).
+                                If Aga_stream(x - 1) = "1" Then Aga_stream(x - 1) = 3
+                                If Aga_stream(x - 1) = "2" Then Aga_stream(x - 1) = 7
                                 If Aga_stream(x - 1) = "???" Or Aga_stream(x - 1) = "" Or Aga_stream(x - 1) = "0" Then
                                     Aga_stream(x - 1) = 0
                                     BSAPCommon.no_of_stream = x - 1

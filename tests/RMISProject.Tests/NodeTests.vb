@@ -192,7 +192,7 @@ Public Class NodeTests
             Forms.RMISMain.Hide()
         End Using
         ' A US MicroFlow unit's streams are counted afresh (US AGA STR1 and STR2 set, STR3 0), not
-        ' added to the count its node row holds.
+        ' added to the count its node row holds, and its AGA types 1 and 2 are AGA-3 and AGA-7.
         Using dev As StandIn = StartBsap(AsMicroflow("bristol-us.txt"))
             AddNode(3, "US MicroFlow", 1, 9, "COM1", 1)
             Scalar("UPDATE tNode SET IsUs = 1 WHERE pk_node_id = 3; SELECT 0")
@@ -201,6 +201,7 @@ Public Class NodeTests
                             dir.btnConnect.PerformClick()
                         End Sub)
             Assert.Equal(2, BSAPCommon.no_of_stream)
+            Assert.Equal({"3", "7"}, BSAPCommon.Aga_stream.Take(2))
             Assert.True(Forms.frmusBSAPMain.Visible)
             Forms.frmusBSAPMain.Close()
             Forms.RMISMain.Hide()
