@@ -7,7 +7,7 @@ Partial Public Class frmAIValue_107
         Try
             ' The timer is stopped while the blocking exchange runs so that ticks cannot overlap.
             ' It restarts only while neither calibrating nor frozen, so polling ends once either
-            ' begins.
+            ' begins; a failed exchange does not end it.
             Timer1.Stop()
             GetData()
 
@@ -15,6 +15,7 @@ Partial Public Class frmAIValue_107
             If (Not IsCalib And Not IsFreeze) Then Timer1.Start()
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)
+            If (Not IsCalib And Not IsFreeze) Then Timer1.Start()
         End Try
     End Sub
     'Purpose: To collect calibration and parameters configuration of AI Point of type 107[Level_Measurement]

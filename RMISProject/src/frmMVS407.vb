@@ -336,8 +336,8 @@ Partial Public Class frmMVS407
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            ' The timer is stopped while the request runs so ticks cannot overlap. It restarts
-            ' only while on the Calibration tab and not frozen, and stays stopped after an error.
+            ' The timer is stopped while the request runs so ticks cannot overlap. It restarts,
+            ' after an error too, only while on the Calibration tab and not frozen.
             Timer1.Stop()
             GetData()
             If (IsCalib = False And IsFreeze = False) Then
@@ -345,6 +345,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer1_Tick", Now)
+            If (IsCalib = False And IsFreeze = False) Then Timer1.Start()
         End Try
     End Sub
 

@@ -54,6 +54,13 @@ Public Class RocPageTests
         Assert.Equal(typed, box(Open(Of T)(group, text)).Text)
     End Sub
 
+    ''' <summary>The link to the unit drops for a few polls (each exchange fails) and comes back.</summary>
+    Private Shared Sub LinkDrops()
+        RMISMain.objComm.PortOpen = False
+        Pump(2500)
+        RMISMain.objComm.PortOpen = True
+    End Sub
+
     <Fact>
     Public Sub FB107PagesShowTheUnitsValuesAndWriteChangesToIt()
         Session("fb107.txt",
@@ -136,6 +143,10 @@ Public Class RocPageTests
                 ai.TabControlEX1.SelectedTab = ai.TabPage3
                 Assert.True(PumpUntil(Function() ai.L3.Text = "Normal Mode", 5000))
                 Assert.Equal("45.2344", ai.L8.Text)
+                ' Failed polls do not end the polling: the live value is read again once the link is back.
+                LinkDrops()
+                ai.L8.Text = ""
+                Assert.True(PumpUntil(Function() ai.L8.Text = "45.2344", 5000))
                 ai.btnFreeze.PerformClick()
                 Assert.Equal("Manual Mode", ai.L3.Text)
                 ' Calibrate reads the zero/mid/span values (180, 25-29); Set Zero writes the set value (31)
