@@ -268,6 +268,7 @@ Partial Public Class frmAIValue_107
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer2_Tick", Now)
+            Timer2.Start()
         End Try
     End Sub
 
@@ -612,6 +613,7 @@ Partial Public Class frmAIValue_107
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer5_Tick", Now)
+            Timer5.Start()
         End Try
     End Sub
 

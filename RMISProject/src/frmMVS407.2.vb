@@ -397,6 +397,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer3_Tick", Now)
+            Timer3.Start()
         End Try
 
     End Sub
@@ -458,6 +459,7 @@ Partial Public Class frmMVS407
 
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer4_Tick", Now)
+            Timer4.Start()
         End Try
 
     End Sub
@@ -551,6 +553,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer5_Tick", Now)
+            Timer5.Start()
         End Try
 
     End Sub
@@ -592,6 +595,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer6_Tick", Now)
+            Timer6.Start()
         End Try
 
     End Sub
@@ -632,6 +636,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer7_Tick", Now)
+            Timer7.Start()
         End Try
 
     End Sub

@@ -525,6 +525,7 @@ Partial Public Class frmMVS407
             End If
         Catch ex As Exception
             SystemErrorLog(ex, Me.Name, "Timer2_Tick", Now)
+            Timer2.Start()
         End Try
     End Sub
 

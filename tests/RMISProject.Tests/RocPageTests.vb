@@ -120,6 +120,22 @@ Public Class RocPageTests
             Sub()
                 ApplyReadsBack(Of frmMeter407)("MR", "Meter #1", Function(p) p.T9, "2.067", "3.068")
                 ApplyReadsBack(Of frmMVS407)("MVS", "MVS 1", Function(p) p.T36, "0", "12.5")
+                ' Failed polls end neither the calibration tab's polling nor a calibration: Cancel
+                ' still restores the sensor (28 = 1, 29 = 7) and gives the page back.
+                Dim mvs As frmMVS407 = Open(Of frmMVS407)("MVS", "MVS 1")
+                mvs.TabControlEX1.SelectedTab = mvs.TabPage4
+                Assert.True(PumpUntil(Function() mvs.L3.Text = "Normal Poll", 5000))
+                LinkDrops()
+                mvs.L8.Text = ""
+                Assert.True(PumpUntil(Function() mvs.L8.Text = "45.2", 5000))
+                mvs.btnFreeze.PerformClick()
+                mvs.btnDPCalib.PerformClick()
+                LinkDrops()
+                mvs.btnCancel.PerformClick()
+                Assert.True(PumpUntil(Function() mvs.Panel1.Enabled, 5000))
+                Assert.Equal("Calibration Cancelled by user and previous values restored", Messages.Last)
+                Forms.frmmain.R_ReqResp(New ROC().ROCOpCode180(40, 0, New ArrayList From {28, 29}))
+                Assert.Equal({"1", "7"}, {frmMVS407.calib_val(28), frmMVS407.calib_val(29)})
                 ' The set point is shown /20 and written *20.
                 ApplyReadsBack(Of frmPID407)("PID", "PID #1", Function(p) p.T3, "5", "6")
                 ' 2000 goes as 40000, above the signed 16-bit range.
@@ -159,7 +175,8 @@ Public Class RocPageTests
                 Assert.Equal("250", ai.T31.Text)
                 Forms.frmmain.R_ReqResp(New ROC().ROCOpCode180(3, 0, New ArrayList From {31, 34, 35}))
                 Assert.Equal({"1.5", "1", "1"}, {frmAIValue_107.calib_val(31), frmAIValue_107.calib_val(34), frmAIValue_107.calib_val(35)})
-                ' Cancel ends calibration (34 = 4) and puts the input back in normal mode.
+                ' Cancel, after failed polls too, ends calibration (34 = 4) and puts the input back in normal mode.
+                LinkDrops()
                 ai.btnCancel.PerformClick()
                 Assert.True(PumpUntil(Function() ai.TabControlEX1.Enabled, 5000))
                 Assert.Equal("Calibration Cancelled by user and previous values restored", Messages.Last)
