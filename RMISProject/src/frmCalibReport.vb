@@ -200,9 +200,8 @@ Public Class frmCalibReport
     Private Sub save_to_File(ByVal file_path As String)
 
 
-        ' Append mode creates the file or adds to its end, so every save writes a new header block
-        ' after any earlier content.
-        Dim fs As New FileStream(file_path, FileMode.Append, FileAccess.Write, FileShare.Read)
+        ' Create mode creates the file or empties an existing one, so a save replaces the file.
+        Dim fs As New FileStream(file_path, FileMode.Create, FileAccess.Write, FileShare.Read)
         Dim sw As New StreamWriter(fs)
         Dim line As String
         Dim i, j As Integer

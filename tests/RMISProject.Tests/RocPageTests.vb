@@ -106,6 +106,16 @@ Public Class RocPageTests
                 report.btnCollect.PerformClick()
                 Assert.Equal(52, report.ListViewGrid1.Items.Count)
                 Assert.Equal({"8", "Differential Pressure", "45.2"}, {1, 2, 3}.Select(Function(i) report.ListViewGrid1.Items(8).SubItems(i).Text))
+                ' Saved again to the same file, the report replaces it: the header and one row a parameter.
+                Dim file As String = IO.Path.GetTempFileName()
+                For Each pass As Integer In {1, 2}
+                    AnswerFileDialog(report.SaveFileDialog1, file)
+                    report.btnSave.PerformClick()
+                Next
+                Dim lines() As String = IO.File.ReadAllLines(file)
+                Assert.Equal(53, lines.Length)
+                Assert.Equal("8" & vbTab & "Differential Pressure" & vbTab & "45.2" & vbTab, lines(9))
+                IO.File.Delete(file)
 
                 ' The AI page refuses letters, a second point and a second minus.
                 Dim ai As frmAIValue_107 = Open(Of frmAIValue_107)("AI", "AI 0-1")
