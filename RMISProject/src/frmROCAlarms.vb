@@ -491,7 +491,7 @@ Public Class frmROCAlarms
             no = no + no_of_log
             no_of_parameters = no_of_log
             Application.DoEvents()
-            For j = 0 To 10
+            For j = 0 To Math.Min(no_of_log, 10) - 1
                 LsvItem = New CommonControls.ListViewItem
 
                 row = ROCCommon.DtAlarms.NewRow()
