@@ -282,6 +282,7 @@ Public Class frmROCAlarms
                         All_Recd = False
                     End If
                 Else
+                    UpdateLisView()
                     Exit Try
                 End If
             Next
