@@ -176,6 +176,7 @@ Public Class frmROCAlarms
             Prg1.Value = Prg1.Value + 5
             Application.DoEvents()
             Dim count As Integer = 0
+            MakeDtAlarmsLogs()
             If common.Product = "FB407" Or common.Product = "FB103" Or common.Product = "FB104" Then
                 If total_events = 240 Then
                     ' Walks a 240-entry circular log backwards from the archive pointer in blocks
@@ -232,7 +233,6 @@ Public Class frmROCAlarms
                     End While
                 End If
             End If
-            MakeDtAlarmsLogs()
             ' Runs one block for every ten events not yet counted. With use_pointer the request
             ' index is taken before stepping down; otherwise it steps down first, so 35 events
             ' give requests at 25, 15, 5 and then 0, because a negative index is clamped below.
