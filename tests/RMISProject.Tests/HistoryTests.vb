@@ -117,6 +117,26 @@ Public Class HistoryTests
             Assert.Equal(14, Cells(CType(OpenPage("Events"), frmROCEvents).lsvEvents).Distinct.Count)
             RocSessionTests.Disconnect()
         End Using
+
+        ' A FloBoss 103's 240-record alarm log is read from its pointer (10): the block below it,
+        ' then the rest from the top down, so all 20 records are listed. Stop lists what was read.
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(TestSupport.StubFile("RocDevice", "fb103.txt")).Concat({"op|120|0|10", "op|120|11|240"}).Concat(
+            Enumerable.Range(1, 20).Select(Function(i) "alarm|2024-06-" & i.ToString("00") & " 10:00:00|1|2|AI1 DP|" & i)))
+        Using TestSupport.StartRoc(file)
+            RocSessionTests.SearchNode()
+            Dim page As frmROCAlarms = CType(OpenPage("Alarms"), frmROCAlarms)
+            Assert.Equal(20, Cells(page.lsvAlarms).Distinct.Count)
+            TestSupport.Messages.Clear()
+            Dim stopper As New System.Windows.Forms.Timer With {.Interval = 10}
+            AddHandler stopper.Tick, Sub()
+                                         If page.btnStop.Enabled Then stopper.Stop() : page.btnStop.PerformClick()
+                                     End Sub
+            stopper.Start()
+            page.btnCollect.PerformClick()
+            Assert.True(TestSupport.PumpUntil(Function() TestSupport.Messages.Contains("Stopped"), 60000), String.Join("|", TestSupport.Messages))
+            Assert.Equal(10, Cells(page.lsvAlarms).Distinct.Count)
+            RocSessionTests.Disconnect()
+        End Using
     End Sub
 
     <Fact>
