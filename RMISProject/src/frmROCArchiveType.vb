@@ -169,7 +169,7 @@ Public Class frmROCArchiveType
                             ' The definition lookup matches the pointtype column against the first
                             ' field, not the middle one.
                             findRows = dsPoint.Tables(0).Select("pointtype=" & findpoint & " and parameter =" & poffset & "")
-                            point = "Point #" & srno & "," & ROCCommon.DtHistory.Rows(i + 1).Item("last_val") & "," & archive_type(srno)
+                            point = "Point #" & srno & "," & ROCCommon.DtHistory.Rows(i + 1).Item("last_val") & "," & archive_type(ct2)
                             If archive_type(ct2) = "" Then
 
                             Else
@@ -216,7 +216,7 @@ Public Class frmROCArchiveType
                             pointtype = CInt(Mid(pStr, 1, Ppos2 - 1))
                             poffset = CInt(Mid(pStr, Ppos2 + 1))
                             findRows = dsPoint.Tables(0).Select("pointtype=" & findpoint & " and parameter =" & poffset & "")
-                            point = "Point #" & srno & "," & ROCCommon.DtExtHistory.Rows(i + 1).Item("last_val") & "," & archive_type(srno)
+                            point = "Point #" & srno & "," & ROCCommon.DtExtHistory.Rows(i + 1).Item("last_val") & "," & archive_type(ct2)
                             If archive_type(ct2) = "" Then
 
                             Else
@@ -269,7 +269,7 @@ Public Class frmROCArchiveType
                         pointtype = CInt(Mid(pStr, 1, Ppos2 - 1))
                         poffset = CInt(Mid(pStr, Ppos2 + 1))
                         findRows = dsPoint.Tables(0).Select("pointtype=" & findpoint & " and parameter =" & poffset & "")
-                        point = "Point #" & srno & "," & ds.Tables(0).Rows(i + 1).Item("last_val") & "," & archive_type(srno)
+                        point = "Point #" & srno & "," & ds.Tables(0).Rows(i + 1).Item("last_val") & "," & archive_type(ct2)
                         If archive_type(ct2) = "" Then
 
                         Else
@@ -350,7 +350,7 @@ Public Class frmROCArchiveType
                         pointtype = CInt(Mid(pStr, 1, Ppos2 - 1))
                         poffset = CInt(Mid(pStr, Ppos2 + 1))
                         findRows = dsPoint.Tables(0).Select("pointtype=" & findpoint & " and parameter =" & poffset & "")
-                        point = "Point #" & srno & "," & ds.Tables(0).Rows(i + 1).Item("last_val") & "," & archive_type(srno)
+                        point = "Point #" & srno & "," & ds.Tables(0).Rows(i + 1).Item("last_val") & "," & archive_type(ct2)
                         If archive_type(ct2) = "" Then
 
                         Else
