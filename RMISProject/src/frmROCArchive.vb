@@ -185,7 +185,7 @@ Public Class frmROCArchive
             If frmROCArchiveType.minutely = True Then
 
                 For i = 0 To frmROCArchiveType.chkLst.Items.Count - 1
-                    If stop_collect = False Or connected = True Then
+                    If stop_collect = False And connected = True Then
                         If frmROCArchiveType.chkLst.GetItemChecked(i) = True Then
                             HistoryNumber = i
 
@@ -503,7 +503,7 @@ GETTime:
 
 
                 For i = 0 To frmROCArchiveType.chkLst.Items.Count - 1
-                    If stop_collect = False Or connected = True Then
+                    If stop_collect = False And connected = True Then
                         If frmROCArchiveType.chkLst.GetItemChecked(i) = True Then
                             HistoryNumber = i
 
