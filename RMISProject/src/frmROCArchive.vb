@@ -306,6 +306,7 @@ GETTime:
                 Prg1.Value = Prg1.Value + 5
                 System.Windows.Forms.Application.DoEvents()
 
+                totHistoryPoint = 0
                 For i = 0 To frmROCArchiveType.chkLst.Items.Count - 1
                     If stop_collect = False And connected = True Then
                         If frmROCArchiveType.chkLst.GetItemChecked(i) = True Then
