@@ -351,7 +351,7 @@ GETTime:
                 ' NoOfDailyArchiveLog records, starting right after the first block. Example: 20
                 ' logged records gives 15 more from DailyHistoryPointNumber + 20. CheckDTConfig
                 ' lets the jump back to GETTime happen only once.
-                If NoOfDailyArchiveLog < 35 And CheckDTConfig = False Then
+                If NoOfLog < 35 And CheckDTConfig = False Then
                     NoOfLog = 35 - NoOfDailyArchiveLog
                     HistoryPointNumber = DailyHistoryPointNumber + NoOfDailyArchiveLog
                     CheckDTConfig = True
