@@ -205,6 +205,75 @@ Public Class HistoryTests
         Forms.frmBarGraph.Close()
         view.Close()
         Forms.RMISMain.Hide()
+
+        ' An extended history point is listed with its own archive type. With the daily pointer at
+        ' 3 the daily archive is read in two passes, each row with one value per point. Stop,
+        ' pressed as a minutely or min/max collection begins, stops it.
+        TestSupport.Reset()
+        DefineLoggedPoints()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "rocmain-daily-pointer.txt")
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(TestSupport.StubFile("RocDevice", "fb107.txt")).Concat(
+            {"op|120|6|3", "param|15|0|7|1", "param|86|0|2|Ext Flow", "param|86|0|3|5,0,17", "param|86|0|4|129", "param|86|0|5|12"}))
+        Using TestSupport.StartRoc(file)
+            RocSessionTests.SearchNode()
+            Dim labels As New List(Of String), cells As New List(Of Integer), ends As New List(Of String)
+            WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
+                Sub(f)
+                    labels.AddRange(f.chkLst1.Items.Cast(Of Object).Select(Function(o) o.ToString))
+                    f.RDaily.Checked = True
+                    f.btnSelect.PerformClick()
+                    TestSupport.Messages.Clear()
+                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
+                        Sub(a)
+                            cells.AddRange(a.lsvArchive.Items.Cast(Of ListViewItem).Select(Function(item) item.SubItems.Count))
+                            a.Close()
+                        End Sub)
+                    f.btnOk.PerformClick()
+                    For Each kind As RadioButton In {f.RMinute, f.RMinMax}
+                        kind.Checked = True
+                        TestSupport.Messages.Clear()
+                        WhenShown(Of frmROCArchive)(Function(a) a.btnStop.Enabled AndAlso a.lblTime.Text <> "", Sub(a) a.btnStop.PerformClick())
+                        WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Count > 0,
+                            Sub(a)
+                                ends.AddRange(TestSupport.Messages)
+                                a.Close()
+                            End Sub)
+                        f.btnOk.PerformClick()
+                    Next
+                    f.Close()
+                End Sub)
+            Forms.frmmain.trvNode.SelectedNode = RocSessionTests.TreeNode("History", "Archive")
+            Assert.Equal({"Point #1,5,0,17,ACCUM/Hour"}, labels)
+            Assert.Equal(35, cells.Count)
+            Assert.Equal({6}, cells.Distinct)
+            Assert.Equal({"Stopped", "Stopped"}, ends)
+            RocSessionTests.Disconnect()
+        End Using
+
+        ' With no daily records counted, 35 are read once.
+        TestSupport.Reset()
+        DefineLoggedPoints()
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(TestSupport.StubFile("RocDevice", "fb107.txt")).Concat({"op|120|6|0"}))
+        Using TestSupport.StartRoc(file)
+            RocSessionTests.SearchNode()
+            Dim rows As Integer
+            WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
+                Sub(f)
+                    f.RDaily.Checked = True
+                    f.btnSelect.PerformClick()
+                    TestSupport.Messages.Clear()
+                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
+                        Sub(a)
+                            rows = a.lsvArchive.Items.Count
+                            a.Close()
+                        End Sub)
+                    f.btnOk.PerformClick()
+                    f.Close()
+                End Sub)
+            Forms.frmmain.trvNode.SelectedNode = RocSessionTests.TreeNode("History", "Archive")
+            Assert.Equal(35, rows)
+            RocSessionTests.Disconnect()
+        End Using
     End Sub
 
     <Fact>
