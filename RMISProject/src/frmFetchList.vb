@@ -538,6 +538,10 @@ Public Class frmFetchList
 
             End While
 
+        Catch ex As Exception
+            Throw
+        Finally
+            ' The controls come back also when a reply throws.
             btnCollect.Enabled = True
             btnStop.Enabled = False
             btnClose.Enabled = True
@@ -546,8 +550,6 @@ Public Class frmFetchList
             pbUpdate.Visible = False
 
             pbUpdate.Value = 0
-        Catch ex As Exception
-            Throw
         End Try
     End Sub
 

@@ -529,6 +529,14 @@ Nextrecord:
             End While
             GoTo [finally]
         Catch ex As Exception
+            ' A reply that throws gives the controls back too.
+            btnCollect.Enabled = True
+            btnStop.Enabled = False
+            btnClose.Enabled = True
+            txtList.Enabled = True
+            btnExcel.Enabled = True
+            pbUpdate.Visible = False
+            pbUpdate.Value = 0
             Throw
         End Try
         Exit Sub

@@ -226,6 +226,25 @@ Public Class UsPagesTests
             fetch.txtValue.Text = "METER-02"
             fetch.btnOk.PerformClick()
             Assert.Equal("METER-02", Rtu("@GV.S1_METER_ID"))
+            ' A write the unit leaves unanswered (it answers slave 1 only) stays queued and goes first
+            ' on the next Collect, where its read-back throws: the buttons come back.
+            fetch.lsvGrid.Row = 9
+            DoubleClick(fetch.lsvGrid.Controls(0))
+            fetch.txtValue.Text = "METER-03"
+            BSAPCommon.slaveaddress = "2"
+            fetch.btnOk.PerformClick()
+            fetch.btnCollect.PerformClick()
+            BSAPCommon.slaveaddress = "1"
+            Assert.True(fetch.btnCollect.Enabled)
+            Assert.True(fetch.btnClose.Enabled)
+            ' frmFetchList throws reading this unit's reply to list 1: its buttons come back too.
+            Dim other As New frmFetchList With {.MdiParent = Forms.RMISMain}
+            other.Show()
+            other.txtlist.Text = "1"
+            other.btnCollect.PerformClick()
+            Assert.True(other.btnCollect.Enabled)
+            Assert.True(other.btnClose.Enabled)
+            other.Close()
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
