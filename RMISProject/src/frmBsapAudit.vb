@@ -220,7 +220,8 @@ utilisation:
             temp_audit_recno = audit_recno
             ' From here the walk goes backward, NME records per request. The first step goes back
             ' NME - 1 and later steps go back NME. When fewer than NME records remain, NME shrinks
-            ' to fit and the last request starts at record 1.
+            ' to fit and the last request starts at record 1. A retry after a short reply (int_c1
+            ' above 0) asks for the same records again.
             If audit_recno > NME Then
                 audit_recno = audit_recno - NME
             End If
@@ -228,7 +229,8 @@ utilisation:
             ' to_be_stop is set by btnStop during the DoEvents calls. It is only checked here, so
             ' the current page still finishes.
             Do While (Not loops And Not to_be_stop)
-                If audit_recno > NME Then
+                If int_c1 > 0 Then
+                ElseIf audit_recno > NME Then
                     If new_day Then
                         audit_recno = audit_recno - NME + 1
                         new_day = False

@@ -223,14 +223,16 @@ Public Class frmUSBsapAudit
 
             ' From here TR_ANS walks back toward 1 in steps of NME, and NME shrinks for the last
             ' request. E.g. TR_ANS = 10 on entering the loop gives requests at 7, then 3, then 1
-            ' with NME = 2.
+            ' with NME = 2. A retry after a short reply (bnn above 0) asks for the same records
+            ' again.
             If TR_ANS > NME Then
                 TR_ANS = TR_ANS - NME
 
             End If
             Do While (Not resp_f) And (Not to_be_stop)
 
-                If TR_ANS > NME Then
+                If bnn > 0 Then
+                ElseIf TR_ANS > NME Then
                     If firstcollect Then
                         TR_ANS = TR_ANS - NME + 1
                         firstcollect = False

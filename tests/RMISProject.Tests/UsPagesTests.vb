@@ -174,6 +174,24 @@ Public Class UsPagesTests
             audit.btnCollect.PerformClick()
             Assert.Contains(audit.lsvAudit.Items.Cast(Of ListViewItem), Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(t) t.Text.Contains("@GV.M1_DP")))
             Assert.Equal({"2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+            ' Again, with the request for the page left unanswered once (the unit answers slave 1
+            ' only): the retry still lists its records. The bar shows 15 once the header is read and
+            ' 20 while the page is asked for.
+            Dim bar As ProgressBar = CType(Field(audit, "Prg1"), ProgressBar)
+            Dim quiet As New System.Windows.Forms.Timer With {.Interval = 1}
+            AddHandler quiet.Tick, Sub()
+                                       If bar.Value = 15 Then
+                                           BSAPCommon.slaveaddress = "2"
+                                       ElseIf bar.Value = 20 AndAlso BSAPCommon.slaveaddress = "2" Then
+                                           quiet.Stop()
+                                           BSAPCommon.slaveaddress = "1"
+                                       End If
+                                   End Sub
+            quiet.Start()
+            audit.btnCollect.PerformClick()
+            BSAPCommon.slaveaddress = "1"
+            Assert.False(quiet.Enabled)
+            Assert.Equal({"2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             Assert.Equal({"1", "2"}, OldestFirst(audit))
             CloseSession(s)
         End Using
@@ -197,6 +215,26 @@ Public Class UsPagesTests
             Assert.Equal(7, lines.Length)
             Assert.Contains(lines, Function(l) l.Contains("@GV.S2_KFACTOR") AndAlso l.Contains(ChrW(9)))
             Assert.Equal({"1", "2", "3", "4", "5", "6"}, OldestFirst(audit))
+            ' Newest first again, with the request for the second page left unanswered once (the
+            ' unit answers slave 1 only): the retry still lists the records of that page. The bar
+            ' moves 5 before each request and 5 after its reply, from 5: with these records it
+            ' shows 30 while the first page is read and 40 while the second is.
+            Dim bar As ProgressBar = CType(Field(audit, "Prg1"), ProgressBar)
+            Dim quiet As New System.Windows.Forms.Timer With {.Interval = 1}
+            AddHandler quiet.Tick, Sub()
+                                       If bar.Value = 30 Then
+                                           BSAPCommon.slaveaddress = "2"
+                                       ElseIf bar.Value = 40 AndAlso BSAPCommon.slaveaddress = "2" Then
+                                           quiet.Stop()
+                                           BSAPCommon.slaveaddress = "1"
+                                       End If
+                                   End Sub
+            audit.chkNew.Checked = True
+            quiet.Start()
+            audit.btnCollect.PerformClick()
+            BSAPCommon.slaveaddress = "1"
+            Assert.False(quiet.Enabled)
+            Assert.Equal({"6", "5", "4", "3", "2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             CloseSession(s)
         End Using
         Forms.RMISMain.Hide()
