@@ -581,8 +581,8 @@ Public Class frmFetchList
         Dim strn As String
         Dim i, j As Integer
 
-        ' Append mode adds rows after any existing content instead of replacing the file.
-        fs = New System.IO.FileStream(file_path, IO.FileMode.Append, IO.FileAccess.Write, IO.FileShare.Read)
+        ' Create mode replaces the contents of an existing file.
+        fs = New System.IO.FileStream(file_path, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.Read)
 
         sw = New System.IO.StreamWriter(fs)
 

@@ -572,8 +572,8 @@ Nextrecord:
     End Sub
 
     Private Sub save_to_File(ByVal file_path As String)
-        ' FileMode.Append adds rows to an existing file instead of replacing it.
-        Dim fs As New FileStream(file_path, FileMode.Append, FileAccess.Write, FileShare.Read)
+        ' FileMode.Create replaces the contents of an existing file.
+        Dim fs As New FileStream(file_path, FileMode.Create, FileAccess.Write, FileShare.Read)
         Dim r, c As Integer
         Dim sw As New StreamWriter(fs)
         Dim str As String

@@ -264,6 +264,13 @@ Public Class UsPagesTests
             fetch.txtValue.Text = "METER-02"
             fetch.btnOk.PerformClick()
             Assert.Equal("METER-02", Rtu("@GV.S1_METER_ID"))
+            ' The export, saved twice to the same file, holds one line a grid row.
+            Dim file As String = Path.GetTempFileName()
+            For n As Integer = 1 To 2
+                TestSupport.AnswerFileDialog(fetch.SaveFileDialog1, file)
+                fetch.btnExcel.PerformClick()
+            Next
+            Assert.Equal(fetch.lsvGrid.Rows, IO.File.ReadAllLines(file).Length)
             ' A write the unit leaves unanswered (it answers slave 1 only) stays queued and goes first
             ' on the next Collect, where its read-back throws: the buttons come back.
             fetch.lsvGrid.Row = 9
@@ -282,6 +289,11 @@ Public Class UsPagesTests
             other.btnCollect.PerformClick()
             Assert.True(other.btnCollect.Enabled)
             Assert.True(other.btnClose.Enabled)
+            For n As Integer = 1 To 2
+                TestSupport.AnswerFileDialog(other.SaveFileDialog1, file)
+                other.btnExcel.PerformClick()
+            Next
+            Assert.Equal(other.lsvGrid.Rows, IO.File.ReadAllLines(file).Length)
             other.Close()
             CloseSession(s)
         End Using
