@@ -124,11 +124,12 @@ Partial Public Class frmBSAPMain
                 ParaDt55.Columns.Add("MSD")
                 ParaDt55 = ds.Tables(0)
                 ParaDr = ParaDt55.Select
-                ' The parameter query must return at least one row, because Rows(0) is read here
-                ' before any row count is checked. Rows are ordered by address, so the first and
-                ' last rows give the lowest and highest address.
-                start_no = ParaDt55.Rows(0)("address")
-                end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                ' Rows are ordered by address, so the first and last rows give the lowest and
+                ' highest address. A query with no rows reads no list.
+                If ParaDt55.Rows.Count > 0 Then
+                    start_no = ParaDt55.Rows(0)("address")
+                    end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                End If
                 ' Aga_stream is zero-based, so stream N uses Aga_stream(N - 1).
                 LstDs = DAL.MakeSelectQuery(RMISConstant.Constants.TBLSTREAM, "fk_bristolTypeId = " & BristolType & " and stream_no = " & stream & " and aga = " & Aga_stream(stream - 1) & "", "")
                 If LstDs.Tables(0).Rows.Count > 0 And ParaDt55.Rows.Count > 0 Then
@@ -156,8 +157,10 @@ Partial Public Class frmBSAPMain
                 ParaDt55.Columns.Add("MSD")
                 ParaDt55 = ds.Tables(0)
                 ParaDr = ParaDt55.Select
-                start_no = ParaDt55.Rows(0)("address")
-                end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                If ParaDt55.Rows.Count > 0 Then
+                    start_no = ParaDt55.Rows(0)("address")
+                    end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                End If
                 stream = 1
                 LstDs = DAL.MakeSelectQuery(RMISConstant.Constants.TBLSTREAM, "fk_bristolTypeId = " & BristolType & " and stream_no = " & stream & " and aga = " & Aga_stream(stream - 1) & "", "")
                 If LstDs.Tables(0).Rows.Count > 0 And ParaDt55.Rows.Count > 0 Then
@@ -186,8 +189,10 @@ Partial Public Class frmBSAPMain
                 ParaDt55.Columns.Add("MSD")
                 ParaDt55 = ds.Tables(0)
                 ParaDr = ParaDt55.Select
-                start_no = ParaDt55.Rows(0)("address")
-                end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                If ParaDt55.Rows.Count > 0 Then
+                    start_no = ParaDt55.Rows(0)("address")
+                    end_no = ParaDt55.Rows(ParaDt55.Rows.Count - 1)("address")
+                End If
                 stream = 1
                 LstDs = DAL.MakeSelectQuery(RMISConstant.Constants.TBLSTREAM, "fk_bristolTypeId = " & BristolType & " and stream_no = " & stream & " and aga = " & Aga_stream(stream - 1) & "", "")
                 If LstDs.Tables(0).Rows.Count > 0 And ParaDt55.Rows.Count > 0 Then

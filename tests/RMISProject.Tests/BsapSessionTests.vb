@@ -112,6 +112,11 @@ Public Class BsapSessionTests
             session.trvNode.SelectedNode = session.trvNode.Nodes(0).Nodes(0)
             Assert.Equal("14.017", session.T17.Text)
             CloseSession(session)
+            ' A MicroFlow unit of code version 3 (product 9) has no on/off parameters in SubTag 22:
+            ' its meter setup still opens.
+            session = CType(OpenSession(True, False, 9, 1, "3"), frmBSAPMain)
+            Assert.IsType(Of frmBSAPMeter)(Pick(session, "Stream-1(AGA-3)>Meter>Setup"))
+            CloseSession(session)
         End Using
         Forms.RMISMain.Hide()
     End Sub
