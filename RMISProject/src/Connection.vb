@@ -182,6 +182,7 @@ Public Class Connection
             If (Not (RMISTran Is Nothing)) Then
                 RMISTran.Rollback()
             End If
+            ExecuteDataTableInsert = -1
         Finally
             CloseConnection()
         End Try
@@ -227,6 +228,7 @@ Public Class Connection
             If (Not (RMISTran Is Nothing)) Then
                 RMISTran.Rollback()
             End If
+            ExecuteDataTableUpdate = -1
 
         Finally
             CloseConnection()
@@ -257,6 +259,7 @@ Public Class Connection
             If (Not (RMISTran Is Nothing)) Then
                 RMISTran.Rollback()
             End If
+            ExecuteDeleteQuery = -1
             CloseConnection()
         Finally
             CloseConnection()
