@@ -160,6 +160,24 @@ Public Class UsPagesTests
         Return CType(Field(audit, "lsvAudit"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text)
     End Function
 
+    ''' <summary>Collects an audit with one request left unanswered (the unit answers slave 1 only): the one sent while the bar moves from quietAt to answerAt; the timer that does it must have run.</summary>
+    Private Shared Sub CollectWithOnePageUnanswered(ByVal audit As Form, ByVal quietAt As Integer, ByVal answerAt As Integer)
+        Dim bar As ProgressBar = CType(Field(audit, "Prg1"), ProgressBar)
+        Dim quiet As New System.Windows.Forms.Timer With {.Interval = 1}
+        AddHandler quiet.Tick, Sub()
+                                   If bar.Value = quietAt Then
+                                       BSAPCommon.slaveaddress = "2"
+                                   ElseIf bar.Value = answerAt AndAlso BSAPCommon.slaveaddress = "2" Then
+                                       quiet.Stop()
+                                       BSAPCommon.slaveaddress = "1"
+                                   End If
+                               End Sub
+        quiet.Start()
+        Click(audit, "btnCollect")
+        BSAPCommon.slaveaddress = "1"
+        Assert.False(quiet.Enabled)
+    End Sub
+
     <Fact>
     Public Sub UsArchiveAndAuditAreRead()
         TestSupport.Reset()
@@ -177,20 +195,7 @@ Public Class UsPagesTests
             ' Again, with the request for the page left unanswered once (the unit answers slave 1
             ' only): the retry still lists its records. The bar shows 15 once the header is read and
             ' 20 while the page is asked for.
-            Dim bar As ProgressBar = CType(Field(audit, "Prg1"), ProgressBar)
-            Dim quiet As New System.Windows.Forms.Timer With {.Interval = 1}
-            AddHandler quiet.Tick, Sub()
-                                       If bar.Value = 15 Then
-                                           BSAPCommon.slaveaddress = "2"
-                                       ElseIf bar.Value = 20 AndAlso BSAPCommon.slaveaddress = "2" Then
-                                           quiet.Stop()
-                                           BSAPCommon.slaveaddress = "1"
-                                       End If
-                                   End Sub
-            quiet.Start()
-            audit.btnCollect.PerformClick()
-            BSAPCommon.slaveaddress = "1"
-            Assert.False(quiet.Enabled)
+            CollectWithOnePageUnanswered(audit, 15, 20)
             Assert.Equal({"2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             Assert.Equal({"1", "2"}, OldestFirst(audit))
             CloseSession(s)
@@ -219,21 +224,8 @@ Public Class UsPagesTests
             ' unit answers slave 1 only): the retry still lists the records of that page. The bar
             ' moves 5 before each request and 5 after its reply, from 5: with these records it
             ' shows 30 while the first page is read and 40 while the second is.
-            Dim bar As ProgressBar = CType(Field(audit, "Prg1"), ProgressBar)
-            Dim quiet As New System.Windows.Forms.Timer With {.Interval = 1}
-            AddHandler quiet.Tick, Sub()
-                                       If bar.Value = 30 Then
-                                           BSAPCommon.slaveaddress = "2"
-                                       ElseIf bar.Value = 40 AndAlso BSAPCommon.slaveaddress = "2" Then
-                                           quiet.Stop()
-                                           BSAPCommon.slaveaddress = "1"
-                                       End If
-                                   End Sub
             audit.chkNew.Checked = True
-            quiet.Start()
-            audit.btnCollect.PerformClick()
-            BSAPCommon.slaveaddress = "1"
-            Assert.False(quiet.Enabled)
+            CollectWithOnePageUnanswered(audit, 30, 40)
             Assert.Equal({"6", "5", "4", "3", "2", "1"}, audit.lsvAudit.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
             CloseSession(s)
         End Using
