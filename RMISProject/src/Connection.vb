@@ -283,6 +283,7 @@ Public Class Connection
     Private Sub OpenConnection()
         If (RMISConn.State = ConnectionState.Closed) Then
             RMISConn.Open()
+            RMISCmd.Connection = RMISConn
         End If
     End Sub
     Private Sub CloseConnection()

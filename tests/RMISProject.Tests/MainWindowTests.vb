@@ -206,8 +206,14 @@ Public Class MainWindowTests
         Assert.Equal({"Parameter is inserted", "Parameter is inserted", "This name is already exist", "Parameter is updated"}, TestSupport.Messages)
         Assert.Equal("Flow,Line Pressure", Scalar("SELECT group_concat(Para_Name) FROM tSpecialParameter"))
         para.Close()
-        ' A statement the database refuses (a number already taken) reports -1, not 0 rows.
-        Assert.Equal(-1, New Connection().ExecuteCommand("insert into tSpecialParameter (Para_Num, Para_Name, is_deleted) values (1, 'Volume', 0)"))
+        ' A statement the database refuses (a number already taken) reports -1, not 0 rows;
+        ' the same Connection still reads afterwards.
+        Dim con As New Connection
+        Assert.Equal(-1, con.ExecuteCommand("insert into tSpecialParameter (Para_Num, Para_Name, is_deleted) values (1, 'Volume', 0)"))
+        Dim rd = con.ExecuteReader("SELECT group_concat(Para_Name) FROM tSpecialParameter")
+        Assert.True(rd IsNot Nothing AndAlso rd.Read())
+        Assert.Equal("Flow,Line Pressure", rd.GetString(0))
+        rd.Close()
     End Sub
 
     <Fact>
