@@ -24,9 +24,8 @@ Public Class CTRL
                     ' Each pass adds one subitem before writing index j, so index j always exists
                     ' when it is written.
                     lsv_item.SubItems.Add(p_dt_source.Columns(j).ColumnName)
-                    ' The cell is converted to String. A DBNull cell makes the conversion throw,
-                    ' the Catch shows the message, and the list keeps only the rows added so far.
-                    lsv_item.SubItems(j).Text = p_dt_source.Rows(i)(j)
+                    ' The cell's own text is shown; a DBNull cell shows as empty.
+                    lsv_item.SubItems(j).Text = p_dt_source.Rows(i)(j).ToString
                 Next
                 p_lsv_destination.Items.Add(lsv_item)
             Next
@@ -46,7 +45,7 @@ Public Class CTRL
                 lsv_item = New ListViewItem()
                 For j = 0 To p_dv_source.Table.Columns.Count - 1
                     lsv_item.SubItems.Add(p_dv_source.Table.Columns(j).ColumnName)
-                    lsv_item.SubItems(j).Text = p_dv_source(i)(j)
+                    lsv_item.SubItems(j).Text = p_dv_source(i)(j).ToString
                 Next
                 p_lsv_destination.Items.Add(lsv_item)
             Next

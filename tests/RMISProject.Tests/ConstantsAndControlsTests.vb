@@ -77,6 +77,26 @@ Public Class ConstantsAndControlsTests
     End Sub
 
     <Fact>
+    Public Sub ListViewFromTableOrViewKeepsTheRowsAfterAnEmptyCell()
+        TestSupport.Reset()
+        Dim dt As New DataTable
+        dt.Columns.Add("Name")
+        dt.Columns.Add("Value", GetType(Double))
+        dt.Rows.Add("a", 1.5)
+        dt.Rows.Add("b", DBNull.Value)
+        dt.Rows.Add("c", 3)
+        Using list As New ListView
+            CommonLib.CTRL.GenerateListViewFromTable(dt, list)
+            Assert.Equal(3, list.Items.Count)
+            Assert.Equal("", list.Items(1).SubItems(1).Text)
+            CommonLib.CTRL.GenerateListViewFromView(New DataView(dt, "", "Name DESC", DataViewRowState.CurrentRows), list)
+            Assert.Equal(3, list.Items.Count)
+            Assert.Equal("a", list.Items(2).Text)
+        End Using
+        Assert.Empty(TestSupport.Messages)
+    End Sub
+
+    <Fact>
     Public Sub TwoDatabaseReportLogsSubreportTablesOnToTheirOwnDatabase()
         Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportClass
         cr.ReportDefinition.ReportObjects.Add(New CrystalDecisions.CrystalReports.Engine.SubreportObject With {
