@@ -860,9 +860,9 @@ Public Class CTRL
 
             ElseIf ctrl.Mask = "####" Then
 
-                ' Applies whatever Required, Enabled or visible say. Empty always fails, and only
-                ' the exact text "0" is refused as zero.
-                If Trim(ctrl.Text).Length = 0 Then
+                ' Empty fails only when the box is required and enabled (visible is not tested),
+                ' and only the exact text "0" is refused as zero.
+                If Trim(ctrl.Text).Length = 0 And ctrl.Required = True And ctrl.Enabled = True Then
                     er.SetError(ctrl, "")
                     er.SetError(ctrl, ctrl.ErrorMessage & " Field Is Required")
                     result = False

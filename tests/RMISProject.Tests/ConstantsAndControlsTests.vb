@@ -54,6 +54,15 @@ Public Class ConstantsAndControlsTests
             Assert.Equal("Phone Field Is Invalid", er.GetError(phone))
             phone.Text = "1234567890"
             Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+            ' A four-digit box left empty fails only when it is required and enabled.
+            Dim pin As New CommonLib.FlexMaskEditBox With {.Mask = "####", .MaxLength = 4, .ErrorMessage = "Pin"}
+            frm.Controls.Add(pin)
+            Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+            pin.Required = True
+            Assert.False(CommonLib.CTRL.checkall(frm, er, True))
+            pin.Enabled = False
+            Assert.True(CommonLib.CTRL.checkall(frm, er, True))
+            frm.Controls.Remove(pin)
             ' A date box: a valid date passes on a day-first machine too; a blank day is reported.
             Dim day As New CommonLib.FlexMaskEditBox With {.Mask = "##/##/####", .MaxLength = 8, .ErrorMessage = "Date"}
             frm.Controls.Remove(phone)
