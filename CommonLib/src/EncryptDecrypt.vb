@@ -351,14 +351,14 @@ Public Class STR
 End Class
 
 Public Class RUNNINGINSTANCELIB
-    Public Declare Function OpenIcon Lib "user32" (ByVal hwnd As Long) As Long
-    Public Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As Long) As Long
+    Public Declare Function OpenIcon Lib "user32" (ByVal hwnd As IntPtr) As Boolean
+    Public Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As IntPtr) As Boolean
 
     Public Shared Function CheckRunningInstance(ByVal StrEXEName As String) As Boolean
         Dim StrLockPath As String = Application.StartupPath & "\Instance.txt"
         Dim LockFile As System.IO.FileStream
         Dim Proc As Process()
-        Dim WndHandle As Long
+        Dim WndHandle As IntPtr
 
         Try
             System.Threading.Monitor.Enter(StrLockPath)
@@ -368,7 +368,7 @@ Public Class RUNNINGINSTANCELIB
 
                 If Proc.Length > 1 Then
                     For Each OtherProc As Process In Proc
-                        If OtherProc.Id <> Process.GetCurrentProcess().Id Then WndHandle = OtherProc.MainWindowHandle.ToInt32
+                        If OtherProc.Id <> Process.GetCurrentProcess().Id Then WndHandle = OtherProc.MainWindowHandle
                     Next
                     OpenIcon(WndHandle)
                     SetForegroundWindow(WndHandle)
