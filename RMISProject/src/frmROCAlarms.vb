@@ -547,10 +547,15 @@ Public Class frmROCAlarms
 
                     ' The DateTime arguments fix the record layout: sno+7 year, sno+6 month, sno+5
                     ' day, sno+4 hour, sno+3 minute and sno+2 second, with sno+8 the tag and sno+9
-                    ' the value.
-                    MDateTime = New DateTime(CInt(mss), CInt(m_MM), CInt(m_State), CInt(mhh), CInt(mhhm), CInt(mmm))
-                    LsvItem.SubItems.Add(CStr(MDateTime))
-                    row("DateTime") = MDateTime
+                    ' the value. A record whose fields give no date (month 13, day 0) is listed with
+                    ' an empty DateTime.
+                    Try
+                        MDateTime = New DateTime(CInt(mss), CInt(m_MM), CInt(m_State), CInt(mhh), CInt(mhhm), CInt(mmm))
+                        LsvItem.SubItems.Add(CStr(MDateTime))
+                        row("DateTime") = MDateTime
+                    Catch ex As ArgumentOutOfRangeException
+                        LsvItem.SubItems.Add("")
+                    End Try
                     LsvItem.SubItems.Add(para_val(sno + 8))
                     row("Tag") = para_val(sno + 8)
                     ' The first four characters of the binary string give the high nibble and the
@@ -564,13 +569,17 @@ Public Class frmROCAlarms
                     str_low_byte = obj.bin_to_int(str_low_byte)
                     product_code = para_val(sno + 1)
                     log_state = obj.bin_to_int(product_code)
-                    ' If no nibble row matches, rows(0) throws and the catch at the end of the
-                    ' method drops the remaining records of this block.
+                    ' A low nibble with no row in the nibble table leaves Set/Clear empty.
                     rows = NblDs.Tables(0).Select("abbrev='L' and alarmtype=" & CInt(str_low_byte) & "")
-                    LsvItem.SubItems.Add(rows(0)("description").ToString)
+                    If rows.Length > 0 Then
+                        LsvItem.SubItems.Add(rows(0)("description").ToString)
+                        row("Set/Clear") = rows(0)("description").ToString
+                    Else
+                        LsvItem.SubItems.Add("")
+                        row("Set/Clear") = ""
+                    End If
 
                     LsvItem.SubItems.Add(para_val(sno + 9))
-                    row("Set/Clear") = rows(0)("description").ToString
                     row("Value") = para_val(sno + 9)
                     Dim vals As New ArrayList
                     vals.Add("Highnibble")

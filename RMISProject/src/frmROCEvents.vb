@@ -769,9 +769,15 @@ aa:
                     All_Recd = True
                 Else
 
-                    dt = New DateTime(CInt(yt2500_year), CInt(strMonth), CInt(strDay), CInt(strHour), CInt(strMin), CInt(strSec))
-                    LsvItem.SubItems.Add(dt)
-                    drNew.Item("DateTime") = dt
+                    ' A record whose fields give no date (month 13, day 0) is listed with an empty
+                    ' DateTime.
+                    Try
+                        dt = New DateTime(CInt(yt2500_year), CInt(strMonth), CInt(strDay), CInt(strHour), CInt(strMin), CInt(strSec))
+                        LsvItem.SubItems.Add(dt)
+                        drNew.Item("DateTime") = dt
+                    Catch ex As ArgumentOutOfRangeException
+                        LsvItem.SubItems.Add("")
+                    End Try
 
                     'Datalog type
                     drTypeName = ptDs.Tables(0).Select("pointtype=" & ptId & "")
@@ -846,10 +852,15 @@ aa:
                             ' The second timestamp of a format 4 event always gets 20xx, whatever
                             ' the product.
                             yt2500_year = "20" + yt2500_year
-                            dt = New DateTime(CInt(yt2500_year), CInt(strMonth), CInt(strDay), CInt(strHour), CInt(strMin), CInt(strSec))
+                            Try
+                                dt = New DateTime(CInt(yt2500_year), CInt(strMonth), CInt(strDay), CInt(strHour), CInt(strMin), CInt(strSec))
 
-                            LsvItem.SubItems.Add(dt)
-                            drNew.Item("Description") = dt
+                                LsvItem.SubItems.Add(dt)
+                                drNew.Item("Description") = dt
+                            Catch ex As ArgumentOutOfRangeException
+                                LsvItem.SubItems.Add("")
+                                drNew.Item("Description") = ""
+                            End Try
 
 
                         ElseIf drFormat(0).Item("Format").ToString = "5" Then

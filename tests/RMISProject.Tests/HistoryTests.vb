@@ -109,11 +109,15 @@ Public Class HistoryTests
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "rocmain-long-logs.txt")
         IO.File.WriteAllLines(file, IO.File.ReadAllLines(TestSupport.StubFile("RocDevice", "fb107.txt")).Concat(
             Enumerable.Range(1, 9).SelectMany(Function(i) {"alarm|2024-06-0" & i & " 10:00:00|1|2|AI1 DP|" & i,
-                                                           "event|2024-06-0" & i & " 10:00:00|15|10|" & i & "|" & i + 1})))
+                                                           "event|2024-06-0" & i & " 10:00:00|15|10|" & i & "|" & i + 1})).Concat(
+            {"alarm|2024-06-10 10:00:00|2|2|AI1 DP|10"}))
         Using TestSupport.StartRoc(file)
             RocSessionTests.SearchNode()
+            ' The newest alarm's low nibble (2) has no Set/Clear text: it is listed without one, and
+            ' the rest of its block after it.
             Dim alarms As List(Of String) = Cells(CType(OpenPage("Alarms"), frmROCAlarms).lsvAlarms)
-            Assert.Equal(13, alarms.Distinct.Count)
+            Assert.Equal(14, alarms.Distinct.Count)
+            Assert.Equal(CDate("2024-06-10 10:00:00").ToString & "|AI1 DP||10|High Alarm", alarms(0))
             Assert.Equal(14, Cells(CType(OpenPage("Events"), frmROCEvents).lsvEvents).Distinct.Count)
             RocSessionTests.Disconnect()
         End Using
