@@ -43,7 +43,7 @@ Public Class frmROCAlarms
         Dim ascii_val, length As Integer
         Dim PtCount As Integer
         Dim no_of_log As Integer
-        Dim use_pointer, pointer_done As Boolean
+        Dim use_pointer, pointer_done, failed As Boolean
         Try
             All_Recd = False
             btnStop.Enabled = True
@@ -295,13 +295,16 @@ Public Class frmROCAlarms
             Prg1.Visible = False
             Exit Function
         Catch ex As Exception
-
+            common.SystemErrorLog(ex, Name, "loadAlarms", Now)
+            MsgBox(ex.Message)
+            failed = True
         End Try
         ' Reached after Exit Try or a caught exception; the buttons and progress bar are restored
-        ' here whichever way collection ends.
+        ' here whichever way collection ends, and a collection an exception ended is not reported
+        ' as collected.
         If stop_collect Then
             MsgBox("Stopped")
-        Else
+        ElseIf Not failed Then
             MsgBox("Collected")
         End If
         btnStop.Enabled = False
@@ -606,7 +609,8 @@ Public Class frmROCAlarms
             Application.DoEvents()
             no = no + no_of_log
         Catch ex As Exception
-
+            ' Rethrown so that loadAlarms logs it and does not report the collection as done.
+            Throw
         End Try
     End Function
 

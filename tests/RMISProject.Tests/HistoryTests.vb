@@ -90,10 +90,20 @@ Public Class HistoryTests
         TestSupport.Reset()
         Using TestSupport.StartRoc(TestSupport.StubFile("RocDevice", "fb107.txt"))
             RocSessionTests.SearchNode()
-            Dim alarms As List(Of String) = Cells(CType(OpenPage("Alarms"), frmROCAlarms).lsvAlarms)
+            Dim page As frmROCAlarms = CType(OpenPage("Alarms"), frmROCAlarms)
+            Dim alarms As List(Of String) = Cells(page.lsvAlarms)
             Assert.Equal(4, alarms.Count)
             Assert.Equal(CDate("2024-05-02 11:00:00").ToString & "|AI2 SP|Clear|350|Rate Alarm", alarms(0))
             Assert.Equal(CDate("2024-05-01 08:15:00").ToString & "|AI1 DP|Set|101.5|Lo Lo Alarm", alarms(3))
+
+            ' A database error during collection (the nibble table gone) is logged, not "Collected".
+            TestSupport.Scalar("ALTER TABLE tROCNibble RENAME TO tROCNibbleGone")
+            TestSupport.Messages.Clear()
+            page.btnCollect.PerformClick()
+            Assert.True(TestSupport.PumpUntil(Function() TestSupport.Messages.Count > 0, 60000))
+            Assert.DoesNotContain("Collected", TestSupport.Messages)
+            Assert.Equal(1, RocSessionTests.Rows("tSystemErrorLog", "form_name = 'frmROCAlarms' AND fun_name = 'loadAlarms'"))
+            TestSupport.Scalar("ALTER TABLE tROCNibbleGone RENAME TO tROCNibble")
 
             Dim events As List(Of String) = Cells(CType(OpenPage("Events"), frmROCEvents).lsvEvents)
             Assert.Equal(5, events.Count)
