@@ -173,6 +173,7 @@ Public Class frmROCArchiveType
                             If archive_type(ct2) = "" Then
 
                             Else
+                                ptName(ct2) = ""
                                 If findRows.Length > 0 Then
                                     ptName(ct2) = findRows(0)("abbrev").ToString
                                 End If
@@ -220,6 +221,7 @@ Public Class frmROCArchiveType
                             If archive_type(ct2) = "" Then
 
                             Else
+                                ptName(ct2) = ""
                                 If findRows.Length > 0 Then
                                     ptName(ct2) = findRows(0)("abbrev").ToString
                                 End If
@@ -273,15 +275,16 @@ Public Class frmROCArchiveType
                         If archive_type(ct2) = "" Then
 
                         Else
-                            ' Here ct2 and pt_No advance only when a definition row is found, but
-                            ' the item is listed either way; the extended loop below does the
-                            ' same.
+                            ' Every listed item takes the next slot, so list index i stays at slot
+                            ' i + 1; a point without a definition row gets an empty name. The
+                            ' extended loop below does the same.
+                            ptName(ct2) = ""
                             If findRows.Length > 0 Then
                                 ptName(ct2) = findRows(0)("abbrev").ToString
-                                pt_No(ct2) = srno - 1
-                                ct2 = ct2 + 1
-
                             End If
+                            pt_No(ct2) = srno - 1
+                            ct2 = ct2 + 1
+
                             chkLst.Items.Add(point)
                         End If
                         srno = srno + 1
@@ -354,12 +357,13 @@ Public Class frmROCArchiveType
                         If archive_type(ct2) = "" Then
 
                         Else
+                            ptName(ct2) = ""
                             If findRows.Length > 0 Then
                                 ptName(ct2) = findRows(0)("abbrev").ToString
-                                pt_No(ct2) = srno - 1
-                                ct2 = ct2 + 1
-
                             End If
+                            pt_No(ct2) = srno - 1
+                            ct2 = ct2 + 1
+
                             chkLst1.Items.Add(point)
                         End If
                         srno = srno + 1
