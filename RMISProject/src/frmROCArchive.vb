@@ -738,8 +738,9 @@ myass:
             TotRecords = (TotLog * PointsPerLog) + 3 - 1
 
             ' no keeps counting across chunks, so once the loop ends this chunk's rows are
-            ' StartingLog through no - 1.
+            ' StartingLog through no - 1. tmpLsvItem grows to hold them.
             StartingLog = CInt(no)
+            ReDim Preserve tmpLsvItem(StartingLog + TotLog)
             For Log = ROCTotPara - 1 To 3 Step -1
                 LsvItem = New CommonControls.ListViewItem()
                 LsvItem.SubItems.Add(no)
@@ -763,7 +764,7 @@ myass:
                 LsvItem.Font = New System.Drawing.Font("Verdana", 9, System.Drawing.FontStyle.Regular)
 
                 ' Rows are held by their running number and added to the grid only after the whole
-                ' chunk is built. tmpLsvItem holds indexes 0 to 1000.
+                ' chunk is built.
                 tmpLsvItem(CInt(no)) = LsvItem
                 no = no + 1
                 System.Windows.Forms.Application.DoEvents()

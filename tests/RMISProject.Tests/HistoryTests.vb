@@ -223,17 +223,19 @@ Public Class HistoryTests
         ' An extended history point is listed with its own archive type. With the daily pointer at
         ' 3 the daily archive is read in two passes, each row with one value per point. A point
         ' whose logged parameter (3,0,99) has no definition keeps its own column, with no name.
+        ' All 1020 extended records (the pointer read as two bytes, as a unit sends it) are listed.
         ' Stop, pressed as a minutely or min/max collection begins, stops it.
         TestSupport.Reset()
         DefineLoggedPoints()
+        TestSupport.Scalar("UPDATE tROCOpcodePara SET length = 2, datatype = 'INT16' WHERE opcode = 120 AND parameter_no = 3")
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "rocmain-daily-pointer.txt")
         IO.File.WriteAllLines(file, IO.File.ReadAllLines(TestSupport.StubFile("RocDevice", "fb107.txt")).Concat(
             {"op|120|6|3", "param|15|0|7|1", "param|86|0|2|Ext Flow", "param|86|0|3|5,0,17", "param|86|0|4|129", "param|86|0|5|12",
-             "param|8|0|1|3,0,99"}))
+             "param|8|0|1|3,0,99", "op|120|3|1020"}))
         Using TestSupport.StartRoc(file)
             RocSessionTests.SearchNode()
             Dim labels As New List(Of String), cells As New List(Of Integer), ends As New List(Of String)
-            Dim daily As New List(Of String)
+            Dim daily As New List(Of String), extended As Integer
             WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
                 Sub(f)
                     labels.AddRange(f.chkLst1.Items.Cast(Of Object).Select(Function(o) o.ToString))
@@ -245,6 +247,15 @@ Public Class HistoryTests
                             cells.AddRange(a.lsvArchive.Items.Cast(Of ListViewItem).Select(Function(item) item.SubItems.Count))
                             daily.Add(a.lsvArchive.Columns(3).Text)
                             daily.AddRange(HistoryTests.Cells(a.lsvArchive))
+                            a.Close()
+                        End Sub)
+                    f.btnOk.PerformClick()
+                    f.RExtended.Checked = True
+                    f.btnSelect.PerformClick()
+                    TestSupport.Messages.Clear()
+                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
+                        Sub(a)
+                            extended = a.lsvArchive.Items.Count
                             a.Close()
                         End Sub)
                     f.btnOk.PerformClick()
@@ -267,6 +278,7 @@ Public Class HistoryTests
             Assert.Equal({6}, cells.Distinct)
             Assert.Equal("AI1 DP     Avg", daily(0))
             Assert.Contains(CStr(#5/1/2024#) & "|45.4|351.3|29050", daily)
+            Assert.Equal(1020, extended)
             Assert.Equal({"Stopped", "Stopped"}, ends)
             RocSessionTests.Disconnect()
         End Using
