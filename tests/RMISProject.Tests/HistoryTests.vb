@@ -33,6 +33,19 @@ Public Class HistoryTests
         tmr.Start()
     End Sub
 
+    ''' <summary>In the archive type dialog, reads one kind of archive: once its page says "Collected", hands the page to read and closes it.</summary>
+    Private Shared Sub CollectArchive(ByVal f As frmROCArchiveType, ByVal kind As RadioButton, ByVal read As Action(Of frmROCArchive))
+        kind.Checked = True
+        f.btnSelect.PerformClick()
+        TestSupport.Messages.Clear()
+        WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
+            Sub(a)
+                read(a)
+                a.Close()
+            End Sub)
+        f.btnOk.PerformClick()
+    End Sub
+
     ''' <summary>A saved FloBoss node on COM2.</summary>
     Private Shared Sub SaveNode()
         Dim node As New tNode With {.node_name = "Station A", .protocol = "ROC", .fk_make_id = 2, .fk_product_id = 10,
@@ -165,15 +178,7 @@ Public Class HistoryTests
             WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
                 Sub(f)
                     For Each kind As RadioButton In {f.RHourly, f.RDaily}
-                        kind.Checked = True
-                        f.btnSelect.PerformClick()
-                        TestSupport.Messages.Clear()
-                        WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
-                            Sub(a)
-                                columns.AddRange(a.lsvArchive.Columns.Cast(Of ColumnHeader).Skip(3).Select(Function(c) c.Text))
-                                a.Close()
-                            End Sub)
-                        f.btnOk.PerformClick()
+                        CollectArchive(f, kind, Sub(a) columns.AddRange(a.lsvArchive.Columns.Cast(Of ColumnHeader).Skip(3).Select(Function(c) c.Text)))
                     Next
                     f.Close()
                 End Sub)
@@ -239,26 +244,13 @@ Public Class HistoryTests
             WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
                 Sub(f)
                     labels.AddRange(f.chkLst1.Items.Cast(Of Object).Select(Function(o) o.ToString))
-                    f.RDaily.Checked = True
-                    f.btnSelect.PerformClick()
-                    TestSupport.Messages.Clear()
-                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
+                    CollectArchive(f, f.RDaily,
                         Sub(a)
                             cells.AddRange(a.lsvArchive.Items.Cast(Of ListViewItem).Select(Function(item) item.SubItems.Count))
                             daily.Add(a.lsvArchive.Columns(3).Text)
                             daily.AddRange(HistoryTests.Cells(a.lsvArchive))
-                            a.Close()
                         End Sub)
-                    f.btnOk.PerformClick()
-                    f.RExtended.Checked = True
-                    f.btnSelect.PerformClick()
-                    TestSupport.Messages.Clear()
-                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
-                        Sub(a)
-                            extended = a.lsvArchive.Items.Count
-                            a.Close()
-                        End Sub)
-                    f.btnOk.PerformClick()
+                    CollectArchive(f, f.RExtended, Sub(a) extended = a.lsvArchive.Items.Count)
                     For Each kind As RadioButton In {f.RMinute, f.RMinMax}
                         kind.Checked = True
                         TestSupport.Messages.Clear()
@@ -292,15 +284,7 @@ Public Class HistoryTests
             Dim rows As Integer
             WhenShown(Of frmROCArchiveType)(Function(f) ROCCommon.IsArchive,
                 Sub(f)
-                    f.RDaily.Checked = True
-                    f.btnSelect.PerformClick()
-                    TestSupport.Messages.Clear()
-                    WhenShown(Of frmROCArchive)(Function(a) TestSupport.Messages.Contains("Collected"),
-                        Sub(a)
-                            rows = a.lsvArchive.Items.Count
-                            a.Close()
-                        End Sub)
-                    f.btnOk.PerformClick()
+                    CollectArchive(f, f.RDaily, Sub(a) rows = a.lsvArchive.Items.Count)
                     f.Close()
                 End Sub)
             Forms.frmmain.trvNode.SelectedNode = RocSessionTests.TreeNode("History", "Archive")
